@@ -1,0 +1,57 @@
+Partial Class FormOptions
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TrackBarContrast As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownContrast As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel9 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RadioButtonParam0 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonParam6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonParam5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonParam4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonParam2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarRGBr As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownRGBr As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TableLayoutPanel12 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonGETpic As System.Windows.Forms.Button
+    Friend WithEvents ButtonDUPpic As System.Windows.Forms.Button
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel11 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarRGBb As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownRGBb As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel10 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarRGBg As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownRGBg As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel15 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonSimul03 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSimul06 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSimul02 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSimul04 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSimul01 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSimul05 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSimul00 As System.Windows.Forms.RadioButton
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel16 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarGAMMA As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownGAMMA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarSATURATION As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownSATURATION As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBoxGammaPLUS As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonInitALL As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel17 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonResetPic As System.Windows.Forms.Button
+    Friend WithEvents ButtonResetRGB As System.Windows.Forms.Button
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel18 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarSIKII As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownSIKII As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButtonSimul10 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel19 As System.Windows.Forms.TableLayoutPanel
+End Class

@@ -1,0 +1,57 @@
+Partial Class FormOptions
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonBW6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonBW9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonBW3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonBW2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonBW1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonBW0 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents ButtonCopy As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxZoomUP As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonParam7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonParam1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonReverseGAMMA As System.Windows.Forms.Button
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownXB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownXG As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownXR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButtonParam8 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBoxGammaMINUS As System.Windows.Forms.CheckBox
+    Friend WithEvents RadioButtonBW8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonBW7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonParam3 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelInfo As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonBW5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonBW4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel21 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarCount As System.Windows.Forms.TrackBar
+    Friend WithEvents TableLayoutPanel20 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarInterval As System.Windows.Forms.TrackBar
+    Friend WithEvents ButtonGETfile As System.Windows.Forms.Button
+    Friend WithEvents ButtonResetRGBplus As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel22 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarRGBplusB As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownRGBplusB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TableLayoutPanel23 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarRGBplusG As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownRGBplusG As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TableLayoutPanel24 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarRGBplusR As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDownRGBplusR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonSimul07 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel27 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarXB As System.Windows.Forms.TrackBar
+    Friend WithEvents TableLayoutPanel26 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarXG As System.Windows.Forms.TrackBar
+    Friend WithEvents TableLayoutPanel25 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBarXR As System.Windows.Forms.TrackBar
+    Friend WithEvents CheckBoxOptionHINT As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rbExample3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbExample2 As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelEXPbase As System.Windows.Forms.Panel
+    Friend WithEvents PanelFonts As System.Windows.Forms.Panel
+    Friend WithEvents PanelFonts2 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridViewEx2 As dNetFontViewer.DataGridViewEx
+    Friend WithEvents PanelFonts1 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridViewEx1 As dNetFontViewer.DataGridViewEx
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents DataGridViewEx5 As dNetFontViewer.DataGridViewEx
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridViewEx3 As dNetFontViewer.DataGridViewEx
+    Friend WithEvents DataGridViewEx4 As dNetFontViewer.DataGridViewEx
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents rbEXP33 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbEXP34 As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelEXP5 As System.Windows.Forms.Panel
+    Friend WithEvents PanelExample1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelEx16 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx15 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx12 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx14 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx13 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx11 As System.Windows.Forms.Label
+    Friend WithEvents PanelExample4 As System.Windows.Forms.Panel
+    Friend WithEvents LabelEx4x As System.Windows.Forms.Label
+    Friend WithEvents LabelEx41 As System.Windows.Forms.Label
+    Friend WithEvents PanelExample2 As System.Windows.Forms.Panel
+    Friend WithEvents LabelPointA As System.Windows.Forms.Label
+    Friend WithEvents LabelEx2A As System.Windows.Forms.Label
+    Friend WithEvents LabelPoint9 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx29 As System.Windows.Forms.Label
+    Friend WithEvents LabelPoint1 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx28 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx22 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx23 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx27 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx26 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx25 As System.Windows.Forms.Label
+    Friend WithEvents LabelEx24 As System.Windows.Forms.Label
+    Friend WithEvents LabelPoint8 As System.Windows.Forms.Label
+    Friend WithEvents LabelPoint7 As System.Windows.Forms.Label
+    Friend WithEvents LabelPoint6 As System.Windows.Forms.Label
+End Class

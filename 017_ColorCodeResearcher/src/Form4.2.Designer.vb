@@ -1,0 +1,51 @@
+Partial Class Form4
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ListBox4 As System.Windows.Forms.ListBox
+    Friend WithEvents DataGridView4 As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonDeleteLastColumn As System.Windows.Forms.Button
+    Friend WithEvents ButtonDeleteLastRow As System.Windows.Forms.Button
+    Friend WithEvents ButtonAddColumn As System.Windows.Forms.Button
+    Friend WithEvents ButtonAddRow As System.Windows.Forms.Button
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItemCopyBitMap As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopyRGB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopy_R As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopy_G As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopy_B As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopyHexSharp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItemCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopyHexOnly As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopyKnown As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopyKnown2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopyHexOnly2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemAddCollection As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckBoxWAKU As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonCopyLastColumn As System.Windows.Forms.Button
+    Friend WithEvents ButtonCopyLastRow As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CheckBoxEditMode As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonCopyAllRows As System.Windows.Forms.Button
+    Friend WithEvents ButtonCopyAllColumns As System.Windows.Forms.Button
+    Friend WithEvents ButtonInitCollections As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxCurrentCell As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonReadFile As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItemCellValue As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItemInsert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemInsertCellRight As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemInsertCellDown As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemInsertColumn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemInsertRow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemDeleteCellLeft As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemDeleteCellUp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemDeleteColumn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemDeleteRow As System.Windows.Forms.ToolStripMenuItem
+End Class

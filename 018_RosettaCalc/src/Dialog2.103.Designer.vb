@@ -1,0 +1,51 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonOldArabians As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel252 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonOldPercian As System.Windows.Forms.Button
+    Friend WithEvents BAopc As System.Windows.Forms.Button
+    Friend WithEvents CAopc As System.Windows.Forms.CheckBox
+    Friend WithEvents BTNopc As System.Windows.Forms.Button
+    Friend WithEvents BFopc As System.Windows.Forms.Button
+    Friend WithEvents LBopc As System.Windows.Forms.Label
+    Friend WithEvents CBopc As System.Windows.Forms.CheckBox
+    Friend WithEvents RBopc As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel255 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBep00 As System.Windows.Forms.RadioButton
+    Friend WithEvents BAgla As System.Windows.Forms.Button
+    Friend WithEvents CAgla As System.Windows.Forms.CheckBox
+    Friend WithEvents BTNgla As System.Windows.Forms.Button
+    Friend WithEvents BFgla As System.Windows.Forms.Button
+    Friend WithEvents LBgla As System.Windows.Forms.Label
+    Friend WithEvents CBgla As System.Windows.Forms.CheckBox
+    Friend WithEvents RBgla As System.Windows.Forms.RadioButton
+    Friend WithEvents BAoab As System.Windows.Forms.Button
+    Friend WithEvents CAoab As System.Windows.Forms.CheckBox
+    Friend WithEvents BTNoab As System.Windows.Forms.Button
+    Friend WithEvents BFoab As System.Windows.Forms.Button
+    Friend WithEvents LBoab As System.Windows.Forms.Label
+    Friend WithEvents CBoab As System.Windows.Forms.CheckBox
+    Friend WithEvents RBoab As System.Windows.Forms.RadioButton
+    Friend WithEvents BAkpd As System.Windows.Forms.Button
+    Friend WithEvents CAkpd As System.Windows.Forms.CheckBox
+    Friend WithEvents BTNkpd As System.Windows.Forms.Button
+    Friend WithEvents BFkpd As System.Windows.Forms.Button
+    Friend WithEvents LBkpd As System.Windows.Forms.Label
+    Friend WithEvents CBkpd As System.Windows.Forms.CheckBox
+    Friend WithEvents RBkpd As System.Windows.Forms.RadioButton
+    Friend WithEvents BAeg2 As System.Windows.Forms.Button
+    Friend WithEvents CAeg2 As System.Windows.Forms.CheckBox
+    Friend WithEvents BFeg2 As System.Windows.Forms.Button
+    Friend WithEvents LBeg2 As System.Windows.Forms.Label
+    Friend WithEvents CBeg2 As System.Windows.Forms.CheckBox
+    Friend WithEvents RBeg2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBeg11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBeg10 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel257 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonCopticEpact As System.Windows.Forms.Button
+    Friend WithEvents BTNcpE As System.Windows.Forms.Button
+    Friend WithEvents LabelHieroglyphs0 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel258 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBhg42 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BFphm As System.Windows.Forms.Button
+    Friend WithEvents LBphm As System.Windows.Forms.Label
+    Friend WithEvents CBphm As System.Windows.Forms.CheckBox
+    Friend WithEvents RBphm As System.Windows.Forms.RadioButton
+    Friend WithEvents BAwct As System.Windows.Forms.Button
+    Friend WithEvents CAwct As System.Windows.Forms.CheckBox
+    Friend WithEvents BFwct As System.Windows.Forms.Button
+    Friend WithEvents LBwct As System.Windows.Forms.Label
+    Friend WithEvents CBwct As System.Windows.Forms.CheckBox
+    Friend WithEvents BTNwct As System.Windows.Forms.Button
+    Friend WithEvents RBwct As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel301 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel291 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel282 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel300 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel290 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel299 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel289 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel298 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel288 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel287 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel297 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel296 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel286 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel295 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel285 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel294 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel284 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel293 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel273 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel259 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel292 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ComboEnglish1a As System.Windows.Forms.ComboBox
+    Friend WithEvents TableLayoutPanel241 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ComboEnglish2a As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelEnglish2 As System.Windows.Forms.Label
+    Friend WithEvents LabelEnglish1 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel303 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel302 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel305 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel304 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ComboEnglish2b As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboEnglish1b As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboEnglish2c As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboEnglish1c As System.Windows.Forms.ComboBox
+    Friend WithEvents RBep02 As System.Windows.Forms.RadioButton
+    Friend WithEvents LBkt0 As System.Windows.Forms.Label
+    Friend WithEvents BtnKatapayaReset As System.Windows.Forms.Button
+    Friend WithEvents LBkt9 As System.Windows.Forms.Label
+    Friend WithEvents LBkt8 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelKNJsmpI As System.Windows.Forms.Label
+    Friend WithEvents LabelKNJsmpJ As System.Windows.Forms.Label
+    Friend WithEvents RBkSJ As System.Windows.Forms.RadioButton
+    Friend WithEvents RBkSI As System.Windows.Forms.RadioButton
+    Friend WithEvents LBxL259 As System.Windows.Forms.Label
+    Friend WithEvents LBxL258 As System.Windows.Forms.Label
+    Friend WithEvents LBxL257 As System.Windows.Forms.Label
+    Friend WithEvents LBxL256 As System.Windows.Forms.Label
+    Friend WithEvents LBxL255 As System.Windows.Forms.Label
+    Friend WithEvents LBxL254 As System.Windows.Forms.Label
+    Friend WithEvents LBxL253 As System.Windows.Forms.Label
+    Friend WithEvents LBxL252 As System.Windows.Forms.Label
+    Friend WithEvents LBxL251 As System.Windows.Forms.Label
+    Friend WithEvents LBxL250 As System.Windows.Forms.Label
+    Friend WithEvents RBxL25 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel54 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel55 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents CBkc3 As System.Windows.Forms.CheckBox
+    Friend WithEvents TableLayoutPanel59 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LBkc2 As System.Windows.Forms.Label
+    Friend WithEvents LBkc3 As System.Windows.Forms.Label
+    Friend WithEvents CBkc2 As System.Windows.Forms.CheckBox
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents RBkn6_D As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel63 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBknK_C As System.Windows.Forms.RadioButton
+    Friend WithEvents RBknK_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel62 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBknJ_C As System.Windows.Forms.RadioButton
+    Friend WithEvents RBknJ_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label737 As System.Windows.Forms.Label
+    Friend WithEvents Label736 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel60 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBknH_C As System.Windows.Forms.RadioButton
+    Friend WithEvents RBknH_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel50 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBknG_C As System.Windows.Forms.RadioButton
+    Friend WithEvents RBknG_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label732 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents RBknI_C As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel61 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents RBknD_A As System.Windows.Forms.RadioButton
+    Friend WithEvents RBknC_A As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,50 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CBabj As System.Windows.Forms.CheckBox
+    Friend WithEvents CBheb As System.Windows.Forms.CheckBox
+    Friend WithEvents CBgrI As System.Windows.Forms.CheckBox
+    Friend WithEvents CBgrA As System.Windows.Forms.CheckBox
+    Friend WithEvents RBheb As System.Windows.Forms.RadioButton
+    Friend WithEvents RBgez As System.Windows.Forms.RadioButton
+    Friend WithEvents RBcyr As System.Windows.Forms.RadioButton
+    Friend WithEvents RBarm As System.Windows.Forms.RadioButton
+    Friend WithEvents RBgrg As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel33 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel40 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents BTNrom As System.Windows.Forms.Button
+    Friend WithEvents BTNheb As System.Windows.Forms.Button
+    Friend WithEvents BTNgre As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel41 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel68 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBg31 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBg30 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelGreekIonian2 As System.Windows.Forms.Label
+    Friend WithEvents LabelGreekIonian4 As System.Windows.Forms.Label
+    Friend WithEvents LabelGreekIonian3 As System.Windows.Forms.Label
+    Friend WithEvents LabelGreekIonian As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel48 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBg13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBg11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBg12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBg10 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel49 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBg21 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBg20 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel42 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelGreekAttic As System.Windows.Forms.Label
+    Friend WithEvents LabelHebrew2 As System.Windows.Forms.Label
+    Friend WithEvents LabelHebrew1 As System.Windows.Forms.Label
+    Friend WithEvents BTNabj As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel95 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelAbjad4 As System.Windows.Forms.Label
+    Friend WithEvents LabelAbjad2 As System.Windows.Forms.Label
+    Friend WithEvents LabelAbjad3 As System.Windows.Forms.Label
+    Friend WithEvents RBknR_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents BTNgrg As System.Windows.Forms.Button
+    Friend WithEvents LBgrg As System.Windows.Forms.Label
+    Friend WithEvents CBgrg As System.Windows.Forms.CheckBox
+    Friend WithEvents BTNarm As System.Windows.Forms.Button
+    Friend WithEvents CAegy As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonMinusReset As Button
+    Friend WithEvents ButtonUserDic As Button
+    Friend WithEvents ButtonHyoujiKirikae As Button
+    Friend WithEvents ButtonKihonSettei As Button
+    Friend WithEvents TableLayoutPanelImitateFlame As TableLayoutPanel
+    Friend WithEvents RBs1 As RadioButton
+    Friend WithEvents RBs0 As RadioButton
+    Friend WithEvents Label97 As Label
+    Friend WithEvents TableLayoutPanel135 As TableLayoutPanel
+    Friend WithEvents RBc7 As RadioButton
+    Friend WithEvents RBc3 As RadioButton
+    Friend WithEvents Label112 As Label
+    Friend WithEvents RBc0 As RadioButton
+    Friend WithEvents RBc2 As RadioButton
+    Friend WithEvents RBc1 As RadioButton
+    Friend WithEvents RBc4 As RadioButton
+    Friend WithEvents RBc5 As RadioButton
+    Friend WithEvents RBc6 As RadioButton
+    Friend WithEvents RBc9 As RadioButton
+    Friend WithEvents RBc8 As RadioButton
+    Friend WithEvents RBcB As RadioButton
+    Friend WithEvents RBcA As RadioButton
+    Friend WithEvents LabelAdd As Label
+    Friend WithEvents Button_Meisuu As Button
+    Friend WithEvents BAary As Button
+    Friend WithEvents CAary As CheckBox
+    Friend WithEvents RBary As RadioButton
+    Friend WithEvents BAaeg As Button
+    Friend WithEvents CAaeg As CheckBox
+    Friend WithEvents RBaeg As RadioButton
+    Friend WithEvents BAmk1 As Button
+    Friend WithEvents BAmk0 As Button
+    Friend WithEvents BAdra As Button
+    Friend WithEvents CAmk1 As CheckBox
+    Friend WithEvents CAmk0 As CheckBox
+    Friend WithEvents CAdra As CheckBox
+    Friend WithEvents RBmk1 As RadioButton
+    Friend WithEvents RBmk0 As RadioButton
+    Friend WithEvents RBdra As RadioButton
+    Friend WithEvents BTNbodh2 As Button
+    Friend WithEvents TabPage6 As TabPage
+    Friend WithEvents TableLayoutPanel116 As TableLayoutPanel
+    Friend WithEvents TbkCmpl As TrackBar
+    Friend WithEvents LbsHexa As Label
+    Friend WithEvents LbsOcta As Label
+End Class

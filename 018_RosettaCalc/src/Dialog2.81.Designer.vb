@@ -1,0 +1,49 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LBn100 As System.Windows.Forms.Label
+    Friend WithEvents CBn100 As System.Windows.Forms.CheckBox
+    Friend WithEvents LbsDeci As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel172 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents rbdDeci06 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci00 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci14 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci11 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci12 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci13 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci07 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci08 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci09 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci03 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci01 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci02 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci05 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbdDeci04 As System.Windows.Forms.RadioButton
+    Friend WithEvents LBkcR As System.Windows.Forms.Label
+    Friend WithEvents LBkcQ As System.Windows.Forms.Label
+    Friend WithEvents CBkcR As System.Windows.Forms.CheckBox
+    Friend WithEvents CBkcQ As System.Windows.Forms.CheckBox
+    Friend WithEvents CBkcU As System.Windows.Forms.CheckBox
+    Friend WithEvents LBkcU As System.Windows.Forms.Label
+    Friend WithEvents CBkcT As System.Windows.Forms.CheckBox
+    Friend WithEvents CBkcS As System.Windows.Forms.CheckBox
+    Friend WithEvents LBkcT As System.Windows.Forms.Label
+    Friend WithEvents LBkcS As System.Windows.Forms.Label
+    Friend WithEvents RBky2 As System.Windows.Forms.RadioButton
+    Friend WithEvents LBkcV As System.Windows.Forms.Label
+    Friend WithEvents CBkcV As System.Windows.Forms.CheckBox
+    Friend WithEvents LBkcY As System.Windows.Forms.Label
+    Friend WithEvents CBkcY As System.Windows.Forms.CheckBox
+    Friend WithEvents LBkcW As System.Windows.Forms.Label
+    Friend WithEvents CBkcW As System.Windows.Forms.CheckBox
+    Friend WithEvents LBkcZ As System.Windows.Forms.Label
+    Friend WithEvents CBkcZ As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelKNJsmp9 As System.Windows.Forms.Label
+    Friend WithEvents RBkS9 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelKNJsmp8 As System.Windows.Forms.Label
+    Friend WithEvents RBkS8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBkS4 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelKNJsmp4 As System.Windows.Forms.Label
+    Friend WithEvents LabelKNJsmpF As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,49 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RBkSF As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelKNJsmpE As System.Windows.Forms.Label
+    Friend WithEvents RBkSE As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelKNJsmp7 As System.Windows.Forms.Label
+    Friend WithEvents RBkS7 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelKNJsmpD As System.Windows.Forms.Label
+    Friend WithEvents RBkSD As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel146 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBdcX As System.Windows.Forms.RadioButton
+    Friend WithEvents RBdc1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanelImitateBase As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel67 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel_UDtax As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LblUDtax2 As System.Windows.Forms.Label
+    Friend WithEvents LblUDtax As System.Windows.Forms.Label
+    Friend WithEvents NumUDtax As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TableLayoutPanel31 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents LblUDdecimal2 As System.Windows.Forms.Label
+    Friend WithEvents LblUDdecimal As System.Windows.Forms.Label
+    Friend WithEvents NumUDdecimal As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBoxMaxDecimal As System.Windows.Forms.ComboBox
+    Friend WithEvents RBcX As System.Windows.Forms.RadioButton
+    Friend WithEvents LBkcZ0 As System.Windows.Forms.Label
+    Friend WithEvents CBkcZ0 As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel154 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel155 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonRadix As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel156 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel157 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelRadix01 As System.Windows.Forms.Label
+    Friend WithEvents rbkRdix1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbkRdix0 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel158 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TbkRdix As System.Windows.Forms.TrackBar
+    Friend WithEvents LbkRdix As System.Windows.Forms.Label
+    Friend WithEvents LbsRdix As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel159 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelRadix02 As System.Windows.Forms.Label
+    Friend WithEvents rbiRdix0 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbiRdix1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel_IntRdix As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LBLUpDnRdix As System.Windows.Forms.Label
+End Class

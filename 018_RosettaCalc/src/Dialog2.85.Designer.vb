@@ -1,0 +1,53 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BAcun As System.Windows.Forms.Button
+    Friend WithEvents BAhie As System.Windows.Forms.Button
+    Friend WithEvents BAbri As System.Windows.Forms.Button
+    Friend WithEvents BAabj As System.Windows.Forms.Button
+    Friend WithEvents CAlev As System.Windows.Forms.CheckBox
+    Friend WithEvents CAcun As System.Windows.Forms.CheckBox
+    Friend WithEvents RBlev As System.Windows.Forms.RadioButton
+    Friend WithEvents RBcun As System.Windows.Forms.RadioButton
+    Friend WithEvents CAhie As System.Windows.Forms.CheckBox
+    Friend WithEvents RBhie As System.Windows.Forms.RadioButton
+    Friend WithEvents CAbri As System.Windows.Forms.CheckBox
+    Friend WithEvents RBbri As System.Windows.Forms.RadioButton
+    Friend WithEvents CAabj As System.Windows.Forms.CheckBox
+    Friend WithEvents RBabj As System.Windows.Forms.RadioButton
+    Friend WithEvents LBkcZ1 As System.Windows.Forms.Label
+    Friend WithEvents CBkcZ1 As System.Windows.Forms.CheckBox
+    Friend WithEvents RBgI2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBgI3 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel177 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBg50 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBg51 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBgI4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel179 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel180 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel181 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel182 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBc00 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBc01 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelCyrillic1 As System.Windows.Forms.Label
+    Friend WithEvents LabelKNJsmpK As System.Windows.Forms.Label
+    Friend WithEvents RBkSK As System.Windows.Forms.RadioButton
+    Friend WithEvents LBkcZ3 As System.Windows.Forms.Label
+    Friend WithEvents LBkcZ2 As System.Windows.Forms.Label
+    Friend WithEvents CBkcZ3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CBkcZ2 As System.Windows.Forms.CheckBox
+    Friend WithEvents TableLayoutPanel187 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBc72 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBc71 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBc70 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelCyrillic3 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel184 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBc10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBc11 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelCyrillic2 As System.Windows.Forms.Label
+    Friend WithEvents RBc80 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBc81 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelCyrillic4 As System.Windows.Forms.Label
+    Friend WithEvents RBkn6_E As System.Windows.Forms.RadioButton
+    Friend WithEvents RBkn8_D As System.Windows.Forms.RadioButton
+End Class

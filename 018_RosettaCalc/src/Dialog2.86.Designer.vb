@@ -1,0 +1,49 @@
+Partial Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RBknA_D As System.Windows.Forms.RadioButton
+    Friend WithEvents LBkcZ4 As System.Windows.Forms.Label
+    Friend WithEvents CBkcZ4 As System.Windows.Forms.CheckBox
+    Friend WithEvents LBkcZ6 As System.Windows.Forms.Label
+    Friend WithEvents LBkcZ5 As System.Windows.Forms.Label
+    Friend WithEvents CBkcZ6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CBkcZ5 As System.Windows.Forms.CheckBox
+    Friend WithEvents TableLayoutPanel190 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelKNJsmpO As System.Windows.Forms.Label
+    Friend WithEvents RBkSO As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelKNJsmpP As System.Windows.Forms.Label
+    Friend WithEvents RBkSP As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelKNJsmpQ As System.Windows.Forms.Label
+    Friend WithEvents RBkSQ As System.Windows.Forms.RadioButton
+    Friend WithEvents LBkcZZ As System.Windows.Forms.Label
+    Friend WithEvents CBkcZZ As System.Windows.Forms.CheckBox
+    Friend WithEvents RBknK_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBknI_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel183 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel185 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBcp00 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBcp01 As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonCoptic As System.Windows.Forms.Button
+    Friend WithEvents LabelCopticC2 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel192 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel193 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBgz2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBgz0 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBgz1 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelGeez1 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel186 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBcp10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBcp11 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelCopticC1 As System.Windows.Forms.Label
+    Friend WithEvents RBcp02 As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel188 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents RBam00 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelArmenian1 As System.Windows.Forms.Label
+    Friend WithEvents BAmk3 As System.Windows.Forms.Button
+    Friend WithEvents CAmk3 As System.Windows.Forms.CheckBox
+    Friend WithEvents RBmk3 As System.Windows.Forms.RadioButton
+    Friend WithEvents BTNcpt As System.Windows.Forms.Button
+    Friend WithEvents LBcpt As System.Windows.Forms.Label
+    Friend WithEvents CBcpt As System.Windows.Forms.CheckBox
+    Friend WithEvents RBcp03 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,53 @@
+Partial Class DialogKeyTop
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItemCut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel_dentakuKeys As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ExButtonL_7seven As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_4four As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_1one As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_0zero As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_8eight As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_5five As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_2two As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_period As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_9nine As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_6six As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_3three As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_equal As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_plus As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_minus As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_kakeru As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonL_waru As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonS_Mminus As RosettaCalc.ExButtonS
+    Friend WithEvents ExButtonS_Mplus As RosettaCalc.ExButtonS
+    Friend WithEvents ExButtonSS_plusminus As RosettaCalc.ExButtonSS
+    Friend WithEvents ExButtonL_C As RosettaCalc.ExButtonL
+    Friend WithEvents ExButtonSS_MRC As RosettaCalc.ExButtonSS
+    Friend WithEvents TableLayoutPanel38 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonSyoGengo2 As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel37 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LBxx389 As System.Windows.Forms.Label
+    Friend WithEvents LBxx388 As System.Windows.Forms.Label
+    Friend WithEvents LBxx387 As System.Windows.Forms.Label
+    Friend WithEvents LBxx386 As System.Windows.Forms.Label
+    Friend WithEvents LBxx385 As System.Windows.Forms.Label
+    Friend WithEvents LBxx384 As System.Windows.Forms.Label
+    Friend WithEvents LBxx383 As System.Windows.Forms.Label
+    Friend WithEvents LBxx382 As System.Windows.Forms.Label
+    Friend WithEvents LBxx381 As System.Windows.Forms.Label
+    Friend WithEvents LBxx380 As System.Windows.Forms.Label
+    Friend WithEvents RBxx38 As System.Windows.Forms.RadioButton
+    Friend WithEvents LBxx379 As System.Windows.Forms.Label
+    Friend WithEvents LBxx378 As System.Windows.Forms.Label
+    Friend WithEvents LBxx377 As System.Windows.Forms.Label
+    Friend WithEvents LBxx376 As System.Windows.Forms.Label
+    Friend WithEvents LBxx375 As System.Windows.Forms.Label
+End Class

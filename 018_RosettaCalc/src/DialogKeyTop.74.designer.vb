@@ -1,0 +1,53 @@
+Partial Class DialogKeyTop
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LBxy078 As System.Windows.Forms.Label
+    Friend WithEvents LBxy077 As System.Windows.Forms.Label
+    Friend WithEvents LBxy076 As System.Windows.Forms.Label
+    Friend WithEvents LBxy075 As System.Windows.Forms.Label
+    Friend WithEvents LBxy074 As System.Windows.Forms.Label
+    Friend WithEvents LBxy073 As System.Windows.Forms.Label
+    Friend WithEvents LBxy072 As System.Windows.Forms.Label
+    Friend WithEvents LBxy071 As System.Windows.Forms.Label
+    Friend WithEvents LBxy070 As System.Windows.Forms.Label
+    Friend WithEvents LBxy089 As System.Windows.Forms.Label
+    Friend WithEvents LBxy088 As System.Windows.Forms.Label
+    Friend WithEvents LBxy087 As System.Windows.Forms.Label
+    Friend WithEvents LBxy086 As System.Windows.Forms.Label
+    Friend WithEvents LBxy085 As System.Windows.Forms.Label
+    Friend WithEvents LBxy084 As System.Windows.Forms.Label
+    Friend WithEvents LBxy083 As System.Windows.Forms.Label
+    Friend WithEvents LBxy082 As System.Windows.Forms.Label
+    Friend WithEvents LBxy081 As System.Windows.Forms.Label
+    Friend WithEvents LBxy080 As System.Windows.Forms.Label
+    Friend WithEvents LBxy099 As System.Windows.Forms.Label
+    Friend WithEvents LBxy098 As System.Windows.Forms.Label
+    Friend WithEvents LBxy097 As System.Windows.Forms.Label
+    Friend WithEvents LBxy096 As System.Windows.Forms.Label
+    Friend WithEvents LBxy095 As System.Windows.Forms.Label
+    Friend WithEvents LBxy094 As System.Windows.Forms.Label
+    Friend WithEvents LBxy093 As System.Windows.Forms.Label
+    Friend WithEvents LBxy092 As System.Windows.Forms.Label
+    Friend WithEvents LBxy091 As System.Windows.Forms.Label
+    Friend WithEvents LBxy090 As System.Windows.Forms.Label
+    Friend WithEvents LBxL659 As System.Windows.Forms.Label
+    Friend WithEvents LBxL658 As System.Windows.Forms.Label
+    Friend WithEvents LBxL657 As System.Windows.Forms.Label
+    Friend WithEvents LBxL656 As System.Windows.Forms.Label
+    Friend WithEvents LBxL655 As System.Windows.Forms.Label
+    Friend WithEvents LBxL654 As System.Windows.Forms.Label
+    Friend WithEvents LBxL653 As System.Windows.Forms.Label
+    Friend WithEvents LBxL652 As System.Windows.Forms.Label
+    Friend WithEvents LBxL651 As System.Windows.Forms.Label
+    Friend WithEvents LBxL650 As System.Windows.Forms.Label
+    Friend WithEvents RBxL65 As System.Windows.Forms.RadioButton
+    Friend WithEvents RBxx90 As System.Windows.Forms.RadioButton
+    Friend WithEvents LBxx909 As System.Windows.Forms.Label
+    Friend WithEvents LBxx908 As System.Windows.Forms.Label
+    Friend WithEvents LBxx907 As System.Windows.Forms.Label
+    Friend WithEvents LBxx906 As System.Windows.Forms.Label
+    Friend WithEvents LBxx905 As System.Windows.Forms.Label
+    Friend WithEvents LBxx904 As System.Windows.Forms.Label
+    Friend WithEvents LBxx903 As System.Windows.Forms.Label
+    Friend WithEvents LBxx902 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class DialogStringEditor
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class DialogStringEditor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonEx_Paste As ButtonEx
+    Friend WithEvents ButtonEx_toRight As ButtonEx
+    Friend WithEvents ButtonEx_toLeft As ButtonEx
+    Friend WithEvents ButtonEx_BoundCenter As ButtonEx
+    Friend WithEvents ButtonEx_BoundRight As ButtonEx
+    Friend WithEvents ButtonEx_BoundLeft As ButtonEx
+    Friend WithEvents ButtonEx_AllClear As ButtonEx
+    Friend WithEvents ButtonEx_DeleteR As ButtonEx
+    Friend WithEvents ButtonEx_DeleteL As ButtonEx
+    Friend WithEvents ButtonEx_Copy As ButtonEx
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents ButtonEx_Space As ButtonEx
+    Friend WithEvents ButtonEx_TbxUndo As ButtonEx
+    Friend WithEvents ButtonEx_tbxAFont As ButtonEx
+    Friend WithEvents ButtonEx_tbxAFColor As ButtonEx
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItemTbxFont As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemTbxTextColor As ToolStripMenuItem
+    Friend WithEvents CheckBoxLR As CheckBox
+    Friend WithEvents CheckBoxRTB As CheckBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents SplitContainer1 As SplitContainer
+    Friend WithEvents ButtonEx_TbxRedo As ButtonEx
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents ButtonEx_Save As ButtonEx
+    Friend WithEvents Timer3 As Timer
+    Friend WithEvents CheckBoxFIX As CheckBox
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItemTbxCut As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemTbxCopyText As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemTbxPaste As ToolStripMenuItem
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents TableLayoutPanel3 As TableLayoutPanel
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEx_PDF As ButtonEx
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEx_RLO As RosettaCalc.ButtonEx
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEx_LRO As RosettaCalc.ButtonEx
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ButtonEx_RLM As RosettaCalc.ButtonEx
+End Class
