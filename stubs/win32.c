@@ -1,0 +1,34 @@
+/* Stand-in for the Windows DLLs that the programs declare (user32, gdi32, winmm, shell32, dwmapi).
+ * Built with gcc into libuser32.so, libgdi32.so, libwinmm.so, libshell32.so and libdwmapi.so and
+ * placed beside each program. There are no Win32 windows, device contexts, EUDC or sound device
+ * here: each call answers as Windows does when it has nothing to act on. */
+#include <stdint.h>
+#include <stddef.h>
+
+typedef intptr_t HANDLE;
+
+/* user32 */
+HANDLE SendMessage(HANDLE hWnd, uint32_t msg, HANDLE wParam, HANDLE lParam) { return 0; }
+HANDLE FindWindow(const char *cls, const char *name) { return 0; }
+HANDLE GetForegroundWindow(void) { return 0; }
+int SetForegroundWindow(HANDLE hWnd) { return 1; }
+int GetWindowThreadProcessId(HANDLE hWnd, int32_t *pid) { if (pid) *pid = 0; return 0; }
+int AttachThreadInput(int32_t from, int32_t to, int attach) { return 1; }
+int ShowWindowAsync(HANDLE hWnd, int32_t cmd) { return 1; }
+int ShowWindow(HANDLE hWnd, int32_t cmd) { return 1; }
+int IsIconic(HANDLE hWnd) { return 0; }
+HANDLE GetDC(HANDLE hWnd) { return 0; }
+int ReleaseDC(HANDLE hWnd, HANDLE hdc) { return 1; }
+
+/* gdi32 */
+int BitBlt(HANDLE dst, int x, int y, int w, int h, HANDLE src, int sx, int sy, uint32_t rop) { return 0; }
+int EnableEUDC(int enable) { return 1; }
+
+/* winmm: no sound device; the sound counts as played. */
+int PlaySound(const void *sound, HANDLE hmod, uint32_t flags) { return 1; }
+
+/* shell32 */
+int SHObjectProperties(HANDLE hWnd, uint32_t type, const void *name, const void *page) { return 1; }
+
+/* dwmapi (HRESULT form): composition is off. */
+int32_t DwmIsCompositionEnabled(int32_t *enabled) { if (enabled) *enabled = 0; return 0; }
