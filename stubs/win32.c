@@ -17,6 +17,11 @@ int AttachThreadInput(int32_t from, int32_t to, int attach) { return 1; }
 int ShowWindowAsync(HANDLE hWnd, int32_t cmd) { return 1; }
 int ShowWindow(HANDLE hWnd, int32_t cmd) { return 1; }
 int IsIconic(HANDLE hWnd) { return 0; }
+typedef struct { int32_t left, top, right, bottom; } RECT;
+typedef struct { int32_t x, y; } POINT;
+int GetWindowRect(HANDLE hWnd, RECT *r) { return 0; }
+int GetClientRect(HANDLE hWnd, RECT *r) { return 0; }
+int ClientToScreen(HANDLE hWnd, POINT *pt) { return 0; }
 HANDLE GetDC(HANDLE hWnd) { return 0; }
 int ReleaseDC(HANDLE hWnd, HANDLE hdc) { return 1; }
 
@@ -32,3 +37,5 @@ int SHObjectProperties(HANDLE hWnd, uint32_t type, const void *name, const void 
 
 /* dwmapi (HRESULT form): composition is off. */
 int32_t DwmIsCompositionEnabled(int32_t *enabled) { if (enabled) *enabled = 0; return 0; }
+/* No window to read: E_HANDLE. */
+int32_t DwmGetWindowAttribute(HANDLE hWnd, uint32_t attr, void *value, uint32_t size) { return (int32_t)0x80070006; }

@@ -148,28 +148,3 @@ Partial Public Class Form1
 
 
 End Class
-
-
-'外字-領域の再認識を行うクラス
-Class EUDC_Reset
-    Private Declare Function EnableEUDC Lib "gdi32.dll" (ByVal b As Boolean) As Boolean
-
-    ''' <summary>
-    ''' Both return values are ignored, so a failure of either call is not reported.
-    ''' </summary>
-    Public Shared Sub Main()
-        '初めに無効にして全てのフォントを再チェック
-        EnableEUDC(False)
-        '再有効化してEUDCを認識
-        EnableEUDC(True)
-    End Sub
-
-    Public Shared Sub Disabled()
-        EnableEUDC(False) 'EUDCを無効にする
-    End Sub
-
-    Public Shared Sub Enabled()
-        EnableEUDC(True) 'EUDCを有効にする
-    End Sub
-
-End Class

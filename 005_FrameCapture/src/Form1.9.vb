@@ -5,55 +5,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     'API宣言----------------------------------------------------------------------
-    <Flags()> Public Enum PlaySoundFlags As Integer
-        ''' <summary>
-        ''' 同期再生で再生が終わるまで制御が戻らない
-        ''' </summary>
-        SND_SYNC = &H0
-        ''' <summary>
-        ''' 非同期再生で、すぐに制御が戻る
-        ''' </summary>
-        SND_ASYNC = &H1
-        ''' <summary>
-        ''' SND_MEMORY は指定せず、かつ pszSound に指定した音声が見つからない
-        ''' </summary>
-        SND_NODEFAULT = &H2
-
-        SND_MEMORY = &H4
-
-        SND_LOOP = &H8
-
-        SND_NOSTOP = &H10
-        ''' <summary>
-        ''' Windows Me/98/95
-        ''' システムにインストールされているサウンドを鳴らす場合、
-        ''' すぐに制御が戻る(非同期再生になる)
-        ''' </summary>
-        SND_NOWAIT = &H2000
-        ''' <summary>
-        ''' pszSound に WIN.INI[sounds] セクションの
-        ''' 実行イベントが含まれている場合に指定する
-        ''' </summary>
-        SND_ALIAS = &H10000
-        ''' <summary>
-        ''' pszSound はシステムイベントの識別子を含んでいる
-        ''' </summary>
-        SND_ALIAS_ID = &H110000
-        ''' <summary>
-        ''' pszSound は waveファイル名を含んでいる
-        ''' </summary>
-        SND_FILENAME = &H20000
-        ''' <summary>
-        ''' pszSound はリソースの識別子を含んでいる
-        ''' </summary>
-        SND_RESOURCE = &H40004
-
-        SND_PURGE = &H40
-        ''' <summary>
-        ''' waveファイル名をアプリケーションから指定された待ち行列に入れる
-        ''' </summary>
-        SND_APPLICATION = &H80
-    End Enum
 
 
     '---------------------------------------------------------------------------------------

@@ -1,6 +1,5 @@
 namespace RosettaExtra
 {
-    [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class Dialog3 : global::System.Windows.Forms.Form
     {
         internal virtual global::System.Windows.Forms.Label Label1641

@@ -2,7 +2,6 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace RosettaExtra
 {
-    [DesignerGenerated()]
     public partial class Dialog3 : System.Windows.Forms.Form
     {
 

@@ -6,7 +6,6 @@ Imports System.Runtime.InteropServices 'シールドアイコン表示用
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Const BCM_SETSHIELD As Int32 = &H160C
 
 
     ''' <summary>

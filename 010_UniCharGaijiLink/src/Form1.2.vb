@@ -15,6 +15,12 @@ Partial Public Class Form1
     Private dtRow1 As DataRow
     Private dtView1 As DataView
 
+    Private dtSet2 As DataSet
+
+    Private dtTbl2 As DataTable
+    Private dtRow2 As DataRow
+    Private dtView2 As DataView
+
     Private dtSet3 As DataSet
 
     Private dtTbl3 As DataTable
@@ -28,6 +34,11 @@ Partial Public Class Form1
     Private defaultEudcFolder As String
 
     Private EUDC_Link()() As String
+
+    Private AppRoamPath As String
+
+    ' 引数チェックを省く試験用の切替え（通常はFalse）
+    Private Const TEST_MODE As Boolean = False
 
 #End Region '"Fieldsフィールド宣言"
 

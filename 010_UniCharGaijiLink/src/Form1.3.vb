@@ -7,7 +7,7 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private DescDic As Dictionary(Of String, String)
+    Private DescDic As New Dictionary(Of String, String)
     Private CurrentEudcFileName As String
     ''' <summary>
     ''' While this is True, the hover highlight and the hover details are suspended.

@@ -5,6 +5,9 @@ Imports System.Drawing.Text
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Private Declare Function SetForegroundWindow Lib "user32.dll" (ByVal hWnd As IntPtr) As Boolean
+    Private Declare Function ShowWindow Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal nCmdShow As Integer) As Boolean
+
     ' 特定外字用の解説記載工事中辞書
 
     Dim HintEudcFileName As String
@@ -387,25 +390,4 @@ Partial Public Class Form1
         Public szTypeName As String
     End Structure
 
-End Class
-
-''' <summary>
-''' Thin wrapper over gdi32 EnableEUDC. Main turns EUDC off and straight back on.
-''' </summary>
-Class EUDC_Reset
-    Private Declare Function EnableEUDC Lib "gdi32.dll" _
-        (ByVal b As Boolean) As Boolean
-
-    Public Shared Sub Main()
-        EnableEUDC(False)
-        EnableEUDC(True)
-    End Sub
-
-    Public Shared Sub Disabled()
-        EnableEUDC(False)
-    End Sub
-
-    Public Shared Sub Enabled()
-        EnableEUDC(True)
-    End Sub
 End Class

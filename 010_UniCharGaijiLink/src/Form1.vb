@@ -23,9 +23,13 @@ Partial Public Class Form1
     Friend WithEvents Label_systemEUDC_NoExist As System.Windows.Forms.Label
     Friend WithEvents TimerBlink As System.Windows.Forms.Timer
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 #Region " 2019.11.10 Ver1.8.0.0 "
 
-    Private Sub Form1_Load(sender As Object, e As System.EventArgs)
+    Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         If TEST_MODE = False Then
 
@@ -110,7 +114,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_Shown(sender As Object, e As System.EventArgs)
+    Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
 
         ListBoxFonts.TopIndex = ListBoxFonts.SelectedIndex
         TimerBlink.Start()
@@ -130,7 +134,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         TimerBlink.Stop()
         Visible = False

@@ -291,7 +291,7 @@ Partial Public Class Form1
         ContextExit()
     End Sub
 
-    Private Sub ToolStripMenuItem_WindowSizeS_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem_WEV.Click, ToolStripMenuItem_WEH.Click, ToolStripMenuItem_WRV.Click, ToolStripMenuItem_WRH.Click, ToolStripMenuItem_WZS.Click, ToolStripMenuItem_WZI.Click, ToolStripMenuItem_WZM.Click, JalraNix.Click
+    Private Sub ToolStripMenuItem_WindowSizeS_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem_WEV.Click, ToolStripMenuItem_WEH.Click, ToolStripMenuItem_WRV.Click, ToolStripMenuItem_WRH.Click, ToolStripMenuItem_WZS.Click, ToolStripMenuItem_WZI.Click, ToolStripMenuItem_WZM.Click, ToolStripMenuItem_WMX.Click
         '最上位メニューを隠し固定確定
         ContextMenuStrip1.Close()
         Dim tsitem As ToolStripMenuItem = sender
@@ -341,7 +341,7 @@ Partial Public Class Form1
                 chou = WdIniSz.Width : tann = WdIniSz.Height
             Case ToolStripMenuItem_WZM.Name
                 chou = WdMinSz.Width : tann = WdMinSz.Height
-            Case JalraNix.Name
+            Case ToolStripMenuItem_WMX.Name
                 ' The frame takes the window's size. On the Windows 10 path, width loses 2*ww and
                 ' height loses ww. E.g. 800x600 with ww 8 gives chou 784, tann 592.
                 chou = Me.Width : tann = Me.Height

@@ -51,10 +51,6 @@ Partial Public Class FormOptions
     Private targetProcessName As String = ""
     Public targetWindowHandle As IntPtr = IntPtr.Zero
 
-    <DllImport("user32.dll", EntryPoint:="GetWindowThreadProcessId", SetLastError:=True)>
-    Private Shared Function GetWindowThreadProcessId(ByVal hwnd As IntPtr, ByRef lpdwProcessId As Integer) As Integer
-    End Function
-
     Public Sub New()
         InitializeComponent()
     End Sub

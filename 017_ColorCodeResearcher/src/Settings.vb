@@ -7,7 +7,7 @@ Imports System.Xml.Serialization
 ''' constructor and public read-write properties.
 ''' </summary>
 <Serializable()> _
-Public Class Settings
+Partial Public Class Settings
 
     Private _text As String
     Private _number As Integer

@@ -691,7 +691,7 @@ Partial Public Class Dialog2
     RBkn7_L.MouseLeave, RBkn7_K.MouseLeave, RBknH_L.MouseLeave, RBknG_6.MouseLeave, RBknI_L.MouseLeave,
     RBknI_K.MouseLeave, RBknR_5.MouseLeave, RBknQ_4.MouseLeave, RBknQ_3.MouseLeave, RBknH_6.MouseLeave,
     RBknL_8.MouseLeave, RBknQ_5.MouseLeave, RBknL_2.MouseLeave, RBknN_Z.MouseLeave, RBknM_Z.MouseLeave,
-    TalmeTec.MouseLeave, RBknK_Z.MouseLeave, RBknO_Z.MouseLeave, RBknJ_Z.MouseLeave, RBknP_Z.MouseLeave,
+    RBknL_Z.MouseLeave, RBknK_Z.MouseLeave, RBknO_Z.MouseLeave, RBknJ_Z.MouseLeave, RBknP_Z.MouseLeave,
     RBknG_W.MouseLeave, RBknE_W.MouseLeave, RBknQ_Z.MouseLeave, RBknR_Z.MouseLeave, RBknV_Z.MouseLeave,
     RBknU_Z.MouseLeave, RBknS_Z.MouseLeave, RBknT_Z.MouseLeave, RBknF_2.MouseLeave, RBknE_7.MouseLeave,
     RBknE_6.MouseLeave, RBknE_2.MouseLeave
@@ -756,7 +756,7 @@ Partial Public Class Dialog2
     RBkn7_L.MouseEnter, RBkn7_K.MouseEnter, RBknH_L.MouseEnter, RBknG_6.MouseEnter, RBknI_L.MouseEnter,
     RBknI_K.MouseEnter, RBknR_5.MouseEnter, RBknQ_4.MouseEnter, RBknQ_3.MouseEnter, RBknH_6.MouseEnter,
     RBknL_8.MouseEnter, RBknQ_5.MouseEnter, RBknL_2.MouseEnter, RBknN_Z.MouseEnter, RBknM_Z.MouseEnter,
-    TalmeTec.MouseEnter, RBknK_Z.MouseEnter, RBknO_Z.MouseEnter, RBknJ_Z.MouseEnter, RBknP_Z.MouseEnter,
+    RBknL_Z.MouseEnter, RBknK_Z.MouseEnter, RBknO_Z.MouseEnter, RBknJ_Z.MouseEnter, RBknP_Z.MouseEnter,
     RBknG_W.MouseEnter, RBknE_W.MouseEnter, RBknQ_Z.MouseEnter, RBknR_Z.MouseEnter, RBknV_Z.MouseEnter,
     RBknU_Z.MouseEnter, RBknS_Z.MouseEnter, RBknT_Z.MouseEnter, RBknF_2.MouseEnter, RBknE_7.MouseEnter,
     RBknE_6.MouseEnter, RBknE_2.MouseEnter

@@ -59,7 +59,7 @@ Partial Public Class Dialog2
     RBknA_D.CheckedChanged, RBknK_8.CheckedChanged, RBknI_8.CheckedChanged, RBkn1_H.CheckedChanged, RBkn0_H.CheckedChanged, RBkn1_K.CheckedChanged, RBkn2_L.CheckedChanged, RBkn2_K.CheckedChanged, RBkn3_M.CheckedChanged, RBkn3_L.CheckedChanged, _
     RBkn3_O.CheckedChanged, RBkn3_N.CheckedChanged, RBkn3_K.CheckedChanged, RBkn4_M.CheckedChanged, RBkn4_K.CheckedChanged, RBkn4_L.CheckedChanged, RBkn5_K.CheckedChanged, RBkn5_M.CheckedChanged, RBkn5_L.CheckedChanged, RBkn6_K.CheckedChanged, _
     RBkn7_L.CheckedChanged, RBkn7_K.CheckedChanged, RBknH_L.CheckedChanged, RBknG_6.CheckedChanged, RBknI_L.CheckedChanged, RBknI_K.CheckedChanged, RBknR_5.CheckedChanged, RBknQ_4.CheckedChanged, RBknQ_3.CheckedChanged, RBknH_6.CheckedChanged, _
-    RBknL_8.CheckedChanged, RBknQ_5.CheckedChanged, RBknL_2.CheckedChanged, RBknN_Z.CheckedChanged, RBknM_Z.CheckedChanged, TalmeTec.CheckedChanged, RBknK_Z.CheckedChanged, RBknO_Z.CheckedChanged, RBknJ_Z.CheckedChanged, RBknP_Z.CheckedChanged, _
+    RBknL_8.CheckedChanged, RBknQ_5.CheckedChanged, RBknL_2.CheckedChanged, RBknN_Z.CheckedChanged, RBknM_Z.CheckedChanged, RBknL_Z.CheckedChanged, RBknK_Z.CheckedChanged, RBknO_Z.CheckedChanged, RBknJ_Z.CheckedChanged, RBknP_Z.CheckedChanged, _
     RBknG_W.CheckedChanged, RBknE_W.CheckedChanged, RBknQ_Z.CheckedChanged, RBknR_Z.CheckedChanged, RBknV_Z.CheckedChanged, RBknU_Z.CheckedChanged, RBknS_Z.CheckedChanged, RBknT_Z.CheckedChanged, RBknF_2.CheckedChanged, RBknE_7.CheckedChanged, _
     RBknE_6.CheckedChanged, RBknE_2.CheckedChanged
         ' The handler stays inert until Initialized is set, so the designer's own CheckedChanged

@@ -23,9 +23,7 @@ Partial Public Class DialogKeyTop
     ''' The outer index is the script row, and the inner index is the digit.
     ''' </summary>
     Dim TokuteiGaijiRBS() As RadioButton
-    Dim TokuteiGaijiLBS()() As Label
     Dim MyGaijiRBS() As RadioButton
-    Dim MyGaijiLBS()() As Label
 
     Dim FC As Color
     Dim BC As Color

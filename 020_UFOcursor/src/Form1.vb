@@ -17,14 +17,6 @@ Partial Public Class Form1
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' Declare Auto lets the runtime choose the ANSI or Unicode PlaySound entry point for the
-    ''' platform. Because pszSound is an IntPtr, the caller passes a raw pointer. Whatever it points
-    ''' to must stay valid and unmoved for as long as PlaySound can read it. With asynchronous
-    ''' playback, that lasts beyond the return of the call.
-    ''' </summary>
-    Private Declare Auto Function PlaySound Lib "winmm.dll" Alias "PlaySound" (ByVal pszSound As IntPtr, ByVal hmod As IntPtr, ByVal fdwSound As PlaySoundFlags) As Boolean
-
-    ''' <summary>
     ''' WithEvents ties handlers declared with Handles to the field. Assigning a new instance
     ''' rewires those handlers to it, and assigning Nothing detaches them.
     ''' </summary>

@@ -5,26 +5,6 @@ Imports System.IO
 Partial Public Class FormSettings
     Inherits System.Windows.Forms.Form
 
-    'WAVサウンドのための宣言
-    Private Declare Auto Function PlaySound Lib "winmm.dll" _
-     Alias "PlaySound" (ByVal pszSound As IntPtr, ByVal hmod As IntPtr, ByVal fdwSound As PlaySoundFlags) As Boolean
-    '再生オプションフラグ
-    <Flags()>
-    Private Enum PlaySoundFlags As Integer
-        SND_SYNC = &H0
-        ''' 非同期再生
-        SND_ASYNC = &H1
-        ''' リソースファイルから再生
-        SND_RESOURCE = &H40004
-        ''' ファイルから再生
-        SND_FILENAME = &H20000
-        ''' サウンドの再生を中止
-        SND_PURGE = &H40
-        ''' メモリから再生
-        SND_MEMORY = &H4
-        ''' システムエラーサウンドを再生
-        SND_ALIAS_SYSTEMEXCLAMATION = &H10010
-    End Enum
     ''' <summary>
     ''' 波形データを再生する
     ''' </summary>

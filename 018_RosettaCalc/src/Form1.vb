@@ -1,0 +1,2 @@
+Public Class Form1
+End Class
