@@ -88,8 +88,8 @@ Public Class Form1
                 ' "C:\PF\Co\JalraNix\JalraNix.exe" gives "C:\PF". It is used only if that
                 ' folder still exists.
                 Dim commapath As String = _InstPath
-                If commapath.Contains(Path.DirectorySeparatorChar & CompanyName) Then
-                    commapath = commapath.Substring(0, commapath.IndexOf(Path.DirectorySeparatorChar & CompanyName))
+                If commapath.Contains("\" & CompanyName) Then
+                    commapath = commapath.Substring(0, commapath.IndexOf("\" & CompanyName))
                     If Directory.Exists(commapath) Then TextBoxProgramFiles.Text = commapath
                 End If
             End If
@@ -255,7 +255,7 @@ MessageBoxIcon.Information)
                 Dim commapath As String = _InstPath
                 ' This is the same cut as in Form1_Load. It keeps the part before the separator
                 ' followed by CompanyName.
-                commapath = commapath.Substring(0, commapath.IndexOf(Path.DirectorySeparatorChar & CompanyName))
+                commapath = commapath.Substring(0, commapath.IndexOf("\" & CompanyName))
                 If TextBoxProgramFiles.Text <> commapath Then
                     ' The warning appears only if the old exe still exists. MainProc deletes the
                     ' old folder when the target differs.
@@ -750,7 +750,7 @@ TitleCut3_String = TitleCut3_String.Remove(TitleCut3_String.IndexOf(" "), 1)
 
         '**************************************************************************
         ' 前回とインストール先が異なる場合に前回設置された物を削除・廃棄を続行する
-        Dim myPathSep As String = Path.DirectorySeparatorChar
+        Dim myPathSep As String = "\"
         '**************************************************************************
         ' 再インストールの場合に従前のセッティングから設置位置を取得する
         ' Re_Install = Trueのとき
@@ -1346,10 +1346,8 @@ TitleCut3_String = TitleCut3_String.Remove(TitleCut3_String.IndexOf(" "), 1)
             Dim obj_shortcutTargetPath As String = objPath
 
             ' 規定設定の作成
-            Dim shellType As Type =
-                Type.GetTypeFromCLSID(
-                    New Guid("72C24DD5-D70A-438B-8A42-98424B88AFB8"))
-            ' The COM object is created from its class id and called late-bound, so no interop
+            Dim shellType As Type = CreateObject("WScript.Shell").GetType()
+            ' The object is created from its ProgId and called late-bound, so no interop
             ' reference is needed.
             Dim shell As Object = Activator.CreateInstance(shellType)
             Dim scObj As Object =
@@ -1380,8 +1378,8 @@ TitleCut3_String = TitleCut3_String.Remove(TitleCut3_String.IndexOf(" "), 1)
 
             ' Both COM objects are released once the shortcut is saved. A new pair is created on
             ' each call.
-            System.Runtime.InteropServices.Marshal.FinalReleaseComObject(scObj)
-            System.Runtime.InteropServices.Marshal.FinalReleaseComObject(shell)
+            If System.Runtime.InteropServices.Marshal.IsComObject(scObj) Then System.Runtime.InteropServices.Marshal.FinalReleaseComObject(scObj)
+            If System.Runtime.InteropServices.Marshal.IsComObject(shell) Then System.Runtime.InteropServices.Marshal.FinalReleaseComObject(shell)
 
         End If
     End Sub

@@ -5,7 +5,7 @@ Partial Public Class Form1
 
 #Region "Form_Event"
 
-    Private Sub Form1_Shown(sender As Object, e As EventArgs)
+    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
         'Validation By Class Validatings
         ValidationMethod(Validity, Trial, TriPeriod)
@@ -54,7 +54,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Validation
         If Cancelled = False Then
 
@@ -524,7 +524,7 @@ Partial Public Class Form1
         ButtonShutterSelector()
         SPD_Saver()
     End Sub
-    Private Sub Form1_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         SPD_Saver()
     End Sub
 
@@ -536,7 +536,7 @@ Partial Public Class Form1
         spd3 = SplitContainer_L.SplitterDistance
         spd4 = SplitContainer_R.Width - SplitContainer_R.SplitterDistance
     End Sub
-    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         '[2014/03/03] time to draw TitleBar Lables
         Call draw_ControlBoxLabels()
@@ -572,7 +572,7 @@ Partial Public Class Form1
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks>Target Form will respond by this status</remarks>
-    Private Sub Form1_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeBegin
         For Each f As Form In My.Application.OpenForms
             If f.Name = FormTarget.Name Then
                 ' This flag is only ever set to True here, and only when FormTarget is among the
@@ -588,7 +588,7 @@ Partial Public Class Form1
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Form1_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
 
         If f2Available Then
             ' FormTarget is made to cover exactly the same bounds as this form before it is

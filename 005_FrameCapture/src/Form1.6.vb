@@ -427,7 +427,7 @@ Partial Public Class Form1
     End Sub
 
     'ビットマップ画像の自動保存
-    Private Sub BitMapAutoSave()
+    Friend Sub BitMapAutoSave()
 
         Dim bmpB As Bitmap
         Dim KETA As Integer
@@ -514,6 +514,9 @@ Partial Public Class Form1
         End If
 
         bmpB = DialogPicture.PictureBox1.Image
+
+        ' Image.Save hands the path to GDI+ as it is, so the separator is made the platform's own.
+        FileName = FileName.Replace("\", System.IO.Path.DirectorySeparatorChar)
 
         Try
             ' The first checked format button wins. If none is checked, no case matches and
@@ -700,7 +703,7 @@ Partial Public Class Form1
         LabelSize4.Refresh()
     End Sub
 
-    Private Sub Form1_Move(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Move(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Move
         Frame()
         'フォーム移動に追従してエリア指定フォームを移動（フォームが開かれている場合のみ）
         Dim notEXIST As Boolean = False
@@ -746,7 +749,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub LabelFolderPathS_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub LabelFolderPathS_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles LabelFolderPath1.Paint, LabelFolderPath2.Paint, LabelFolderPath3.Paint, LabelFolderPath4.Paint
         If Initialized = False Then Exit Sub
 
         Dim lbl As Label = CType(sender, Label)

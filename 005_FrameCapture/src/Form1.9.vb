@@ -156,7 +156,7 @@ Partial Public Class Form1
     End Sub
     '----------------------------------------------------------------------------
     'フォームがアクティブになった時に発生します。
-    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ACTV = True
 
         draw_ControlBoxLabels()
@@ -166,7 +166,7 @@ Partial Public Class Form1
 
     '----------------------------------------------------------------------------
     '------------------------------------------------------------------------
-    Private Sub Form1_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
         ACTV = False
 
         draw_ControlBoxLabels()

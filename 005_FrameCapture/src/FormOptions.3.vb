@@ -4,7 +4,7 @@ Partial Public Class FormOptions
     ''' <summary>
     ''' FormOptionのLoad用 起動時に、一度だけセットする。
     ''' </summary>
-    Private Sub FormOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The sync button is painted by the same handler as the fixing button.
         AddHandler Button_ColorTrackSync.Paint, AddressOf Button_ColorTrackFixing_Paint
@@ -239,7 +239,7 @@ Partial Public Class FormOptions
     ''' <summary>
     ''' FormOptionのShown用 ロードされた後、 Me.Show(表示)される度にセットする。
     ''' </summary>
-    Private Sub FormOptions_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormOptions_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         init = True
         '・Form.Show後の格納
         ButtonOK.Select() 'Form.Show後らしい
@@ -408,14 +408,14 @@ Partial Public Class FormOptions
         DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
-    Private Sub FormOptions_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FormOptions_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' This runs on every close, including cancel, so tab, size and position persist even when
         ' option values are discarded.
         Form1.optTAB = TabControl1.SelectedIndex
         Form1.optionSZ = Me.Size
         Form1.optionLocation = Me.Location
     End Sub
-    Private Sub FormOptions_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub FormOptions_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' Focus is handed back to the open picture dialog.
         If Form1.DiagPicIsDisplayed Then DialogPicture.Activate()
         ' After Dispose this instance cannot be shown again, so each showing needs a new form and

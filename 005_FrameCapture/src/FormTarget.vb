@@ -75,4 +75,25 @@ Partial Public Class FormTarget
 
     End Sub
 
+    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Form1.d2_ESCAPE = True       '２番めのフォームの状態
+        'つかんだ位置を記憶
+        If (e.Button And System.Windows.Forms.MouseButtons.Left) = System.Windows.Forms.MouseButtons.Left Then
+            mousePoint = New Point(e.X, e.Y)
+        End If
+    End Sub
+
+    '照準（中心を通る十字と対角線）
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+        Dim w As Integer = PictureBox1.ClientSize.Width
+        Dim h As Integer = PictureBox1.ClientSize.Height
+        Using p As New Pen(Color.Red, 1)
+            e.Graphics.DrawLine(p, w \ 2, 0, w \ 2, h)
+            e.Graphics.DrawLine(p, 0, h \ 2, w, h \ 2)
+            p.DashStyle = Drawing2D.DashStyle.Dot
+            e.Graphics.DrawLine(p, 0, 0, w, h)
+            e.Graphics.DrawLine(p, w, 0, 0, h)
+        End Using
+    End Sub
+
 End Class

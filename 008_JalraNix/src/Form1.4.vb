@@ -229,7 +229,7 @@ Partial Public Class Form1
                     szMsg = DlSz_2
             End Select
             ' 空き容量の確認と処理の中断
-            dr = New DriveInfo("C")
+            dr = New DriveInfo(If(Environment.GetEnvironmentVariable("SystemDrive"), "/"))
             SzFree = dr.AvailableFreeSpace
             ' The working space is 2.5 times the download total, and the result is rounded to
             ' Long. For example, 1,000,000 bytes needs 2,500,000 bytes free. Only drive C is

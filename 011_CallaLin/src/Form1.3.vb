@@ -23,7 +23,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' settingsOut stores geometry only while WindowState is Normal, so a minimised or hidden
         ' window goes through size_Normalize before saving.
         If Me.WindowState = FormWindowState.Minimized Or Me.Visible = False Then
@@ -186,7 +186,7 @@ Partial Public Class Form1
 #Region "フォーム周りの動作"
 
     '－－－－－－最大化、最小化LabelControlの位置調整－－－－－－－－
-    Private Sub Form1_Resize(sender As Object, e As EventArgs)
+    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         ' Glyphs are redrawn on every resize, including a minimise, because the maximise glyph
         ' depends on WindowState.
         draw_ControlBoxLabels()
@@ -212,7 +212,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_ResizeEnd(sender As Object, e As EventArgs)
+    Private Sub Form1_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
 
         Frame()
         Me.TopMost = True

@@ -426,14 +426,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_Activated(sender As Object, e As EventArgs)
+    Private Sub Form1_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
         ACTV = True
         draw_ControlBoxLabels()
 
     End Sub
 
-    Private Sub Form1_Deactivate(sender As Object, e As EventArgs)
+    Private Sub Form1_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
 
         ACTV = False
         draw_ControlBoxLabels()

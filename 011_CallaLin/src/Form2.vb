@@ -9,7 +9,7 @@ Partial Public Class Form2
     ''' </summary>
     Private sv_chou As Integer, sv_tann As Integer, sv_elsw As Boolean, sv_curr As Point
     Private sv_PCsw As Boolean, sv_PLsw As Boolean
-    Private ww As Integer
+    Private ww As Integer = 7
     Public loc As Point, siz As Size
     Private mousePoint As Point
 

@@ -337,7 +337,7 @@ Partial Public Class FormOptions
         End If
     End Sub
 
-    Private Sub CheckBoxCENTER_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxCENTER_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxCENTER.CheckedChanged
         If CheckBoxCENTER.Checked = True Then
             '移動・拡大に無関係（常に共存不能）
             If CheckBoxSIZE.Checked = True Or CheckBoxPOINT.Checked = True Then

@@ -120,7 +120,7 @@ Partial Public Class FormOptions
     End Sub
 
     'Tooltip表示処理
-    Private Sub TrackBar_ColorS_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TrackBar_ColorS_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar_ColorR.MouseEnter, TrackBar_ColorG.MouseEnter, TrackBar_ColorB.MouseEnter
         Dim mySender As TrackBar = CType(sender, TrackBar)
         ToolTip1.SetToolTip(mySender, RGB_ToolTipText())
     End Sub

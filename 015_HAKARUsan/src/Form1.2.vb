@@ -9,7 +9,7 @@ Partial Public Class Form1
 
     Private WithEvents TimerAttatch As Timer
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' When this returns True the form closes before any settings are read. Cancelled makes
@@ -77,6 +77,15 @@ Partial Public Class Form1
         AddHandler Me.Activated, AddressOf Form1_Activated
 
         frameSZ = SystemInformation.FrameBorderSize
+        Dim g As Graphics = CreateGraphics()
+        gX = g.DpiX : gY = g.DpiY
+        g.Dispose()
+        dpiX = CInt(gX) : dpiY = CInt(gY)
+        PMSZ = Screen.PrimaryScreen.Bounds.Size
+        WASZ = Screen.PrimaryScreen.WorkingArea.Size
+        ww = frameSZ.Width
+        Win10sw = (OSverSW = "10")
+        TimerAttatch = New Timer()
         SMF = New Font(SystemInformation.MenuFont.Name, SystemInformation.MenuFont.Size, FontStyle.Regular)
 
         ' Each combo box needs at least one item, or setting index 0 throws.
@@ -135,7 +144,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         ' SaveSetteiXML writes only after this flag is set, so closing before Shown never
         ' overwrites the stored settings.
@@ -218,7 +227,7 @@ Partial Public Class Form1
 
     Private Sub Form1_FormClosing(ByVal sender As Object,
                                   ByVal e As System.Windows.Forms.FormClosingEventArgs
-                                  )
+                                  ) Handles Me.FormClosing
 
         If Cancelled = False Then SaveSetteiXML()
 

@@ -187,12 +187,12 @@ Partial Public Class Form1
         Return i
     End Function
 
-    Private Sub Form1_Resize(sender As Object, e As EventArgs)
+    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         ' Every Resize step re-measures and rewrites the labels.
         KeiSoKu()
     End Sub
 
-    Private Sub Form1_ResizeEnd(sender As Object, e As EventArgs)
+    Private Sub Form1_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
         CenterPositioning()
         ' The size is recorded once, when resizing finishes, not on each Resize step.
         saveSize = Me.Size
@@ -228,6 +228,7 @@ Partial Public Class Form1
             aiH = aiH.PadLeft(aiW.Length)
         End If
         Me.Label1.Text = "縦 " + aiH + " px" + vbCrLf + "横 " + aiW + " px"
+        TanniSet(H, W)
         ' Diagonal in pixels; 300 x 400 gives 500.
         TAIKAKU1 = CSng(Math.Sqrt(Math.Pow(H, 2) + Math.Pow(W, 2)))
         If RadioButton_angle.Checked = True Then

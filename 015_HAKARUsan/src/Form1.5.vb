@@ -84,6 +84,7 @@ Partial Public Class Form1
     Private Sub getMyProcess()
         myProcess = Process.GetCurrentProcess
         myProcessID = myProcess.Id
+        myHandle = Me.Handle
     End Sub
 
     '他のフォームのリサイズ・移動

@@ -52,7 +52,7 @@ Partial Public Class Form1
     Private attatchsw As Boolean
 
 
-    Public settei() As String
+    Public settei(23) As String
     Dim Initialized As Boolean
     Public Cancelled As Boolean
     Public Merchandised As Boolean

@@ -1,4 +1,4 @@
-Imports System.Globalization
+﻿Imports System.Globalization
 
 Partial Public Class Dialog2
     Inherits System.Windows.Forms.Form
@@ -8,7 +8,7 @@ Partial Public Class Dialog2
     ''' control arrays and both option grids, and then reapplies fonts and colours. Later steps
     ''' index the arrays built here, so their order matters.
     ''' </summary>
-    Private Sub Dialog2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Dialog2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Form1.CalledFromSettei = True
 
@@ -980,6 +980,9 @@ Partial Public Class Dialog2
         Next
 
         CheckBoxPrior.Checked = Form1.PRIOR
+
+        Initialized = True
+        LatePreviews()
 
     End Sub
 

@@ -412,7 +412,7 @@ label1:
         DialogToolTipShow(ToolTip1.GetToolTip(sender), ToolTip2.GetToolTip(sender), sender.tag)
     End Sub
 
-    Private Sub Dialog2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Dialog2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         DialogKanjiSyousuuten.Close()
         DialogKanjiSyousuuten.Dispose()
         Exit Sub
@@ -658,7 +658,7 @@ label1:
         Exit Sub
     End Sub
 
-    Private Sub Dialog2_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Dialog2_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         CancelResetter()
     End Sub
     ''' <summary>

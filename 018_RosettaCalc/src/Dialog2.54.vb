@@ -437,17 +437,17 @@ Partial Public Class Dialog2
             End Select
         End With
     End Sub
-    Private Sub Dialog2_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Dialog2_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Timer2.Start()
     End Sub
-    Private Sub Dialog2_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Dialog2_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
         Timer2.Stop()
         ' The check keeps Hide from being called on a form that has already been disposed.
         If DialogAddIn.IsDisposed = False Then
             DialogAddIn.Hide()
         End If
     End Sub
-    Private Sub Dialog2_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Dialog2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
         Timer2.Stop()
         If DialogAddIn.IsDisposed = False Then
             DialogAddIn.Hide()

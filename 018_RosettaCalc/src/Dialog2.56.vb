@@ -313,7 +313,7 @@ Partial Public Class Dialog2
                 Exit Sub
         End Select
     End Sub
-    Private Sub Dialog2_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub Dialog2_MouseLeave(sender As Object, e As EventArgs) Handles MyBase.MouseLeave
         Form1.Activate()
     End Sub
     Private Sub CheckBoxStayDisp_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxStayDisp.CheckedChanged

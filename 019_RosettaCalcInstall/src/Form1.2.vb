@@ -78,9 +78,9 @@ Partial Public Class Form1
                 ' The path is cut before the company folder, e.g. "D:\Apps\Co\Calc\Calc.exe" with
                 ' CompanyName "Co" gives "D:\Apps". The result is proposed only if that folder
                 ' still exists.
-                If IPF.Contains(DirectorySeparatorChar & Me.CompanyName) Then
+                If IPF.Contains("\" & Me.CompanyName) Then
 
-                    IPF = IPF.Substring(0, IPF.IndexOf(DirectorySeparatorChar & Me.CompanyName))
+                    IPF = IPF.Substring(0, IPF.IndexOf("\" & Me.CompanyName))
 
                     If Directory.Exists(IPF) Then
 
@@ -328,7 +328,7 @@ Partial Public Class Form1
                 ' This is the same cut as in Form1_Load, which checks for the company segment
                 ' first; here _InstPath is expected to contain it. The notice appears only when
                 ' the chosen folder differs and the earlier file still exists.
-                IPF = IPF.Substring(0, IPF.IndexOf(DirectorySeparatorChar & Me.CompanyName))
+                IPF = IPF.Substring(0, IPF.IndexOf("\" & Me.CompanyName))
 
                 If TextBoxProgramFiles.Text <> IPF AndAlso File.Exists(_InstPath) Then
 

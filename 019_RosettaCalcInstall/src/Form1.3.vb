@@ -30,7 +30,7 @@ Partial Public Class Form1
         Dim rSelectedFullPath As String
         rSelectedFullPath = TextBoxProgramFiles.Text & "\" & rCompanyProductPath
 
-        Dim sepChr As String = IO.Path.DirectorySeparatorChar
+        Dim sepChr As String = "\"
         Dim rPreviousInstallParentPath As String = ""
         ' The previous folder is only considered when the recorded path contains a separator, the
         ' company name and MyAppName. Any other value leaves rPreviousInstallParentPath empty, so

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' handler is removed first so that the validation in Form1_Shown never runs on this closing
     ''' form.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If AppVersions() Then
             Cancelled = True
             Me.TopMost = False
@@ -86,6 +86,7 @@ Partial Public Class Form1
             Cursor.Position = New Point(a + (c / 2), b + (d / 2))
         End If
         BackColor = Color.FromArgb((LabelAreaColor.Text))
+        Opacity = CInt(LabelOpacity2.Text) / 100
         w = (LabelLineWidth.Text)
         ClickDepth = (LabelClickDepth.Text)
         ClickDepth2 = LabelClickDepth2.Text
@@ -275,7 +276,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Form1_ShownProc()
 
         ValidationMethod(Validity, Trial, TriPeriod)

@@ -253,7 +253,7 @@ Partial Public Class FormSettings
         End Select
     End Sub
 
-    Private Sub FormSettings_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FormSettings_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         'ユーザーが閉じた場合（終了・再開の選択以外）は再開させる
         If e.CloseReason = System.Windows.Forms.CloseReason.UserClosing AndAlso UserSelectedExit = False Then
             Form1.Label_Restart.Text = "Restart"
@@ -335,7 +335,7 @@ Partial Public Class FormSettings
         End If
     End Sub
 
-    Private Sub FormSettings_Shown(sender As Object, e As System.EventArgs)
+    Private Sub FormSettings_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
         'メインフォームのウィンドウが表示されてから
         'Mainフォームのカーソル位置などを取得してから初期設定を始める
 

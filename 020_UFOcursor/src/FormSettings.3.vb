@@ -7,7 +7,7 @@ Partial Public Class FormSettings
     ''' timers and sounds. VB converts the text implicitly, so a label whose text does not fit the
     ''' target type throws at that line and the rest of Load does not run.
     ''' </summary>
-    Private Sub Form7_Load(sender As Object, e As EventArgs)
+    Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         CycleMeter = Form1.LabelCycleMeter.Text.Substring(0, 1) 'Cycleのメーターの規定値
         ' Load runs once per form instance, so each of these Paint handlers is attached once.

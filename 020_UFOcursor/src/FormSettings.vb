@@ -23,7 +23,7 @@ Partial Class FormSettings
     ''' </summary>
     Private waveBuffer As Byte()
 
-    Private settei As String()
+    Private settei As String() = New String(107) {}
     Private CyclePattern As Integer
     Private CycleCROSS As Boolean
     Private CycleMeter As Integer
@@ -35,8 +35,10 @@ Partial Class FormSettings
     Private CursorNZworkSW As String
     Private carpetNormSW As Boolean
     Private GijiDekaSW As Boolean
-    Private miliSec As Integer
-    Private nanoSec As Integer
+    Private miliSec As Integer = Form1.LabelmiliSec.Text
+    Private default_color As Color
+    Private deba_step As Double
+    Private nanoSec As Integer = Form1.LabelnanoSec.Text
     Private idouRyou As Integer
     Private speed As Integer
     Private opacity1 As Integer
@@ -100,7 +102,7 @@ Partial Class FormSettings
     Private MacroRinging As Boolean
     Private wavPath0 As String
     Private wavPath1 As String
-    Private wavOrgan As String()
+    Private wavOrgan As String() = New String(7) {}
 
     Private h As Integer
     Private w As Integer

@@ -760,4 +760,15 @@ Public Class FormUFOcarpet
     Private Sub FormUFOcarpet_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         CarpetSize_Reset()
     End Sub
+    ''' <summary>
+    ''' カーペットの大きさを Form1 に記録した選択域に戻します。スキャナーが主のときは、走査の刻みに合わせた大きさ（Tag）にします。
+    ''' </summary>
+    Private Sub CarpetSize_Reset()
+        If Form1.Label_LordOfCarpet.Text = "Scanner" Then
+            Me.Size = New Size(CInt(Form1.LabelcarpetW.Tag), CInt(Form1.LabelcarpetH.Tag))
+        Else
+            Me.Size = New Size(CInt(Form1.LabelcarpetW.Text), CInt(Form1.LabelcarpetH.Text))
+        End If
+    End Sub
+
 End Class

@@ -1240,7 +1240,7 @@ ByVal e As KeyEventArgs)
     ''' Repeating the current direction warps if any modifier is held; otherwise it stops a running
     ''' glide or starts one. A new direction turns the arrow first, then warps or starts moving.
     ''' </summary>
-    Private Sub UDLR_proc(ByVal sw As String)
+    Friend Sub UDLR_proc(ByVal sw As String)
         If LabelGiji.Tag = sw Then
             Select Case Control.ModifierKeys
                 Case Is <> Keys.None

@@ -584,16 +584,16 @@ Partial Public Class FormUFOshape
 
             ' No key here maps to a diagonal; only the four straight arrows are keyed.
             Case Keys.Up
-                UDLR_proc("↑")
+                FormUFOcursor.UDLR_proc("↑")
 
             Case Keys.Down
-                UDLR_proc("↓")
+                FormUFOcursor.UDLR_proc("↓")
 
             Case Keys.Left
-                UDLR_proc("←")
+                FormUFOcursor.UDLR_proc("←")
 
             Case Keys.Right
-                UDLR_proc("→")
+                FormUFOcursor.UDLR_proc("→")
 
         End Select
     End Sub

@@ -3,7 +3,7 @@ Imports System.Xml.Serialization
 
 Namespace JalraNixTOOL
 <Serializable()> _
-Public Class Settings
+Partial Public Class Settings
 
     Private _settei As String() = {"Settei"}
 

@@ -1,0 +1,396 @@
+Imports System.Drawing
+Imports System.Drawing.Imaging
+Imports System.IO
+Imports System.Windows.Forms
+Imports Microsoft.Win32
+Imports FrameCapture
+Imports Xunit
+
+Public Class FrameCaptureTests
+
+    Private Shared ReadOnly DataDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "brabetro", "Frame Capture")
+    Private Shared ReadOnly SaveDir As String = Path.Combine(Path.GetTempPath(), "fc-tests")
+
+    ''' <summary>Writes the values that the installer writes for a new user's trial; the serial carries the install date.</summary>
+    Public Shared Sub Install()
+        If Directory.Exists(DataDir) Then Directory.Delete(DataDir, True)
+        Directory.CreateDirectory(DataDir)
+        Dim instDate As String = Directory.GetCreationTime(DataDir).ToString()
+        Registry.CurrentUser.DeleteSubKeyTree("Software\brabetro\Frame Capture", False)
+        Using key = Registry.CurrentUser.CreateSubKey("Software\brabetro\Frame Capture")
+            key.SetValue("00_Installed AppPath", Path.Combine(Application.StartupPath, "Frame Capture.exe"))
+            key.SetValue("01_Installed Date", instDate)
+            key.SetValue("02_Serial Number", "【 Frame Capture_" & instDate & "-ABCDEFGH 】")
+            key.SetValue("99_Condition", "Trial")
+        End Using
+        If Directory.Exists(SaveDir) Then Directory.Delete(SaveDir, True)
+        Directory.CreateDirectory(SaveDir)
+        Settings.Instance = New Settings()
+    End Sub
+
+    Private Shared Function Started(Optional install As Boolean = True) As Form1
+        If install Then FrameCaptureTests.Install()
+        Global.FrameCapture.My.MyProject.Forms.Form1 = Nothing
+        Dim f As Form1 = Global.FrameCapture.My.MyProject.Forms.Form1
+        ShowForm(f)
+        Return f
+    End Function
+
+    ''' <summary>Points the save fields at the test folder: name "shot", 3 digits from 7, PNG.</summary>
+    Private Shared Sub SaveTo(f As Form1)
+        f.LabelFolderPath1.Text = SaveDir
+        f.TextBoxFileName1.Text = "shot"
+        f.NumericUpDownKeta1.Value = 3
+        f.TextBoxNumbering1.Text = "007"
+        f.RB_png1.Checked = True
+    End Sub
+
+    <Fact>
+    Public Sub StartsBehindTheLicenceCheckAsATrial()
+        Using f = Started()
+            Assert.True(f.Visible)
+            Assert.Empty(Shown)
+            Using key = Registry.CurrentUser.OpenSubKey("Software\brabetro\Frame Capture")
+                Assert.Equal("Trial", key.GetValue("99_Condition"))
+                Assert.NotNull(key.GetValue(""))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShutterSavesThePixelsOfTheFramedArea()
+        Using f = Started()
+            SaveTo(f)
+            f.optCHKas = True
+            Dim r As New Rectangle(f.PictureBox1.PointToScreen(Point.Empty), f.PictureBox1.ClientSize)
+            Using under As New Form With {.FormBorderStyle = FormBorderStyle.None, .BackColor = Color.FromArgb(200, 30, 60), .StartPosition = FormStartPosition.Manual, .ShowInTaskbar = False}
+                under.Bounds = Rectangle.Inflate(r, 20, 20)
+                under.Show()
+                f.BringToFront()
+                Pump(500)
+                Dim expected As New Bitmap(r.Width, r.Height)
+                Using g = Graphics.FromImage(expected)
+                    g.CopyFromScreen(r.Location, Point.Empty, r.Size)
+                End Using
+                f.ButtonShutter1.PerformClick()
+                Dim file = Path.Combine(SaveDir, "shot007.png")
+                Assert.True(IO.File.Exists(file))
+                Assert.Equal("008", f.TextBoxNumbering1.Text)
+                Using saved As New Bitmap(file)
+                    Assert.Equal(r.Size, saved.Size)
+                    Assert.Equal(Color.FromArgb(200, 30, 60).ToArgb(), saved.GetPixel(r.Width \ 2, r.Height \ 2).ToArgb())
+                    ' Before the shot the screen there shows the frame's own inside, not the window under it.
+                    Assert.NotEqual(expected.GetPixel(r.Width \ 2, r.Height \ 2).ToArgb(), saved.GetPixel(r.Width \ 2, r.Height \ 2).ToArgb())
+                End Using
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Runs the action on the first visible form of type T once it opens (for modal dialogs).</summary>
+    Private Shared Sub WhenShown(Of T As Form)(action As Action(Of T))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                If d Is Nothing Then Return
+                                tm.Stop()
+                                action(d)
+                            End Sub
+        tm.Start()
+    End Sub
+
+    Private Shared Function Dialog() As DialogPicture
+        Return Global.FrameCapture.My.MyProject.Forms.DialogPicture
+    End Function
+
+    <Fact>
+    Public Sub ShotWithoutAutoSaveShowsThePreviewAndItsSaveButtonSavesIt()
+        Using f = Started()
+            SaveTo(f)
+            f.ButtonShutter1.PerformClick()
+            Assert.True(WaitFor(Function() f.DiagPicIsDisplayed AndAlso Dialog().Visible))
+            Assert.Equal(f.PictureBox1.ClientSize, Dialog().PictureBox1.Image.Size)
+            Assert.Equal("shot007", Dialog().TextBoxFileName.Text)
+            Assert.False(IO.File.Exists(Path.Combine(SaveDir, "shot007.png")))
+            Dialog().ButtonSave.PerformClick()
+            Assert.True(IO.File.Exists(Path.Combine(SaveDir, "shot007.png")))
+            Assert.Equal("shot008", Dialog().TextBoxFileName.Text)
+            Dialog().Close()
+            Assert.False(f.DiagPicIsDisplayed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachFormatIsWrittenInItsOwnEncoding()
+        Using f = Started()
+            SaveTo(f)
+            f.optCHKas = True
+            Dim formats = {ImageFormat.Bmp, ImageFormat.Gif, ImageFormat.Jpeg, ImageFormat.Png, ImageFormat.Tiff}
+            Dim buttons = {f.RB_bmp2, f.RB_gif3, f.RB_jpg4, f.RB_png1, f.RB_tif2}
+            Dim exts = {".bmp", ".gif", ".jpg", ".png", ".tif"}
+            For i = 0 To 4
+                buttons(i).Checked = True
+                Assert.Equal(i, Dialog().ComboBoxKAKUCHO.SelectedIndex)
+                f.Shutter_proc()
+                Dim file = Path.Combine(SaveDir, "shot" & (7 + i).ToString("000") & exts(i))
+                Using img = Image.FromFile(file)
+                    Assert.Equal(formats(i).Guid, img.RawFormat.Guid)
+                End Using
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AFixedNameAsksBeforeOverwriting()
+        Using f = Started()
+            SaveTo(f)
+            f.NumericUpDownKeta1.Value = 0
+            f.optCHKas = True
+            Dim file = Path.Combine(SaveDir, "shot.png")
+            IO.File.WriteAllText(file, "old")
+            Answer(DialogResult.No)
+            f.Shutter_proc()
+            Assert.Equal("old", IO.File.ReadAllText(file))
+            Assert.Contains("上書き", Shown(0))
+            Assert.Contains("保存されていません", Shown(1))
+            Answer(DialogResult.Yes)
+            f.Shutter_proc()
+            Using img = Image.FromFile(file)
+                Assert.Equal(f.PictureBox1.ClientSize, img.Size)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSelfTimerCountsDownThenShoots()
+        Using f = Started()
+            f.NumericUpDownSec1.Value = 2
+            f.ButtonExTimer1.PerformClick()
+            Assert.Equal("2", f.ButtonExTimer1.Text)
+            Assert.Equal("STOP", f.ButtonShutter1.Text)
+            Assert.False(f.ITsw)
+            Assert.True(WaitFor(Function() f.ITsw, 5000))
+            Assert.Equal("Timer", f.ButtonExTimer1.Text)
+            Assert.True(WaitFor(Function() Dialog().Visible))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ABurstTakesTheSetNumberOfShotsThenShowsThePreview()
+        Using f = Started()
+            f.optCHKbs = True
+            f.optNUMbsC = 3
+            f.BurstTimer.Interval = 200
+            f.ButtonShutter1.PerformClick()
+            Assert.False(f.DiagPicIsDisplayed)
+            Assert.True(WaitFor(Function() f.ITL = 2 AndAlso f.DiagPicIsDisplayed, 5000))
+            Assert.True(WaitFor(Function() Not f.BurstTimer.Enabled, 3000))
+            Assert.Equal("連続撮影", f.ButtonShutter1.Text)
+            Assert.Equal("3 / 3", Dialog().LabelITP.Text)
+            Dialog().ButtonBack.PerformClick()
+            Assert.Equal(1, Dialog().ITP)
+            Assert.True(Dialog().ButtonFore.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheFourFacesShareTheSaveFolderAndFullScreenShotsTheWholeScreen()
+        Using f = Started()
+            f.LabelFolderPath3.Text = SaveDir
+            Assert.Equal(SaveDir, f.LabelFolderPath1.Text)
+            Assert.Equal(SaveDir, f.LabelFolderPath4.Text)
+            f.CheckBoxFullScreen2.Checked = True
+            Assert.True(f.CheckBoxFullScreen1.Checked)
+            Dim scr = Screen.PrimaryScreen.Bounds.Size
+            Assert.Equal("横" & scr.Width & "x縦" & scr.Height, f.LabelSize1.Text)
+            f.Shutter_proc()
+            Assert.Equal(scr, f.ImgSzTbl(f.ITL))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheChosenCursorIsDrawnIntoAFullScreenShot()
+        Using f = Started()
+            WhenShown(Of DialogCursors)(Sub(d)
+                                            d.RadioButton5.Checked = True
+                                            GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.RadioButton5, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+                                        End Sub)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.LabelCursor1, {EventArgs.Empty})
+            Assert.Equal("4", f.CheckBoxCursor1.Tag.ToString())
+            Assert.Equal("4", f.LabelCursor3.Tag.ToString())
+            f.CheckBoxFullScreen1.Checked = True
+            Cursor.Position = New Point(f.Left + 5, f.Bottom + 150)
+            f.Shutter_proc()
+            Dim without = CType(f.ImageTbl(f.ITL), Bitmap).GetPixel(f.Left + 10, f.Bottom + 155)
+            f.CheckBoxCursor4.Checked = True
+            Assert.True(f.CheckBoxCursor1.Checked)
+            f.Shutter_proc()
+            Dim shot = CType(f.ImageTbl(f.ITL), Bitmap)
+            Dim changed = 0
+            For x = 0 To 20
+                For y = 0 To 20
+                    If shot.GetPixel(f.Left + 5 + x, f.Bottom + 150 + y) <> without Then changed += 1
+                Next
+            Next
+            Assert.True(changed > 10)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheControlStripMovesToEachSide()
+        Using f = Started()
+            f.RadioButton_T1.Checked = True
+            Assert.False(f.SplitContainerBase_T.Panel1Collapsed)
+            Assert.True(f.SplitContainerBase_B.Panel2Collapsed)
+            Assert.True(f.TextBoxFileName2.Enabled)
+            Assert.False(f.TextBoxFileName1.Enabled)
+            f.RadioButton_L2.Checked = True
+            Assert.True(f.RadioButton_L1.Checked)
+            Assert.False(f.SplitContainerBase_L.Panel1Collapsed)
+            Assert.True(f.SplitContainerBase_T.Panel1Collapsed)
+            f.RadioButton_R1.Checked = True
+            Assert.False(f.SplitContainerBase_R.Panel2Collapsed)
+            Assert.True(f.TextBoxFileName4.Enabled)
+            f.RadioButton_B1.Checked = True
+            Assert.False(f.SplitContainerBase_B.Panel2Collapsed)
+            Assert.True(f.SplitContainerBase_R.Panel2Collapsed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NudgesMoveTheFrameAndEdgeButtonsResizeIt()
+        Using f = Started()
+            Dim loc = f.Location
+            f.ButtonMTP1.PerformClick()
+            f.ButtonMRT1.PerformClick()
+            Assert.Equal(New Point(loc.X + 1, loc.Y - 1), f.Location)
+            Dim sz = f.Size
+            f.ButtonORR.PerformClick()
+            f.ButtonOTU.PerformClick()
+            Assert.Equal(New Size(sz.Width + 1, sz.Height + 1), f.Size)
+            Dim inner = f.PictureBox1.Height
+            f.ButtonIBD.PerformClick()
+            Pump(100)
+            Assert.Equal(inner + 1, f.PictureBox1.Height)
+            Assert.Equal("横" & f.PictureBox1.Width & "x縦" & f.PictureBox1.Height, f.LabelSize1.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CentringPutsTheFramedAreaInTheMiddleOfTheScreen()
+        Using f = Started()
+            Answer(DialogResult.Yes, DialogResult.Yes)
+            f.ButtonCTR1.PerformClick()
+            Dim r As New Rectangle(f.PictureBox1.PointToScreen(Point.Empty), f.PictureBox1.ClientSize)
+            Dim scr = Screen.PrimaryScreen.Bounds
+            Assert.InRange(r.X + r.Width \ 2 - scr.Width \ 2, -1, 1)
+            Assert.InRange(r.Y + r.Height \ 2 - scr.Height \ 2, -1, 1)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FittingToAWindowWaitsForTheClickThenSizesAndPlacesTheFramedArea()
+        Using f = Started()
+            Dim opt = Global.FrameCapture.My.MyProject.Forms.FormOptions
+            Answer(DialogResult.Yes)
+            opt.TaisyouSentaku()
+            Assert.Equal(0.0, opt.Opacity)
+            Dim timer = CType(GetType(FormOptions).GetField("_TimerAttatch", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(opt), Timer)
+            Assert.True(timer.Enabled)
+            timer.Stop()
+            opt.Dispose()
+            ' What the fit does with the chosen window's rectangle.
+            f.optNUMszW = 300 : f.optNUMszH = 200 : f.optNUMptX = 150 : f.optNUMptY = 120
+            f.optRBTpLT = True
+            f.swResizeAndMove = True
+            f.sizeResize()
+            f.move2orderedPoint()
+            Assert.Equal(New Rectangle(150, 120, 300, 200), New Rectangle(f.PictureBox1.PointToScreen(Point.Empty), f.PictureBox1.ClientSize))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSightCoversTheFramedAreaAndIsRemovedAgain()
+        Using f = Started()
+            f.ButtonTargetScope1.PerformClick()
+            Dim t = Application.OpenForms.OfType(Of FormTarget)().Single()
+            Assert.Equal("照準を" & vbNewLine & "消去", f.ButtonTargetScope1.Text)
+            Assert.Equal(f.Bounds, t.Bounds)
+            Assert.Equal(New Size(f.PictureBox1.Width + 2, f.PictureBox1.Height + 2), t.PictureBox1.Size)
+            Using bmp As New Bitmap(t.PictureBox1.Width, t.PictureBox1.Height)
+                t.PictureBox1.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+                Assert.Equal(Color.Red.ToArgb(), bmp.GetPixel(bmp.Width \ 2, 3).ToArgb())
+            End Using
+            f.ButtonTargetScope1.PerformClick()
+            Assert.Empty(Application.OpenForms.OfType(Of FormTarget)())
+            Assert.Equal("照準を" & vbNewLine & "表示", f.ButtonTargetScope2.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheOptionsDialogSetsBurstModeAndItsPreviewAdjustsThePicture()
+        Using f = Started()
+            Dim negative As Color
+            WhenShown(Of FormOptions)(Sub(o)
+                                          For i = 0 To o.TabControl1.TabCount - 1
+                                              o.TabControl1.SelectedIndex = i
+                                          Next
+                                          o.RadioButtonSimul05.Checked = True
+                                          Dim src = CType(o.PictureBox1.Image, Bitmap).GetPixel(0, 0)
+                                          Dim neg = CType(o.PictureBox2.Image, Bitmap).GetPixel(0, 0)
+                                          negative = Color.FromArgb(255 - neg.R, 255 - neg.G, 255 - neg.B)
+                                          Assert.Equal(src.ToArgb(), negative.ToArgb())
+                                          o.CheckBoxBURST.Checked = True
+                                          o.NumericUpDownCount.Value = 4
+                                          o.ButtonOK.PerformClick()
+                                      End Sub)
+            f.ButtonOption1.PerformClick()
+            Assert.True(f.optCHKbs)
+            Assert.Equal(4, f.optNUMbsC)
+            Assert.Equal(5, f.optRBsm)
+            Assert.Equal("連続撮影", f.ButtonShutter1.Text)
+            Assert.NotEqual(Color.Empty, negative)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DraggingTheTitleMovesTheFrame()
+        Using f = Started()
+            Dim loc = f.Location
+            Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+            GetType(Control).GetMethod("OnMouseDown", flags).Invoke(f.Label_ControlTitlebar, {New MouseEventArgs(MouseButtons.Left, 1, 10, 5, 0)})
+            GetType(Control).GetMethod("OnMouseMove", flags).Invoke(f.Label_ControlTitlebar, {New MouseEventArgs(MouseButtons.Left, 0, 40, 25, 0)})
+            Assert.Equal(New Point(loc.X + 30, loc.Y + 20), f.Location)
+            GetType(Control).GetMethod("OnMouseUp", flags).Invoke(f.Label_ControlTitlebar, {New MouseEventArgs(MouseButtons.Left, 1, 40, 25, 0)})
+            GetType(Control).GetMethod("OnMouseMove", flags).Invoke(f.Panel_BC, {New MouseEventArgs(MouseButtons.Left, 0, 80, 80, 0)})
+            Assert.Equal(New Point(loc.X + 30, loc.Y + 20), f.Location)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingShowsTheTrialSplashAndTheSettingsComeBackOnTheNextRun()
+        Dim f = Started()
+        SaveTo(f)
+        f.RadioButton_L1.Checked = True
+        f.Location = New Point(40, 30)
+        Dim licence As String = Nothing
+        WhenShown(Of SplashScreen1)(Sub(sp)
+                                        licence = sp.LabelLicence.Text
+                                        sp.Close()
+                                    End Sub)
+        f.Close()
+        Assert.StartsWith("試用版" & ChrW(&H3000) & "利用期限", licence)
+        Assert.True(IO.File.Exists(Path.Combine(DataDir, "Frame Capture.config")))
+        ' On Windows the folder's creation time stays the install time; Mono reports the last change.
+        Directory.SetLastWriteTime(DataDir, DateTime.Parse(Registry.CurrentUser.OpenSubKey("Software\brabetro\Frame Capture").GetValue("01_Installed Date")))
+        Using g = Started(install:=False)
+            Assert.Empty(Shown)
+            Assert.Equal(SaveDir, g.LabelFolderPath2.Text)
+            Assert.Equal("shot", g.TextBoxFileName4.Text)
+            Assert.True(g.RB_png3.Checked)
+            Assert.True(g.RadioButton_L1.Checked)
+            Assert.False(g.SplitContainerBase_L.Panel1Collapsed)
+            Assert.Equal(New Point(40, 30), g.Location)
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,77 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>
+''' Entry of the test exe. JalraNix reads its caller from the command line, so its scenarios run in a
+''' child process started with the program's own arguments and the scenario named in G4_SCENARIO,
+''' with its own HOME (settings, documents, fonts) and machine registry. Without G4_SCENARIO this is
+''' UiDriver.Main.
+''' </summary>
+Public Module Child
+
+    Public Sub Main(args As String())
+        Dim scenario As String = Environment.GetEnvironmentVariable("G4_SCENARIO")
+        If String.IsNullOrEmpty(scenario) Then
+            UiDriver.Main(args)
+            Return
+        End If
+        Reset()
+        Dim dot As Integer = scenario.LastIndexOf("."c)
+        Assembly.GetExecutingAssembly().GetType(scenario.Substring(0, dot), True).GetMethod(scenario.Substring(dot + 1)).Invoke(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>The child's home folder; its STUB_LOG is home/started.log.</summary>
+    Public Function NewHome() As String
+        Dim home As String = Path.Combine(Path.GetTempPath(), "jalranix-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(home, "registry"))
+        Return home
+    End Function
+
+    ''' <summary>Runs scenario (Type.Method) in a child process with the given program arguments; its exit code.</summary>
+    Public Function RunChild(scenario As MethodInfo, home As String, ParamArray args As String()) As Integer
+        Dim exe As String = New Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath
+        Dim psi As New ProcessStartInfo("mono", """" & exe & """ " & String.Join(" ", args)) With {.UseShellExecute = False}
+        psi.EnvironmentVariables("G4_SCENARIO") = scenario.DeclaringType.FullName & "." & scenario.Name
+        psi.EnvironmentVariables("HOME") = home
+        psi.EnvironmentVariables.Remove("XDG_CONFIG_HOME")
+        psi.EnvironmentVariables.Remove("XDG_DOCUMENTS_DIR")
+        psi.EnvironmentVariables("MONO_REGISTRY_PATH") = Path.Combine(home, "registry")
+        psi.EnvironmentVariables("STUB_LOG") = Path.Combine(home, "started.log")
+        ' The machine keys that every Windows has, in the child's own registry.
+        Dim setup As New ProcessStartInfo("mono", """" & Path.Combine(Environment.GetEnvironmentVariable("STUBS_DIR"), "bin", "host-setup.exe") & """") With {.UseShellExecute = False}
+        For Each k As String In {"HOME", "MONO_REGISTRY_PATH"}
+            setup.EnvironmentVariables(k) = psi.EnvironmentVariables(k)
+        Next
+        Process.Start(setup).WaitForExit()
+        Using p = Process.Start(psi)
+            If Not p.WaitForExit(180000) Then
+                p.Kill()
+                Return -1
+            End If
+            Return p.ExitCode
+        End Using
+    End Function
+
+    Private WithEvents DialogWatcher As Timer
+    Private acceptDialog1 As Boolean
+
+    ''' <summary>Answers the 確認事項 dialog (Dialog1) whenever it opens: accept ticks CheckBox1 and presses 承認.</summary>
+    Public Sub AnswerDialog1(accept As Boolean)
+        acceptDialog1 = accept
+        DialogWatcher = New Timer With {.Interval = 50}
+        DialogWatcher.Start()
+    End Sub
+
+    Private Sub DialogWatcher_Tick(sender As Object, e As EventArgs) Handles DialogWatcher.Tick
+        For Each d As Dialog1 In Application.OpenForms.OfType(Of Dialog1)().Where(Function(f) f.Visible).ToList()
+            If acceptDialog1 Then
+                d.CheckBox1.Checked = True
+                d.OK_Button.PerformClick()
+            Else
+                d.Cancel_Button.PerformClick()
+            End If
+        Next
+    End Sub
+
+End Module

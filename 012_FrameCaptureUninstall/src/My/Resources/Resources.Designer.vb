@@ -1,0 +1,37 @@
+Option Strict On
+Option Explicit On
+
+Namespace My.Resources
+
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up localized strings, etc.
+    '''</summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("FrameCaptureUninstall.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property FrameCapture60() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("FrameCapture60"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Uninstall60() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Uninstall60"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+    End Module
+End Namespace

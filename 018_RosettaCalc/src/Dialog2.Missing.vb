@@ -1,0 +1,403 @@
+Imports System.Globalization
+
+Partial Public Class Dialog2
+    Inherits System.Windows.Forms.Form
+
+#Region "ユーザーファイル（AppRoamPath\FILES）"
+    ''' <summary>
+    ''' UserADD.txt holds one line a row of DataGridView2, its nine fields tab-separated in the
+    ''' order of dtTblAD (item, the four added strings, 追加, 値1 to 値3). Rows beyond the file keep
+    ''' their defaults; a missing file leaves them all.
+    ''' </summary>
+    Private Sub ReadUserADD()
+        Dim fileName As String = Form1.AppRoamPath & "\FILES\UserADD.txt"
+        If System.IO.File.Exists(fileName) = False Then Exit Sub
+        Dim lines() As String = System.IO.File.ReadAllLines(fileName, System.Text.Encoding.GetEncoding("UTF-16"))
+        For i As Integer = 0 To Math.Min(lines.Length, dtTblAD.Rows.Count) - 1
+            Dim arrayT() As String = lines(i).Split(Chr(9))
+            For j As Integer = 1 To Math.Min(arrayT.Length, dtTblAD.Columns.Count) - 1
+                If j = 5 Then
+                    dtTblAD.Rows(i)(j) = CBool(arrayT(j))
+                ElseIf j > 5 Then
+                    dtTblAD.Rows(i)(j) = CInt(arrayT(j))
+                Else
+                    dtTblAD.Rows(i)(j) = arrayT(j)
+                End If
+            Next
+            CBa(i).Checked = CBool(dtTblAD.Rows(i)(5))
+        Next
+    End Sub
+
+    Private Sub SaveUserADD()
+        Dim sb As New System.Text.StringBuilder()
+        For Each r As DataRow In dtTblAD.Rows
+            Dim f(dtTblAD.Columns.Count - 1) As String
+            For j As Integer = 0 To f.Length - 1
+                f(j) = If(r(j) Is DBNull.Value, "", r(j).ToString)
+            Next
+            sb.AppendLine(String.Join(Chr(9), f))
+        Next
+        System.IO.Directory.CreateDirectory(Form1.AppRoamPath & "\FILES")
+        System.IO.File.WriteAllText(Form1.AppRoamPath & "\FILES\UserADD.txt", sb.ToString, System.Text.Encoding.GetEncoding("UTF-16"))
+    End Sub
+
+    ''' <summary>
+    ''' The user dictionary: the first line names the columns of DataGridView3, each further line
+    ''' is one row of strings, tab-separated. UserDicI.txt is the copy made at install.
+    ''' </summary>
+    Private Sub ReadUserDic(ByVal txtName As String)
+        Dim fileName As String = Form1.AppRoamPath & "\FILES\" & txtName
+        DataGridView3.DataSource = Nothing
+        dtTblS1.Clear()
+        dtTblS1.Rows.Clear()
+        dtTblS1.Columns.Clear()
+        Dim lines() As String = {}
+        If System.IO.File.Exists(fileName) Then
+            lines = System.IO.File.ReadAllLines(fileName, System.Text.Encoding.GetEncoding("UTF-16"))
+        Else
+            MessageBox.Show("ユーザー辞書'" & txtName & "'が存在しません。", "ファイルエラー")
+        End If
+        Dim heads() As String = If(lines.Length > 0, lines(0).Split(Chr(9)), New String() {"1"})
+        For Each h As String In heads
+            dtTblS1.Columns.Add(New DataColumn(h, GetType(String)))
+        Next
+        For i As Integer = 1 To lines.Length - 1
+            Dim arrayT() As String = lines(i).Split(Chr(9))
+            Dim dtRow As DataRow = dtTblS1.NewRow()
+            For j As Integer = 0 To Math.Min(arrayT.Length, heads.Length) - 1
+                If arrayT(j) <> "" Then dtRow(j) = arrayT(j)
+            Next
+            dtTblS1.Rows.Add(dtRow)
+        Next
+        dtViewS1 = New DataView(dtTblS1, "", "", DataViewRowState.CurrentRows)
+        DataGridView3.DataSource = dtViewS1
+        For Each c As DataGridViewColumn In DataGridView3.Columns
+            c.SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
+        If UDF <> "" Then
+            DataGridView3.DefaultCellStyle.Font = New Font(UDF, DataGridView3.DefaultCellStyle.Font.Size)
+        End If
+        DataGridView3.ClearSelection()
+    End Sub
+
+    Private Sub SaveUserDic()
+        DataGridView3.EndEdit()
+        Dim sb As New System.Text.StringBuilder()
+        Dim heads(dtTblS1.Columns.Count - 1) As String
+        For j As Integer = 0 To heads.Length - 1 : heads(j) = dtTblS1.Columns(j).ColumnName : Next
+        sb.AppendLine(String.Join(Chr(9), heads))
+        For Each r As DataRow In dtTblS1.Rows
+            If r.RowState = DataRowState.Deleted Then Continue For
+            Dim f(heads.Length - 1) As String
+            For j As Integer = 0 To f.Length - 1
+                f(j) = If(r(j) Is DBNull.Value, "", r(j).ToString)
+            Next
+            sb.AppendLine(String.Join(Chr(9), f))
+        Next
+        System.IO.Directory.CreateDirectory(Form1.AppRoamPath & "\FILES")
+        System.IO.File.WriteAllText(Form1.AppRoamPath & "\FILES\UserDic.txt", sb.ToString, System.Text.Encoding.GetEncoding("UTF-16"))
+    End Sub
+
+    ''' <summary>UserWP3T.txt names the font of the user dictionary grid (UDF) on its first line.</summary>
+    Private Sub ReadUserWP3T()
+        Dim fileName As String = Form1.AppRoamPath & "\FILES\UserWP3T.txt"
+        If System.IO.File.Exists(fileName) = False Then Exit Sub
+        Dim lines() As String = System.IO.File.ReadAllLines(fileName, System.Text.Encoding.GetEncoding("UTF-16"))
+        If lines.Length > 0 AndAlso lines(0) <> "" AndAlso UDF = "" Then
+            UDF = lines(0)
+            DataGridView3.DefaultCellStyle.Font = New Font(UDF, DataGridView3.DefaultCellStyle.Font.Size)
+        End If
+    End Sub
+#End Region
+
+#Region "マイナス符号"
+    ''' <summary>
+    ''' Applies the minus style of row (値1 sign, 値2 position, 値3 blank) of DataGridView2 to a
+    ''' negative preview; a text without "-" is returned as it is.
+    ''' </summary>
+    Private Sub MinusSyoGenGo(ByVal inn As String, ByVal row As Integer, ByRef out As String)
+        If inn.Contains("-") = False Then out = inn : Exit Sub
+        Dim v1 As Integer = 0, v2 As Integer = 2, v3 As Integer = 0
+        If row < dtTblAD.Rows.Count Then
+            v1 = CInt(dtTblAD.Rows(row)(6)) : v2 = CInt(dtTblAD.Rows(row)(7)) : v3 = CInt(dtTblAD.Rows(row)(8))
+        ElseIf TBf1 IsNot Nothing AndAlso row < TBf1.Length AndAlso TBf1(row) <> "" Then
+            v1 = CInt(TBf1(row)) : v2 = CInt(TBf2(row)) : v3 = CInt(TBf3(row))
+        End If
+        Dim body As String = inn.Replace("-", "")
+        If v1 = 1 Then out = "(" & body & ")" : Exit Sub
+        Dim sign As String = {"-", "(", "△", "▲", "負", "负"}(v1)
+        Select Case v3
+            Case 1 : sign = " " & sign
+            Case 2 : sign = sign & " "
+            Case 3 : sign = " " & sign & " "
+        End Select
+        If v2 <= 2 Then out = sign & body Else out = body & sign
+    End Sub
+
+    Private Sub MinusFugou(ByVal inn As String, ByVal row As Integer, ByRef out As String)
+        MinusSyoGenGo(If(inn.StartsWith("-"), inn, "-" & inn), row, out)
+    End Sub
+#End Region
+
+#Region "プレビュー"
+    Private Sub SyoGenGoChanged()
+        For I As Integer = 0 To LBF1.Length - 1
+            SyoGenGo(I, "-123456789.012", LBF1(I).Text)
+            MinusSyoGenGo(LBF1(I).Text, I, LBF1(I).Text)
+            ToolTip1.SetToolTip(LBF1(I), LBF1(I).Text)
+            ToolTip1.SetToolTip(CBF1(I), LBF1(I).Text)
+        Next
+    End Sub
+
+    Private Shared Function U(ByVal cp As Integer) As String
+        Return Char.ConvertFromUtf32(cp)
+    End Function
+
+    ''' <summary>算木数字: units, hundreds… take the vertical rods, tens, thousands… the horizontal ones; 〇 for zero.</summary>
+    Private Sub CountingRodNumeralsChanged()
+        Const styleTitle As String = "CountingRodsNum"
+        LBcrd.Tag = styleTitle : CBcrd.Tag = styleTitle : LabelCountingRodsNum1.Tag = styleTitle
+        Dim s As String = "1987", e As String = ""
+        For i As Integer = 0 To s.Length - 1
+            Dim d As Integer = AscW(s(i)) - 48, p As Integer = s.Length - 1 - i
+            e &= If(d = 0, "〇", U(If(p Mod 2 = 0, &H1D360, &H1D369) + d - 1))
+        Next
+        If CbxCountingRods.Checked Then
+            MinusFugou(e, 57, e)
+        End If
+        Dim head As String = "[1,987]→　"
+        CntgRodLine(0) = head.Length : CntgRodLine(1) = 0 : CntgRodLine(2) = 0 : CntgRodLine(3) = 0
+        LBcrd.Text = head & e
+        ToolTip1.SetToolTip(LBcrd, e)
+        ToolTip1.SetToolTip(CBcrd, e)
+    End Sub
+
+    ''' <summary>タミル数字: positional digits (RBdv01) or the traditional ௰ ௱ ௲ form (RBdv00).</summary>
+    Private Sub DravidianChanged()
+        Const styleTitle As String = "Dravidian"
+        LBdra.Tag = styleTitle : CBdra.Tag = styleTitle
+        Dim e As String = ""
+        If RBdv01.Checked Then
+            For Each c As Char In "1987" : e &= U(&HBE6 + AscW(c) - 48) : Next
+        Else
+            e = U(&HBF2) & U(&HBEF) & U(&HBF1) & U(&HBEE) & U(&HBF0) & U(&HBED)
+        End If
+        If CbxDravidians.Checked Then e = e.Replace(U(&HBE7) & U(&HBF0), U(&HBF0))
+        LBdra.Text = "[1,987]→　" & e
+        ToolTip1.SetToolTip(LBdra, e)
+        ToolTip1.SetToolTip(CBdra, e)
+    End Sub
+
+    ''' <summary>マヤ数字: base 20, 1,987 = 4·400 + 19·20 + 7.</summary>
+    Private Sub MayaChanged()
+        LBmay.Tag = "Maya" : CBmay.Tag = "Maya"
+        Dim n As Integer = 1987, e As String = ""
+        Do
+            e = U(&H1D2E0 + n Mod 20) & e : n \= 20
+        Loop While n > 0
+        LBmay.Text = "[1,987]→　" & e
+        ToolTip1.SetToolTip(LBmay, e)
+        ToolTip1.SetToolTip(CBmay, e)
+        MayaButtonTooltipSETTING()
+    End Sub
+
+    Private Sub MayaButtonTooltipSETTING()
+        Dim e As String = ""
+        For i As Integer = 0 To 19
+            e &= U(&H1D2E0 + i) & If(i = 9, vbCrLf, "　")
+        Next
+        If CbxMaya20.Checked Then e &= vbCrLf & U(&H1D2E0) & "〜" & U(&H1D2F3)
+        ToolTip1.SetToolTip(ButtonMaya, e)
+    End Sub
+
+    ''' <summary>Digit scripts written like the Levantines preview: ワラング・クシティ, パハウ・フモン, メンデ・キカクイ.</summary>
+    Private Sub LateDigitsChanged(ByVal LB As Label, ByVal CB As CheckBox, ByVal title As String, ByVal e As String)
+        LB.Tag = title : CB.Tag = title
+        LB.Text = "[1,987]→　" & e
+        ToolTip1.SetToolTip(LB, e)
+        ToolTip1.SetToolTip(CB, e)
+    End Sub
+
+    Private Sub WarangCitiChanged()
+        Dim e As String = ""
+        For Each c As Char In "1987" : e &= U(&H118E0 + AscW(c) - 48) : Next
+        If CbxWarangCiti.Checked Then e = U(&H118E1) & U(&H118F2) & U(&H118F1) & U(&H118E7)
+        LateDigitsChanged(LBwct, CBwct, "WarangCiti", e)
+    End Sub
+
+    Private Sub PahawhHmongChanged()
+        Dim e As String = ""
+        For Each c As Char In "1987" : e &= U(&H16B50 + AscW(c) - 48) : Next
+        If CbxPahawhHmong.Checked Then e = U(&H16B51) & U(&H16B5D) & U(&H16B59) & U(&H16B5C) & U(&H16B58) & U(&H16B5B) & U(&H16B57)
+        LateDigitsChanged(LBphm, CBphm, "PahawhHmong", e)
+    End Sub
+
+    ''' <summary>Each digit 1-9 takes the combining mark of its power (tens U+1E8D1, hundreds U+1E8D2, thousands U+1E8D3).</summary>
+    Private Sub MendeKikakuiChanged()
+        Dim s As String = "1987", e As String = ""
+        For i As Integer = 0 To s.Length - 1
+            Dim d As Integer = AscW(s(i)) - 48, p As Integer = s.Length - 1 - i
+            If d > 0 Then e &= U(&H1E8C7 + d - 1) & If(p > 0, U(&H1E8D0 + p), "")
+        Next
+        If CbxMendeKikakui.Checked Or CbxMendeCombi.Checked Then e = e.Replace(U(&H1E8C7) & U(&H1E8D3), U(&H1E8D3))
+        LateDigitsChanged(LBmnd, CBmnd, "MendeKikakui", e)
+    End Sub
+
+    ''' <summary>The previews of the families that have no Form1 conversion, drawn once the dialog is loaded.</summary>
+    Private Sub LatePreviews()
+        CountingRodNumeralsChanged()
+        DravidianChanged()
+        MayaChanged()
+        WarangCitiChanged()
+        PahawhHmongChanged()
+        MendeKikakuiChanged()
+        RBet_CheckedChanged(Nothing, EventArgs.Empty)
+    End Sub
+
+    Private Sub RBcrd_CheckedChanged(sender As Object, e As EventArgs) Handles RBcrd0.CheckedChanged, RBcrd1.CheckedChanged, RBcrd2.CheckedChanged, RBcrd3.CheckedChanged, CbxCountingRods.CheckedChanged
+        If Initialized = False Then Exit Sub
+        CountingRodNumeralsChanged()
+    End Sub
+
+    Private Sub RBmay_CheckedChanged(sender As Object, e As EventArgs) Handles RBmay0.CheckedChanged, RBmay1.CheckedChanged, RBmay2.CheckedChanged, RBmay3.CheckedChanged,
+                                                                               RBmay4.CheckedChanged, RBmay5.CheckedChanged, RBmay6.CheckedChanged, CbxMaya20.CheckedChanged
+        If Initialized = False Then Exit Sub
+        MayaChanged()
+    End Sub
+
+    Private Sub CbxWarangCiti_CheckedChanged(sender As Object, e As EventArgs) Handles CbxWarangCiti.CheckedChanged
+        If Initialized = False Then Exit Sub
+        WarangCitiChanged()
+    End Sub
+
+    Private Sub CbxPahawhHmong_CheckedChanged(sender As Object, e As EventArgs) Handles CbxPahawhHmong.CheckedChanged
+        If Initialized = False Then Exit Sub
+        PahawhHmongChanged()
+    End Sub
+
+    Private Sub CbxMendeKikakui_CheckedChanged(sender As Object, e As EventArgs) Handles CbxMendeKikakui.CheckedChanged, CbxMendeCombi.CheckedChanged
+        If Initialized = False Then Exit Sub
+        MendeKikakuiChanged()
+    End Sub
+
+    Private Sub RBet_CheckedChanged(sender As Object, e As EventArgs) Handles RBet00.CheckedChanged, RBet01.CheckedChanged, RBet10.CheckedChanged,
+                                                                              RBet11.CheckedChanged, RBet20.CheckedChanged, RBet21.CheckedChanged
+        If Initialized = False Then Exit Sub
+        ' エトルリア数字: I 𐌠, V 𐌡, X 𐌢, L 𐌣, C 𐌟 (additive, from the right when reversed).
+        LBetr.Tag = "Etruscans"
+        Dim signs As New List(Of String)
+        For Each n As Integer In {&H1031F, &H1031F, &H1031F, &H1031F, &H1031F, &H1031F, &H1031F, &H1031F, &H1031F, &H10323, &H10322, &H10322, &H10322, &H10321, &H10320, &H10320}
+            signs.Add(U(n))
+        Next
+        ' RBet01, RBet11 and RBet21 (index 3 to 5) write the signs from right to left.
+        For i As Integer = 3 To RBet.Length - 1
+            If RBet(i).Checked Then signs.Reverse()
+        Next
+        Dim s As String = String.Concat(signs)
+        LBetr.Text = "[987]→　" & s
+        ToolTip1.SetToolTip(LBetr, s)
+    End Sub
+
+    Private Sub ComboEnglish_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboEnglish1a.SelectedIndexChanged, ComboEnglish1b.SelectedIndexChanged,
+            ComboEnglish1c.SelectedIndexChanged, ComboEnglish2a.SelectedIndexChanged, ComboEnglish2b.SelectedIndexChanged, ComboEnglish2c.SelectedIndexChanged
+        Dim CB As ComboBox = CType(sender, ComboBox)
+        ToolTip1.SetToolTip(CB, CStr(CB.SelectedItem))
+    End Sub
+#End Region
+
+#Region "漢字文化圏"
+    ''' <summary>
+    ''' Copies the on/off table iCBkc into jCBkc ("1"/"0") that KanjiBunkaKen reads, and shows the
+    ''' state of each option of the selected sphere on its label.
+    ''' </summary>
+    Private Sub CBkc_Changer()
+        If iCBkc Is Nothing OrElse iCBkc(0) Is Nothing Then Exit Sub
+        ReDim jCBkc(iCBkc.Length - 1)
+        For i As Integer = 0 To iCBkc.Length - 1
+            If iCBkc(i) Is Nothing Then Continue For
+            jCBkc(i) = iCBkc(i).Select(Function(b) If(b, "1", "0")).ToArray()
+        Next
+        If LBkc Is Nothing OrElse CBkc Is Nothing Then Exit Sub
+        For i As Integer = 0 To LBkc.Length - 1
+            LBkc(i).Enabled = CBkc(i).Checked
+        Next
+    End Sub
+
+    ''' <summary>The kanji set of the selected sphere changed: save it and redraw the five samples.</summary>
+    Private Sub RBkSet_Change()
+        KNJNumbersSaving()
+        For i As Integer = 0 To LBk.Length - 1
+            Form1.KanjiBunkaKen(i, "54321", LBk(i).Text, False, iRBky, iRBkc, iRBkd, jCBkc, iRBkn)
+        Next
+    End Sub
+#End Region
+
+#Region "DataGridView1（現地語通貨表記）"
+    Private Function Compare_refCultureGB(ByVal x As CultureInfo, ByVal y As CultureInfo) As Integer
+        Return String.Compare(x.Name, y.Name, StringComparison.Ordinal)
+    End Function
+
+    ''' <summary>Rows of right-to-left cultures show their native name and formats right-to-left.</summary>
+    Private Sub DGVRTL1()
+        For j As Integer = 0 To DataGridView1.RowCount - 1
+            Dim nm As String = CStr(DataGridView1.Item(0, j).Value)
+            If nm Is Nothing Then Continue For
+            If New CultureInfo(nm, False).TextInfo.IsRightToLeft Then
+                For n3 As Integer = 4 To DataGridView1.ColumnCount - 1
+                    DataGridView1.Item(n3, j).Style.Alignment = DataGridViewContentAlignment.MiddleRight
+                Next
+            End If
+        Next
+    End Sub
+
+    Private Sub DGVRTL2()
+        DGVRTL1()
+        DataGridView1.Refresh()
+    End Sub
+#End Region
+
+#Region "ツールチップとドラッグ"
+    ''' <summary>Sizes ToolTip1 to its text at the size that ToolTip1_Draw paints (45, or 12 for a tip starting with "&lt;").</summary>
+    Private Sub ToolTip1_Popup(ByVal sender As Object, ByVal e As PopupEventArgs)
+        If CheckBoxSetteiToolTip.CheckState <> CheckState.Checked Then Exit Sub
+        Dim text As String = ToolTip1.GetToolTip(e.AssociatedControl)
+        If text = "" Then Exit Sub
+        Dim fontSize As Single = If(text.StartsWith("<"), 12, 45)
+        Dim fnm As String = If(ToolTipFont Is Nothing, Me.Font.Name, ToolTipFont.Name)
+        Using font As New Font(fnm, fontSize), g As Graphics = Me.CreateGraphics(), sf As New StringFormat(StringFormatFlags.NoWrap)
+            Dim boxSize As SizeF = g.MeasureString(text, font, New SizeF(0, 0), sf)
+            e.ToolTipSize = New Size(CInt(boxSize.Width) + 20, CInt(boxSize.Height) + 20)
+        End Using
+    End Sub
+
+    Private Sub DataGridView23_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView2.CellMouseDown, DataGridView3.CellMouseDown
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        Dim dgv As DataGridView = CType(sender, DataGridView)
+        ' MouseMove compares grid coordinates, so the press point is taken in the grid, not the cell.
+        mouseDownPoint = dgv.PointToClient(Control.MousePosition)
+        dragR = e.RowIndex
+        dragC = e.ColumnIndex
+        ' which is False for a drag from DataGridView2 and True for one from DataGridView3.
+        which = (sender Is DataGridView3)
+    End Sub
+#End Region
+
+#Region "説明書（pdf）"
+    ''' <summary>Shift held: the pdf is fetched again (MSW). The name comes from GetPdfName.</summary>
+    Private Sub ButtonPdf_Click(sender As Object, e As EventArgs) Handles ButtonADD.Click, ButtonAbjad.Click, ButtonAegean.Click, ButtonArmenian.Click, ButtonAryabhata.Click,
+            ButtonBinOctHex.Click, ButtonBrahmis.Click, ButtonBraille.Click, ButtonCoptic.Click, ButtonCopticEpact.Click, ButtonCountingRodsNum.Click, ButtonCuneiforms.Click,
+            ButtonCyrillic.Click, ButtonDravidians.Click, ButtonEgyptians.Click, ButtonEnglish.Click, ButtonEtruscans.Click, ButtonGeez.Click, ButtonGeorgian.Click,
+            ButtonGlagolitic.Click, ButtonGothic.Click, ButtonGreek.Click, ButtonHebrew.Click, ButtonHieroglyphs.Click, ButtonHyoujiKirikae.Click, ButtonKanji.Click,
+            ButtonKanji1.Click, ButtonKanji2.Click, ButtonKanji3.Click, ButtonKatapayadi.Click, ButtonKihonSettei.Click, ButtonLevantines.Click, ButtonMarks.Click,
+            ButtonMaya.Click, ButtonMendeKikakui.Click, ButtonOldArabians.Click, ButtonOldPercian.Click, ButtonPahawhHmong.Click, ButtonRadix.Click, ButtonRoman.Click,
+            ButtonRumi.Click, ButtonSyoGengo.Click, ButtonSyoGengo1.Click, ButtonSyoGengo2.Click, ButtonSyoGengo3.Click, ButtonSyoGengo4.Click, ButtonUserDic.Click,
+            ButtonWarangCiti.Click, BTNmrk.Click
+        Dim MSW As Boolean = ((ModifierKeys And Keys.Shift) = Keys.Shift)
+        Dim Pn As String = GetPdfName(CType(sender, Control).Name)
+        If Pn = "" Then Exit Sub
+        DialogToolTipHide()
+        Call ClassPDF.PDF_class(Pn & ".pdf", MSW)
+    End Sub
+#End Region
+
+End Class

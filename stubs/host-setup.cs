@@ -1,0 +1,40 @@
+// Host stand-in step, run by stubs/env (compiled once by mcs into stubs/bin/host-setup.exe).
+// It sets up the registry keys that every Windows has and the programs read, when they are
+// missing: HKCU EUDC\<default code page> (the EUDC link key, empty), and HKLM
+// SOFTWARE\Microsoft\Windows NT\CurrentVersion\Fonts filled from this machine's fonts (fc-list):
+// one value "Family Style (TrueType)" or "(OpenType)" per face, holding the font file's path.
+using System;
+using System.Diagnostics;
+using System.IO;
+using Microsoft.Win32;
+
+class HostSetup
+{
+    const string FontsKey = @"SOFTWARE\Microsoft\Windows NT\CurrentVersion\Fonts";
+
+    static void Main()
+    {
+        string eudc = @"EUDC\" + System.Text.Encoding.Default.CodePage;
+        using (RegistryKey key = Registry.CurrentUser.OpenSubKey(eudc))
+            if (key == null) Registry.CurrentUser.CreateSubKey(eudc).Close();
+
+        using (RegistryKey key = Registry.LocalMachine.OpenSubKey(FontsKey))
+            if (key != null) return;
+        var psi = new ProcessStartInfo("fc-list", "-f \"%{family[0]}|%{style[0]}|%{file}\\n\"") {
+            UseShellExecute = false, RedirectStandardOutput = true };
+        string[] lines;
+        using (Process fc = Process.Start(psi)) {
+            lines = fc.StandardOutput.ReadToEnd().Split('\n');
+            fc.WaitForExit();
+        }
+        using (RegistryKey key = Registry.LocalMachine.CreateSubKey(FontsKey))
+            foreach (string line in lines) {
+                string[] f = line.Split('|');
+                if (f.Length != 3) continue;
+                string ext = Path.GetExtension(f[2]).ToLowerInvariant();
+                if (ext != ".ttf" && ext != ".ttc" && ext != ".otf") continue;
+                string name = f[1] == "Regular" || f[1] == "" ? f[0] : f[0] + " " + f[1];
+                key.SetValue(name + (ext == ".otf" ? " (OpenType)" : " (TrueType)"), f[2]);
+            }
+    }
+}

@@ -1,0 +1,85 @@
+/* Stand-in for Windows' shell "open" of a web address or a document: Process.Start("https://...")
+ * or Process.Start("C:\...\script.vbs").
+ * Mono 6.8 on Linux never reaches its xdg-open fallback when it shell-executes something that is
+ * no program (the fallback leaves as soon as it begins, mono/mono#19836): it looks an address up
+ * as a program file ("<folder>/https://host/page" in the current folder and on PATH), and refuses
+ * a document because it is not executable. stubs/env preloads this library (LD_PRELOAD). It
+ * answers that such an address is a program, and in Mono that a readable document may be
+ * started; starting either runs "xdg-open ADDRESS-OR-FILE" from PATH (stubs/tools/xdg-open).
+ * Every other path goes through untouched. */
+#define _GNU_SOURCE
+#include <dlfcn.h>
+#include <string.h>
+#include <sys/stat.h>
+#include <unistd.h>
+#include <errno.h>
+
+static const char *address_in(const char *path)
+{
+    const char *p;
+    if (path == NULL) return NULL;
+    if ((p = strstr(path, "/http://")) != NULL || (p = strstr(path, "/https://")) != NULL) return p + 1;
+    return NULL;
+}
+
+static int (*real_access)(const char *, int);
+static int (*real_stat)(const char *, struct stat *);
+
+static int in_mono(void)
+{
+    static int mono = -1;
+    if (mono < 0) {
+        char exe[512];
+        ssize_t n = readlink("/proc/self/exe", exe, sizeof exe - 1);
+        exe[n > 0 ? n : 0] = 0;
+        const char *name = strrchr(exe, '/');
+        mono = name != NULL && strncmp(name + 1, "mono", 4) == 0;
+    }
+    return mono;
+}
+
+/* A readable regular file, in a Mono process. */
+static int document(const char *path)
+{
+    struct stat st;
+    if (!real_access) real_access = (int (*)(const char *, int))dlsym(RTLD_NEXT, "access");
+    if (!real_stat) real_stat = (int (*)(const char *, struct stat *))dlsym(RTLD_NEXT, "stat");
+    return in_mono() && real_stat(path, &st) == 0 && S_ISREG(st.st_mode) && real_access(path, R_OK) == 0;
+}
+
+int access(const char *path, int mode)
+{
+    if (address_in(path)) return 0;
+    if (!real_access) real_access = (int (*)(const char *, int))dlsym(RTLD_NEXT, "access");
+    int result = real_access(path, mode);
+    if (result != 0 && (mode & X_OK) && document(path)) return 0;
+    return result;
+}
+
+int stat(const char *path, struct stat *st)
+{
+    if (address_in(path)) {
+        memset(st, 0, sizeof *st);
+        st->st_mode = S_IFREG | 0755;
+        return 0;
+    }
+    if (!real_stat) real_stat = (int (*)(const char *, struct stat *))dlsym(RTLD_NEXT, "stat");
+    return real_stat(path, st);
+}
+
+int execve(const char *path, char *const argv[], char *const envp[])
+{
+    static int (*real)(const char *, char *const[], char *const[]);
+    const char *address = address_in(path);
+    if (address) {
+        char *const open_argv[] = { "xdg-open", (char *)address, NULL };
+        return execvpe("xdg-open", open_argv, envp);
+    }
+    if (!real) real = (int (*)(const char *, char *const[], char *const[]))dlsym(RTLD_NEXT, "execve");
+    int result = real(path, argv, envp);
+    if (errno == EACCES && document(path)) {
+        char *const open_argv[] = { "xdg-open", (char *)path, NULL };
+        return execvpe("xdg-open", open_argv, envp);
+    }
+    return result;
+}
