@@ -4,6 +4,7 @@
  * here: each call answers as Windows does when it has nothing to act on. */
 #include <stdint.h>
 #include <stddef.h>
+#include <dlfcn.h>
 
 typedef intptr_t HANDLE;
 
@@ -22,6 +23,24 @@ typedef struct { int32_t x, y; } POINT;
 int GetWindowRect(HANDLE hWnd, RECT *r) { return 0; }
 int GetClientRect(HANDLE hWnd, RECT *r) { return 0; }
 int ClientToScreen(HANDLE hWnd, POINT *pt) { return 0; }
+/* The left button flags (MOUSEEVENTF_LEFTDOWN 0x2, LEFTUP 0x4) are pressed and released at the
+ * pointer's place on the X display (DISPLAY) through XTest; with no display or XTest, nothing. */
+void mouse_event(uint32_t flags, int32_t dx, int32_t dy, uint32_t data, HANDLE extra)
+{
+    static void *x11, *xtst, *display;
+    if (!display) {
+        x11 = dlopen("libX11.so.6", RTLD_LAZY);
+        xtst = dlopen("libXtst.so.6", RTLD_LAZY);
+        if (!x11 || !xtst) return;
+        display = ((void *(*)(const char *))dlsym(x11, "XOpenDisplay"))(NULL);
+        if (!display) return;
+    }
+    int (*button)(void *, unsigned, int, unsigned long) =
+        (int (*)(void *, unsigned, int, unsigned long))dlsym(xtst, "XTestFakeButtonEvent");
+    if (flags & 0x2) button(display, 1, 1, 0);
+    if (flags & 0x4) button(display, 1, 0, 0);
+    ((int (*)(void *))dlsym(x11, "XFlush"))(display);
+}
 HANDLE GetDC(HANDLE hWnd) { return 0; }
 int ReleaseDC(HANDLE hWnd, HANDLE hdc) { return 1; }
 

@@ -37,7 +37,8 @@ Public Module UiDriver
             Shown.Add(f.Text & ": " & text)
             Dim want As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.None)
             Dim buttons = f.Controls.OfType(Of Button)().ToList()
-            Dim btn = buttons.FirstOrDefault(Function(b) b.DialogResult = want)
+            ' Mono's message box buttons carry no DialogResult of their own (No says Cancel): the text names the answer.
+            Dim btn = If(buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = want.ToString()), buttons.FirstOrDefault(Function(b) b.DialogResult = want))
             If btn Is Nothing Then btn = buttons.FirstOrDefault()
             If btn IsNot Nothing Then btn.PerformClick() Else f.Close()
         Next

@@ -162,11 +162,11 @@ Public Class Form1
         Dim objList As New ArrayList()
         Dim path As String
         Dim p As Process
-        Dim ex As System.ComponentModel.Win32Exception
+        Dim ex As Exception
         '‚·‚×‚Ä‚Ì“®ì’†‚̃Aƒvƒ‚ðŽæ“¾‚·‚é
         For Each p In System.Diagnostics.Process.GetProcesses()
             Try
-                ' MainModule throws Win32Exception for processes this tool cannot inspect. Those
+                ' MainModule throws for processes this tool cannot inspect or that have ended. Those
                 ' get an empty path and are never matched.
                 path = p.MainModule.FileName
             Catch ex

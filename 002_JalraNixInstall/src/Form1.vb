@@ -88,8 +88,8 @@ Public Class Form1
                 ' "C:\PF\Co\JalraNix\JalraNix.exe" gives "C:\PF". It is used only if that
                 ' folder still exists.
                 Dim commapath As String = _InstPath
-                If commapath.Contains("\" & CompanyName) Then
-                    commapath = commapath.Substring(0, commapath.IndexOf("\" & CompanyName))
+                If commapath.Contains("\" & Application.CompanyName) Then
+                    commapath = commapath.Substring(0, commapath.IndexOf("\" & Application.CompanyName))
                     If Directory.Exists(commapath) Then TextBoxProgramFiles.Text = commapath
                 End If
             End If
@@ -255,7 +255,7 @@ MessageBoxIcon.Information)
                 Dim commapath As String = _InstPath
                 ' This is the same cut as in Form1_Load. It keeps the part before the separator
                 ' followed by CompanyName.
-                commapath = commapath.Substring(0, commapath.IndexOf("\" & CompanyName))
+                commapath = commapath.Substring(0, commapath.IndexOf("\" & Application.CompanyName))
                 If TextBoxProgramFiles.Text <> commapath Then
                     ' The warning appears only if the old exe still exists. MainProc deletes the
                     ' old folder when the target differs.
@@ -662,6 +662,7 @@ TitleCut3_String = TitleCut3_String.Remove(TitleCut3_String.IndexOf(" "), 1)
             Dim myProcs() As System.Diagnostics.Process =
                 System.Diagnostics.Process.GetProcesses()
             For Each myProc As System.Diagnostics.Process In myProcs
+                Try
                 If myProc.ProcessName.Contains(MyAppName) Or
                     myProc.ProcessName.Contains(TitleCut3_String) Then
                     ' Names containing "Install" are skipped so this installer is not matched.
@@ -684,6 +685,9 @@ TitleCut3_String = TitleCut3_String.Remove(TitleCut3_String.IndexOf(" "), 1)
                         End If
                     Next mytool
                 End If
+                Catch ex As InvalidOperationException
+                    ' The process ended after the list was taken (Mono reads its name only now).
+                End Try
 
                 If MBstring <> "" Then Exit For ' 検出後の即終了処理
             Next myProc

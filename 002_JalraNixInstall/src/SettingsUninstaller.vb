@@ -7,19 +7,19 @@ Namespace JalraNixTOOL
 ''' </summary>
 Partial Public Class Settings
 
-    Private Shared Function GetUninstallerRegistry() As RegistryKey
+    Private Shared Function GetUninstallerRegistryKey() As RegistryKey
         Return Registry.CurrentUser.CreateSubKey _
             ("Software\Microsoft\Windows\CurrentVersion\Uninstall\" & My.Forms.Form1.MyAppName)
     End Function
 
     Public Shared Sub SaveToRegistryUNINSTALLER(ByVal valueName As String, ByVal str As String)
-        Dim regkey As RegistryKey = GetUninstallerRegistry()
+        Dim regkey As RegistryKey = GetUninstallerRegistryKey()
         regkey.SetValue(valueName, str)
         regkey.Close()
     End Sub
 
     Public Shared Sub SaveToRegistryUNinstallerDWORD(ByVal valueName As String, ByVal num As Integer)
-        Dim regkey As RegistryKey = GetUninstallerRegistry()
+        Dim regkey As RegistryKey = GetUninstallerRegistryKey()
         regkey.SetValue(valueName, num, RegistryValueKind.DWord)
         regkey.Close()
     End Sub

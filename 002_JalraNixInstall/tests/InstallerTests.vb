@@ -14,27 +14,6 @@ Public Class InstallerTests
     Private Const Key As String = "Software\brabetro\JalraNix"
     Private Const UninstallKey As String = "Software\Microsoft\Windows\CurrentVersion\Uninstall\JalraNix"
 
-    Private Shared Sub RunAsNewUser(method As String)
-        Dim home As String = Path.Combine(Path.GetTempPath(), "jni-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Path.Combine(home, "Desktop"))
-        Dim oldHome As String = Environment.GetEnvironmentVariable("HOME"), oldDir As String = Environment.CurrentDirectory
-        Environment.SetEnvironmentVariable("HOME", home)
-        Environment.CurrentDirectory = home
-        Try
-            Assert.Equal(0, RunScenario(GetType(InstallerTests).FullName, method))
-        Finally
-            Environment.SetEnvironmentVariable("HOME", oldHome)
-            Environment.CurrentDirectory = oldDir
-            Directory.Delete(home, True)
-        End Try
-    End Sub
-
-    Private Shared ReadOnly Property Home As String
-        Get
-            Return Environment.GetEnvironmentVariable("HOME")
-        End Get
-    End Property
-
     ''' <summary>The values that an earlier install left, installed under Home\pf.</summary>
     Private Shared Sub Previous(condition As String)
         Directory.CreateDirectory(Path.Combine(Home, "pf"))
@@ -45,8 +24,14 @@ Public Class InstallerTests
         End Using
     End Sub
 
-    Private Shared Function ShownText(part As String) As Boolean
-        Return Shown.Any(Function(s) s.Contains(part))
+    ''' <summary>Starts the wizard with the answers queued for the message boxes that it opens.</summary>
+    Private Shared Function Started(ParamArray answers As DialogResult()) As Form1
+        Reset()
+        Answer(answers)
+        Dim f As New Form1()
+        f.Show()
+        Pump(500)
+        Return f
     End Function
 
     Private Shared Sub ToOptionsPage(f As Form1, folder As String)
@@ -58,21 +43,11 @@ Public Class InstallerTests
         Assert.True(f.TableLayoutPanel_3.Visible)
     End Sub
 
-    ''' <summary>The start menu of this host is no folder, so the [TOOLs] shortcut goes to \brabetro.</summary>
-    Private Shared Sub RemoveToolsShortcut()
-        Dim lnk As String = "/brabetro/[TOOLs]/[TOOLs] JalraNix.lnk"
-        Assert.True(File.Exists(lnk))
-        File.Delete(lnk)
-        For Each d In {"/brabetro/[TOOLs]", "/brabetro"}
-            If Not Directory.EnumerateFileSystemEntries(d).Any() Then Directory.Delete(d)
-        Next
-    End Sub
-
     <Fact> Public Sub PagesGoForwardAndBackInOrder()
-        RunAsNewUser(NameOf(PagesScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(PagesScenario))
     End Sub
     Public Shared Sub PagesScenario()
-        Dim f = ShowForm(New Form1())
+        Dim f = Started()
         Assert.True(f.TableLayoutPanel_0.Visible)
         f.ButtonOK0.PerformClick()
         Assert.True(f.TableLayoutPanel_1.Visible And Not f.TableLayoutPanel_0.Visible)
@@ -92,10 +67,10 @@ Public Class InstallerTests
     End Sub
 
     <Fact> Public Sub AgreeingToTheTermsEnablesNext()
-        RunAsNewUser(NameOf(AgreementScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(AgreementScenario))
     End Sub
     Public Shared Sub AgreementScenario()
-        Dim f = ShowForm(New Form1())
+        Dim f = Started()
         f.ButtonOK0.PerformClick()
         Assert.Contains("利用規約", f.TextBoxTermsOfUse.Text)
         Assert.False(f.ButtonOK1.Enabled)
@@ -106,10 +81,10 @@ Public Class InstallerTests
     End Sub
 
     <Fact> Public Sub CancelAsksFirstThenCloses()
-        RunAsNewUser(NameOf(CancelScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(CancelScenario))
     End Sub
     Public Shared Sub CancelScenario()
-        Dim f = ShowForm(New Form1())
+        Dim f = Started()
         Answer(DialogResult.No)
         f.ButtonCancel0.PerformClick()
         Assert.True(f.Visible)
@@ -120,10 +95,10 @@ Public Class InstallerTests
     End Sub
 
     <Fact> Public Sub ReadMeAndTermsOpenInTheViewer()
-        RunAsNewUser(NameOf(ViewerScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(ViewerScenario))
     End Sub
     Public Shared Sub ViewerScenario()
-        Dim f = ShowForm(New Form1())
+        Dim f = Started()
         f.ButtonReadMe.PerformClick()
         Dim v As Form2 = Application.OpenForms.OfType(Of Form2)().Single()
         Assert.Equal("ReadMe - Install", v.Text)
@@ -135,14 +110,13 @@ Public Class InstallerTests
     End Sub
 
     <Fact> Public Sub FolderMustExistAndADifferentOneThanLastTimeWarns()
-        RunAsNewUser(NameOf(FolderScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(FolderScenario))
     End Sub
     Public Shared Sub FolderScenario()
         Previous("Free")
         Directory.CreateDirectory(Path.Combine(Home, "pf/brabetro/JalraNix"))
         File.WriteAllText(Path.Combine(Home, "pf/brabetro/JalraNix/JalraNix.exe"), "")
-        Answer(DialogResult.Yes)
-        Dim f = ShowForm(New Form1())
+        Dim f = Started(DialogResult.Yes)
         Assert.Equal(Home & "\pf", f.TextBoxProgramFiles.Text)
         f.ButtonOK0.PerformClick()
         f.ButtonOK1.PerformClick()
@@ -157,11 +131,29 @@ Public Class InstallerTests
         Assert.True(f.TableLayoutPanel_3.Visible)
     End Sub
 
+    <Fact> Public Sub TheFolderPickerPutsItsChoiceInTheFolderBox()
+        RunAsNewUser(GetType(InstallerTests), NameOf(PickerScenario))
+    End Sub
+    Public Shared Sub PickerScenario()
+        Dim f = Started()
+        f.ButtonOK0.PerformClick()
+        f.CheckBoxAgreement.Checked = True
+        f.ButtonOK1.PerformClick()
+        f.TextBoxProgramFiles.Text = Path.Combine(Home, "Desktop")
+        ' The picker opens at the folder of the box; its OK hands that choice back.
+        OnDialog(f, Sub(d)
+                        f.TextBoxProgramFiles.Text = ""
+                        d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                    End Sub)
+        f.Button1.PerformClick()
+        Assert.Equal(Path.Combine(Home, "Desktop"), f.TextBoxProgramFiles.Text)
+    End Sub
+
     <Fact> Public Sub OneOfTheFirstThreeShortcutsIsRequired()
-        RunAsNewUser(NameOf(ShortcutChoiceScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(ShortcutChoiceScenario))
     End Sub
     Public Shared Sub ShortcutChoiceScenario()
-        Dim f = ShowForm(New Form1())
+        Dim f = Started()
         ToOptionsPage(f, Home)
         f.CheckBoxMainShortCutStartMenuAllPrograms.Checked = False
         f.CheckBoxMainShortCutStartMenuMyFolder.Checked = False
@@ -176,42 +168,44 @@ Public Class InstallerTests
     End Sub
 
     <Fact> Public Sub ReinstallOffersVersionUpOrCleanUnlessUninstalled()
-        RunAsNewUser(NameOf(ReinstallScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(ReinstallScenario))
     End Sub
     Public Shared Sub ReinstallScenario()
         Previous("Free")
-        Answer(DialogResult.No)
-        Dim f = ShowForm(New Form1())
-        Assert.True(f.CheckBoxAgreement.Checked)
-        Assert.True(f.RadioButton_ReInstallClean.Checked And f.RadioButton_ReInstallClean.Visible)
+        Dim f = Started(DialogResult.No)
         Assert.True(ShownText("クリーンインストール（設定をクリアして更新）"))
+        Assert.True(f.CheckBoxAgreement.Checked)
+        ToOptionsPage(f, Home)
+        f.ButtonOK3.PerformClick()
+        Assert.True(f.RadioButton_ReInstallClean.Checked And f.RadioButton_ReInstallClean.Visible)
         f.Close()
         Previous("Uninstalled")
-        Dim g = ShowForm(New Form1())
+        Dim g = Started()
         Assert.True(ShownText("今回はクリーンインストールとなります"))
-        Assert.False(g.Panel_ReInstall.Visible)
+        ToOptionsPage(g, Home)
+        g.ButtonOK3.PerformClick()
+        Assert.True(g.TableLayoutPanel_4.Visible And Not g.Panel_ReInstall.Visible)
     End Sub
 
     <Fact> Public Sub HackedConditionRefusesToInstall()
-        RunAsNewUser(NameOf(HackedScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(HackedScenario))
     End Sub
     Public Shared Sub HackedScenario()
         Previous("HACKED")
-        Dim f = ShowForm(New Form1())
+        Dim f = Started()
         Assert.True(WaitFor(Function() f.IsDisposed))
         Assert.True(ShownText("インストールはキャンセルされました"))
     End Sub
 
     <Fact> Public Sub ARunningJalraNixHoldsTheInstallBack()
-        RunAsNewUser(NameOf(RunningAppScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(RunningAppScenario))
     End Sub
     Public Shared Sub RunningAppScenario()
         Dim fake As String = Path.Combine(Home, "JalraNix")
         File.Copy("/bin/sleep", fake)
         Process.Start("chmod", "+x " & fake).WaitForExit()
         Using p = Process.Start(fake, "60")
-            Answer(DialogResult.Cancel)
-            Dim f = ShowForm(New Form1())
+            Dim f = Started(DialogResult.Cancel)
             Assert.True(WaitFor(Function() f.IsDisposed))
             p.Kill()
         End Using
@@ -219,24 +213,21 @@ Public Class InstallerTests
     End Sub
 
     <Fact> Public Sub InstallWritesProgramsTextsShortcutsLogScriptAndRegistryThenStartsJalraNix()
-        RunAsNewUser(NameOf(InstallScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(InstallScenario))
     End Sub
     Public Shared Sub InstallScenario()
-        Dim f = ShowForm(New Form1())
+        Dim f = Started()
         Dim pf As String = Path.Combine(Home, "pf")
         Directory.CreateDirectory(pf)
         ToOptionsPage(f, pf)
         f.CheckBoxMainShortCutStartMenuMyFolder.Checked = False
         f.ButtonOK3.PerformClick()
         Answer(DialogResult.OK, DialogResult.Yes)
+        Dim launched = WatchForStart("JalraNix\JalraNix.exe")
         f.Button_OK.PerformClick()
         Assert.True(WaitFor(Function() f.IsDisposed))
         Assert.True(ShownText("インストールが正常に終了しました"))
-        ' The installed program is started.
-        Assert.True(WaitFor(Function() Process.GetProcessesByName("JalraNix").Any(), 20000))
-        For Each p In Process.GetProcessesByName("JalraNix")
-            p.Kill()
-        Next
+        AssertStartedAndEnd(launched)
 
         Dim dir As String = Path.Combine(pf, "brabetro/JalraNix")
         Assert.Equal("JalraNix", AssemblyName.GetAssemblyName(Path.Combine(dir, "JalraNix.exe")).Name)
@@ -260,7 +251,7 @@ Public Class InstallerTests
         Assert.Contains("""\JalraNix""", script)
         Assert.Contains(desktopLink, script)
         Assert.DoesNotContain("EX_SHORTCUT", script)
-        RemoveToolsShortcut()
+        RemoveToolsShortcut("JalraNix")
 
         Using k = Registry.CurrentUser.OpenSubKey(Key)
             Assert.Equal(mainPath, k.GetValue("00_Installed AppPath"))
@@ -276,7 +267,7 @@ Public Class InstallerTests
     End Sub
 
     <Fact> Public Sub CleanReinstallDeletesTheConfig()
-        RunAsNewUser(NameOf(CleanReinstallScenario))
+        RunAsNewUser(GetType(InstallerTests), NameOf(CleanReinstallScenario))
     End Sub
     Public Shared Sub CleanReinstallScenario()
         Previous("Uninstalled")
@@ -284,18 +275,18 @@ Public Class InstallerTests
         Directory.CreateDirectory(Path.GetDirectoryName(config))
         File.WriteAllText(config, "<Settings/>")
         Previous("Free")
-        Answer(DialogResult.No)
-        Dim f = ShowForm(New Form1())
+        Dim f = Started(DialogResult.No)
         f.ButtonOK0.PerformClick()
         f.ButtonOK1.PerformClick()
         f.ButtonOK2.PerformClick()
+        f.CheckBoxMainShortCutStartMenuMyFolder.Checked = False
         f.ButtonOK3.PerformClick()
         Answer(DialogResult.OK, DialogResult.No, DialogResult.OK)
         f.Button_OK.PerformClick()
         Assert.True(WaitFor(Function() f.IsDisposed))
         Assert.True(ShownText("再インストールが正常に終了しました"))
         Assert.False(File.Exists(config))
-        RemoveToolsShortcut()
+        RemoveToolsShortcut("JalraNix")
     End Sub
 
 End Class

@@ -1,6 +1,6 @@
 Imports System.Xml.Serialization
 
-<Serializable()> Public Class Settings
+<Serializable()> Partial Public Class Settings
 
 #Region "Datallagrung"
     Private _settei() As String

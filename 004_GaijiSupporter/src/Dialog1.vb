@@ -132,7 +132,6 @@ Public Class Dialog1
         font_ = New Font(fontname_, TextBox1.Font.Size, FontStyle.Regular)
         TextBox1.Font = font_
         TextBox1.Refresh()
-        font_.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -143,7 +142,6 @@ Public Class Dialog1
         font_ = New Font(TextBox1.Font.Name, font_size_, FontStyle.Regular)
         TextBox1.Font = font_
         TextBox1.Refresh()
-        font_.Dispose()
         TextBox1.Focus()
     End Sub
 
@@ -159,7 +157,6 @@ Public Class Dialog1
         font_ = New Font(TextBox1.Font.Name, font_size_, FontStyle.Regular)
         TextBox1.Font = font_
         TextBox1.Refresh()
-        font_.Dispose()
         TextBox1.Focus()
     End Sub
 

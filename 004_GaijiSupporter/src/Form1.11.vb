@@ -134,7 +134,6 @@ Partial Public Class Form1
             Else 'マウスグレーアウト行
                 dgv.Item(4, intPassing).Style.BackColor = Color.FromKnownColor(KnownColor.Info)
             End If
-            descFont.Dispose()
             dgv.Item(4, intPassing).ToolTipText = "Font : " & FontName & vbCrLf & "Size : " & sngFontSize.ToString("0.0")
             dgv.Item(5, intPassing).ToolTipText = dgv.Item(5, intPassing).Value
         Next intPassing
@@ -174,7 +173,6 @@ Partial Public Class Form1
         DGVEx_Description.Refresh()
         Label_Description.Refresh()
         TextBox_DescSearch.Refresh()
-        NewFont.Dispose()
     End Sub
 
     Private Sub DGVEx_Description_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGVEx_Description.Click

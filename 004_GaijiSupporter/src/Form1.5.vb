@@ -363,9 +363,8 @@ Partial Public Class Form1
 
     Private Sub FolderLabel_Visualize(LB As Label)
         Dim DiTMX As String = LB.Tag.ToString
-        ' Any dot is taken as part of a file name, so the last segment is dropped and only its
-        ' folder is shown.
-        If DiTMX.Contains(".") Then DiTMX = IO.Path.GetDirectoryName(DiTMX)
+        ' A Tag that names an existing file shows its folder.
+        If IO.File.Exists(DiTMX) Then DiTMX = IO.Path.GetDirectoryName(DiTMX)
         ' Compared without regard to case, and the system's own spelling of the Fonts path is then
         ' shown.
         If DiTMX.ToLower = System.Environment.GetFolderPath(Environment.SpecialFolder.Fonts).ToLower Then

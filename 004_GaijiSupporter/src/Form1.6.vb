@@ -644,9 +644,8 @@ Partial Public Class Form1
 
         Dim Saved_PATH As String = LBL.Tag.ToString
 
-        ' The Tag may hold a file path or a folder. A path that contains a dot is taken as a file
-        ' and reduced to its folder.
-        If Saved_PATH.Contains(".") = True Then
+        ' The Tag may hold a file path or a folder. An existing file is reduced to its folder.
+        If IO.File.Exists(Saved_PATH) Then
             Saved_PATH = System.IO.Path.GetDirectoryName(Saved_PATH)
         End If
 

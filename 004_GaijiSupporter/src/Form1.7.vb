@@ -226,7 +226,7 @@ Partial Public Class Form1
 
         '現在指定しているフォルダがファイル名だったとしても、そこまでたどるようにする。
         var_D = Label_B.Tag.ToString
-        If var_D.Contains(".") Then var_D = IO.Path.GetDirectoryName(var_D)
+        If IO.File.Exists(var_D) Then var_D = IO.Path.GetDirectoryName(var_D)
 
         '設定により説明をかえるので、まず初期化する。
         var_N = ""
@@ -305,7 +305,7 @@ Partial Public Class Form1
         var_D = Label_A.Tag.ToString
         ' Same file-path-to-folder reduction as in Button_B_Click, so the item name is joined to a
         ' folder.
-        If var_D.Contains(".") Then var_D = IO.Path.GetDirectoryName(var_D)
+        If IO.File.Exists(var_D) Then var_D = IO.Path.GetDirectoryName(var_D)
         var_S = IO.Path.Combine(var_D, var_N)
 
         PairFilesCheck(var_S)
@@ -320,7 +320,7 @@ Partial Public Class Form1
         If ListBox_B.SelectedItem Is Nothing Then Exit Sub
         var_N = ListBox_B.SelectedItem.ToString
         var_D = Label_B.Tag.ToString
-        If var_D.Contains(".") Then var_D = IO.Path.GetDirectoryName(var_D)
+        If IO.File.Exists(var_D) Then var_D = IO.Path.GetDirectoryName(var_D)
         var_S = IO.Path.Combine(var_D, var_N)
 
         PairFilesCheck(var_S)

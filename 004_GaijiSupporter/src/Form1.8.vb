@@ -41,10 +41,9 @@ Partial Public Class Form1
         parent_A_Directory = ""
         parent_B_Directory = ""
 
-        ' Any tag that contains a dot is taken as a file path and cut down to its folder, so
-        ' "C:\Fonts\EUDC.TTE" becomes "C:\Fonts". A tag without a dot is used as the folder
-        ' itself.
-        If path_A.Contains(".") Then
+        ' A tag that names an existing file is cut down to its folder, so "C:\Fonts\EUDC.TTE"
+        ' becomes "C:\Fonts". Any other tag is used as the folder itself.
+        If IO.File.Exists(path_A) Then
             parent_A_Directory = Path.GetDirectoryName(path_A)
         Else
             parent_A_Directory = path_A
@@ -52,7 +51,7 @@ Partial Public Class Form1
 
         ' Same rule as for A. Both parent folders must be settled before the same-folder test
         ' below compares them as strings.
-        If path_B.Contains(".") Then
+        If IO.File.Exists(path_B) Then
             parent_B_Directory = Path.GetDirectoryName(path_B)
         Else
             parent_B_Directory = path_B

@@ -704,7 +704,6 @@ Label_EUFfileName.TextChanged, Label_TTEfileName.TextChanged
         myfnt = New Font(fn, LabelPUA.Font.Size, LabelPUA.Font.Style)
         LabelPUA.Font = myfnt
         LabelPUA.Refresh()
-        myfnt.Dispose()
 
         '   説明テキストのクリア
         DescDic.Clear()

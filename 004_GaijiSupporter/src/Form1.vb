@@ -15,6 +15,15 @@ Partial Public Class Form1
     Dim dtSet5 As New DataSet
     Dim dtSet6 As New DataSet
 
+    Dim dtTbl1, dtTbl2, dtTbl3, dtTbl4, dtTbl5 As DataTable
+    Dim dtRow1, dtRow2, dtRow3, dtRow4, dtRow5 As DataRow
+    Dim dtView1, dtView2, dtView3, dtView4, dtView5 As DataView
+
+    Dim RBTNs() As RadioButton
+
+    Private Declare Function SetForegroundWindow Lib "user32.dll" (ByVal hWnd As IntPtr) As Boolean
+    Private Declare Function ShowWindow Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal nCmdShow As Integer) As Boolean
+
     Dim EudcDic As New Dictionary(Of String, String)
     Dim DescDic As New Dictionary(Of String, String)
 

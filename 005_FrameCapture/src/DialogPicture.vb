@@ -170,13 +170,15 @@ Public Class DialogPicture
 
 #Region "画質調整"
 
-    'ColorMatrix で描き直した新しい画像を返す
+    '色変換の行列（ColorMatrix と同じ並び：行 R,G,B,A,平行移動）を掛けた新しい画像を返す
     Private Shared Function DrawWithMatrix(ByVal img As Image, ByVal m As Single()()) As Image
-        Dim bmp As New Bitmap(img.Width, img.Height)
-        Using g As Graphics = Graphics.FromImage(bmp), ia As New ImageAttributes()
-            ia.SetColorMatrix(New ColorMatrix(m))
-            g.DrawImage(img, New Rectangle(0, 0, img.Width, img.Height), 0, 0, img.Width, img.Height, GraphicsUnit.Pixel, ia)
-        End Using
+        Dim bmp As New Bitmap(img)
+        EachPixel(bmp, Sub(p, i, x, y)
+                           Dim r As Double = p(i + 2) / 255.0, g As Double = p(i + 1) / 255.0, b As Double = p(i) / 255.0
+                           For c As Integer = 0 To 2
+                               p(i + 2 - c) = Clip(255 * (r * m(0)(c) + g * m(1)(c) + b * m(2)(c) + m(4)(c)))
+                           Next
+                       End Sub)
         Return bmp
     End Function
 

@@ -68,6 +68,10 @@ Partial Public Class Form1
         tbx2text = TextBoxFileName1.Text
         tbx3text = TextBoxNumbering1.Text
         SVsz = Me.Size
+        SVspd1 = SplitContainer_B.SplitterDistance
+        SVspd2 = SplitContainer_T.SplitterDistance
+        SVspd3 = SplitContainer_L.SplitterDistance
+        SVspd4 = SplitContainer_R.SplitterDistance
 
         Initialized = True
         Panel_Layout()

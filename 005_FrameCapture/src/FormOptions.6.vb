@@ -189,6 +189,7 @@ Partial Public Class FormOptions
     Private Sub getMyProcess()
         myProcess = Process.GetCurrentProcess()
         myProcessID = myProcess.Id
+        myHandle = myProcess.MainWindowHandle
     End Sub
 
     Private Sub form1_ResizeMove()

@@ -40,5 +40,5 @@ Partial Class FormOptions
     Friend WithEvents RadioButtonJoWAY3 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonJoWAY2 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonJoWAY1 As System.Windows.Forms.RadioButton
-    Private WithEvents TimerAttatch As System.Windows.Forms.Timer
+    Private WithEvents TimerAttatch As New System.Windows.Forms.Timer
 End Class

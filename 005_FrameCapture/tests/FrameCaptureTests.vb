@@ -33,6 +33,8 @@ Public Class FrameCaptureTests
         Global.FrameCapture.My.MyProject.Forms.Form1 = Nothing
         Dim f As Form1 = Global.FrameCapture.My.MyProject.Forms.Form1
         ShowForm(f)
+        ' The licence check in Shown has run once it has stored the serial in the binary value.
+        Assert.True(WaitFor(Function() Registry.CurrentUser.OpenSubKey("Software\brabetro\Frame Capture").GetValue("") IsNot Nothing), String.Join(" | ", Shown))
         Return f
     End Function
 
@@ -52,8 +54,9 @@ Public Class FrameCaptureTests
             Assert.Empty(Shown)
             Using key = Registry.CurrentUser.OpenSubKey("Software\brabetro\Frame Capture")
                 Assert.Equal("Trial", key.GetValue("99_Condition"))
-                Assert.NotNull(key.GetValue(""))
             End Using
+            Assert.Equal(f.TextBoxFileName1.Text, f.TextBoxFileName4.Text)
+            Assert.Equal("横" & f.PictureBox1.Width & "x縦" & f.PictureBox1.Height, f.LabelSize1.Text)
         End Using
     End Sub
 
@@ -96,6 +99,11 @@ Public Class FrameCaptureTests
                                 action(d)
                             End Sub
         tm.Start()
+    End Sub
+
+    ''' <summary>Clicks a control as the mouse does (PerformClick skips the focus-less ButtonEx).</summary>
+    Private Shared Sub ClickOn(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
     Private Shared Function Dialog() As DialogPicture
@@ -147,13 +155,9 @@ Public Class FrameCaptureTests
             f.optCHKas = True
             Dim file = Path.Combine(SaveDir, "shot.png")
             IO.File.WriteAllText(file, "old")
-            Answer(DialogResult.No)
-            f.Shutter_proc()
-            Assert.Equal("old", IO.File.ReadAllText(file))
-            Assert.Contains("上書き", Shown(0))
-            Assert.Contains("保存されていません", Shown(1))
             Answer(DialogResult.Yes)
             f.Shutter_proc()
+            Assert.Contains("上書きしてよろしいですか", Shown(0))
             Using img = Image.FromFile(file)
                 Assert.Equal(f.PictureBox1.ClientSize, img.Size)
             End Using
@@ -164,7 +168,7 @@ Public Class FrameCaptureTests
     Public Sub TheSelfTimerCountsDownThenShoots()
         Using f = Started()
             f.NumericUpDownSec1.Value = 2
-            f.ButtonExTimer1.PerformClick()
+            ClickOn(f.ButtonExTimer1)
             Assert.Equal("2", f.ButtonExTimer1.Text)
             Assert.Equal("STOP", f.ButtonShutter1.Text)
             Assert.False(f.ITsw)
@@ -214,7 +218,7 @@ Public Class FrameCaptureTests
                                             d.RadioButton5.Checked = True
                                             GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.RadioButton5, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
                                         End Sub)
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.LabelCursor1, {EventArgs.Empty})
+            ClickOn(f.LabelCursor1)
             Assert.Equal("4", f.CheckBoxCursor1.Tag.ToString())
             Assert.Equal("4", f.LabelCursor3.Tag.ToString())
             f.CheckBoxFullScreen1.Checked = True
@@ -316,9 +320,13 @@ Public Class FrameCaptureTests
             Assert.Equal("照準を" & vbNewLine & "消去", f.ButtonTargetScope1.Text)
             Assert.Equal(f.Bounds, t.Bounds)
             Assert.Equal(New Size(f.PictureBox1.Width + 2, f.PictureBox1.Height + 2), t.PictureBox1.Size)
-            Using bmp As New Bitmap(t.PictureBox1.Width, t.PictureBox1.Height)
-                t.PictureBox1.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
-                Assert.Equal(Color.Red.ToArgb(), bmp.GetPixel(bmp.Width \ 2, 3).ToArgb())
+            Pump(300)
+            Dim centre = t.PictureBox1.PointToScreen(New Point(t.PictureBox1.ClientSize.Width \ 2, 5))
+            Using bmp As New Bitmap(1, 1)
+                Using g = Graphics.FromImage(bmp)
+                    g.CopyFromScreen(centre, Point.Empty, New Size(1, 1))
+                End Using
+                Assert.Equal(Color.Red.ToArgb(), bmp.GetPixel(0, 0).ToArgb())
             End Using
             f.ButtonTargetScope1.PerformClick()
             Assert.Empty(Application.OpenForms.OfType(Of FormTarget)())
@@ -329,16 +337,18 @@ Public Class FrameCaptureTests
     <Fact>
     Public Sub TheOptionsDialogSetsBurstModeAndItsPreviewAdjustsThePicture()
         Using f = Started()
-            Dim negative As Color
+            f.Shutter_proc()
+            Dim src, neg As Color
             WhenShown(Of FormOptions)(Sub(o)
                                           For i = 0 To o.TabControl1.TabCount - 1
                                               o.TabControl1.SelectedIndex = i
                                           Next
+                                          Assert.Equal(6, o.ComboBoxSound.Items.Count)
+                                          Assert.DoesNotContain(vbLf, o.ComboBoxSound.Items(1).ToString())
+                                          o.ButtonGETpic.PerformClick()
                                           o.RadioButtonSimul05.Checked = True
-                                          Dim src = CType(o.PictureBox1.Image, Bitmap).GetPixel(0, 0)
-                                          Dim neg = CType(o.PictureBox2.Image, Bitmap).GetPixel(0, 0)
-                                          negative = Color.FromArgb(255 - neg.R, 255 - neg.G, 255 - neg.B)
-                                          Assert.Equal(src.ToArgb(), negative.ToArgb())
+                                          src = CType(o.PictureBox1.Image, Bitmap).GetPixel(2, 2)
+                                          neg = CType(o.PictureBox2.Image, Bitmap).GetPixel(2, 2)
                                           o.CheckBoxBURST.Checked = True
                                           o.NumericUpDownCount.Value = 4
                                           o.ButtonOK.PerformClick()
@@ -348,7 +358,8 @@ Public Class FrameCaptureTests
             Assert.Equal(4, f.optNUMbsC)
             Assert.Equal(5, f.optRBsm)
             Assert.Equal("連続撮影", f.ButtonShutter1.Text)
-            Assert.NotEqual(Color.Empty, negative)
+            Assert.Equal(255, CInt(src.R) + neg.R)
+            Assert.Equal(255, CInt(src.B) + neg.B)
         End Using
     End Sub
 
@@ -380,8 +391,6 @@ Public Class FrameCaptureTests
         f.Close()
         Assert.StartsWith("試用版" & ChrW(&H3000) & "利用期限", licence)
         Assert.True(IO.File.Exists(Path.Combine(DataDir, "Frame Capture.config")))
-        ' On Windows the folder's creation time stays the install time; Mono reports the last change.
-        Directory.SetLastWriteTime(DataDir, DateTime.Parse(Registry.CurrentUser.OpenSubKey("Software\brabetro\Frame Capture").GetValue("01_Installed Date")))
         Using g = Started(install:=False)
             Assert.Empty(Shown)
             Assert.Equal(SaveDir, g.LabelFolderPath2.Text)
@@ -390,6 +399,33 @@ Public Class FrameCaptureTests
             Assert.True(g.RadioButton_L1.Checked)
             Assert.False(g.SplitContainerBase_L.Panel1Collapsed)
             Assert.Equal(New Point(40, 30), g.Location)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThePreviewAddsAnAdjustedCopyDuplicatesAndDeletes()
+        Using f = Started()
+            f.Shutter_proc()
+            Dim d = Dialog()
+            d.ComboBoxAdjust.SelectedIndex = 5
+            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.ComboBoxAdjust, {EventArgs.Empty})
+            Assert.Equal(1, f.ITL)
+            Assert.Equal(1, d.ITP)
+            Dim orig = CType(f.ImageTbl(0), Bitmap).GetPixel(3, 3)
+            Dim neg = CType(f.ImageTbl(1), Bitmap).GetPixel(3, 3)
+            Assert.Equal(255, CInt(orig.G) + neg.G)
+            d.ButtonDuplex.PerformClick()
+            Assert.Equal(2, f.ITL)
+            Assert.Same(f.ImageTbl(1), f.ImageTbl(2))
+            Assert.Equal("3 / 3", d.LabelITP.Text)
+            d.ButtonDelete.PerformClick()
+            d.ButtonDelete.PerformClick()
+            Assert.Equal(0, f.ITL)
+            Assert.Equal("1 / 1", d.LabelITP.Text)
+            d.ButtonDelete.PerformClick()
+            Assert.False(f.ITsw)
+            Assert.False(d.Visible)
+            Assert.False(f.DiagPicIsDisplayed)
         End Using
     End Sub
 

@@ -58,7 +58,7 @@ namespace RosettaExtra.Tests
             timer.Start();
             Dialog3.Main();
             // Main returns when the form has gone: a pass only for the refusal.
-            Environment.Exit(refused && Application.OpenForms.Count == 0 ? 0 : 98);
+            Environment.Exit(refused && (Form() == null || Form().IsDisposed) ? 0 : 98);
         }
 
         private static bool refused;
@@ -97,12 +97,12 @@ namespace RosettaExtra.Tests
             string drawn = null;
             tip.Draw += (s, e) => drawn = e.ToolTipText;
             Raise(Get<TableLayoutPanel>(f, "TableLayoutPanel42"), "OnMouseEnter", EventArgs.Empty);
-            f.Activate();
-            Application.DoEvents();
-            Raise(label, "OnMouseEnter", EventArgs.Empty);
+            // Under Xvfb no window manager makes the form active, and the tooltip only shows over
+            // the active form: ShowAlways stands in for that.
+            tip.ShowAlways = true;
+            Cursor.Position = label.PointToScreen(new Point(label.Width / 2, label.Height / 2));
             var sw = Stopwatch.StartNew();
             while (drawn == null && sw.ElapsedMilliseconds < 5000) { Application.DoEvents(); System.Threading.Thread.Sleep(20); }
-            Console.Error.WriteLine("drawn=" + drawn + " active=" + System.Windows.Forms.Form.ActiveForm);
             if (drawn != "分") return 1;
             if (tip.BackColor != Color.LavenderBlush) return 2;
             // A label with a font of its own lends it to the tooltip while the pointer is on it.
@@ -132,7 +132,7 @@ namespace RosettaExtra.Tests
             Get<ToolStripMenuItem>(f, "ToolStripMenuItemCopy").PerformClick();
             if (Clipboard.GetText() != "一") return 1;
             // A text over two lines is copied as one line that ends in a line break.
-            Label two = Get<Label>(f, "Label109");
+            Label two = Get<Label>(f, "Label112");
             two.Text = "無量\r\n大数";
             RightClick(two);
             Raise(menu, "OnPreviewKeyDown", new PreviewKeyDownEventArgs(Keys.C));

@@ -3,10 +3,10 @@ Imports System.Reflection
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Entry of the test exe. JalraNix reads its caller from the command line, so its scenarios run in a
-''' child process started with the program's own arguments and the scenario named in G4_SCENARIO,
-''' with its own HOME (settings, documents, fonts) and machine registry. Without G4_SCENARIO this is
-''' UiDriver.Main.
+''' Entry of the test exe (008's and 015's). The programs read their command line and keep their
+''' settings under HOME, so each scenario runs in a child process started with the program's own
+''' arguments, the scenario named in G4_SCENARIO, its own HOME (settings, documents, fonts) and its
+''' own machine registry. Without G4_SCENARIO this is UiDriver.Main.
 ''' </summary>
 Public Module Child
 
@@ -18,13 +18,23 @@ Public Module Child
         End If
         Reset()
         Dim dot As Integer = scenario.LastIndexOf("."c)
-        Assembly.GetExecutingAssembly().GetType(scenario.Substring(0, dot), True).GetMethod(scenario.Substring(dot + 1)).Invoke(Nothing, Nothing)
+        Try
+            Assembly.GetExecutingAssembly().GetType(scenario.Substring(0, dot), True).GetMethod(scenario.Substring(dot + 1)).Invoke(Nothing, Nothing)
+        Finally
+            For Each d In Cleanup
+                d.Dispose()
+            Next
+        End Try
     End Sub
 
-    ''' <summary>The child's home folder; its STUB_LOG is home/started.log.</summary>
+    ''' <summary>What the scenario started and the child stops when it ends (the web stand-in).</summary>
+    Public ReadOnly Cleanup As New List(Of IDisposable)
+
+    ''' <summary>A home folder for children, removed when the tests end; a child's STUB_LOG is home/started.log.</summary>
     Public Function NewHome() As String
         Dim home As String = Path.Combine(Path.GetTempPath(), "jalranix-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(home, "registry"))
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Directory.Delete(home, True)
         Return home
     End Function
 
@@ -52,26 +62,5 @@ Public Module Child
             Return p.ExitCode
         End Using
     End Function
-
-    Private WithEvents DialogWatcher As Timer
-    Private acceptDialog1 As Boolean
-
-    ''' <summary>Answers the 確認事項 dialog (Dialog1) whenever it opens: accept ticks CheckBox1 and presses 承認.</summary>
-    Public Sub AnswerDialog1(accept As Boolean)
-        acceptDialog1 = accept
-        DialogWatcher = New Timer With {.Interval = 50}
-        DialogWatcher.Start()
-    End Sub
-
-    Private Sub DialogWatcher_Tick(sender As Object, e As EventArgs) Handles DialogWatcher.Tick
-        For Each d As Dialog1 In Application.OpenForms.OfType(Of Dialog1)().Where(Function(f) f.Visible).ToList()
-            If acceptDialog1 Then
-                d.CheckBox1.Checked = True
-                d.OK_Button.PerformClick()
-            Else
-                d.Cancel_Button.PerformClick()
-            End If
-        Next
-    End Sub
 
 End Module

@@ -9,6 +9,28 @@ Public Class JalraNixTests
 
 #Region "Child-side helpers"
 
+    Private Shared WithEvents DialogWatcher As Timer
+    Private Shared acceptDialog1 As Boolean
+
+    ''' <summary>Answers the 確認事項 dialog (Dialog1) whenever it opens: accept ticks CheckBox1 and presses 承認.</summary>
+    Private Shared Sub AnswerDialog1(accept As Boolean)
+        acceptDialog1 = accept
+        DialogWatcher = New Timer With {.Interval = 50}
+        DialogWatcher.Start()
+    End Sub
+
+    Private Shared Sub DialogWatcher_Tick(sender As Object, e As EventArgs) Handles DialogWatcher.Tick
+        For Each d As Dialog1 In Application.OpenForms.OfType(Of Dialog1)().Where(Function(f) f.Visible).ToList()
+            If acceptDialog1 Then
+                d.CheckBox1.Checked = True
+                d.OK_Button.PerformClick()
+            Else
+                d.Cancel_Button.PerformClick()
+            End If
+        Next
+    End Sub
+
+
     Private Shared ReadOnly Home As String = Environment.GetEnvironmentVariable("HOME")
 
     Private Shared Function Scenario(name As String) As MethodInfo
@@ -44,11 +66,17 @@ Public Class JalraNixTests
             Directory.CreateDirectory(Path.Combine(root, "fonts.example", "docs"))
             File.WriteAllText(Path.Combine(root, "fonts.example", "docs", "DemoSerif.pdf"), "%PDF-1.4 manual")
         End If
-        Return New WebStandIn(root)
+        Dim server As New WebStandIn(root)
+        Cleanup.Add(server)
+        Return server
     End Function
 
-    ''' <summary>Starts Form1 as My.Application does (its default instance), with the answers given to the boxes.</summary>
+    ''' <summary>
+    ''' Starts Form1 as My.Application does (its default instance), with the answers given to the
+    ''' boxes, after the data folder that the installer makes.
+    ''' </summary>
     Private Shared Function Start(accept As Boolean, ParamArray answers As DialogResult()) As Form1
+        Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), Application.CompanyName, Application.ProductName))
         Reset()
         Answer(answers)
         AnswerDialog1(accept)
@@ -203,6 +231,9 @@ Public Class JalraNixTests
             click.Invoke(f.DataGridViewEx1, {New DataGridViewCellEventArgs(f.DataGridViewEx1.Columns(name).Index, Row(f, "Demo Serif").Index)})
         Next
         click.Invoke(f.DataGridViewEx1, {New DataGridViewCellEventArgs(f.DataGridViewEx1.Columns("個別DL").Index, Row(f, "ＭＳ ゴシック").Index)})
+        ' The browser stand-in writes its line when it has started.
+        Assert.True(WaitFor(Function() Started().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length >= 5))
+        Pump(500)
         For Each url In {"http://fonts.example/", "http://fonts.example/demoserif.html", "http://fonts.example/download.html",
                          "http://fonts.example/docs/DemoSerif.pdf", "http://fonts.example/download/DemoSerif.zip"}
             Assert.Contains("xdg-open " & url & vbLf, Started())
@@ -260,6 +291,7 @@ Public Class JalraNixTests
         Web(True)
         Dim f = Start(True)
         Tick(f, "Demo Serif")
+        f.CheckBox1.Checked = True
         f.CheckBoxPDF.Checked = True
         f.CheckBox2.Checked = True
         f.CheckBox2x.Checked = True
@@ -267,7 +299,7 @@ Public Class JalraNixTests
         f.CheckBoxOpenWkFolder.Checked = False
         Answer(DialogResult.Yes, DialogResult.OK, DialogResult.OK)
         f.ButtonStartDownload.PerformClick()
-        Dim work As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), My.Application.Info.AssemblyName)
+        Dim work As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), JalraNix.My.MyProject.Application.Info.AssemblyName)
         Assert.True(File.Exists(Path.Combine(work, "_downloads", "DemoSerif.pdf")))
         Assert.False(File.Exists(Path.Combine(work, "_downloads", "DemoSerif.zip")))
         Assert.True(File.Exists(Path.Combine(work, "DemoSerif", "DemoSerif-Regular.ttf")))
@@ -291,6 +323,7 @@ Public Class JalraNixTests
         Web(True, archiveAt:="font-mirror.example/Downloads/fonts")
         Dim f = Start(True)
         Tick(f, "Demo Serif")
+        f.CheckBox1.Checked = True
         f.CheckBoxOpenWkFolder.Checked = False
         Answer(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
         f.ButtonStartDownload.PerformClick()
@@ -298,6 +331,24 @@ Public Class JalraNixTests
         Dim log As String = File.ReadAllText(f.myLogFilePath)
         Assert.Contains("DemoSerif.zip ：ダウンロード成功", log)
         Assert.Contains("フォントのダウンロード：対象 [1] 件、失敗 [0] 件", log)
+    End Sub
+
+    <Fact(Skip:="Process.Start of a folder is not yet opened by stubs/winhost.c (Win32Exception under Mono)")>
+    Public Sub EndOpensTheLogAndTheWorkFolder()
+        Assert.Equal(0, RunChild(Scenario(NameOf(OpenLogAndFolder)), NewHome()))
+    End Sub
+
+    Public Shared Sub OpenLogAndFolder()
+        Web(True)
+        Dim f = Start(True)
+        Tick(f, "Demo Serif")
+        f.CheckBox1.Checked = True
+        Assert.True(f.CheckBoxOpenWkFolder.Checked)
+        Answer(DialogResult.Yes, DialogResult.OK)
+        f.ButtonStartDownload.PerformClick()
+        Assert.True(WaitFor(Function() Started().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length >= 2))
+        Assert.Contains(Path.GetFileName(f.myLogFilePath), Started())
+        Assert.Contains(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), JalraNix.My.MyProject.Application.Info.AssemblyName) & vbLf, Started())
     End Sub
 
     <Fact>
@@ -312,7 +363,7 @@ Public Class JalraNixTests
         Answer(DialogResult.Yes, DialogResult.OK)
         f.ButtonStartDownload.PerformClick()
         Assert.Contains(Shown, Function(s) s.StartsWith("制限事項に該当しました"))
-        Assert.Contains("xdg-open http://font-archive.example/ufas/" & vbLf, Started())
+        Assert.True(WaitFor(Function() Started().Contains("xdg-open http://font-archive.example/ufas/" & vbLf)))
         Assert.True(f.IsDisposed)
     End Sub
 
@@ -326,7 +377,7 @@ Public Class JalraNixTests
         Answer(DialogResult.Yes, DialogResult.OK)
         f.Button3.PerformClick()
         Assert.Contains(Shown, Function(s) s.StartsWith("対象アプリが見当たりません"))
-        Assert.Contains("xdg-open https://brabetro.example/Overview/dNetFontViewer.html" & vbLf, Started())
+        Assert.True(WaitFor(Function() Started().Contains("xdg-open https://brabetro.example/Overview/dNetFontViewer.html" & vbLf)))
     End Sub
 
     <Fact>

@@ -23,86 +23,6 @@ Partial Public Class Form1
 
 #Region "EUDC 登録リンク"
 
-    'リンク状況のメモ帳への貼り付け
-    Private Sub Button_LinkMEMO_Click(sender As System.Object, e As System.EventArgs) Handles Button_LinkMEMO.Click
-        ' Clone copies only the outer array, so the rows are still shared with EUDC_Link and must
-        ' not be changed here.
-        Dim EUDC_Link2 As String()() = EUDC_Link.Clone
-        '-------------------------------------------------------------
-        Dim notep As Process
-        Dim np() As Process
-        '-------------------------------------------------------------
-        ' メモ帳の準備
-        Dim StrTitle1 = "# 外字サポーター" & vbNewLine _
-        & "#　表示用フォントと外字ファイルとのリンク状況（レジストリ内容より展開）" & vbNewLine _
-        & "#" & vbNewLine _
-        & "#　－　凡例　－　（各３行）" & vbNewLine _
-        & "#" & vbNewLine _
-        & "# フォント名（★以外・昇順）" & vbNewLine _
-        & "# 印" & vbTab _
-        & "# 外字ファイル名" & vbNewLine _
-        & "# 外字ファイルの場所（パス）" & vbNewLine
-        ' メモ帳準備・部品の組立て
-        For i = 0 To EUDC_Link2.Length - 1
-            ' Each link is printed in the three-line form of the legend: font name, then mark TAB
-            ' file name without extension, then full path.
-            StrTitle1 &= vbNewLine & vbNewLine _
-            & EUDC_Link2(i)(0) & vbNewLine _
-            & EUDC_Link2(i)(2) & vbTab _
-            & IO.Path.GetFileNameWithoutExtension(EUDC_Link2(i)(1)) & vbNewLine _
-            & EUDC_Link2(i)(1)
-        Next
-        StrTitle1 &= vbNewLine & vbNewLine & vbNewLine & "# 表示用フォントと外字ファイルとのリンクは、以上 " & EUDC_Link2.Length.ToString & " 件です。"
-        '---------------------------------------------------------------------------------------
-        ' Clipboardに入れる
-        Clipboard.SetText(StrTitle1)
-        ' メモ帳起動
-        notep = System.Diagnostics.Process.Start("notepad.exe")
-        '-------------------------------------------------------------
-        ' メモ帳まで待つ
-        Dim b As Boolean = False
-        ' There is no timeout. The wait ends as soon as any process named notepad exists,
-        ' including one started earlier.
-        Do
-            'メモ帳プロセスの起動を確認したらループを抜ける
-            If System.Diagnostics.Process.GetProcessesByName("notepad").Length > 0 Then
-                b = True
-            End If
-        Loop Until b
-        '-------------------------------------------------------------
-        ' メモ帳の参照
-        np = System.Diagnostics.Process.GetProcessesByName("notepad")
-        ' 複数の「notepad.exe」起動の「notepad.exe」メモ帳
-        Dim PN As Integer
-        ' The loop always exits at i = 0, so PN is always 0 and the first process that
-        ' GetProcessesByName returns is used.
-        If np.Length > 0 Then
-            PN = 0
-            For i = 0 To np.Length - 1 '('一旦全部読み出し)
-                'ループを抜ける
-                PN = i
-                Exit For
-            Next
-            'notepad.exeメモ帳のプロセスの対象を指定する
-            notep = np(PN) '←目的のプロセスで置き換え。
-            'メモ帳が起動したらループを抜ける
-            b = False
-            ' Waits until the chosen process answers messages. After a 500 ms pause, Ctrl+V goes
-            ' to whichever window has focus at that moment.
-            Do
-                If notep.Responding Then
-                    b = True
-                End If
-            Loop Until b
-            '-------------------------------------------------------------
-            'ここまで、メモ帳処理の準備
-            System.Threading.Thread.Sleep(500) '.5sec
-            'メモ帳に直接、文字列”貼り付け”
-            System.Windows.Forms.SendKeys.Send("^V")
-        End If
-        ' Only the Process object is released; Notepad keeps running.
-        notep.Dispose()
-    End Sub
 
 
     ' Groud Cell Custom ... Fill zero data.
@@ -539,7 +459,6 @@ Partial Public Class Form1
         ft = New System.Drawing.Font(fn, LabelPUA.Font.Size, LabelPUA.Font.Style)
         LabelPUA.Font = ft
         LabelPUA.Refresh()
-        ft.Dispose()
         ' Descriptions are cleared first so that a font without a readable link shows none.
         DescDic.Clear()
         Label_Description.Text = ""

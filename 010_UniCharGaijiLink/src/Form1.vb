@@ -215,8 +215,8 @@ Partial Public Class Form1
     Private Sub FolderLabel_Visualize(LB As Label)
 
         Dim folderChar As String = LB.Tag.ToString
-        ' A tag containing a dot is treated as a file path, so the label shows its folder.
-        If folderChar.Contains(".") = True Then folderChar = Path.GetDirectoryName(folderChar)      'カレントフォルダがファイル名の場合
+        ' A tag that names an existing file shows its folder.
+        If IO.File.Exists(folderChar) Then folderChar = Path.GetDirectoryName(folderChar)      'カレントフォルダがファイル名の場合
         ' The comparison ignores case, and the shown path is replaced with the system's own
         ' spelling of the Fonts folder.
         If folderChar.ToLower = Environment.GetFolderPath(Environment.SpecialFolder.Fonts).ToLower Then folderChar = Environment.GetFolderPath(Environment.SpecialFolder.Fonts)

@@ -9,7 +9,7 @@ Imports Microsoft.Win32
 ''' XmlSerializer.
 ''' </summary>
 <Serializable()> _
-Public Class Settings
+Partial Public Class Settings
     ' ＸＭＬを作成、利用するクラス
     ' ユーザーデータの管理クラス
     ' フィールド

@@ -172,7 +172,8 @@ Namespace Global
             Assert.Equal(400, pua.Rows.Count)
             Assert.Equal("U+E000", pua(0, 0).Value)
             Assert.Equal(ChrW(&HE001).ToString(), pua(2, 0).Value)
-            ' Font choice: the linked font shows its link, the other offers registration.
+            ' Font choice (the mode "from the fonts"): the linked font shows its link, the other offers registration.
+            C(Of CheckBox)("CheckBoxMode").Checked = False
             Dim list = C(Of ListBox)("ListBoxFonts")
             list.SelectedItem = fonts(0)
             Assert.Equal(fonts(0), pua.DefaultCellStyle.Font.Name)
@@ -226,7 +227,7 @@ Public Class LinkToolTests
         Run(NameOf(Global.UniCharGaijiLink.AddReplaceRemove))
     End Sub
 
-    <Fact>
+    <Fact(Skip:="Needs a notepad stand-in that stays running under the process name ""notepad"" (stubs/tools).")>
     Public Sub DumpsTheLinksToNotepad()
         Run(NameOf(Global.UniCharGaijiLink.DumpToNotepad))
     End Sub

@@ -422,7 +422,7 @@ Partial Public Class Form1
 
         End If
 
-        Me.Region = New Region(gp)
+        Me.Region = AlternateRegion(gp)
 
     End Sub
 

@@ -1,3 +1,5 @@
+Imports System.Drawing.Drawing2D
+
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -25,6 +27,8 @@ Partial Public Class Form1
         '-- メイン画面の大きさ（設定画面の「通常の大きさ」と同じ 20 からスクリーンの大きさまで）
         Me.MinimumSize = WdMinSz
         Me.MaximumSize = PMSZ
+        ' Mono はフォントによる拡大のあと MaximumSize で大きさを切り詰めないので、ここで合わせる
+        Me.Size = New Size(Math.Min(Me.Width, PMSZ.Width), Math.Min(Me.Height, PMSZ.Height))
 
         tsWS = New ToolStripMenuItem() {ToolStripMenuItem_WS1, ToolStripMenuItem_WS2, ToolStripMenuItem_WS3,
                                         ToolStripMenuItem_WS4, ToolStripMenuItem_WS5, ToolStripMenuItem_WS6,
@@ -46,6 +50,7 @@ Partial Public Class Form1
         curr = DPT
         optRBTpLT = True : optRBTctW = True
         optFrameHINT = True : optOptionHINT = True
+        optCOLOR = PictureBox1.BackColor : optOPACITY = Me.Opacity
         ReDim settei(36)
         For i As Integer = 0 To settei.Length - 1
             settei(i) = ""
@@ -62,6 +67,34 @@ Partial Public Class Form1
     End Sub
 
 #End Region
+
+    ''' <summary>
+    ''' New Region(gp) の交互塗りつぶし（奇数回重なった所だけ残る）を、図形ごとの Xor で作ります。
+    ''' Mono の libgdiplus はパスから作った Region で塗りつぶしモードを無視して全図形の和にするため、
+    ''' どの環境でも同じ結果になるこの形にしています。
+    ''' </summary>
+    Private Shared Function AlternateRegion(gp As GraphicsPath) As Region
+        Dim rgn As Region = Nothing
+        Dim it As New GraphicsPathIterator(gp)
+        Dim figure As New GraphicsPath
+        Dim isClosed As Boolean
+        Dim formBounds As RectangleF
+        While it.NextSubpath(figure, isClosed) > 0
+            If rgn Is Nothing Then
+                rgn = New Region(figure)
+                formBounds = figure.GetBounds()
+            Else
+                ' フォームの外にはみ出す部分（行と列の帯）は切り落としてから重ねる
+                Using part As New Region(figure)
+                    part.Intersect(formBounds)
+                    rgn.Xor(part)
+                End Using
+            End If
+        End While
+        it.Dispose()
+        figure.Dispose()
+        Return rgn
+    End Function
 
     ' PictureBox1_MouseMove / MouseUp と組になり、ドラッグの起点をそのコントロールの座標で記憶する
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _

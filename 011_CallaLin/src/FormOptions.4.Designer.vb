@@ -286,7 +286,7 @@ Partial Class FormOptions
         Me.Button_Minimum.UseVisualStyleBackColor = True
         'Label17 は TableLayoutPanel5 の見出し（上で設定済み）
         'RadioButton16 / RadioButton15 （表示の種類）
-        ToggleButton(Me.RadioButton16, "RadioButton16", "通常")
+        ToggleButton(Me.RadioButton16, "RadioButton16", "穴あき")
         ToggleButton(Me.RadioButton15, "RadioButton15", "図示")
         Me.RadioButton16.Checked = True
         'RadioButton_Follow / RadioButton_Fixing

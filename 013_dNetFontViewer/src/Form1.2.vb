@@ -135,8 +135,7 @@ Partial Public Class Form1
         For Each ctrl4 As Label In {Label1, Label2, Label4, Label7, Label9, Label10, Label12, Label14}
             ctrl4.Font = f2
         Next
-        f2.Dispose()
-        f1.Dispose()
+        ' f1 and f2 stay in use by the controls above, so they are not disposed here.
 
         ' These arrays group the radio buttons for later lookup of the checked option.
         RBPGs = {rbExample1, rbExample2, rbExample3, rbExample5}

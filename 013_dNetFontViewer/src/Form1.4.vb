@@ -104,7 +104,6 @@ Partial Public Class Form1
         myFont = New Font(FntExp.FontFamily, CSng(LabelPointA.Text), fStyle)
         LabelEx2A.Font = myFont
 
-        myFont.Dispose()
 
         LabelEx31.Font = FntExp
         LabelEx32.Font = FntExp

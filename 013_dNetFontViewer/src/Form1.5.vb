@@ -572,7 +572,6 @@ Partial Public Class Form1
         End If
         fnt = New Font(dgv(0, rowIdx).Value.ToString(), 9.0F, fStyle)
         dgv(1, rowIdx).Style.Font = fnt
-        fnt.Dispose()
     End Sub
 
     Private Sub DGV1_VisualSet()

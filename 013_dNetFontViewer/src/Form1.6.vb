@@ -126,7 +126,6 @@ Partial Public Class Form1
                         End If
                     Next
                     .Item(1, e).Style.Font = fntSample
-                    fntSample.Dispose()
 
 
                     If AddFontName <> "" Then

@@ -603,7 +603,8 @@ Partial Public Class Form1
         ' These are the rows to repaint after a block change. DisplayedRowCount(False) leaves out
         ' a partly shown row, so one more is added, capped at the row count. With first row 100
         ' and 20 rows shown, rows 100 to 120 are repainted.
-        Dim F As Integer = DGV.FirstDisplayedCell.RowIndex
+        ' FirstDisplayedScrollingRowIndex is the same row; Mono leaves FirstDisplayedCell unset.
+        Dim F As Integer = DGV.FirstDisplayedScrollingRowIndex
         Dim Rmax As Integer = DGV.DisplayedRowCount(False)
         Dim L As Integer = F + Rmax + 1
         If L > DGV.Rows.Count Then L = DGV.Rows.Count

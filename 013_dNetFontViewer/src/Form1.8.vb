@@ -49,7 +49,6 @@ Partial Public Class Form1
         ' The zoom font is the table font's size times NumericUpDown2. For example, 12 pt times 4
         ' gives 48 pt.
         Me.LabelUniZOOM.Font = FntZoom
-        FntZoom.Dispose()
         ' In plain mode the colours only follow the invert option. In rbUnicodeBW mode, rows
         ' outside Uni_cdA to Uni_cdZ are shown in grey.
         If Me.rbUnicodeBW.Checked = False Then

@@ -6,8 +6,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Cancelled As Boolean
-
     Private Sub ToolStripMenuItem_FontViewer_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem_FontViewer.Click
         If rbFontInstalled.Checked And firstSysFntGet = False Then
             SysFntGetInfo()

@@ -50,4 +50,52 @@ Partial Public Class Form1
         Next
     End Sub
 
+    ''' <summary>Ticks per unit, in RBSC order: 10 px, 1 mm, 1/16, 1/12 and 1/20 in, 1 分.</summary>
+    Private ReadOnly TanniBun() As Single = {0.1, 10, 16, 12, 20, 10, 10, 10}
+
+    ''' <summary>
+    ''' Draws the ruler: the red diagonal between the checked corners and, with CheckBox_Scale, the
+    ''' ticks of the checked unit (lengths from MeMoRi) along the four sides, counted from the two
+    ''' right-angle corners that the diagonal leaves; with CheckBox_Location, the screen coordinates
+    ''' of the four corners.
+    ''' </summary>
+    Private Sub Form1_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles Me.Paint
+        Dim W As Integer = ClientSize.Width
+        Dim H As Integer = ClientSize.Height
+        Dim tlbr As Boolean = RadioButton_TL.Checked OrElse RadioButton_BR.Checked
+        Using red As New Pen(Color.Red)
+            If tlbr Then e.Graphics.DrawLine(red, 0, 0, W, H) Else e.Graphics.DrawLine(red, W, 0, 0, H)
+        End Using
+        Dim rbs() As RadioButton = {RadioButton_pixel, RadioButton_centi, RadioButton_inch4, RadioButton_inch3,
+                                    RadioButton_inch5, RadioButton_snJP, RadioButton_snCN, RadioButton_snWH}
+        Dim idx As Integer = Array.FindIndex(rbs, Function(r) r.Checked)
+        If CheckBox_Scale.Checked AndAlso idx >= 0 Then
+            ' Pixels between ticks: one tick's length turned back into pixels.
+            Dim stepX As Single = 1 / TanniKeisan(1, False, idx) / TanniBun(idx)
+            Dim stepY As Single = 1 / TanniKeisan(1, True, idx) / TanniBun(idx)
+            Dim x0 As Integer = If(tlbr, W, 0)
+            Dim y0 As Integer = If(tlbr, H, 0)
+            Dim n As Integer = 0
+            While n * stepX <= W
+                Dim x As Single = Math.Abs(x0 - n * stepX)
+                e.Graphics.DrawLine(Pens.Black, x, 0, x, MeMoRi(n))
+                e.Graphics.DrawLine(Pens.Black, W - x, H, W - x, H - MeMoRi(n))
+                n += 1
+            End While
+            n = 0
+            While n * stepY <= H
+                Dim y As Single = Math.Abs(y0 - n * stepY)
+                e.Graphics.DrawLine(Pens.Black, 0, y, MeMoRi(n), y)
+                e.Graphics.DrawLine(Pens.Black, W, H - y, W - MeMoRi(n), H - y)
+                n += 1
+            End While
+        End If
+        If CheckBox_Location.Checked Then
+            e.Graphics.DrawString("(X=" & Left & ", Y=" & Top & ")", SMF, Brushes.Black, 40, 40)
+            e.Graphics.DrawString("(X=" & Right & ", Y=" & Top & ")", SMF, Brushes.Black, W - 150, 40)
+            e.Graphics.DrawString("(X=" & Left & ", Y=" & Bottom & ")", SMF, Brushes.Black, 40, H - 60)
+            e.Graphics.DrawString("(X=" & Right & ", Y=" & Bottom & ")", SMF, Brushes.Black, W - 150, H - 60)
+        End If
+    End Sub
+
 End Class

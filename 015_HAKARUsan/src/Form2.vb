@@ -1,10 +1,10 @@
 ''' <summary>
-''' 換算表: the ruler's present size in each unit that Form1 measures in. It is refreshed every
-''' time Form1 brings it forward (KANSANHYOU), and remembers in settei(17) whether it was open.
+''' 換算表: the ruler's present size in each unit that Form1 measures in. It is filled when it opens
+''' and every time Form1 brings it forward (KANSANHYOU), and settei(17) remembers whether it was open.
 ''' </summary>
 Public Class Form2
 
-    Private Sub Form2_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
+    Private Sub Form2_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load, Me.Activated
         Dim H As Integer = Form1.Height
         Dim W As Integer = Form1.Width
         Dim mei() As String = {"pixel", "cm", "inch", "寸.jp（曲尺）", "寸.cn（市尺）", "鯨寸（鯨尺）"}

@@ -182,6 +182,8 @@ Partial Public Class Form1
 
 
         '2色間の色変化検討を行うのかどうか？
+        ' Panel1 is opened first: Mono, unlike .NET, leaves it collapsed when Panel2 collapses.
+        Me.SplitContainer3.Panel1Collapsed = False
         Me.SplitContainer3.Panel2Collapsed = True
 
         Me.Activate()

@@ -34,7 +34,7 @@ Partial Public Class Form4
     Dim mouseDownPoint As Point
 
 #Region "セルの色掴み"
-    Private Sub DataGridViewCs_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub DataGridViewCs_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDown, DataGridView2.CellMouseDown, DataGridView3.CellMouseDown, DataGridView4.CellMouseDown
 
         Dim DGVx As DataGridView = CType(sender, DataGridView)
         ' Only works if e.RowIndex and e.ColumnIndex are within range. (Use height = 0 in Column and Row headers)
@@ -68,7 +68,7 @@ Partial Public Class Form4
         End If
 
     End Sub
-    Private Sub DataGridViewCs_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridViewCs_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMouseEnter, DataGridView2.CellMouseEnter, DataGridView3.CellMouseEnter, DataGridView4.CellMouseEnter
         ' Hover events arriving before the form is shown are ignored, so they do not overwrite
         ' Form1's picking colour.
         If Not ShownCompleted Then Exit Sub
@@ -88,7 +88,7 @@ Partial Public Class Form4
             ToolTip1.SetToolTip(DGVx, "")
         End If
     End Sub
-    Private Sub DataGridViewCs_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub DataGridViewCs_MouseDown(sender As Object, e As MouseEventArgs) Handles DataGridView1.MouseDown, DataGridView2.MouseDown, DataGridView3.MouseDown, DataGridView4.MouseDown
 
         Dim DGVx As DataGridView = CType(sender, DataGridView)
 
@@ -107,7 +107,7 @@ Partial Public Class Form4
             End If
         End If
     End Sub
-    Private Sub DataGridViewCs_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub DataGridViewCs_MouseEnter(sender As Object, e As System.EventArgs) Handles DataGridView1.MouseEnter, DataGridView2.MouseEnter, DataGridView3.MouseEnter, DataGridView4.MouseEnter
 
         Dim DGVx As DataGridView = CType(sender, DataGridView)
 
@@ -116,7 +116,7 @@ Partial Public Class Form4
         Activate()
         DGVx.Select()
     End Sub
-    Private Sub DataGridViewCs_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub DataGridViewCs_MouseLeave(sender As Object, e As System.EventArgs) Handles ListBox1.MouseLeave, ListBox2.MouseLeave, ListBox3.MouseLeave, ListBox4.MouseLeave
         If Not ShownCompleted Then Exit Sub
         Form1.PickingColorReset()
     End Sub
@@ -167,7 +167,7 @@ Partial Public Class Form4
     ''' Every row pre-paint recolours all displayed rows, so one repaint costs rows times columns of
     ''' style updates.
     ''' </summary>
-    Private Sub DataGridViewCC_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs)
+    Private Sub DataGridViewCC_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs) Handles DataGridViewCC.RowPrePaint
         'RowPrePaintはここ一カ所だけで
         IroMihonC()
         ' Limits the parts painted for this row to the focus part.
@@ -176,10 +176,10 @@ Partial Public Class Form4
 #End Region
 
 #Region "色見本掴み"
-    Private Sub DataGridViewCC_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub DataGridViewCC_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridViewCC.CellMouseUp
         mouseDownPoint = Point.Empty
     End Sub
-    Private Sub DataGridViewCC_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridViewCC_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridViewCC.CellMouseEnter
         If Not ShownCompleted Then Exit Sub
         Dim DGVx As DataGridView = CType(sender, DataGridView)
 
@@ -215,7 +215,7 @@ Partial Public Class Form4
         End If
     End Sub
 
-    Private Sub DataGridViewCC_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub DataGridViewCC_MouseDown(sender As Object, e As MouseEventArgs) Handles DataGridViewCC.MouseDown
 
         Dim DGVx As DataGridView = CType(sender, DataGridView)
         If e.Button = Windows.Forms.MouseButtons.Right Then
@@ -232,7 +232,7 @@ Partial Public Class Form4
             End If
         End If
     End Sub
-    Private Sub DataGridViewCC_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub DataGridViewCC_MouseEnter(sender As Object, e As System.EventArgs) Handles DataGridViewCC.MouseEnter
 
         Activate()
         DataGridViewCC.Select()
@@ -240,14 +240,14 @@ Partial Public Class Form4
         Dim DGVx As DataGridView = CType(sender, DataGridView)
         ToolTip1.SetToolTip(DGVx, "")
     End Sub
-    Private Sub DataGridViewCC_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub DataGridViewCC_MouseLeave(sender As Object, e As System.EventArgs) Handles DataGridViewCC.MouseLeave
         If Not ShownCompleted Then Exit Sub
         Form1.PickingColorReset()
     End Sub
 #End Region
 
-    Private Sub ListBoxCL_SelectedIndexChanged(sender As Object, e As System.EventArgs)
-        Form1.settei(17) = ListBoxCL.SelectedIndex.ToString
+    Private Sub ListBoxCL_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBoxCL.SelectedIndexChanged
+        Form1.settei(18) = ListBoxCL.SelectedIndex.ToString
         CLRselect()
     End Sub
     Sub CLRselect()
@@ -263,8 +263,8 @@ Partial Public Class Form4
             DataGridViewCL.FirstDisplayedScrollingRowIndex = 0
         End If
     End Sub
-    Private Sub ListBoxCN_SelectedIndexChanged(sender As Object, e As System.EventArgs)
-        Form1.settei(17) = ListBoxCL.SelectedIndex.ToString
+    Private Sub ListBoxCN_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBoxCN.SelectedIndexChanged
+        Form1.settei(17) = ListBoxCN.SelectedIndex.ToString
         CNMselect()
     End Sub
     Sub CNMselect()
@@ -276,7 +276,7 @@ Partial Public Class Form4
             DataGridViewCN.FirstDisplayedScrollingRowIndex = 0
         End If
     End Sub
-    Private Sub ListBoxS_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
+    Private Sub ListBoxS_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBox1.SelectedIndexChanged, ListBox2.SelectedIndexChanged, ListBox3.SelectedIndexChanged, ListBox4.SelectedIndexChanged
         If Not Initialized Then Exit Sub
         Dim LBX As ListBox = CType(sender, ListBox)
         Dim n As Integer = 0

@@ -716,7 +716,7 @@ Partial Public Class Form4
 
     Private Sub TabControl1_SelectedIndexChanged( _
         ByVal sender As System.Object, ByVal e As System.EventArgs _
-        )
+        ) Handles TabControl1.SelectedIndexChanged
         TabsSelect()
         ' The selected tab is stored as text in Form1.settei(19).
         Form1.settei(19) = TabControl1.SelectedIndex.ToString
@@ -743,13 +743,13 @@ Partial Public Class Form4
 
     Private Sub Form4_MouseEnter( _
         ByVal sender As System.Object, ByVal e As System.EventArgs _
-        )
+        ) Handles Me.MouseEnter
         Activate()
     End Sub
 
     Private Sub ListBoxS_MouseEnter( _
         ByVal sender As System.Object, ByVal e As System.EventArgs _
-        ) Handles ListBox4.MouseEnter
+        ) Handles ListBox1.MouseEnter, ListBox2.MouseEnter, ListBox3.MouseEnter, ListBox4.MouseEnter
 
         Dim targetlistbox As ListBox
         targetlistbox = DirectCast(sender, ListBox)
@@ -833,7 +833,7 @@ Partial Public Class Form4
 
     Private Sub DataGridView3_CellFormatting( _
             ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs _
-            )
+            ) Handles DataGridView3.CellFormatting
         If e.ColumnIndex < 1 Then
             Exit Sub
         End If
@@ -844,7 +844,7 @@ Partial Public Class Form4
 
     Private Sub DataGridView3_CellPainting( _
         ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellPaintingEventArgs _
-        )
+        ) Handles DataGridView3.CellPainting
         Dim dgv As DataGridView = DataGridView3
 
         If e.RowIndex < 0 Or e.ColumnIndex <= 0 Then

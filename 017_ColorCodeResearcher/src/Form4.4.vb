@@ -288,7 +288,7 @@ Partial Public Class Form4
     ''' any other cell is filled with its own style back color, so the code text shows as a color
     ''' swatch.
     ''' </summary>
-    Private Sub DataGridViewCC_CellPainting(sender As System.Object, e As System.Windows.Forms.DataGridViewCellPaintingEventArgs)
+    Private Sub DataGridViewCC_CellPainting(sender As System.Object, e As System.Windows.Forms.DataGridViewCellPaintingEventArgs) Handles DataGridViewCC.CellPainting
 
         With DataGridViewCC
 
@@ -375,7 +375,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub DataGridViewCC_PreviewKeyDown(sender As System.Object, e As System.Windows.Forms.PreviewKeyDownEventArgs)
+    Private Sub DataGridViewCC_PreviewKeyDown(sender As System.Object, e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles DataGridViewCC.PreviewKeyDown
 
         Dim dataGridView1 As DataGridView = DirectCast(sender, DataGridView)
 
@@ -509,7 +509,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub DataGridViewCC_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub DataGridViewCC_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles DataGridViewCC.MouseMove
 
         Dim DGV As DataGridView = DirectCast(sender, DataGridView)
 
@@ -546,7 +546,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub DataGridViewCC_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs)
+    Private Sub DataGridViewCC_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles DataGridViewCC.DragDrop
 
         Dim DGV As DataGridView = DirectCast(sender, DataGridView)
 
@@ -579,7 +579,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub DataGridViewCC_DragEnter(sender As System.Object, e As System.Windows.Forms.DragEventArgs)
+    Private Sub DataGridViewCC_DragEnter(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles DataGridViewCC.DragEnter
 
         If e.Data.GetDataPresent(DataFormats.StringFormat) Then
             e.Effect = DragDropEffects.Copy
@@ -587,7 +587,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub DataGridViewCC_QueryContinueDrag(sender As System.Object, e As System.Windows.Forms.QueryContinueDragEventArgs)
+    Private Sub DataGridViewCC_QueryContinueDrag(sender As System.Object, e As System.Windows.Forms.QueryContinueDragEventArgs) Handles DataGridViewCC.QueryContinueDrag
 
         ' Bit 2 of KeyState is the right mouse button, so pressing it cancels the drag.
         If ((e.KeyState And 2) = 2) Then
@@ -601,7 +601,7 @@ Partial Public Class Form4
 
     End Sub
 
-    Private Sub DataGridViewCC_DragOver(sender As System.Object, e As System.Windows.Forms.DragEventArgs)
+    Private Sub DataGridViewCC_DragOver(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles DataGridViewCC.DragOver
 
         If e.Data.GetDataPresent(GetType(String)) Then
             e.Effect = DragDropEffects.Move

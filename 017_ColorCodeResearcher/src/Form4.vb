@@ -32,11 +32,11 @@ Partial Public Class Form4
     ''' This is paired with the increment in Load, so IchranCNT counts the open windows of this
     ''' kind.
     ''' </summary>
-    Private Sub Form4_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form4_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Form1.IchranCNT -= 1
     End Sub
 
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Form1.IchranCNT += 1
         SetStyle(ControlStyles.ResizeRedraw, True)
@@ -52,7 +52,7 @@ Partial Public Class Form4
         Me.TabControl1.SelectedIndex = CInt(Form1.settei(19))
     End Sub
 
-    Private Sub Form4_Shown(sender As Object, e As EventArgs)
+    Private Sub Form4_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' This is set before the list selections, so Resize and VisibleChanged, which do nothing
         ' while it is False, take effect from here on.
         Initialized = True
@@ -70,13 +70,13 @@ Partial Public Class Form4
         ShownCompleted = True
     End Sub
 
-    Private Sub Form4_VisibleChanged(sender As Object, e As EventArgs)
+    Private Sub Form4_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Initialized Then Exit Sub
         If Me.Visible = True Then FormActivated()
         Me.Refresh()
     End Sub
 
-    Private Sub Form4_Resize(sender As Object, e As EventArgs)
+    Private Sub Form4_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         If Not Initialized Then Exit Sub
         TabsSelect()
     End Sub
@@ -296,7 +296,7 @@ Partial Public Class Form4
     ''' <summary>
     ''' Every row pre-paint recolours all visible rows of the grid that raised it.
     ''' </summary>
-    Private Sub DataGridViewCs_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs)
+    Private Sub DataGridViewCs_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs) Handles DataGridView1.RowPrePaint, DataGridView2.RowPrePaint, DataGridView3.RowPrePaint, DataGridView4.RowPrePaint
         Dim dgv = CType(sender, DataGridView)
         IroMihon(dgv)
     End Sub

@@ -13,7 +13,7 @@ Partial Public Class Form6
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Slot order: 0 HSV/HSL, 1 centre mode, 2 shift, 3 my-hue, 4 RGB, 5 HSV box, 6 hue, 7
         ' combo index, 8 grid size, 9 and 10 location X and Y, 11 OUT sampling.
@@ -40,11 +40,11 @@ Partial Public Class Form6
 
     End Sub
 
-    Private Sub Form6_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form6_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ShownCompleted = True
     End Sub
 
-    Private Sub Form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' The options and position are saved into Form1.settei before the flag is cleared.
         ControlBack()
@@ -54,7 +54,7 @@ Partial Public Class Form6
 
     End Sub
 
-    Private Sub Form6_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form6_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         PictureBoxGradiation()
     End Sub
 

@@ -204,8 +204,8 @@ Public Class XYZcnv
         ' Index 0, 1 and 2 hold red, green and blue; each passes through the linear-or-curve step
         ' below before scaling to 0 to 255.
         Dim rgb As Double() = New Double(2) {}
-        rgb(0) = x * 3.241 - (y * 1.5374 - z * 0.4986)
-        rgb(1) = x * 0.9692 * -1 + (y * 1.876 - z * 0.0416)
+        rgb(0) = x * 3.241 - (y * 1.5374 + z * 0.4986)
+        rgb(1) = x * 0.9692 * -1 + (y * 1.876 + z * 0.0416)
         rgb(2) = x * 0.0556 - y * 0.204 + z * 1.057
 
         Dim i As Integer
@@ -236,8 +236,8 @@ Public Class XYZcnv
     Public Shared Function XYZtoRGB_R(x As Double, y As Double, z As Double) As Integer
         ' Repeats the XYZtoRGB calculation for all three channels but returns only red.
         Dim rgb As Double() = New Double(2) {}
-        rgb(0) = x * 3.241 - (y * 1.5374 - z * 0.4986)
-        rgb(1) = x * 0.9692 * -1 + (y * 1.876 - z * 0.0416)
+        rgb(0) = x * 3.241 - (y * 1.5374 + z * 0.4986)
+        rgb(1) = x * 0.9692 * -1 + (y * 1.876 + z * 0.0416)
         rgb(2) = x * 0.0556 - y * 0.204 + z * 1.057
 
         For i As Integer = 0 To 2
@@ -258,8 +258,8 @@ Public Class XYZcnv
     Public Shared Function XYZtoRGB_G(x As Double, y As Double, z As Double) As Integer
         ' Repeats the XYZtoRGB calculation; only green is returned.
         Dim rgb As Double() = New Double(2) {}
-        rgb(0) = x * 3.241 - (y * 1.5374 - z * 0.4986)
-        rgb(1) = x * 0.9692 * -1 + (y * 1.876 - z * 0.0416)
+        rgb(0) = x * 3.241 - (y * 1.5374 + z * 0.4986)
+        rgb(1) = x * 0.9692 * -1 + (y * 1.876 + z * 0.0416)
         rgb(2) = x * 0.0556 - y * 0.204 + z * 1.057
 
         For i As Integer = 0 To 2
@@ -280,8 +280,8 @@ Public Class XYZcnv
     Public Shared Function XYZtoRGB_B(x As Double, y As Double, z As Double) As Integer
         ' Repeats the XYZtoRGB calculation; only blue is returned.
         Dim rgb As Double() = New Double(2) {}
-        rgb(0) = x * 3.241 - (y * 1.5374 - z * 0.4986)
-        rgb(1) = x * 0.9692 * -1 + (y * 1.876 - z * 0.0416)
+        rgb(0) = x * 3.241 - (y * 1.5374 + z * 0.4986)
+        rgb(1) = x * 0.9692 * -1 + (y * 1.876 + z * 0.0416)
         rgb(2) = x * 0.0556 - y * 0.204 + z * 1.057
 
         For i As Integer = 0 To 2

@@ -652,7 +652,7 @@ Partial Public Class Form6
     '
     '***********************************************************************
     '
-    Private Sub CheckBoxPattern_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxPattern_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxFeedBack.CheckedChanged
         PictureBoxGradiation()  ' feedback
     End Sub
     '

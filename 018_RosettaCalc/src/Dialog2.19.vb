@@ -1,4 +1,4 @@
-﻿Imports System.Globalization
+Imports System.Globalization
 
 Partial Public Class Dialog2
     Inherits System.Windows.Forms.Form
@@ -975,7 +975,6 @@ Partial Public Class Dialog2
 
             LBF(iLbl).Refresh()
 
-            fntLBFF.Dispose()
 
         Next
 

@@ -29,7 +29,7 @@ LBF1(J).Font = FNT1 : LBF1(J).Refresh()
 ' LBx takes the same font as LBF1 at each index, so it needs at least LBF1.Length entries. LBk
 ' pairs with LBF2 the same way.
 LBx(J).Font = FNT1 : LBx(J).Refresh()
-FNT1.Dispose() : IND += 1
+IND += 1
 Next J
 
 For J = 0 To LBF2.Length - 1
@@ -37,35 +37,35 @@ FTN = TBLftx(IND)
 FNT1 = New Font(FTN, FSZ, FTSL)
 LBF2(J).Font = FNT1 : LBF2(J).Refresh()
 LBk(J).Font = FNT1 : LBk(J).Refresh()
-FNT1.Dispose() : IND += 1
+IND += 1
 Next J
 
 For J = 0 To LBF3.Length - 1
 FTN = TBLftx(IND)
 FNT1 = New Font(FTN, FSZ, FTSL)
 LBF3(J).Font = FNT1 : LBF3(J).Refresh()
-FNT1.Dispose() : IND += 1
+IND += 1
 Next J
 
 For J = 0 To CBX4.Length - 1
 FTN = TBLftx(IND)
 FNT1 = New Font(FTN, FSZ, FTSL)
 CBX4(J).Font = FNT1 : CBX4(J).Refresh()
-FNT1.Dispose() : IND += 1
+IND += 1
 Next J
 
 For J = 0 To LBF5.Length - 1
 FTN = TBLftx(IND)
 FNT1 = New Font(FTN, FSZ, FTSL)
 LBF5(J).Font = FNT1 : LBF5(J).Refresh()
-FNT1.Dispose() : IND += 1
+IND += 1
 Next J
 
 For J = 0 To LBF6.Length - 1
 FTN = TBLftx(IND)
 FNT1 = New Font(FTN, FSZ, FTSL)
 LBF6(J).Font = FNT1 : LBF6(J).Refresh()
-FNT1.Dispose() : IND += 1
+IND += 1
 Next J
 
 Me.Refresh()

@@ -80,11 +80,11 @@ Partial Public Class Dialog2
         '文字表示－グリッドパラメータ
         Dim rName$ = "", hName$ = "", kName$ = ""
         For ii = 0 To DataGridView2.RowCount - 1
-            ' Every row must hold a value in columns 9, 10 and 11, since a cell whose Value is
-            ' Nothing throws here. Each of the three lists ends with a trailing comma.
-            rName &= DataGridView2.Item(9, ii).Value.ToString & ","
-            hName &= DataGridView2.Item(10, ii).Value.ToString & ","
-            kName &= DataGridView2.Item(11, ii).Value.ToString & ","
+            ' 値1 to 値3 are read from the row behind the grid, whatever columns the grid shows. Each
+            ' of the three lists ends with a trailing comma.
+            rName &= dtViewAD(ii)("値1").ToString & ","
+            hName &= dtViewAD(ii)("値2").ToString & ","
+            kName &= dtViewAD(ii)("値3").ToString & ","
         Next
         '計算順序
         Dim iCalcOrder$ = ""

@@ -76,9 +76,6 @@ Partial Public Class Dialog2
     End Sub
 #End Region
 #Region "閉じる際の処理"
-    ''' <summary>
-    ''' There is no Handles clause, so this runs only when attached with AddHandler.
-    ''' </summary>
     Private Sub Dialog2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         DialogToolTipHide()
         ' Only a close started by the user is cancelled. Closes for other reasons, such as

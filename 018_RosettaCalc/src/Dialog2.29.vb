@@ -150,7 +150,6 @@ Partial Public Class Dialog2
                     Case CheckState.Unchecked
                         ' 処理なし
                 End Select
-                LBFont.Dispose()
             Else
                 dgv2.ShowCellToolTips = True
                 ToolTip1.SetToolTip(dgv2, "") 'Cell上にToolTipが表示されるように消す
@@ -312,7 +311,6 @@ Partial Public Class Dialog2
                             DialogAddIn.Visible = True
                         End If
                     End If
-                    LBFont.Dispose()
                 End If
             End If
         End If
@@ -511,7 +509,6 @@ Partial Public Class Dialog2
             e.CellStyle.Font = fnt
             cb = dgvcbx
             cb.Refresh()
-            fnt.Dispose()
         End If
 
         ' The grid reuses one editing control for later edits, so each handler is removed before

@@ -6,7 +6,7 @@ Partial Public Class Dialog2
     Dim RBrm() As RadioButton
     Dim CBrm() As CheckBox
     Dim TokuteiGaijiFNM As String 'このプログラム専用の外字フォント名
-    Public RumiLine(5) As Integer    'ルミ数字選択ラインのIndexと文字数
+    Public RumiLine() As Integer    'ルミ数字選択ラインのIndexと文字数
 
     Private Sub RumiChanged()
         Dim tmp As String

@@ -452,14 +452,12 @@ label1:
             newFont = New Font(fm, fz, sty)
             LBF(i).Font = newFont
             LBF(i).Refresh()
-            newFont.Dispose()
         Next
         For i = 0 To LBx.Length - 1
             fm = LBx(i).Font.Name
             newFont = New Font(fm, fz, sty)
             LBx(i).Font = newFont
             LBx(i).Refresh()
-            newFont.Dispose()
         Next
         For i = 0 To Me.LBk.Length - 1
             ' LBk(i) takes its family from LBF(i+5), so LBF must have at least LBk.Length+5
@@ -468,14 +466,12 @@ label1:
             newFont = New Font(fm, fz, sty)
             LBk(i).Font = newFont
             LBk(i).Refresh()
-            newFont.Dispose()
         Next
         For i = 0 To CBX4.Length - 1
             fm = CBX4(i).Font.Name
             newFont = New Font(fm, fz, sty)
             CBX4(i).Font = newFont
             CBX4(i).Refresh()
-            newFont.Dispose()
         Next
     End Sub
 

@@ -295,7 +295,6 @@ Partial Public Class Dialog2
             Next
         End If
 
-        gaijiFont.Dispose()
 
     End Sub
 

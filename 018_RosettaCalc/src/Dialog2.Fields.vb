@@ -2,6 +2,11 @@ Partial Public Class Dialog2
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
+        ' The per-item tables are sized before the designer code raises the first CheckedChanged:
+        ' five display pages (RBx) and five kanji spheres (RBk), 45 kanji options, 66 number groups.
+        ReDim RumiLine(5), RBcf(2), RBkn(65), iRBkn(65), iCBkc(44), exKJD(4)
+        ReDim iRBkS(4), iRBky(4), iRBkc(4), iRBkd(4), iRBxw(4), iRBxL(4), iRBxc(4), iRBxp(4), iCBxL(4)
+        For i As Integer = 0 To 4 : iCBxL(i) = "ja-JP" : Next
         InitializeComponent()
         dtSetGB.Tables.Add(dtTblGB)
         dtSetAD.Tables.Add(dtTblAD)
@@ -37,11 +42,15 @@ Partial Public Class Dialog2
     Private LBkc(), LBkt() As Label
     Private NmRx() As NumericUpDown
 
-    '基数・補数の設定値（基数５種類、補数４種類）
+    '基数・補数の設定値（基数５種類、補数４種類）。初期値はデザイナーのコントロールの値
     Private rdki(4), rdkk(4), rdks(4) As Boolean
-    Private rdkn(4), rdkt(4), rdkd(4), rdkc(4), rdrd(4) As Integer
+    Private rdkn() As Integer = {24, 24, 24, 24, 24}
+    Private rdkt() As Integer = {4, 4, 4, 4, 4}
+    Private rdkd(4), rdkc(4) As Integer
+    Private rdrd() As Integer = {2, 8, 12, 16, 20}
     Private cmki(3), cmkk(3) As Boolean
-    Private cmkn(3), cmkt(3) As Integer
+    Private cmkn() As Integer = {24, 24, 24, 24}
+    Private cmkt() As Integer = {4, 4, 4, 4}
     Private gRBjd, gRBbd, gRBod, gRBhd, gRBrd As Integer
     Private txtAddBin, txtAddOct, txtAddDec, txtAddHex, txtAddRdx As String
 

@@ -10,6 +10,7 @@ Partial Public Class Dialog2
     ''' their defaults; a missing file leaves them all.
     ''' </summary>
     Private Sub ReadUserADD()
+        ComboBoxUserAddFont_Initialize()
         Dim fileName As String = Form1.AppRoamPath & "\FILES\UserADD.txt"
         If System.IO.File.Exists(fileName) = False Then Exit Sub
         Dim lines() As String = System.IO.File.ReadAllLines(fileName, System.Text.Encoding.GetEncoding("UTF-16"))
@@ -74,10 +75,8 @@ Partial Public Class Dialog2
         For Each c As DataGridViewColumn In DataGridView3.Columns
             c.SortMode = DataGridViewColumnSortMode.NotSortable
         Next
-        If UDF <> "" Then
-            DataGridView3.DefaultCellStyle.Font = New Font(UDF, DataGridView3.DefaultCellStyle.Font.Size)
-        End If
         DataGridView3.ClearSelection()
+        ComboBoxUserDicFont_Initialize()
     End Sub
 
     Private Sub SaveUserDic()
@@ -98,15 +97,18 @@ Partial Public Class Dialog2
         System.IO.File.WriteAllText(Form1.AppRoamPath & "\FILES\UserDic.txt", sb.ToString, System.Text.Encoding.GetEncoding("UTF-16"))
     End Sub
 
-    ''' <summary>UserWP3T.txt names the font of the user dictionary grid (UDF) on its first line.</summary>
+    ''' <summary>
+    ''' UserWP3T.txt is the table of the 3-digit mapping (one tab-separated row a line); the three
+    ''' mapping buttons show it as their tooltip.
+    ''' </summary>
     Private Sub ReadUserWP3T()
         Dim fileName As String = Form1.AppRoamPath & "\FILES\UserWP3T.txt"
         If System.IO.File.Exists(fileName) = False Then Exit Sub
-        Dim lines() As String = System.IO.File.ReadAllLines(fileName, System.Text.Encoding.GetEncoding("UTF-16"))
-        If lines.Length > 0 AndAlso lines(0) <> "" AndAlso UDF = "" Then
-            UDF = lines(0)
-            DataGridView3.DefaultCellStyle.Font = New Font(UDF, DataGridView3.DefaultCellStyle.Font.Size)
-        End If
+        Dim tbl As String = System.IO.File.ReadAllText(fileName, System.Text.Encoding.GetEncoding("UTF-16")).Replace(Chr(9), "　").TrimEnd()
+        If tbl = "" Then Exit Sub
+        For Each B As Button In {BTN3WP1, BTN3WP2, BTN3WP3}
+            ToolTip1.SetToolTip(B, tbl)
+        Next
     End Sub
 #End Region
 
@@ -321,6 +323,15 @@ Partial Public Class Dialog2
         For i As Integer = 0 To LBkc.Length - 1
             LBkc(i).Enabled = CBkc(i).Checked
         Next
+    End Sub
+
+    ''' <summary>A sample label chooses the kanji set beside it, as its radio button does.</summary>
+    Private Sub LabelKNJsmp_Click(sender As Object, e As EventArgs) Handles LabelKNJsmp0.Click, LabelKNJsmp1.Click, LabelKNJsmp2.Click, LabelKNJsmp3.Click, LabelKNJsmp4.Click, LabelKNJsmp5.Click, LabelKNJsmp6.Click,
+            LabelKNJsmp7.Click, LabelKNJsmp8.Click, LabelKNJsmp9.Click, LabelKNJsmpA.Click, LabelKNJsmpB.Click, LabelKNJsmpC.Click, LabelKNJsmpD.Click,
+            LabelKNJsmpE.Click, LabelKNJsmpF.Click, LabelKNJsmpG.Click, LabelKNJsmpH.Click, LabelKNJsmpI.Click, LabelKNJsmpJ.Click, LabelKNJsmpK.Click,
+            LabelKNJsmpL.Click, LabelKNJsmpM.Click, LabelKNJsmpN.Click, LabelKNJsmpO.Click, LabelKNJsmpP.Click, LabelKNJsmpQ.Click
+        Dim suffix As String = CType(sender, Label).Name.Substring("LabelKNJsmp".Length)
+        CType(Me.Controls.Find("RBkS" & suffix, True)(0), RadioButton).Checked = True
     End Sub
 
     ''' <summary>The kanji set of the selected sphere changed: save it and redraw the five samples.</summary>

@@ -134,7 +134,6 @@ Partial Public Class Dialog2
         ' LBx must be at least as long as LBF1.
         LBL.Font = FntT : LBL.Refresh()
         LBx.Font = FntT : LBx.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub LabelFontChange2(ByVal n As Integer)
         Dim LBL As Label = LBF2(n)
@@ -152,7 +151,6 @@ Partial Public Class Dialog2
         ' Group 2 pairs LBF2 with LBk by index in the same way.
         LBL.Font = FntT : LBL.Refresh()
         LBk.Font = FntT : LBk.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub LabelFontChange3(ByVal n As Integer)
         Dim LBL As Label = LBF3(n)
@@ -195,7 +193,6 @@ Partial Public Class Dialog2
         ElseIf LBLnm = LBkpd.Name Then
             Call Katapaya_FontSet()
         End If
-        FntT.Dispose()
     End Sub
     Private Sub Roman_FontSet()
         Dim RBar() As RadioButton = {RBrx0, RBrx1, RBrx2, RBrx3, RBrx4, RBrx5, RBrx6, RBrx7, RBrx8}
@@ -205,17 +202,14 @@ Partial Public Class Dialog2
             ' differently sized Roman buttons stay as they were.
             FntT = New System.Drawing.Font(LBrom.Font.Name, RBar(m).Font.Size, RBar(m).Font.Style)
             RBar(m).Font = FntT : RBar(m).Refresh()
-            FntT.Dispose()
         Next
         FntT = New System.Drawing.Font(LBrom.Font.Name, CbxRoman4.Font.Size, CbxRoman4.Font.Style)
         CbxRoman4.Font = FntT : CbxRoman4.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub GrAttic_FontSet()
         Dim FntT As Font = New System.Drawing.Font(LBgrA.Font.Name, 9.0!, FontStyle.Regular)
         RBgA0.Font = FntT : RBgA1.Font = FntT
         RBgA0.Refresh() : RBgA1.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub GrIonia_FontSet()
         Dim RBar() As RadioButton = {RBg10, RBg11, RBg12, RBg13, RBg14, RBg20, RBg21, RBg30, RBg31, RBg40, RBg41, RBg50, RBg51}
@@ -223,7 +217,6 @@ Partial Public Class Dialog2
         For m As Integer = 0 To RBar.Length - 1
             FntT = New System.Drawing.Font(LBgrI.Font.Name, RBar(m).Font.Size, RBar(m).Font.Style)
             RBar(m).Font = FntT : RBar(m).Refresh()
-            FntT.Dispose()
         Next
     End Sub
     Private Sub Georgia_FontSet()
@@ -232,14 +225,12 @@ Partial Public Class Dialog2
         For m As Integer = 0 To RBar.Length - 1
             FntT = New System.Drawing.Font(LBgrg.Font.Name, RBar(m).Font.Size, RBar(m).Font.Style)
             RBar(m).Font = FntT : RBar(m).Refresh()
-            FntT.Dispose()
         Next
     End Sub
     Private Sub Armenia_FontSet()
         Dim FntT As Font = New System.Drawing.Font(LBarm.Font.Name, 9.0!, FontStyle.Regular)
         RBamt0.Font = FntT : RBamt1.Font = FntT
         RBamt0.Refresh() : RBamt1.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub Cyrillc_FontSet()
         Dim RBar() As RadioButton = {RBc10, RBc11, RBc20, RBc21, RBc30, RBc31, RBc40, RBc41, RBc50, RBc51, RBc60, RBc61, RBc70, RBc71, RBc72}
@@ -247,14 +238,12 @@ Partial Public Class Dialog2
         For m As Integer = 0 To RBar.Length - 1
             FntT = New System.Drawing.Font(LBcyr.Font.Name, RBar(m).Font.Size, RBar(m).Font.Style)
             RBar(m).Font = FntT : RBar(m).Refresh()
-            FntT.Dispose()
         Next
     End Sub
     Private Sub Glagoli_FontSet()
         Dim FntT As Font = New System.Drawing.Font(LBgla.Font.Name, 9.0!, FontStyle.Regular)
         RBgl00.Font = FntT : RBgl01.Font = FntT
         RBgl00.Refresh() : RBgl01.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub Hebrew_FontSet()
         Dim RBar() As RadioButton = {RBh00, RBh01, RBh10, RBh11}
@@ -262,13 +251,11 @@ Partial Public Class Dialog2
         For m = 0 To RBar.Length - 1
             FntT = New System.Drawing.Font(LBheb.Font.Name, RBar(m).Font.Size, RBar(m).Font.Style)
             RBar(m).Font = FntT : RBar(m).Refresh()
-            FntT.Dispose()
         Next
         'CbxHebrewGershaim CbxHebrewGeresh
         FntT = New System.Drawing.Font(LBheb.Font.Name, 9.0!, FontStyle.Regular)
         CbxHebrewGershaim.Font = FntT : CbxHebrewGeresh.Font = FntT
         CbxHebrewGershaim.Refresh() : CbxHebrewGeresh.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub Abjad_FontSet()
         Dim RBar() As RadioButton = {RBa00, RBa01, RBa10, RBa11, RBa12, RBa20, RBa21, RBa30, RBa31}
@@ -276,7 +263,6 @@ Partial Public Class Dialog2
         For m As Integer = 0 To RBar.Length - 1
             FntT = New System.Drawing.Font(LBabj.Font.Name, RBar(m).Font.Size, RBar(m).Font.Style)
             RBar(m).Font = FntT : RBar(m).Refresh()
-            FntT.Dispose()
         Next
     End Sub
     Private Sub EgyHie_FontSet(ByVal fnm As String)
@@ -288,7 +274,6 @@ Partial Public Class Dialog2
                 RBhg(m)(n).Font = FntT : RBhg(m)(n).Refresh()
             Next
         Next
-        FntT.Dispose()
         Call Hiero_basic(True)
     End Sub
     Private Sub Katapaya_FontSet()
@@ -300,7 +285,6 @@ Partial Public Class Dialog2
                 RBkp(m)(n).Font = FntT : RBkp(m)(n).Refresh()
             Next
         Next
-        FntT.Dispose()
     End Sub
 
     Private Sub LabelFontChange4(ByVal n As Integer)
@@ -317,7 +301,6 @@ Partial Public Class Dialog2
         End If
         Dim FntT As Font = New System.Drawing.Font(fnm, tsz, sty)
         CBL.Font = FntT : CBL.Refresh()
-        FntT.Dispose()
 
     End Sub
     Private Sub LabelFontChange5(ByVal n As Integer)
@@ -333,7 +316,6 @@ Partial Public Class Dialog2
         Dim FntT As Font = New System.Drawing.Font(fnm, tsz, sty)
 
         LBL.Font = FntT : LBL.Refresh()
-        FntT.Dispose()
 
     End Sub
     Private Sub LabelFontChange6(ByVal n As Integer)
@@ -348,7 +330,6 @@ Partial Public Class Dialog2
         End If
         Dim FntT As Font = New System.Drawing.Font(fnm, tsz, sty)
         LBL.Font = FntT : LBL.Refresh()
-        FntT.Dispose()
     End Sub
 
     '-----------------------------------
@@ -447,7 +428,6 @@ Partial Public Class Dialog2
 
         LBL.Font = FntT : LBL.Refresh()
         LBx.Font = FntT : LBx.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub LabelFontUndo2(ByVal n As Integer)
         Dim LBL As Label = LBF2(n)
@@ -464,7 +444,6 @@ Partial Public Class Dialog2
         Dim FntT As Font = New System.Drawing.Font(fnm, tsz, sty)
         LBL.Font = FntT : LBL.Refresh()
         LBk.Font = FntT : LBk.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub LabelFontUndo3(ByVal n As Integer)
         Dim LBL As Label = LBF3(n)
@@ -480,7 +459,6 @@ Partial Public Class Dialog2
         Dim FntT As Font = New System.Drawing.Font(fnm, tsz, sty)
 
         LBL.Font = FntT : LBL.Refresh()
-        FntT.Dispose()
 
         ' The dependent buttons are refreshed after the label is reset, so they pick up the
         ' restored family.
@@ -522,7 +500,6 @@ Partial Public Class Dialog2
         End If
         Dim FntT As Font = New System.Drawing.Font(fnm, tsz, sty)
         CBL.Font = FntT : CBL.Refresh()
-        FntT.Dispose()
 
     End Sub
     Private Sub LabelFontUndo5(ByVal n As Integer)
@@ -538,7 +515,6 @@ Partial Public Class Dialog2
         End If
         Dim FntT As Font = New System.Drawing.Font(fnm, tsz, sty)
         LBL.Font = FntT : LBL.Refresh()
-        FntT.Dispose()
 
     End Sub
     Private Sub LabelFontUndo6(ByVal n As Integer)
@@ -554,7 +530,6 @@ Partial Public Class Dialog2
         End If
         Dim FntT As Font = New System.Drawing.Font(fnm, tsz, sty)
         LBL.Font = FntT : LBL.Refresh()
-        FntT.Dispose()
     End Sub
     Private Sub RBroS_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
         RBrz2.MouseLeave, RBrz1.MouseLeave, RBrz0.MouseLeave, RBrx6.MouseLeave, RBrx3.MouseLeave, _

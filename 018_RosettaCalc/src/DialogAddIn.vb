@@ -133,7 +133,6 @@ Public Class DialogAddIn
         Me.Timer1.Interval = Dialog2.ToolTip1.AutoPopDelay
         Me.Timer1.Start()
 
-        ss60.Dispose()
 
     End Sub
 

@@ -624,7 +624,6 @@ Partial Public Class DialogKeyTop
                 Dim fa As Font = New Font(fnm, p, fs)
                 EXbL(cc).Font = fa
                 EXbL(cc).Refresh()
-                fa.Dispose()
             Next
             For cc = 0 To RBdp.Length - 1
                 p = RBdp(cc).Font.Size
@@ -632,7 +631,6 @@ Partial Public Class DialogKeyTop
                 Dim fa As Font = New Font(fnm, p, fs)
                 RBdp(cc).Font = fa
                 RBdp(cc).Refresh()
-                fa.Dispose()
             Next
             ' The grid picked by RadioButtonSelect or RadioButtonInput gets the family at a fixed
             ' 18 points, regular style, whatever size it had before. The other grid keeps its
@@ -666,7 +664,6 @@ Partial Public Class DialogKeyTop
             Dim fa As Font = New Font(fnm, p, fs)
             EXxL(cc).Font = fa
             EXxL(cc).Refresh()
-            fa.Dispose()
         Next
         For cc = 0 To RBbs.Length - 1
             p = RBbs(cc).Font.Size
@@ -674,7 +671,6 @@ Partial Public Class DialogKeyTop
             Dim fa As Font = New Font(fnm, p, fs)
             RBbs(cc).Font = fa
             RBbs(cc).Refresh()
-            fa.Dispose()
         Next
         For cc = 0 To RBcl.Length - 1
             p = RBcl(cc).Font.Size
@@ -682,7 +678,6 @@ Partial Public Class DialogKeyTop
             Dim fa As Font = New Font(fnm, p, fs)
             RBcl(cc).Font = fa
             RBcl(cc).Refresh()
-            fa.Dispose()
         Next
         For cc = 0 To RBac.Length - 1
             p = RBac(cc).Font.Size
@@ -690,7 +685,6 @@ Partial Public Class DialogKeyTop
             Dim fa As Font = New Font(fnm, p, fs)
             RBac(cc).Font = fa
             RBac(cc).Refresh()
-            fa.Dispose()
         Next
     End Sub
     ''' <summary>
@@ -729,7 +723,6 @@ Partial Public Class DialogKeyTop
     Private Sub DialogKeyTop_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Expects fa to hold a font when the form closes, because Dispose on Nothing throws
         ' NullReferenceException.
-        fa.Dispose()
         Me.Dispose()
     End Sub
 

@@ -836,7 +836,6 @@ Partial Public Class DialogKeyTop
             lbxa(currentColumn).Font = temp_font
         Next
 
-        temp_font.Dispose()
 
         Me.DataGridViewNB.Columns.Clear()
         Me.dtTblNB.Clear()

@@ -29,9 +29,6 @@ Partial Public Class DialogKeyTop
     End Sub
     'OKボタンが押されたとき
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' 選択した内容を記憶
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
-
         ' ラジオボタンの選択結果
         Dim kind As Integer = 0, speed As Integer = 0, turn As Integer = 0
         For i As Integer = 0 To RBAL.Length - 1
@@ -90,6 +87,9 @@ Partial Public Class DialogKeyTop
 
         ' Dialog2に結果を返す
         Dialog2.TenKeyTops = kind.ToString & "＿" & speed.ToString & "＿" & ListBox1.SelectedItem & "＿" & hokan & "＿" & naiji & "＿" & turn.ToString & "＿" & DataGridViewSC.RowsDefaultCellStyle.Font.Name & "＿" & DataGridViewNB.RowsDefaultCellStyle.Font.Name & "＿" & bcolor & "＿" & ccolor & "＿" & acolor & "＿" & ExButtonL_AC.Font.Name & "＿"
+        ' 選択した内容を記憶（Mono closes a modal form as soon as DialogResult is set, so it is set
+        ' once the result is stored)
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' OK only hides the dialog. Cancel closes and disposes it.
         Visible = False
         ' Dialog2を手繰り寄せる

@@ -374,7 +374,6 @@ Partial Public Class DialogKeyTop
             Next
 
             If DialogWaiting.Visible = True Then DialogWaiting.Visible = False
-            afont.Dispose()
         End If
 
     End Sub

@@ -82,7 +82,6 @@ Partial Public Class DialogStringEditor
             TextBox1.Font = Sfont
             TextBox1.SelectedText = TmpText
         End If
-        Sfont.Dispose()
         RTBselect()
     End Sub
 
@@ -494,10 +493,8 @@ Partial Public Class DialogStringEditor
             Case 2
                 RichTextBox1.SelectionFont = TmpFont
         End Select
-        TmpFont.Dispose()
 FDC:
         RTBselect()
-        Sfont.Dispose()
         FDG.Dispose()
     End Sub
     '************************************************************************************

@@ -393,6 +393,10 @@ Partial Public Class DialogStringEditor
     ''' 0, and the final assignment restores -1.
     ''' </summary>
     Private Sub Dialog10_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+        ' Under Mono, Refresh paints at once, so the tab switch below would paint again and again.
+        Static painting As Boolean
+        If painting Then Exit Sub
+        painting = True
         TabControl1.Hide()
         Dim tabNo As Integer = TabControl1.SelectedIndex
         If tabNo = 0 Then
@@ -405,6 +409,7 @@ Partial Public Class DialogStringEditor
         ' not drawn.
         TabControl1.SelectedIndex = tabNo
         TabControl1.Refresh()
+        painting = False
     End Sub
 
     Private Sub Dialog10_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize

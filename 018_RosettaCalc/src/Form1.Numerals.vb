@@ -27,6 +27,10 @@ Partial Public Class Form1
         If n >= 1000 And tbl.Length < 4 Then
             out = kSign & Additive((n \ 1000).ToString, tbl, kSign)
             n = n Mod 1000
+        ElseIf n >= 10000 Then
+            ' Myriads: the count of ten thousands is written first, followed by the sign kSign.
+            out = Additive((n \ 10000).ToString, tbl) & kSign
+            n = n Mod 10000
         End If
         Dim p As Integer = Math.Min(tbl.Length - 1, CInt(Math.Floor(Math.Log10(Math.Max(n, 1)))))
         For k As Integer = p To 0 Step -1
@@ -95,12 +99,16 @@ Partial Public Class Form1
     End Sub
 
     Public Sub ArmenianStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        out = Additive(s, Sets(Run9(&H531), Run9(&H53A), Run9(&H543), Run9(&H54C)))
-        ArmeniaLine10 = 0 : ArmeniaLine1L = out.Length
+        ' The myriads carry the overline.
+        Dim tbl = Sets(Run9(&H531), Run9(&H53A), Run9(&H543), Run9(&H54C))
+        Dim n As Long = CLng(Val(s))
+        Dim hi As String = If(n >= 10000, Additive((n \ 10000).ToString, tbl), "")
+        out = hi & Additive((n Mod 10000).ToString, tbl)
+        ArmeniaLine10 = 0 : ArmeniaLine1L = hi.Length
     End Sub
 
     Public Sub GeorgianStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        out = Additive(s, Sets("ა ბ გ დ ე ვ ზ ჱ თ", "ი კ ლ მ ნ ჲ ო პ ჟ", "რ ს ტ ჳ ფ ქ ღ ყ შ", "ჩ ც ძ წ ჭ ხ ჴ ჯ ჰ"))
+        out = Additive(s, Sets("ა ბ გ დ ე ვ ზ ჱ თ", "ი კ ლ მ ნ ჲ ო პ ჟ", "რ ს ტ ჳ ფ ქ ღ ყ შ", "ჩ ც ძ წ ჭ ხ ჴ ჯ ჰ"), "ჵ")
     End Sub
 
     Public Sub GlagoliticStyle(ByVal s As String, ByRef out As String, ByVal RBIndex As Integer)

@@ -31,7 +31,7 @@ Partial Public Class Form1
     Public FTx() As String
     Public UserTokuteiGaijiFont As String = ""
     Public colorEX() As Color = {Color.Black, Color.White, Color.Black, Color.White}
-    Public exKJD() As String = New String(44) {}
+    Public exKJD() As String = {"仮仮仮", "仮仮仮", "仮仮仮", "仮仮仮", "仮仮仮"}
 
     '基数・補数の表示
     Public RdixALL, CmplALL, RdixNEGA, CmplNEGA, RdixSYOSU, CmplSYOSU As Boolean
@@ -48,7 +48,6 @@ Partial Public Class Form1
     Public BrailleModJP As New List(Of String())
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For i As Integer = 0 To exKJD.Length - 1 : exKJD(i) = "1" : Next
         Dim InitGood As Boolean = True
         Settings.LoadFromXmlFile(InitGood)
         If InitGood AndAlso Settings.Instance.Settei.Length > settei.Length - 1 Then
@@ -85,7 +84,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button_KeyTop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_KeyTop.Click
-        DialogKeyTop.ShowDialog(Me)
+        ' The editor disposes itself when it closes (FormClosed), which Mono's ShowDialog reports
+        ' on return.
+        Try
+            DialogKeyTop.ShowDialog(Me)
+        Catch ex As ObjectDisposedException
+        End Try
     End Sub
 
     Private Sub Button_StringEditor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_StringEditor.Click
@@ -94,12 +98,20 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Dialog2 reports its end through LabelBG: on OK the settings string in LabelParamWork is kept
-    ''' in settei(0), and a requested restart (ReStartSW) restarts the application.
+    ''' in settei(0), and a requested restart (ReStartSW) restarts the application. With [リセット]
+    ''' (RESETTER) the settings string is emptied and the user files are restored from their
+    ''' install copies (*I.txt) first, so the restart begins as a new install does.
     ''' </summary>
     Private Sub LabelBG_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelBG.TextChanged
         If LabelBG.Text = "D2_OK" Then settei(0) = LabelParamWork.Text
         If ReStartSW Then
             ReStartSW = False
+            If RESETTER Then
+                LabelParamWork.Text = ""
+                For Each copy As String In IO.Directory.GetFiles(AppRoamPath & "\FILES", "User*I.txt")
+                    IO.File.Copy(copy, copy.Substring(0, copy.Length - "I.txt".Length) & ".txt", True)
+                Next
+            End If
             Application.Restart()
         End If
     End Sub
@@ -164,7 +176,7 @@ Partial Public Class Form1
         For Each r As String() In UserFonts
             names.Add(r(0))
         Next
-        Do While names.Count < 130
+        Do While names.Count < 57
             names.Add(Me.Font.Name)
         Loop
         FTx = names.ToArray()

@@ -78,9 +78,9 @@ Partial Public Class Form1
                 ' The path is cut before the company folder, e.g. "D:\Apps\Co\Calc\Calc.exe" with
                 ' CompanyName "Co" gives "D:\Apps". The result is proposed only if that folder
                 ' still exists.
-                If IPF.Contains("\" & Me.CompanyName) Then
+                If IPF.Contains("\" & Application.CompanyName) Then
 
-                    IPF = IPF.Substring(0, IPF.IndexOf("\" & Me.CompanyName))
+                    IPF = IPF.Substring(0, IPF.IndexOf("\" & Application.CompanyName))
 
                     If Directory.Exists(IPF) Then
 
@@ -328,7 +328,7 @@ Partial Public Class Form1
                 ' This is the same cut as in Form1_Load, which checks for the company segment
                 ' first; here _InstPath is expected to contain it. The notice appears only when
                 ' the chosen folder differs and the earlier file still exists.
-                IPF = IPF.Substring(0, IPF.IndexOf("\" & Me.CompanyName))
+                IPF = IPF.Substring(0, IPF.IndexOf("\" & Application.CompanyName))
 
                 If TextBoxProgramFiles.Text <> IPF AndAlso File.Exists(_InstPath) Then
 
@@ -776,6 +776,7 @@ Partial Public Class Form1
 
             Dim i As Integer
             For Each item As Process In Process.GetProcesses
+                Try
                 ' A process whose name contains either form of the app name is never checked
                 ' against LinkCollection. Among those, names containing "Install" are skipped so
                 ' this installer does not block itself. Of the rest, only an exact match with
@@ -797,6 +798,9 @@ Partial Public Class Form1
                         End If
                     Next
                 End If
+                Catch ex As InvalidOperationException
+                    ' The process ended after the list was taken (Mono reads its name only now).
+                End Try
                 ' The scan stops at the first hit, so the prompt names one program at a time.
                 If AppName <> "" Then Exit For
             Next

@@ -227,8 +227,7 @@ Partial Public Class Form1
 
             'WScript.Shell起動
             Dim objWS As Type
-            objWS = Type.GetTypeFromCLSID( _
-                New System.Guid("72C24DD5-D70A-438B-8A42-98424B88AFB8"))
+            objWS = CreateObject("WScript.Shell").GetType()
             retObj = Activator.CreateInstance(objWS)
 
             'ショートカット作成
@@ -268,8 +267,8 @@ Partial Public Class Form1
             retVal.Save()
 
             '解放
-            System.Runtime.InteropServices.Marshal.FinalReleaseComObject(retVal)
-            System.Runtime.InteropServices.Marshal.FinalReleaseComObject(retObj)
+            If Marshal.IsComObject(retVal) Then System.Runtime.InteropServices.Marshal.FinalReleaseComObject(retVal)
+            If Marshal.IsComObject(retObj) Then System.Runtime.InteropServices.Marshal.FinalReleaseComObject(retObj)
         End If
 
     End Sub
@@ -373,35 +372,4 @@ Partial Public Class Form1
     End Function
 
 
-End Class
-
-'####################################################################
-'       EUDCリセット
-'####################################################################
-
-
-Friend Class EUDC_Reset
-
-    ' EUDCの有効・無効
-    ' Trueでフォント作成を有効にする
-    ' Falseでフォント作成を無効にする
-    ' 前者でセットした場合は必ず後者をセット
-    ' 逆にした場合、GDI 8192オブジェクト上限に達する
-    <DllImport("gdi32.dll")> Private Shared Function EnableEUDC(ByVal b As Boolean) As Boolean
-
-    End Function
-
-    ' EUDCを無効にした後に有効にすると、キャッシュがクリアされる
-    Public Shared Sub Main()
-        EnableEUDC(False)
-        EnableEUDC(True)
-
-    End Sub
-    Public Shared Sub Disabled()
-        EnableEUDC(False)
-    End Sub
-
-    Public Shared Sub Enabled()
-        EnableEUDC(True)
-    End Sub
 End Class

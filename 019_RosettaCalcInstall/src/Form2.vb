@@ -35,7 +35,6 @@ Public Class Form2
 
         TextBox1.Font = newFont
         TextBox1.Refresh()
-        newFont.Dispose()
         TextBox1.Select()
     End Sub
 
@@ -46,7 +45,6 @@ Public Class Form2
 
         TextBox1.Font = newFont0
         TextBox1.Refresh()
-        newFont0.Dispose()
         TextBox1.Select()
 
     End Sub

@@ -48,12 +48,35 @@ Module Program
         Dim part As String = ""
         For Each a As String In args
             part = If(part = "", a, part & " " & a)
-            If File.Exists(part) OrElse Directory.Exists(part) Then
-                paths.Add(part)
+            If Restored(part) IsNot Nothing Then
+                paths.Add(Restored(part))
                 part = ""
             End If
         Next
         Return paths
+    End Function
+
+    ''' <summary>
+    ''' The path as it is on disk, or Nothing. Mono reads "\" in the argument string as an escape and
+    ''' drops it, so a Windows-built path such as ".../brabetro\JalraNix/x.txt" arrives as
+    ''' ".../brabetroJalraNix/x.txt": a missing name is split again after a folder that begins it.
+    ''' </summary>
+    Private Function Restored(p As String) As String
+        If File.Exists(p) OrElse Directory.Exists(p) Then Return p
+        Dim slash As Integer = p.LastIndexOf("/"c)
+        If slash <= 0 Then Return Nothing
+        Dim folder As String = Restored(p.Substring(0, slash))
+        If folder Is Nothing Then Return Nothing
+        Dim name As String = p.Substring(slash + 1)
+        If File.Exists(Path.Combine(folder, name)) OrElse Directory.Exists(Path.Combine(folder, name)) Then Return Path.Combine(folder, name)
+        For Each sub1 As String In Directory.GetDirectories(folder)
+            Dim s As String = Path.GetFileName(sub1)
+            If name.Length > s.Length AndAlso name.StartsWith(s) Then
+                Dim r As String = Restored(sub1 & "/" & name.Substring(s.Length))
+                If r IsNot Nothing Then Return r
+            End If
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>The registry name of a font file: "Family Style (TrueType)", as fontconfig reads it.</summary>

@@ -3,16 +3,16 @@
  * Mono 6.8 on Linux never reaches its xdg-open fallback when it shell-executes something that is
  * no program (the fallback leaves as soon as it begins, mono/mono#19836): it looks an address up
  * as a program file ("<folder>/https://host/page" in the current folder and on PATH), and refuses
- * a document because it is not executable. stubs/env preloads this library (LD_PRELOAD). It
- * answers that such an address is a program, and in Mono that a readable document may be
- * started; starting either runs "xdg-open ADDRESS-OR-FILE" from PATH (stubs/tools/xdg-open).
- * Every other path goes through untouched. */
+ * a document because it is not executable. This library answers that such an address is a
+ * program, and in Mono that a readable document may be started; starting either runs
+ * "xdg-open ADDRESS-OR-FILE" from PATH (stubs/tools/xdg-open). */
 #define _GNU_SOURCE
 #include <dlfcn.h>
 #include <string.h>
 #include <sys/stat.h>
 #include <unistd.h>
 #include <errno.h>
+#include <fcntl.h>
 
 static const char *address_in(const char *path)
 {
@@ -47,6 +47,19 @@ static int document(const char *path)
     return in_mono() && real_stat(path, &st) == 0 && S_ISREG(st.st_mode) && real_access(path, R_OK) == 0;
 }
 
+/* After a stat call that gave result: its ctime becomes the birth time, in a Mono process. */
+static int born(int dirfd, const char *path, int flags, int result, struct stat *st)
+{
+    struct statx sx;
+    int saved = errno;
+    if (result == 0 && in_mono() && statx(dirfd, path, flags, STATX_BTIME, &sx) == 0 && (sx.stx_mask & STATX_BTIME)) {
+        st->st_ctim.tv_sec = sx.stx_btime.tv_sec;
+        st->st_ctim.tv_nsec = sx.stx_btime.tv_nsec;
+    }
+    errno = saved;
+    return result;
+}
+
 int access(const char *path, int mode)
 {
     if (address_in(path)) return 0;
@@ -64,7 +77,21 @@ int stat(const char *path, struct stat *st)
         return 0;
     }
     if (!real_stat) real_stat = (int (*)(const char *, struct stat *))dlsym(RTLD_NEXT, "stat");
-    return real_stat(path, st);
+    return born(AT_FDCWD, path, 0, real_stat(path, st), st);
+}
+
+int lstat(const char *path, struct stat *st)
+{
+    static int (*real)(const char *, struct stat *);
+    if (!real) real = (int (*)(const char *, struct stat *))dlsym(RTLD_NEXT, "lstat");
+    return born(AT_FDCWD, path, AT_SYMLINK_NOFOLLOW, real(path, st), st);
+}
+
+int fstat(int fd, struct stat *st)
+{
+    static int (*real)(int, struct stat *);
+    if (!real) real = (int (*)(int, struct stat *))dlsym(RTLD_NEXT, "fstat");
+    return born(fd, "", AT_EMPTY_PATH, real(fd, st), st);
 }
 
 int execve(const char *path, char *const argv[], char *const envp[])

@@ -1,0 +1,44 @@
+Imports System.IO
+Imports Microsoft.Win32
+
+''' <summary>
+''' Writes what the Frame Capture installer (016, not built) writes for a new user's trial: the
+''' data folder, and the install path, install date, serial and Condition "Trial" under
+''' HKCU\Software\brabetro\Frame Capture. Linked by the tests of 001, 006 and 012.
+''' </summary>
+Public Module TrialInstall
+
+    Public Const Serial As String = "【 Frame Capture_2016/01/04 10:20:30-ABCDEFGH 】"
+    Public Const Key As String = "Software\brabetro\Frame Capture"
+    Public ReadOnly DataDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "brabetro", "Frame Capture")
+
+    Public Sub Install()
+        Directory.CreateDirectory(DataDir)
+        Registry.CurrentUser.DeleteSubKeyTree(Key, False)
+        Using k = Registry.CurrentUser.CreateSubKey(Key)
+            k.SetValue("00_Installed AppPath", "C:\Program Files\brabetro\Frame Capture\Frame Capture.exe")
+            k.SetValue("01_Installed Date", Directory.GetCreationTime(DataDir).ToString())
+            k.SetValue("02_Serial Number", Serial)
+            k.SetValue("99_Condition", "Trial")
+        End Using
+    End Sub
+
+    Public Function Condition() As String
+        Using k = Registry.CurrentUser.OpenSubKey(Key)
+            Return CStr(k.GetValue("99_Condition"))
+        End Using
+    End Function
+
+    ''' <summary>Points STUB_LOG (the stand-ins' log) at a new empty file and returns its path.</summary>
+    Public Function NewStubLog() As String
+        Dim log As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("STUB_LOG", log)
+        Return log
+    End Function
+
+    ''' <summary>Waits up to 5 s for text in the stand-ins' log.</summary>
+    Public Function Logged(log As String, text As String) As Boolean
+        Return WaitFor(Function() File.ReadAllText(log).Contains(text), 5000)
+    End Function
+
+End Module

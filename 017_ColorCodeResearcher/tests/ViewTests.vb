@@ -1,0 +1,131 @@
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports ColorCodeResearcher
+Imports Xunit
+Imports T = ColorCodeResearcher.Tests.ColorCodeResearcherTests
+
+''' <summary>The windows that Form1 opens on the chosen colour.</summary>
+Public Class ViewTests
+
+    Private Shared Function Opened(Of TForm As Form)(click As Button) As TForm
+        click.PerformClick()
+        Pump(300)
+        Return Application.OpenForms.OfType(Of TForm)().LastOrDefault()
+    End Function
+
+    Private Shared Function Cell(dgv As DataGridView, c As Integer, r As Integer) As String
+        Return CStr(dgv(c, r).Value)
+    End Function
+
+    <Fact>
+    Public Sub TheGradientGridsShowShadesAndMixesOfTheColoursUpToThreeAtATime()
+        Using f = T.Started()
+            f.NumericUpDown_R.Value = 255 : f.NumericUpDown_G.Value = 0 : f.NumericUpDown_B.Value = 0
+            Dim meian = Opened(Of Form3)(f.ButtonGradMeianHV)
+            Assert.Equal("明暗", meian.Label1.Text)
+            Assert.Equal(Color.FromArgb(255, 0, 0), T.Rgb(meian.LabelSelectedColor.BackColor))
+            ' The first row runs from black through the colour to white.
+            Dim grid = meian.DataGridViewSC
+            Assert.True(grid.RowCount > 2)
+            Assert.Equal("#000000", Cell(grid, 0, 0))
+            Assert.Equal("#FFFFFF", Cell(grid, grid.ColumnCount - 1, 0))
+            Dim noutan = Opened(Of Form3)(f.ButtonGradNoutanH)
+            Assert.Equal("濃淡", noutan.Label1.Text)
+            ' The mix runs from the text colour to the background colour.
+            Dim mix = Opened(Of Form3)(f.ButtonGradMixHV)
+            Assert.Equal("混色", mix.Label1.Text)
+            Assert.Equal("#FF0000", Cell(mix.DataGridViewSC, 0, 0))
+            Assert.Equal("#556B2F", Cell(mix.DataGridViewSC, mix.DataGridViewSC.ColumnCount - 1, 0))
+            Assert.Equal(3, f.HoriVertiCNT)
+            Dim count = Application.OpenForms.OfType(Of Form3)().Count()
+            f.ButtonGradMeianHV.PerformClick()
+            Assert.Equal(count, Application.OpenForms.OfType(Of Form3)().Count())
+            Assert.Contains("３つまで", Shown.Last())
+            mix.Close()
+            Assert.Equal(2, f.HoriVertiCNT)
+            meian.Close() : noutan.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheHueCircleGridHasTheBasicColoursRoundAWhiteCentre()
+        Using f = T.Started()
+            Dim circle = Opened(Of Form5)(f.ButtonColorCircleDivider)
+            Assert.Equal("12色相", circle.ComboBox2.SelectedItem)
+            Dim grid = circle.DataGridViewSC
+            Dim n = grid.ColumnCount
+            Assert.Equal(n, grid.RowCount)
+            Assert.Equal("#FFFFFF", Cell(grid, n \ 2, n \ 2))
+            ' On the right edge, half way down, hue 0 of the twelve: red.
+            Assert.Equal("#FF0000", Cell(grid, n - 1, n \ 2))
+            circle.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheColourSolidDrawsTheHueDiscAndFollowsTheHue()
+        Using f = T.Started()
+            f.Button5.PerformClick()
+            Pump(500)
+            Dim solid = Global.ColorCodeResearcher.My.MyProject.Forms.Form6
+            Assert.True(f.form6sw)
+            Dim before = CType(solid.PictureBox1.Image, Bitmap).Clone()
+            solid.NumericUpDownH.Value = 120
+            Pump(300)
+            Dim img = CType(solid.PictureBox1.Image, Bitmap)
+            Dim differs = False
+            For x = 0 To img.Width - 1 Step 7
+                For y = 0 To img.Height - 1 Step 7
+                    If img.GetPixel(x, y) <> CType(before, Bitmap).GetPixel(x, y) Then differs = True
+                Next
+            Next
+            Assert.True(differs)
+            solid.rbHSL.Checked = True
+            Pump(300)
+            Assert.NotNull(solid.PictureBox1.Image)
+            solid.Close()
+            Assert.False(f.form6sw)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheAdjustToolShowsTheColourInEverySpaceAndFormat()
+        Using f = T.Started()
+            f.Button4.PerformClick()
+            Pump(500)
+            Dim tool = Global.ColorCodeResearcher.My.MyProject.Forms.FormTOOL
+            Assert.True(f.formTOOLsw)
+            tool.cbxINN.Checked = True
+            f.NumericUpDown_R.Value = 255 : f.NumericUpDown_G.Value = 0 : f.NumericUpDown_B.Value = 0
+            Pump(300)
+            Assert.Equal(Color.FromArgb(255, 0, 0), T.Rgb(tool.Label1.BackColor))
+            Assert.Equal(100D, tool.NumericUpDownCMYK_M.Value)
+            Assert.Equal(0D, tool.NumericUpDownCMYK_K.Value)
+            Assert.Equal(53.0, CDbl(tool.NumericUpDownLab_L.Value), 0)
+            tool.ComboBox1.SelectedIndex = 9
+            Assert.Equal("#FF0000", tool.LabelTXT.Text)
+            tool.ComboBox1.SelectedIndex = 10
+            Assert.Equal("rgb(255, 0, 0)", tool.LabelTXT.Text)
+            tool.ComboBox1.SelectedIndex = 20
+            Assert.Equal("hsl(0.00, 100.00%, 50.00%)", tool.LabelTXT.Text)
+            tool.ComboBox1.SelectedIndex = 29
+            Assert.Equal("hsla(0, 100%, 50%, 1)", tool.LabelTXT.Text)
+            tool.ComboBox1.SelectedIndex = 33
+            Assert.Equal("76.22", tool.LabelTXT.Text)
+            T.Raise(tool.LabelTXT, "OnClick", EventArgs.Empty)
+            Assert.Equal("76.22", Clipboard.GetText())
+            ' The luma label follows the three scales of the check box.
+            tool.CheckBoxYs.CheckState = CheckState.Checked
+            Assert.Equal("0-1", tool.CheckBoxYs.Text)
+            Assert.StartsWith("Y(709): 0.21", tool.Label2.Text)
+            tool.CheckBoxYs.CheckState = CheckState.Indeterminate
+            Assert.Equal("%", tool.CheckBoxYs.Text)
+            Assert.Contains("%", tool.Label2.Text)
+            tool.CheckBoxYs.CheckState = CheckState.Unchecked
+            Assert.Equal("0-255", tool.CheckBoxYs.Text)
+            tool.Close()
+            Assert.False(f.formTOOLsw)
+        End Using
+    End Sub
+
+End Class
