@@ -34,7 +34,9 @@ Public Module Child
     Public Function NewHome() As String
         Dim home As String = Path.Combine(Path.GetTempPath(), "jalranix-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(home, "registry"))
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Directory.Delete(home, True)
+        Dim remove As EventHandler = Sub() If Directory.Exists(home) Then Directory.Delete(home, True)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, remove
+        AddHandler AppDomain.CurrentDomain.DomainUnload, remove
         Return home
     End Function
 

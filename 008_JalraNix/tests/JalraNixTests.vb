@@ -333,7 +333,7 @@ Public Class JalraNixTests
         Assert.Contains("フォントのダウンロード：対象 [1] 件、失敗 [0] 件", log)
     End Sub
 
-    <Fact(Skip:="Process.Start of a folder is not yet opened by stubs/winhost.c (Win32Exception under Mono)")>
+    <Fact>
     Public Sub EndOpensTheLogAndTheWorkFolder()
         Assert.Equal(0, RunChild(Scenario(NameOf(OpenLogAndFolder)), NewHome()))
     End Sub

@@ -136,15 +136,16 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Slots: 0 and 1 the text and background colours as ARGB, 2 the colour chosen ("1" text, "2"
-    ''' background), 4 to 6 the hint, border and mirror check boxes, 7 and 8 the size, 11 and 12
-    ''' the location, 13 the copy format, 14 the gradient mode (CheckState), 15 the pointer
-    ''' check box and 18 the basic-colour group. 3 (gamma), 9 and 10 (FormBwFw), 16, 17 and 19 and
-    ''' up (the other windows) are kept by their users.
+    ''' Slots: 0 and 1 the text and background colours as ARGB (the background is the panel's,
+    ''' which Label1 shows through), 2 the colour chosen ("1" text, "2" background), 4 to 6 the
+    ''' hint, border and mirror check boxes, 7 and 8 the size, 11 and 12 the location, 13 the copy
+    ''' format, 14 the gradient mode (CheckState), 15 the pointer check box and 18 the
+    ''' basic-colour group. 3 (gamma), 9 and 10 (FormBwFw), 16, 17 and 19 and up (the other
+    ''' windows) are kept by their users.
     ''' </summary>
     Private Sub settingsOut()
         settei(0) = Label1.ForeColor.ToArgb.ToString
-        settei(1) = Label1.BackColor.ToArgb.ToString
+        settei(1) = TableLayoutPanel_Label1.BackColor.ToArgb.ToString
         settei(2) = If(RadioButton_ForeColor.Checked, "1", "2")
         settei(4) = CheckBoxHint.Checked.ToString
         settei(5) = CheckBoxBL.Checked.ToString
@@ -161,7 +162,7 @@ Partial Public Class Form1
 
     Private Sub settingsInn()
         Label1.ForeColor = Color.FromArgb(CInt(settei(0)))
-        Label1.BackColor = Color.FromArgb(CInt(settei(1)))
+        TableLayoutPanel_Label1.BackColor = Color.FromArgb(CInt(settei(1)))
         If settei(2) = "2" Then
             RadioButton_BackColor.Checked = True
         Else

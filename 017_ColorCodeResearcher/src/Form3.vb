@@ -74,6 +74,10 @@ Public Class Form3
 
         ' Shown until the first color is passed in.
         LabelSelectedColor.BackColor = Color.Red
+        ' The rows and the filled columns are sized to the grid, so it never scrolls. Under Mono a
+        ' grid sized exactly to fit keeps showing and hiding its scroll bars and never finishes
+        ' painting.
+        DataGridViewSC.ScrollBars = ScrollBars.None
 
         Initialized = True
 

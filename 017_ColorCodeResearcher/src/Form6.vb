@@ -32,12 +32,11 @@ Partial Public Class Form6
 #Region "Variables Miembro"
 
     'the datasets/datatables/datarows/and dataviews for Palette
-    Dim ds As DataSet
+    Dim ds As DataSet = New DataSet
     ''' <summary>
-    ''' Like ds, these stay Nothing until assigned, so any use before then throws
-    ''' NullReferenceException.
+    ''' One table, rebuilt on every draw; the row and the view stay Nothing until a draw assigns them.
     ''' </summary>
-    Dim dt As DataTable
+    Dim dt As DataTable = ds.Tables.Add("テーブル")
     Dim dr As DataRow
     Dim dv As DataView
     'svc () variables for Color Collection

@@ -7,6 +7,9 @@ Partial Public Class FormTOOL
     ''' or slider is being edited is left as it is.
     ''' </summary>
     Private Sub colorValues(ByVal c As System.Drawing.Color)
+        ' Nothing is spread before Shown, which spreads Form1's colour: Mono's track bars check
+        ' their range while InitializeComponent is still setting it.
+        If Not init Then Exit Sub
 
         '座標値を埋める
         Dim RGBh, RGB2, RGB255 As Integer

@@ -235,4 +235,75 @@ Public Class ColorCodeResearcherTests
         End Using
     End Sub
 
+    Private Shared Function Pixels(pb As PictureBox) As String
+        Dim bmp = CType(pb.Image, Bitmap)
+        Dim sb As New System.Text.StringBuilder
+        For x = 0 To bmp.Width - 1 Step 9
+            For y = 0 To bmp.Height - 1 Step 9
+                sb.Append(bmp.GetPixel(x, y).ToArgb)
+            Next
+        Next
+        Return sb.ToString
+    End Function
+
+    <Fact>
+    Public Sub ThePaletteHasItsViewsAndTurns()
+        Using f = Started()
+            Dim seen As New HashSet(Of String)
+            For Each state In {CheckState.Checked, CheckState.Indeterminate, CheckState.Unchecked}
+                f.CheckBoxGD.CheckState = state
+                Assert.True(seen.Add(Pixels(f.PictureBox1)), state.ToString)
+            Next
+            f.CheckBoxGD.CheckState = CheckState.Checked
+            f.CheckBoxCW.CheckState = CheckState.Indeterminate
+            Dim wheel = Pixels(f.PictureBox1)
+            f.NumericUpDownRotate.Value = 90
+            Assert.Equal(90, f.TrackBarRotate.Value)
+            Assert.NotEqual(wheel, Pixels(f.PictureBox1))
+            ' Another group of basic colours gives another wheel.
+            f.ComboBox2.SelectedIndex = 0
+            Assert.NotEqual(wheel, Pixels(f.PictureBox1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSettingsComeBackOnTheNextRun()
+        Dim f = Started()
+        f.RadioButton_BackColor.Checked = True
+        f.NumericUpDown_R.Value = 1 : f.NumericUpDown_G.Value = 2 : f.NumericUpDown_B.Value = 3
+        f.Location = New Point(40, 30)
+        f.ComboBox3.SelectedIndex = 4
+        f.ComboBox2.SelectedIndex = 1
+        f.CheckBoxGD.CheckState = CheckState.Indeterminate
+        f.CheckBoxTriangle.Checked = False
+        f.Close()
+        Assert.True(File.Exists(Path.Combine(DataDir, "ColorCodeResearcher.config")))
+        Using g = Started(install:=False)
+            Assert.Empty(Shown)
+            Assert.True(g.RadioButton_BackColor.Checked)
+            Assert.Equal(Color.FromArgb(1, 2, 3), Rgb(g.Label1.BackColor))
+            Assert.Equal(New Point(40, 30), g.Location)
+            Assert.Equal(4, g.ComboBox3.SelectedIndex)
+            Assert.Equal(1, g.ComboBox2.SelectedIndex)
+            Assert.Equal(CheckState.Indeterminate, g.CheckBoxGD.CheckState)
+            Assert.False(g.CheckBoxTriangle.Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheBasicColoursAreResetToTheirInstalledState()
+        Using f = Started()
+            Dim basic = Path.Combine(DataDir, "FILES", "BasicColors.txt")
+            File.WriteAllLines(basic, File.ReadAllLines(basic, System.Text.Encoding.Unicode).Take(3), System.Text.Encoding.Unicode)
+            ' Yes: reset; Yes: to the installed values; then the notice.
+            Answer(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+            Raise(f.LabelCollapser, "OnClick", EventArgs.Empty)
+            f.Button1.PerformClick()
+            Assert.Equal(File.ReadAllText(Path.Combine(DataDir, "FILES", "BasicColorsInit.txt")), File.ReadAllText(basic))
+            Assert.Equal(4, f.ComboBox2.Items.Count)
+            Assert.Equal(3, f.ComboBox2.SelectedIndex)
+            Assert.Contains("初期値に戻しました", Shown.Last())
+        End Using
+    End Sub
+
 End Class

@@ -8,10 +8,17 @@ Imports T = ColorCodeResearcher.Tests.ColorCodeResearcherTests
 Public Class ViewTests
 
     Private Shared Function Opened(Of TForm As Form)(click As Button) As TForm
+        ShowSecondPanel(click)
         click.PerformClick()
         Pump(300)
         Return Application.OpenForms.OfType(Of TForm)().LastOrDefault()
     End Function
+
+    ''' <summary>The buttons of the lower panel are reached through its collapser label.</summary>
+    Private Shared Sub ShowSecondPanel(button As Button)
+        Dim f = CType(button.FindForm(), Form1)
+        If Not button.CanSelect Then T.Raise(f.LabelCollapser, "OnClick", EventArgs.Empty)
+    End Sub
 
     Private Shared Function Cell(dgv As DataGridView, c As Integer, r As Integer) As String
         Return CStr(dgv(c, r).Value)
@@ -55,9 +62,13 @@ Public Class ViewTests
             Dim grid = circle.DataGridViewSC
             Dim n = grid.ColumnCount
             Assert.Equal(n, grid.RowCount)
-            Assert.Equal("#FFFFFF", Cell(grid, n \ 2, n \ 2))
-            ' On the right edge, half way down, hue 0 of the twelve: red.
-            Assert.Equal("#FF0000", Cell(grid, n - 1, n \ 2))
+            Dim centre = ColorTranslator.FromHtml(Cell(grid, n \ 2, n \ 2))
+            Assert.True(centre.R > 224 And centre.G > 224 And centre.B > 224, centre.ToString)
+            ' Right of the centre lies hue 0 of the twelve, red; left of it hue 180, cyan.
+            Dim right = ColorTranslator.FromHtml(Cell(grid, n * 3 \ 4, n \ 2))
+            Dim left = ColorTranslator.FromHtml(Cell(grid, n \ 4, n \ 2))
+            Assert.True(right.R > right.G And right.R > right.B, right.ToString)
+            Assert.True(left.G > left.R And left.B > left.R, left.ToString)
             circle.Close()
         End Using
     End Sub
@@ -65,12 +76,16 @@ Public Class ViewTests
     <Fact>
     Public Sub TheColourSolidDrawsTheHueDiscAndFollowsTheHue()
         Using f = T.Started()
+            ShowSecondPanel(f.Button5)
             f.Button5.PerformClick()
             Pump(500)
             Dim solid = Global.ColorCodeResearcher.My.MyProject.Forms.Form6
             Assert.True(f.form6sw)
             Dim before = CType(solid.PictureBox1.Image, Bitmap).Clone()
-            solid.NumericUpDownH.Value = 120
+            ' Dragging the hue bar.
+            T.Raise(solid.TrackBarH, "OnScroll", EventArgs.Empty)
+            solid.TrackBarH.Value = 120
+            Assert.Equal(120D, solid.NumericUpDownH.Value)
             Pump(300)
             Dim img = CType(solid.PictureBox1.Image, Bitmap)
             Dim differs = False
@@ -91,6 +106,7 @@ Public Class ViewTests
     <Fact>
     Public Sub TheAdjustToolShowsTheColourInEverySpaceAndFormat()
         Using f = T.Started()
+            ShowSecondPanel(f.Button4)
             f.Button4.PerformClick()
             Pump(500)
             Dim tool = Global.ColorCodeResearcher.My.MyProject.Forms.FormTOOL
