@@ -22,21 +22,28 @@ Public Class UFOcursorTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Diag()
+    Private Shared ReadOnly Property F1 As Form1
+        Get
+            Return UFOcursor.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    Private Shared Sub Dump(tag As String)
+        Console.WriteLine("== " & tag & " " & Cursor.Position.ToString() & " shown:" & String.Join(" | ", Shown))
+        Shown.Clear()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Console.WriteLine("   " & f.Name & " vis=" & f.Visible & " " & f.WindowState.ToString() & " " & f.Bounds.ToString())
+        Next
+    End Sub
+
+    Public Shared Sub Explore()
         Install()
-        Answer(DialogResult.No, DialogResult.No)
         AddHandler Application.ThreadException, Sub(s, ev) Console.WriteLine("TE: " & ev.Exception.ToString())
-        Dim f = UFOcursor.My.MyProject.Forms.Form1
-        Try
-            f.Show()
-            Pump(3000)
-        Finally
-            Console.WriteLine(String.Join(vbLf, Shown))
-            Console.WriteLine(Registry.CurrentUser.OpenSubKey("Software\brabetro\UFOcursor").GetValue("01_Installed Date") & " / " & Directory.GetCreationTime(DataDir).ToString() & " / " & Registry.CurrentUser.OpenSubKey("Software\brabetro\UFOcursor").GetValue("99_Condition"))
-            Console.WriteLine(String.Join(",", Directory.GetFileSystemEntries(DataDir)))
-        End Try
-        Console.WriteLine(String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name & ":" & x.Visible)))
+        Answer(DialogResult.No)
+        F1.Show()
+        Pump(3000)
+        Dump("after start")
+        Environment.Exit(0)
     End Sub
 
 End Class
