@@ -131,6 +131,14 @@ Namespace Global
             Assert.Contains(fonts(0) & vbNewLine & "●" & vbTab & "A" & vbNewLine & Path.Combine(Work, "A.TTE"), memo)
             Assert.Contains("以上 2 件", memo)
             f.Close()
+            EndStarted("notepad")
+        End Sub
+
+        ''' <summary>Ends the stand-in programs of this name that this process started.</summary>
+        Public Shared Sub EndStarted(name As String)
+            For Each p In Process.GetProcessesByName(name)
+                If File.ReadAllText("/proc/" & p.Id & "/stat").Split(" "c)(3) = Process.GetCurrentProcess().Id.ToString() Then p.Kill()
+            Next
         End Sub
 
         Public Shared Sub ReinstallSamples()
@@ -227,7 +235,7 @@ Public Class LinkToolTests
         Run(NameOf(Global.UniCharGaijiLink.AddReplaceRemove))
     End Sub
 
-    <Fact(Skip:="Needs a notepad stand-in that stays running under the process name ""notepad"" (stubs/tools).")>
+    <Fact(Skip:="Mono 6.8: Process.Responding is always False, so the wait for notepad in Button_LinkMEMO_Click never ends (the notepad stand-in itself is in place)")>
     Public Sub DumpsTheLinksToNotepad()
         Run(NameOf(Global.UniCharGaijiLink.DumpToNotepad))
     End Sub

@@ -152,8 +152,8 @@ Partial Class FormSettings
     ''' A DataTable can belong to only one DataSet; adding it to a second one throws
     ''' ArgumentException.
     ''' </summary>
-    Private dtSetCSP As DataSet
-    Private dtTblCSP As DataTable
+    Private dtSetCSP As DataSet = New DataSet()
+    Private dtTblCSP As DataTable = dtSetCSP.Tables.Add("カスタムサイクルパターン")
     ''' <summary>
     ''' A row made by NewRow stays detached until Rows.Add. Edits to it are not seen by the table,
     ''' its views or a bound grid before that.
