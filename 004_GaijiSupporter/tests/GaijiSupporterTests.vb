@@ -58,6 +58,16 @@ Public Class GaijiSupporterTests
         End Using
     End Function
 
+    ''' <summary>Waits for the stand-in programs of this name that this process started, and ends them.</summary>
+    Private Shared Sub EndStarted(name As String)
+        Dim mine = Function() Process.GetProcessesByName(name).Where(Function(p) File.ReadAllText("/proc/" & p.Id & "/stat").Split(" "c)(3) = Process.GetCurrentProcess().Id.ToString()).ToArray()
+        Assert.True(WaitFor(Function() mine().Length > 0, 5000))
+        For Each p In mine()
+            p.Kill()
+            p.WaitForExit()
+        Next
+    End Sub
+
     Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
         c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
@@ -73,11 +83,17 @@ Public Class GaijiSupporterTests
         Assert.Equal("128 128 128", EditorValue("Color", "Grid"))
         Assert.Equal("255 0 0", EditorValue("Color", "Curve"))
         Assert.True(WaitFor(Function() File.Exists(StubLog) AndAlso File.ReadAllLines(StubLog).Skip(before).Any(Function(l) l.StartsWith("eudcedit")), 5000))
-        ' The slider and the button start the editor with any even size.
+        ' The slider and the button start the editor with any even size, once the running one has ended.
         f.NumericUpDown1.Value = 150
         Assert.True(f.RadioButtonPitchX.Checked)
+        Answer(DialogResult.OK)
+        f.Button_EUDCedit1.PerformClick()
+        Assert.Contains(Shown, Function(s) s.Contains("先に外字エディタを終了させてください"))
+        Assert.Equal(96, EditorValue("Bitmap", "BitmapSize"))
+        EndStarted("eudcedit")
         f.Button_EUDCedit1.PerformClick()
         Assert.Equal(150, EditorValue("Bitmap", "BitmapSize"))
+        EndStarted("eudcedit")
         f.Close()
         Assert.Equal(64, EditorValue("Bitmap", "BitmapSize"))
     End Sub
@@ -88,6 +104,7 @@ Public Class GaijiSupporterTests
         Dim f = Started()
         f.CheckBox_PitchReCover.CheckState = CheckState.Unchecked
         Raise(f.PictureBox3a, "OnDoubleClick", EventArgs.Empty)
+        EndStarted("eudcedit")
         f.Close()
         Assert.Equal(128, EditorValue("Bitmap", "BitmapSize"))
     End Sub
@@ -246,6 +263,7 @@ Public Class GaijiSupporterTests
             Assert.True(WaitFor(Function() f.DGVEx_Description.Rows.Count = 1))
             Assert.Contains(f.DGVEx_Description.Rows(0).Cells.Cast(Of DataGridViewCell)(), Function(c) CStr(c.FormattedValue) = "さんずい")
         End Using
+        EndStarted("notepad")
     End Sub
 
     <Fact>

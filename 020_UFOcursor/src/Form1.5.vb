@@ -280,7 +280,7 @@ Partial Public Class Form1
         ' While the settings form is open and end users may not use it, clicks only bring that
         ' form forward.
         If formSettingsAvail Then 'Form.Activate
-            If Not LabelSettingsAllowToEndUser.Text Then 'フラグ
+            If Not CBool(LabelSettingsAllowToEndUser.Text) Then 'フラグ
                 FormSettings.Select() ' do Form.Activate
                 Exit Sub
             End If
@@ -357,7 +357,7 @@ Partial Public Class Form1
 
     Private Sub MMTimerDoubleClick_Elapsed(sender As Object, e As EventArgs) Handles MMTimerDoubleClick.Elapsed
         If formSettingsAvail Then 'Form.Activate
-            If Not LabelSettingsAllowToEndUser.Text Then 'フラグ
+            If Not CBool(LabelSettingsAllowToEndUser.Text) Then 'フラグ
                 FormSettings.Select() ' do Form.Activate
                 Exit Sub
             End If
@@ -421,11 +421,11 @@ Partial Public Class Form1
         End Select
     End Sub
     Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles TableLayoutPanel1.MouseUp, Label_Message.MouseUp
-        If Not Label_ClickMouseUP.Text Then
+        If Not CBool(Label_ClickMouseUP.Text) Then
             Exit Sub
         End If
         If formSettingsAvail Then 'Form.Activate
-            If Not LabelSettingsAllowToEndUser.Text Then 'フラグ
+            If Not CBool(LabelSettingsAllowToEndUser.Text) Then 'フラグ
                 FormSettings.Select() ' do Form.Activate
                 Exit Sub
             End If
@@ -496,7 +496,7 @@ Partial Public Class Form1
         i = 0
         TickProcess()
 
-        If Not Label_PrecisionTimerSW.Text Then
+        If Not CBool(Label_PrecisionTimerSW.Text) Then
             i = -1
             TickProcess()
         End If

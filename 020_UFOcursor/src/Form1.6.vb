@@ -137,9 +137,6 @@ Partial Public Class Form1
         Call Settings.SaveToXmlFile()
     End Sub
     ''' <summary>
-    ''' Copies each setting label's Text, and for four items a Tag, into settei at a fixed index.
-    ''' </summary>
-    ''' <summary>
     ''' settingsOut の逆：settei の各項目を設定ラベルへ戻し、Form1 が直接使う値を取り出します。
     ''' </summary>
     Private Sub settingsInn()
@@ -257,6 +254,9 @@ Partial Public Class Form1
         miliSec = CInt(LabelmiliSec.Text)
     End Sub
 
+    ''' <summary>
+    ''' Copies each setting label's Text, and for four items a Tag, into settei at a fixed index.
+    ''' </summary>
     Private Sub settingsOut()
         If Not Initialized Then Exit Sub
         '

@@ -33,14 +33,14 @@ Partial Public Class Form1
         Me.LabelidouRyou = New System.Windows.Forms.Label() With {.Name = "LabelidouRyou", .Visible = False}
         Me.Labelspeed = New System.Windows.Forms.Label() With {.Name = "Labelspeed", .Visible = False}
         Me.Labelsw = New System.Windows.Forms.Label() With {.Name = "Labelsw", .Visible = False}
-        Me.LabelufoX = New System.Windows.Forms.Label() With {.Name = "LabelufoX", .Visible = False}
+        Me.LabelufoX = New System.Windows.Forms.Label() With {.Name = "LabelufoX", .Text = "***", .Visible = False}
         Me.LabelufoY = New System.Windows.Forms.Label() With {.Name = "LabelufoY", .Visible = False}
         Me.LabelcursorX = New System.Windows.Forms.Label() With {.Name = "LabelcursorX", .Visible = False}
         Me.LabelcursorY = New System.Windows.Forms.Label() With {.Name = "LabelcursorY", .Visible = False}
         Me.LabelcarpetX = New System.Windows.Forms.Label() With {.Name = "LabelcarpetX", .Visible = False}
         Me.LabelcarpetY = New System.Windows.Forms.Label() With {.Name = "LabelcarpetY", .Visible = False}
-        Me.LabelcarpetH = New System.Windows.Forms.Label() With {.Name = "LabelcarpetH", .Visible = False}
-        Me.LabelcarpetW = New System.Windows.Forms.Label() With {.Name = "LabelcarpetW", .Visible = False}
+        Me.LabelcarpetH = New System.Windows.Forms.Label() With {.Name = "LabelcarpetH", .Text = "100", .Visible = False}
+        Me.LabelcarpetW = New System.Windows.Forms.Label() With {.Name = "LabelcarpetW", .Text = "100", .Visible = False}
         Me.Labelthrough = New System.Windows.Forms.Label() With {.Name = "Labelthrough", .Visible = False}
         Me.LabelOpacity1 = New System.Windows.Forms.Label() With {.Name = "LabelOpacity1", .Visible = False}
         Me.LabelAreaClockWork = New System.Windows.Forms.Label() With {.Name = "LabelAreaClockWork", .Visible = False}

@@ -39,6 +39,14 @@ Public Class FormUFOcarpet
     Dim Initialized As Boolean
 
     Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        miliSec = CInt(Form1.LabelmiliSec.Text)
+        BrinkSlower = CDbl(Form1.LabelBrinkSlower.Text)
+        carpetNormSW = CBool(Form1.LabelcarpetNorm.Text)
+        CarpetColor = Color.FromArgb(CInt(Form1.LabelCarpetColor.Text))
+        CarpetSpeedmeterColor = Color.FromArgb(CInt(Form1.LabelCarpetSpeedMeterColor.Text))
+        CycleMeter = CInt(Form1.LabelCycleMeter.Text.Substring(0, 1))
+        CycleThird = CInt(Form1.LabelCycleMeter.Text.Substring(2, 1))
+        Transmission = CInt(Form1.LabelTransmission.Text)
         CarpetSize_Reset()
         ' The label holds a percentage, for example "30" gives an opacity of 0.3.
         Me.Opacity = CInt(Form1.LabelOpacity3.Text) / 100

@@ -42,6 +42,8 @@ Partial Public Class FormUFOcursor
         Timer2_nanoSec.Interval = nanoSec * Transmission
         AddHandler Me.KeyDown, AddressOf Form2_KeyDown
         AddHandler LabelGiji.Paint, AddressOf LabelGiji_Paint
+        ' 疑似カーソルは、Form1 に記録したマウスポインタの位置（カーペットの中心）に置きます。
+        Me.Location = New Point(CInt(Form1.LabelcursorX.Text) - Me.Width \ 2, CInt(Form1.LabelcursorY.Text) - Me.Height \ 2)
         p1 = Me.Location
         q1 = FormUFOshape.Location
         Initialized = True
@@ -49,12 +51,33 @@ Partial Public Class FormUFOcursor
     End Sub
 
     ''' <summary>
-    ''' 選択：移動を止めて UFO 類を隠し、疑似カーソルの指す位置（マウスポインタの位置）でクリックします。
+    ''' 選択：UFO が今指している記号（LabelGiji.Tag）の機能を実行します。矢印は移動の開始／停止、
+    ''' ◎ は UFO 類を隠してマウスポインタの位置でクリックし、カーペットの点滅へ移ります。
     ''' </summary>
     Sub ClickProc()
         If Initialized = False Then Return
-        ARRIVAL()
-        MouseControlsLIB.MouseControls.LeftClick()
+        Select Case LabelGiji.Tag
+            Case "←", "↑", "→", "↓", "↖", "↗", "↘", "↙"
+                ArrivalOrMoving(LabelGiji.Tag)
+            Case "◎"
+                ARRIVAL()
+                MouseControlsLIB.MouseControls.LeftClick()
+            Case "□"
+                Form1.Label_Restart.Text = "Restart"
+            Case "♯"
+                UFOchange()
+            Case "▽"
+                SpeedChange()
+                FormUFOshape.Labelsw.Text = "SPEEDCHG"
+            Case "★"
+                MacroStartExit()
+            Case "■"
+                FormUFOshape.Labelsw.Text = "GijiDeka"
+            Case "▼"
+                FormUFOshape.Labelsw.Text = "Change"
+            Case "◆"
+                FormUFOshape.Labelsw.Text = "CROSS"
+        End Select
     End Sub
 
     ''' <summary>
@@ -93,6 +116,7 @@ Partial Public Class FormUFOcursor
         swIdou = True
         thruCNT = 1
         Form1.Labelsw.Text = "move2"
+        FormUFOshape.Labelsw.Text = "move2"
         FormUFOcarpet.Labelsw.Text = "move2"
         FormUFOcarpet.UFOcarpetMessage("MOVING")
         TimerSW = True

@@ -644,7 +644,7 @@ New Point(CInt(gw * 0.678F), CInt(gw * 0.742F))}
                         ' With Label_ClickMouseUP on, the click is sent from Label1_MouseUp
                         ' instead, so only one of the two paths calls ClickProc. The label text is
                         ' read as a Boolean.
-                        If Not Form1.Label_ClickMouseUP.Text Then
+                        If Not CBool(Form1.Label_ClickMouseUP.Text) Then
                             ClickProc()
                         End If
                     Case Click3 = "1"
@@ -662,7 +662,7 @@ New Point(CInt(gw * 0.678F), CInt(gw * 0.742F))}
             Case "M"
                 Select Case True
                     Case Click1 = "2"
-                        If Not Form1.Label_ClickMouseUP.Text Then
+                        If Not CBool(Form1.Label_ClickMouseUP.Text) Then
                             ClickProc()
                         End If
                     Case Click3 = "2"
@@ -680,7 +680,7 @@ New Point(CInt(gw * 0.678F), CInt(gw * 0.742F))}
             Case "R"
                 Select Case True
                     Case Click1 = "3"
-                        If Not Form1.Label_ClickMouseUP.Text Then
+                        If Not CBool(Form1.Label_ClickMouseUP.Text) Then
                             ClickProc()
                         End If
                     Case Click3 = "3"
@@ -702,7 +702,7 @@ New Point(CInt(gw * 0.678F), CInt(gw * 0.742F))}
     ''' click fires on release without waiting for the timer.
     ''' </summary>
     Private Sub Label1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles LabelGiji.MouseUp
-        If Not Form1.Label_ClickMouseUP.Text Then Exit Sub
+        If Not CBool(Form1.Label_ClickMouseUP.Text) Then Exit Sub
         If Eclicks = 1 Then
             Select Case e.Button
                 Case Windows.Forms.MouseButtons.Left
@@ -1191,7 +1191,7 @@ ByVal e As KeyEventArgs)
             ' Unless LabelSettingsAllowToEndUser is on, the cursor forms are closed before the
             ' settings open.
             Case Keys.Escape, Keys.D8, Keys.A, Keys.S, Keys.NumPad8, Keys.F8
-                If Not Form1.LabelSettingsAllowToEndUser.Text Then
+                If Not CBool(Form1.LabelSettingsAllowToEndUser.Text) Then
                     FormUFOshape.Close()
                     FormUFOshape.Dispose()
                     Me.Close()

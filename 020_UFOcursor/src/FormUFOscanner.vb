@@ -68,6 +68,19 @@ Public Class FormUFOscanner
         AddHandler LabelGiji.Paint, AddressOf LabelGiji_Paint
 
         MMTimerDoubleClick.Interval = SystemInformation.DoubleClickTime
+        dispX = Screen.PrimaryScreen.Bounds.Width
+        dispY = Screen.PrimaryScreen.Bounds.Height
+        nanoSec = CInt(Form1.LabelnanoSec.Text)
+        miliSec = CInt(Form1.LabelmiliSec.Text)
+        speed = CInt(Form1.Labelspeed.Text)
+        through = CInt(Form1.Labelthrough.Text)
+        NZworkSW = Form1.LabelCursorNZwork.Text
+        CursorColor = Color.FromArgb(CInt(Form1.LabelCursorColor.Text))
+        CursorShapeS = Form1.LabelCursorShapeS.Text
+        ScannerSlower = CDbl(Form1.LabelScannerSlower.Text)
+        BrinkSlower = CDbl(Form1.LabelBrinkSlower.Text)
+        CycleMeter = CInt(Form1.LabelCycleMeter.Text.Substring(0, 1))
+        Transmission = CInt(Form1.LabelTransmission.Text)
 
         ' The label text must hold at least six characters. Each one is a button code: 1/2/3 mean
         ' a single left/middle/right click, and 4/5/6 mean a double click.

@@ -184,6 +184,16 @@ Partial Public Class FormUFOshape
         CycleInitializer()
     End Sub
 
+    ''' <summary>
+    ''' 形と大きさを整え、Form1 が決めた UFO の位置に置いてから、疑似カーソル（FormUFOcursor）を出します。
+    ''' </summary>
+    Private Sub FormUFOshape_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        UFOsizeCompute()
+        UFOshapeMake()
+        Me.Location = New Point(CInt(Form1.LabelufoX.Text), CInt(Form1.LabelufoY.Text))
+        FormUFOcursor.Show()
+    End Sub
+
     Private Sub ColorDefaultProc()
 
         ExButtonCenter.BackColor = colorDefault

@@ -4,12 +4,19 @@
 Module UFOpositions
 
     ''' <summary>
-    ''' 開き直す前に、マウスポインタを Form1 に記録したカーペットの中心（LabelcursorX/Y）へ戻し、
-    ''' UFO の位置をカーペット基準の既定位置（"***"）に戻します。
+    ''' 開き直す前に、カーペット・疑似カーソル・UFO の位置を今のマウスポインタの位置に合わせて Form1 に記録します。
+    ''' カーペットは大きさを保ったままポインタを中心に置き、UFO はその右下の角に置きます。
     ''' </summary>
     Friend Sub rePositioning()
-        Cursor.Position = New Point(CInt(Form1.LabelcursorX.Text), CInt(Form1.LabelcursorY.Text))
-        Form1.LabelufoX.Text = "***"
+        Dim p As Point = Cursor.Position
+        Dim w As Integer = CInt(Form1.LabelcarpetW.Text)
+        Dim h As Integer = CInt(Form1.LabelcarpetH.Text)
+        Form1.LabelcursorX.Text = p.X.ToString
+        Form1.LabelcursorY.Text = p.Y.ToString
+        Form1.LabelcarpetX.Text = (p.X - w \ 2).ToString
+        Form1.LabelcarpetY.Text = (p.Y - h \ 2).ToString
+        Form1.LabelufoX.Text = (p.X + w \ 2).ToString
+        Form1.LabelufoY.Text = (p.Y + h \ 2).ToString
     End Sub
 
 End Module
