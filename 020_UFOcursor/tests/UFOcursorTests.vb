@@ -251,7 +251,7 @@ Public Class UFOcursorTests
     ' ---------------------------------------------------------------- the carpet and the UFO cursor
 
     ''' <summary>Steps to the UFO: one selection (ClickDepth 1) of the upper right quarter, with a tick of 100 ms.</summary>
-    Private Shared Function ToUFO(changes As String, ParamArray more As Func(Of Boolean)()) As Func(Of Boolean)()
+    Private Shared Function ToUFO(ParamArray more As Func(Of Boolean)()) As Func(Of Boolean)()
         Dim F1 = Forms.Form1
         Dim steps As New List(Of Func(Of Boolean)) From {
             AddressOf Started,
@@ -270,13 +270,13 @@ Public Class UFOcursorTests
     ''' <summary>Records the symbols that the UFO steps through, then waits for "→", selects it and reports the glide.</summary>
     Public Shared Sub GlideScenario()
         Dim seen As New Text.StringBuilder, start As Point
-        Drive(UFO, ToUFO(UFO,
+        Drive(UFO, ToUFO(
               Function()
                   If seen.Length = 0 OrElse seen(seen.Length - 1) <> Tag()(0) Then seen.Append(Tag())
                   Return seen.Length > 14
               End Function,
-              Function() Tag() = "→",
               Function()
+                  If Tag() <> "→" Then Return False
                   start = Cursor.Position
                   Return Key(Forms.FormUFOcursor, Keys.D1)
               End Function,
@@ -307,15 +307,15 @@ Public Class UFOcursorTests
     ''' <summary>The arrow keys glide, key 3 shifts the gear, key 6 warps, key 4 switches to the scanner.</summary>
     Public Shared Sub UFOKeysScenario()
         Dim start As Point, sw As Stopwatch = Nothing, lines As New List(Of String)
-        Drive(UFO & ";17=True", ToUFO(UFO,
+        Drive(UFO & ";17=True", ToUFO(
               Function()
                   start = Cursor.Position
                   Return Key(Forms.FormUFOcursor, Keys.Left)
               End Function,
               Function() Cursor.Position = New Point(start.X - 100, start.Y),
               Function() Key(Forms.FormUFOcursor, Keys.D3) AndAlso Add(lines, Forms.Form1.LabelTransmission.Text),
-              Function() Tag() = "↓",
               Function()
+                  If Tag() <> "↓" Then Return False
                   start = Cursor.Position
                   sw = Stopwatch.StartNew()
                   Return Key(Forms.FormUFOcursor, Keys.D6)
@@ -367,9 +367,9 @@ Public Class UFOcursorTests
     ''' </summary>
     Public Shared Sub ClickScenario()
         Dim target As Form = Nothing, clicks = 0
-        Drive(UFO, ToUFO(UFO,
-              Function() Tag() = "◎",
+        Drive(UFO, ToUFO(
               Function()
+                  If Tag() <> "◎" Then Return False
                   target = New Form With {.FormBorderStyle = FormBorderStyle.None, .StartPosition = FormStartPosition.Manual,
                                           .Bounds = New Rectangle(Cursor.Position - New Size(100, 100), New Size(200, 200))}
                   AddHandler target.MouseDown, Sub() clicks += 1
