@@ -1,6 +1,7 @@
 // Host stand-in step, run by stubs/env (compiled once by mcs into stubs/bin/host-setup.exe).
 // It sets up the registry keys that every Windows has and the programs read, when they are
-// missing: HKCU EUDC\<default code page> (the EUDC link key, empty), and HKLM
+// missing: HKCU EUDC\<default code page> (the EUDC link key, empty), HKCU
+// Software\Microsoft\Windows\CurrentVersion\Run (the autostart key, empty), and HKLM
 // SOFTWARE\Microsoft\Windows NT\CurrentVersion\Fonts filled from this machine's fonts (fc-list):
 // one value "Family Style (TrueType)" or "(OpenType)" per face, holding the font file's path.
 using System;
@@ -17,6 +18,9 @@ class HostSetup
         string eudc = @"EUDC\" + System.Text.Encoding.Default.CodePage;
         using (RegistryKey key = Registry.CurrentUser.OpenSubKey(eudc))
             if (key == null) Registry.CurrentUser.CreateSubKey(eudc).Close();
+        string run = @"Software\Microsoft\Windows\CurrentVersion\Run";
+        using (RegistryKey key = Registry.CurrentUser.OpenSubKey(run))
+            if (key == null) Registry.CurrentUser.CreateSubKey(run).Close();
 
         using (RegistryKey key = Registry.LocalMachine.OpenSubKey(FontsKey))
             if (key != null) return;

@@ -25,7 +25,7 @@ static const char *address_in(const char *path)
 }
 
 static int (*real_access)(const char *, int);
-/* The path of this thread's last access(path, X_OK) call, until its next stat call. */
+/* The path of this thread's last access(path, X_OK) call, until its next stat, lstat or fstat call. */
 static __thread char probed[4096];
 static int (*real_stat)(const char *, struct stat *);
 
@@ -101,6 +101,7 @@ int lstat(const char *path, struct stat *st)
 {
     static int (*real)(const char *, struct stat *);
     if (!real) real = (int (*)(const char *, struct stat *))dlsym(RTLD_NEXT, "lstat");
+    probed[0] = 0;
     return born(AT_FDCWD, path, AT_SYMLINK_NOFOLLOW, real(path, st), st);
 }
 
@@ -108,6 +109,7 @@ int fstat(int fd, struct stat *st)
 {
     static int (*real)(int, struct stat *);
     if (!real) real = (int (*)(int, struct stat *))dlsym(RTLD_NEXT, "fstat");
+    probed[0] = 0;
     return born(fd, "", AT_EMPTY_PATH, real(fd, st), st);
 }
 
