@@ -33,14 +33,14 @@ Public Class SettingsDialogTests
         End Using
     End Sub
 
-    Private Shared ReadOnly Property F1 As Form1
+    Friend Shared ReadOnly Property F1 As Form1
         Get
             Return Global.RosettaCalc.My.MyProject.Forms.Form1
         End Get
     End Property
 
     ''' <summary>The main window, started once for the whole test class.</summary>
-    Private Shared Function Started() As Form1
+    Friend Shared Function Started() As Form1
         If Global.RosettaCalc.My.MyProject.Forms.m_Form1 Is Nothing OrElse Not F1.Visible Then
             Install()
             AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
@@ -53,7 +53,7 @@ Public Class SettingsDialogTests
     End Function
 
     ''' <summary>The settings dialog as the main window's 設定 key opens it.</summary>
-    Private Shared Function Settings() As Dialog2
+    Friend Shared Function Settings() As Dialog2
         Started().Button_Settei.PerformClick()
         Dim d = Global.RosettaCalc.My.MyProject.Forms.Dialog2
         Assert.True(WaitFor(Function() d.Visible))
@@ -62,7 +62,7 @@ Public Class SettingsDialogTests
     End Function
 
     ''' <summary>Runs open, which shows a modal dialog of type T, and act on that dialog once it is visible.</summary>
-    Private Shared Sub Modal(Of T As Form)(open As Action, act As Action(Of T))
+    Friend Shared Sub Modal(Of T As Form)(open As Action, act As Action(Of T))
         Dim failure As Exception = Nothing
         Dim tm As New Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
@@ -261,12 +261,12 @@ Public Class SettingsDialogTests
     End Sub
 
     ''' <summary>Clicks a key as the user does (PerformClick skips keys that take no focus or sit on a hidden tab).</summary>
-    Private Shared Sub Press(b As Control)
+    Friend Shared Sub Press(b As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Types a value into a grid cell and leaves the row, as the user does.</summary>
-    Private Shared Sub Type(g As DataGridView, col As Integer, row As Integer, value As String)
+    Friend Shared Sub Type(g As DataGridView, col As Integer, row As Integer, value As String)
         g.CurrentCell = g(col, row)
         g.BeginEdit(True)
         g.EditingControl.Text = value
