@@ -508,7 +508,7 @@ Partial Public Class Dialog2
         End If
     End Sub
 
-    Private Sub RBegS_CheckedChanged(sender As Object, e As EventArgs) Handles RBeg00.CheckedChanged, RBeg01.CheckedChanged, RBeg02.CheckedChanged, RBeg03.CheckedChanged, RBeg04.CheckedChanged
+    Private Sub RBegS_CheckedChanged(sender As Object, e As EventArgs) Handles RBeg00.CheckedChanged, RBeg01.CheckedChanged, RBeg02.CheckedChanged, RBeg03.CheckedChanged, RBeg04.CheckedChanged, RBeg10.CheckedChanged, RBeg11.CheckedChanged
         'Egyptian numerals
         EgyptianChanged()
     End Sub

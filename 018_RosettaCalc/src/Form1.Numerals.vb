@@ -56,6 +56,16 @@ Partial Public Class Form1
         Return out
     End Function
 
+    ''' <summary>Sets the combining mark after each letter (a surrogate pair is one letter), or after the first only.</summary>
+    Private Shared Function LetterMarks(ByVal s As String, ByVal mark As String, ByVal firstOnly As Boolean) As String
+        Dim t As New Globalization.StringInfo(s)
+        Dim out As String = ""
+        For i As Integer = 0 To t.LengthInTextElements - 1
+            out &= t.SubstringByTextElements(i, 1) & If(firstOnly And i > 0, "", mark)
+        Next
+        Return out
+    End Function
+
     Private Shared Function Utf(ByVal cp As Integer) As String
         Return Char.ConvertFromUtf32(cp)
     End Function
@@ -70,7 +80,9 @@ Partial Public Class Form1
     Public Sub RomanStyle(ByVal s As String, ByRef out As String, ByVal RomStyle() As Integer)
         Dim n As Integer = CInt(Val(s))
         Dim th As Integer = n \ 1000
-        Dim tbl = Sets("I II III IV V VI VII VIII IX", "X XX XXX XL L LX LXX LXXX XC", "C CC CCC CD D DC DCC DCCC CM")
+        ' RomStyle(5) 0 (減算則 off) writes 4 and 9 by addition: IIII, VIIII.
+        Dim tbl = If(RomStyle(5) = 0, Sets("I II III IIII V VI VII VIII VIIII", "X XX XXX XXXX L LX LXX LXXX LXXXX", "C CC CCC CCCC D DC DCC DCCC DCCCC"),
+                     Sets("I II III IV V VI VII VIII IX", "X XX XXX XL L LX LXX LXXX XC", "C CC CCC CD D DC DCC DCCC CM"))
         RomanLine10 = 0 : RomanLineS0 = 0 : RomanLine20 = 0 : RomanLineD0 = 0
         RomanLine1L = 0 : RomanLineSL = 0 : RomanLine2L = 0 : RomanLineDL = 0
         If th >= 4 Then
@@ -81,21 +93,48 @@ Partial Public Class Form1
         Else
             out = New String("M"c, th) & Additive((n Mod 1000).ToString, tbl)
         End If
+        ' RomStyle(0): ASCII, fullwidth, Unicode ligatures (Ⅶ: the last 1 to 12 in one sign) or Unicode
+        ' single letters, each in capitals and small letters.
+        Dim k As Integer = Math.Max(0, Math.Min(RomStyle(0), 7))
+        Dim v As Integer = If(n Mod 100 <= 12, n Mod 100, n Mod 10)
+        Dim tail As Integer = If(k = 4 Or k = 5, Additive(v.ToString, tbl).Length, 0)
+        out = String.Concat(out.Select(Function(c) {"IVXLCDM", "ivxlcdm", "ＩＶＸＬＣＤＭ", "ｉｖｘｌｃｄｍ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ"}(k)("IVXLCDM".IndexOf(c))))
+        If tail > 0 Then out = out.Substring(0, out.Length - tail) & ChrW(If(k = 4, &H2160, &H2170) + v - 1)
     End Sub
 
     Public Sub GreekStyleIonian(ByVal s As String, ByRef out As String, ByVal GreekStl() As Integer)
-        out = Additive(s, Sets("α β γ δ ε ϛ ζ η θ", "ι κ λ μ ν ξ ο π ϟ", "ρ σ τ υ φ χ ψ ω ϡ"), "͵") & "ʹ"
+        ' GreekStl(1) to (3): the letter of 6, 90 and 900; (4) the thousands sign ʹ or ͵; (6) capitals (0)
+        ' or small letters; (7) the keraia added (0) or left out.
+        Dim v = Function(i As Integer, c As String) c.Split(" "c)(Math.Min(GreekStl(i), c.Split(" "c).Length - 1))
+        out = Additive(s, Sets("α β γ δ ε " & v(1, "ϝ στ ϛ ς ͷ") & " ζ η θ", "ι κ λ μ ν ξ ο π " & v(2, "ϙ ϟ"), "ρ σ τ υ φ χ ψ ω " & v(3, "ͳ ϡ")), v(4, "ʹ ͵"))
+        If GreekStl(7) = 0 Then out &= "ʹ"
+        If GreekStl(6) = 0 Then out = out.ToUpper
     End Sub
 
     Public Sub GreekStyleAttic(ByVal s As String, ByRef out As String, ByVal GreekStl() As Integer)
-        ' Acrophonic: Ι 1, Π 5, Δ 10, 𐅄 50, Η 100, 𐅅 500, Χ 1000, 𐅆 5000, Μ 10000
-        out = Additive(s, Sets("Ι ΙΙ ΙΙΙ ΙΙΙΙ Π ΠΙ ΠΙΙ ΠΙΙΙ ΠΙΙΙΙ", "Δ ΔΔ ΔΔΔ ΔΔΔΔ 𐅄 𐅄Δ 𐅄ΔΔ 𐅄ΔΔΔ 𐅄ΔΔΔΔ",
+        ' Acrophonic: Ι 1, Π 5, Δ 10, 𐅄 50, Η 100, 𐅅 500, Χ 1000, 𐅆 5000, Μ 10000; GreekStl(0) 1 writes 5 as 𐅃.
+        out = If(GreekStl(0) = 1, "𐅃", "Π")
+        out = Additive(s, Sets("Ι ΙΙ ΙΙΙ ΙΙΙΙ Π ΠΙ ΠΙΙ ΠΙΙΙ ΠΙΙΙΙ".Replace("Π", out), "Δ ΔΔ ΔΔΔ ΔΔΔΔ 𐅄 𐅄Δ 𐅄ΔΔ 𐅄ΔΔΔ 𐅄ΔΔΔΔ",
                                 "Η ΗΗ ΗΗΗ ΗΗΗΗ 𐅅 𐅅Η 𐅅ΗΗ 𐅅ΗΗΗ 𐅅ΗΗΗΗ", "Χ ΧΧ ΧΧΧ ΧΧΧΧ 𐅆 𐅆Χ 𐅆ΧΧ 𐅆ΧΧΧ 𐅆ΧΧΧΧ"))
     End Sub
 
+    ''' <summary>
+    ''' RBIndex(0): 500-900 as ת״ק… (0) or the final letters ך ם ן ף ץ (1); RBIndex(1): the thousands
+    ''' added up in ת (0, תת״ר) or as a letter with geresh (1, א׳); RBIndex(2) and (3): gershaim before
+    ''' the last letter, geresh after a single letter.
+    ''' </summary>
     Public Sub HebrewStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        out = Additive(s, Sets("א ב ג ד ה ו ז ח ט", "י כ ל מ נ ס ע פ צ", "ק ר ש ת תק תר תש תת תתק"), "׳")
-        If out.Length > 1 Then out = out.Insert(out.Length - 1, "״") Else out &= "׳"
+        Dim tbl = Sets("א ב ג ד ה ו ז ח ט", "י כ ל מ נ ס ע פ צ", If(RBIndex(0) = 1, "ק ר ש ת ך ם ן ף ץ", "ק ר ש ת תק תר תש תת תתק"))
+        Dim n As Long = CLng(Val(s))
+        Dim th As Long = n \ 1000
+        out = Additive((n Mod 1000).ToString, tbl)
+        If out.Length > 1 And RBIndex(2) = 1 Then out = out.Insert(out.Length - 1, "״")
+        If out.Length = 1 And RBIndex(3) = 1 Then out &= "׳"
+        If th > 0 And RBIndex(1) = 1 Then
+            out = Additive(th.ToString, tbl) & "׳" & out
+        ElseIf th > 0 Then
+            out = New String("ת"c, CInt(th * 1000 \ 400)) & Additive((th * 1000 Mod 400).ToString, tbl) & out
+        End If
     End Sub
 
     Public Sub ArmenianStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
@@ -105,55 +144,118 @@ Partial Public Class Form1
         Dim hi As String = If(n >= 10000, Additive((n \ 10000).ToString, tbl), "")
         out = hi & Additive((n Mod 10000).ToString, tbl)
         ArmeniaLine10 = 0 : ArmeniaLine1L = hi.Length
+        ' RBIndex(1) 1: small letters.
+        If RBIndex(1) = 1 Then out = out.ToLower
     End Sub
 
     Public Sub GeorgianStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        out = Additive(s, Sets("ა ბ გ დ ე ვ ზ ჱ თ", "ი კ ლ მ ნ ჲ ო პ ჟ", "რ ს ტ ჳ ფ ქ ღ ყ შ", "ჩ ც ძ წ ჭ ხ ჴ ჯ ჰ"), "ჵ")
+        ' RBIndex(0): Asomtavruli, Nuskhuri or Mkhedruli letters; RBIndex(1): 400 as უ (ႳჃ in Asomtavruli) or ჳ.
+        out = Additive(s, Sets("ა ბ გ დ ე ვ ზ ჱ თ", "ი კ ლ მ ნ ჲ ო პ ჟ", "რ ს ტ " & If(RBIndex(1) = 0, "უ", "ჳ") & " ფ ქ ღ ყ შ", "ჩ ც ძ წ ჭ ხ ჴ ჯ ჰ"), "ჵ")
+        If RBIndex(0) < 2 Then out = String.Concat(out.Select(Function(c) ChrW(AscW(c) + If(RBIndex(0) = 0, -&H30, &H1C30)))).Replace("Ⴓ", "ႳჃ")
     End Sub
 
     Public Sub GlagoliticStyle(ByVal s As String, ByRef out As String, ByVal RBIndex As Integer)
         out = Additive(s, Sets("Ⰰ Ⰱ Ⰲ Ⰳ Ⰴ Ⰵ Ⰶ Ⰷ Ⰸ", "Ⰺ Ⰻ Ⰼ Ⰽ Ⰾ Ⰿ Ⱀ Ⱁ Ⱂ", "Ⱃ Ⱄ Ⱅ Ⱆ Ⱇ Ⱈ Ⱉ Ⱊ Ⱋ", "Ⱌ Ⱍ Ⱎ Ⱏ Ⱐ Ⱑ Ⱒ Ⱓ Ⱔ"))
+        ' RBIndex 1: small letters.
+        If RBIndex = 1 Then out = out.ToLower
     End Sub
 
+    ''' <summary>
+    ''' RBIndex(0): capitals (0) or small letters (1); RBIndex(1) to (7) pick the letter of 6 (ѕ ꙃ), 7 (з ꙁ),
+    ''' 10 (і ї), 90 (ч ҁ), 800 (ѡ ѿ), 900 (ц ѧ) and 400 (ѵ ѹ ꙋ). The titlo stands over the last letter.
+    ''' </summary>
     Public Sub CyrillicStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        out = Additive(s, Sets("а в г д є ѕ з и ѳ", "і к л м н ѯ о п ч", "р с т у ф х ѱ ѡ ц"), "҂")
-        If out.Length > 0 Then out = out.Insert(Math.Max(out.Length - 1, 0), "҃")
+        Dim v = Function(i As Integer, c As String) c.Split(" "c)(Math.Min(RBIndex(i), c.Split(" "c).Length - 1))
+        out = Additive(s, Sets("а в г д є " & v(1, "ѕ ꙃ") & " " & v(2, "з ꙁ") & " и ѳ", v(3, "і ї") & " к л м н ѯ о п " & v(4, "ч ҁ"),
+                               "р с т " & v(7, "ѵ ѹ ꙋ") & " ф х ѱ " & v(5, "ѡ ѿ") & " " & v(6, "ц ѧ")), "҂")
+        If out.Length > 0 Then out &= "҃"
+        If RBIndex(0) = 0 Then out = out.ToUpper
     End Sub
 
     Public Sub CopticStyle(ByVal s As String, ByRef out As String, ByVal vCPT() As Integer)
-        out = Additive(s, Sets("ⲁ ⲃ ⲅ ⲇ ⲉ ⲋ ⲍ ⲏ ⲑ", "ⲓ ⲕ ⲗ ⲙ ⲛ ⲝ ⲟ ⲡ ϥ", "ⲣ ⲥ ⲧ ⲩ ⲫ ⲭ ⲯ ⲱ ⳁ"), "͇")
-        CopticZERO = 0 : CopticLENG = out.Length
+        ' vCPT(1): Coptic capitals, small letters, or Greek capitals and small letters in their place; vCPT(0)
+        ' 0 draws the overline over the whole. The thousands carry the combining mark ͇ under each letter.
+        Dim tbl = If(vCPT(1) >= 2, Sets("α β γ δ ε ϛ ζ η θ", "ι κ λ μ ν ξ ο π ϟ", "ρ σ τ υ φ χ ψ ω ϡ"), Sets("ⲁ ⲃ ⲅ ⲇ ⲉ ⲋ ⲍ ⲏ ⲑ", "ⲓ ⲕ ⲗ ⲙ ⲛ ⲝ ⲟ ⲡ ϥ", "ⲣ ⲥ ⲧ ⲩ ⲫ ⲭ ⲯ ⲱ ⳁ"))
+        Dim n As Long = CLng(Val(s))
+        out = If(n >= 1000, LetterMarks(Additive((n \ 1000).ToString, tbl), "͇", False), "") & Additive((n Mod 1000).ToString, tbl)
+        If vCPT(1) Mod 2 = 0 Then out = out.ToUpper
+        If vCPT(0) = 0 Then CopticZERO = 0 : CopticLENG = out.Length
     End Sub
 
     Public Sub CopticEpactStyle(ByVal s As String, ByRef out As String, ByVal i As Integer, ByVal fontName As String)
-        out = Additive(s, Sets(Run9(&H102E1), Run9(&H102EA), Run9(&H102F3)), Utf(&H102E1) & Utf(&H102FB))
+        ' The thousands are their digit followed by the thousands mark 𐋠.
+        Dim n As Long = CLng(Val(s))
+        Dim tbl = Sets(Run9(&H102E1), Run9(&H102EA), Run9(&H102F3))
+        out = If(n >= 1000, Additive((n \ 1000).ToString, tbl) & Utf(&H102E0), "") & Additive((n Mod 1000).ToString, tbl)
+        ' Styles 1 and 2 set the combining tilde on the first letter or on each.
+        If i = 1 Or i = 2 Then out = LetterMarks(out, "̃", i = 1)
     End Sub
 
     Public Sub GothicStyle(ByVal s As String, ByRef out As String, ByVal GothicStl As Integer)
+        ' Style 0 draws the line over the letters, style 4 sets a point before and after them.
         out = Additive(s, Sets(Run9(&H10330), Run9(&H10339), Run9(&H10342)))
-        GothicLine10 = 0 : GothicLine1L = out.Length
+        GothicLine10 = 0 : GothicLine1L = If(GothicStl = 0, out.Length, 0)
+        If GothicStl = 4 Then out = "•" & out & "•"
+        ' Style 3 sets the combining dot above on each letter.
+        If GothicStl = 3 Then out = LetterMarks(out, "̇", False)
     End Sub
 
     Public Sub GeezStyle(ByVal s As String, ByRef out As String, ByVal RBIndex As Integer)
-        ' Pairs of digits (1-99) are followed by ፻ for each hundred.
+        ' Pairs of digits (1-99) are followed by ፻ for each hundred. Style 0 (Ａ) writes each thousand
+        ' with ሺ after its count, and the hundreds below it.
         Dim n As Long = CLng(Val(s))
         Dim tbl = Sets(Run9(&H1369), Run9(&H1372))
         out = ""
+        If RBIndex = 0 And n >= 1000 Then
+            GeezStyle((n \ 1000).ToString, out, 0)
+            Dim r As String = ""
+            GeezStyle((n Mod 1000).ToString, r, 0)
+            out = If(n \ 1000 > 1, out, "") & "ሺ" & r
+            Return
+        End If
         Dim hi As Long = n \ 100, lo As Long = n Mod 100
         If hi > 0 Then out = If(hi > 1, Additive(hi.ToString, tbl), "") & "፻"
         If lo > 0 Then out &= Additive(lo.ToString, tbl)
     End Sub
 
     Public Sub AbjadStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        out = Additive(s, Sets("ا ب ج د ه و ز ح ط", "ي ك ل م ن س ع ف ص", "ق ر ش ت ث خ ذ ض ظ", "غ بغ جغ دغ هغ وغ زغ حغ طغ"))
+        ' RBIndex(0): 5 and 10 as ه ي or ﻫ ی; (1): 20 as ك ک گ; (2): 2, 3, 7 as ب ج ز or پ چ ژ; (3): the eastern
+        ' order (60 س, 90 ص, 300 ش, 800 ض, 900 ظ, 1000 غ) or the western (ص ض س ظ غ ش).
+        Dim w As Boolean = RBIndex(3) = 1
+        Dim v = Function(i As Integer, c As String) c.Split(" "c)(Math.Min(RBIndex(i), c.Split(" "c).Length - 1))
+        Dim k As String = If(w, "ش", "غ")
+        Dim u As String = "ا " & v(2, "ب پ") & " " & v(2, "ج چ") & " د " & v(0, "ه ﻫ") & " و " & v(2, "ز ژ") & " ح ط"
+        out = Additive(s, Sets(u, v(0, "ي ی") & " " & v(1, "ك ک گ") & " ل م ن " & If(w, "ص ع ف ض", "س ع ف ص"), If(w, "ق ر س ت ث خ ذ ظ غ", "ق ر ش ت ث خ ذ ض ظ"),
+                               k & " " & String.Join(" ", u.Split(" "c).Skip(1).Select(Function(x) x & k))))
     End Sub
 
+    ''' <summary>
+    ''' One sign a digit, from the sign of 1 of its place: RBIndex(0) 0 hieratic gaiji (U+E100, 16 a place),
+    ''' 2 demotic gaiji (U+E180, 16 a place), 3 Meroitic gaiji (U+E1E0, 9 a place), 4 Meroitic cursive
+    ''' (U+109C0, 9 a place). RBIndex(1) 0 (←) gives the units first, 1 (→) the highest place first.
+    ''' </summary>
     Public Sub EgyptiansStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        out = Repeat(s, {Utf(&H133FA), Utf(&H13386), Utf(&H13362), Utf(&H131BC), Utf(&H130AD), Utf(&H13190), Utf(&H13068)})
+        If RBIndex(0) = 1 Then
+            out = Repeat(s, {Utf(&H133FA), Utf(&H13386), Utf(&H13362), Utf(&H131BC), Utf(&H130AD), Utf(&H13190), Utf(&H13068)})
+            Return
+        End If
+        Dim b As Integer = {&HE100, 0, &HE180, &HE1E0, &H109C0}(Math.Min(RBIndex(0), 4))
+        Dim stp As Integer = If(RBIndex(0) >= 3, 9, 16)
+        Dim n As String = s.TrimStart("0"c)
+        out = ""
+        For p As Integer = 0 To n.Length - 1
+            Dim d As Integer = AscW(n(n.Length - 1 - p)) - 48
+            If d > 0 Then out = If(RBIndex(1) = 1, Utf(b + stp * p + d - 1) & out, out & Utf(b + stp * p + d - 1))
+        Next
     End Sub
 
+    ''' <summary>
+    ''' RBIndex(0): the sign of 1 (𓏺 𓐄 𓃉); RBIndex(1): the sign of 100,000 (𓆐 𓆏); RBIndex(4) 1 (set Ｂ): the
+    ''' gaiji of each sign at U+E000 plus its place in the hieroglyph block.
+    ''' </summary>
     Public Sub HieroglyphStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        EgyptiansStyle(s, out, RBIndex)
+        Dim cps() As Integer = {{&H133FA, &H13404, &H130C9}(Math.Min(RBIndex(0), 2)), &H13386, &H13362, &H131BC, &H130AD, If(RBIndex(1) = 1, &H1318F, &H13190), &H13068}
+        out = Repeat(s, cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray())
     End Sub
 
     Public Sub AegeanStyle(ByVal s As String, ByRef out As String)
@@ -162,21 +264,28 @@ Partial Public Class Form1
 
     Public Sub OldPercianStyle(ByVal s As String, ByRef out As String)
         ' 𐏑 1, 𐏒 2, 𐏓 10, 𐏔 20, 𐏕 100
+        ' The count of hundreds is written as the lower numbers are, before 𐏕.
         Dim n As Integer = CInt(Val(s))
-        out = ""
-        If n >= 100 Then out = If(n \ 100 > 1, Repeat((n \ 100).ToString, {Utf(&H103D1)}), "") & Utf(&H103D5) : n = n Mod 100
-        out &= String.Concat(Enumerable.Repeat(Utf(&H103D4), n \ 20)) & If((n Mod 20) >= 10, Utf(&H103D3), "")
-        n = n Mod 10
-        out &= String.Concat(Enumerable.Repeat(Utf(&H103D2), n \ 2)) & If(n Mod 2 = 1, Utf(&H103D1), "")
+        Dim low = Function(x As Integer) String.Concat(Enumerable.Repeat(Utf(&H103D4), x \ 20)) & If((x Mod 20) >= 10, Utf(&H103D3), "") &
+                                         String.Concat(Enumerable.Repeat(Utf(&H103D2), (x Mod 10) \ 2)) & If(x Mod 2 = 1, Utf(&H103D1), "")
+        out = If(n >= 100, If(n \ 100 > 1, low(n \ 100), "") & Utf(&H103D5), "") & low(n Mod 100)
     End Sub
 
     Public Sub BrahmisStyle(ByVal s As String, ByRef out As String, ByVal RBstyles() As Integer)
-        If RBstyles(1) = 1 Then
-            out = Additive(s, Sets(Run9(&H11052), Run9(&H1105B), Utf(&H11064) & " " & Utf(&H11053) & Utf(&H11064) & " " & Utf(&H11054) & Utf(&H11064) & " " & Utf(&H11055) & Utf(&H11064) & " " & Utf(&H11056) & Utf(&H11064) & " " & Utf(&H11057) & Utf(&H11064) & " " & Utf(&H11058) & Utf(&H11064) & " " & Utf(&H11059) & Utf(&H11064) & " " & Utf(&H1105A) & Utf(&H11064)), Utf(&H11065))
-        Else
-            out = Digits(s, &H11066)
-        End If
+        ' RBstyles(0): Brahmi numbers, Brahmi digits, Sinhala archaic numbers, Sinhala Lith digits.
+        Select Case RBstyles(0)
+            Case 1 : out = Digits(s, &H11066)
+            Case 3 : out = Digits(s, &HDE6)
+            Case Else : out = IndicNumbers(CLng(Val(s)), If(RBstyles(0) = 2, &H111E1, &H11052))
+        End Select
     End Sub
+
+    ''' <summary>Numbers from one at u: 1-9, 10-90, then 100 and 1000, each followed by its multiplier past one.</summary>
+    Private Shared Function IndicNumbers(ByVal n As Long, ByVal u As Integer) As String
+        Dim lo As Long = n Mod 100, h As Long = (n \ 100) Mod 10
+        Dim out As String = If(n >= 1000, Utf(u + 19) & If(n \ 1000 > 1, IndicNumbers(n \ 1000, u), ""), "") & If(h > 0, Utf(u + 18) & If(h > 1, Utf(u + CInt(h) - 1), ""), "")
+        Return out & If(lo >= 10, Utf(u + 8 + CInt(lo \ 10)), "") & If(lo Mod 10 > 0, Utf(u + CInt(lo Mod 10) - 1), "")
+    End Function
 
     Private Shared Function Digits(ByVal s As String, ByVal zero As Integer) As String
         Dim out As String = ""
@@ -195,60 +304,121 @@ Partial Public Class Form1
     End Sub
 
     Public Sub CuneiformStyle(ByVal s As String, ByRef out As String, ByVal CuneiOPT() As Integer, ByVal fontName As String)
-        ' Sexagesimal: each place is written with tens (𒌋) and ones (𒁹), places separated by a space.
+        ' Sexagesimal: each place is its tens sign (𒌋 𒎙 𒌍 𒐏 𒐐) and its ones sign from the table that
+        ' CuneiOPT(0) chooses; an empty place is a space.
+        Dim ones() As String = {"𒁹 𒈫 𒐈 𒐉 𒐊 𒐋 𒑃 𒐍 𒐎", "𒁹 𒈫 𒐈 𒐼 𒐊 𒐋 𒑂 𒑄 𒑆", "𒁹 𒈫 𒐈 𒑖 𒐊 𒐋 𒐌 𒐍 𒑉",
+                                "𒀸 𒐀 𒐁 𒐂 𒐃 𒐄 𒐅 𒐆 𒐇", "𒀸 𒋰 𒐻 𒐂 𒐃 𒐄 𒐅 𒐆 𒐇", "𒀸 𒋰 𒐺 𒐽 𒄿 𒑀 𒑁 𒑅 𒑇"}
+        Dim one() As String = ones(Math.Max(0, Math.Min(CuneiOPT(0), 5))).Split(" "c)
+        Dim tens() As String = {"", "𒌋", "𒎙", "𒌍", "𒐏", "𒐐"}
         Dim n As Long = CLng(Val(s))
-        Dim places As New List(Of String)
+        out = ""
         Do
             Dim d As Integer = CInt(n Mod 60)
-            places.Insert(0, String.Concat(Enumerable.Repeat("𒌋", d \ 10)) & String.Concat(Enumerable.Repeat("𒁹", d Mod 10)))
+            Dim pl As String = tens(d \ 10) & If(d Mod 10 > 0, one(d Mod 10 - 1), "")
+            out = If(pl = "", " ", pl) & out
             n \= 60
         Loop While n > 0
-        out = String.Join(" ", places)
     End Sub
 
     Public Sub RumiStyle(ByVal s As String, ByRef out As String, ByVal RumiOPT() As Integer)
-        out = Additive(s, Sets(Run9(&H10E60), Run9(&H10E69), Run9(&H10E72)), Utf(&H10E7B))
-        RumiZERO = 0 : RumiLENG = -2 : Rumi1000 = -2 : Rumi1000000 = -2 : RumiRtoL = 0
+        Dim n As Long = CLng(Val(s))
+        Dim tbl = Sets(Run9(&H10E60), Run9(&H10E69), Run9(&H10E72))
+        ' The thousands are their digits, underlined, the millions twice: RumiOPT(0) 1 has the tooltip draw the lines
+        ' (Rumi1000 and Rumi1000000: the length of the text outside each line), 0 sets the combining
+        ' low lines. RumiOPT(1) 1 writes right to left.
+        Dim hm As String = If(n >= 1000000, Additive((n \ 1000000).ToString, tbl), "")
+        Dim hk As String = If(n >= 1000, Additive((n \ 1000 Mod 1000).ToString, tbl), "")
+        If RumiOPT(0) = 0 Then hm = LetterMarks(hm, "̳", False) : hk = LetterMarks(hk, "̲", False)
+        Dim t As New Globalization.StringInfo(hm & hk & Additive((n Mod 1000).ToString, tbl))
+        out = ""
+        For i As Integer = 0 To t.LengthInTextElements - 1
+            out = If(RumiOPT(1) = 1, t.SubstringByTextElements(i, 1) & out, out & t.SubstringByTextElements(i, 1))
+        Next
+        RumiZERO = 0 : RumiLENG = -2 : Rumi1000 = -2 : Rumi1000000 = -2 : RumiRtoL = RumiOPT(1)
+        If RumiOPT(0) = 1 And n >= 1000 Then RumiLENG = out.Length : Rumi1000 = out.Length - hm.Length - hk.Length
+        If RumiOPT(0) = 1 And n >= 1000000 Then Rumi1000000 = out.Length - hm.Length
     End Sub
 
+    ''' <summary>
+    ''' Lvs(0) is the script (Phoenician, Imperial Aramaic, Inscriptional Parthian, Inscriptional Pahlavi,
+    ''' Psalter Pahlavi, Kharoshthi, Palmyrene, Nabataean, Hatran, Manichaean), Lvs(4) the cruciform
+    ''' Nabataean four. The signs add up from the largest; a sign of 100 or more follows its multiplier.
+    ''' The signs are given from the units up, as the right-to-left script reads in a left-to-right line.
+    ''' </summary>
     Public Sub LevantinesStyle(ByVal s As String, ByRef out As String, ByVal Lvs() As Integer)
-        ' Phoenician signs: 1 𐤖, 10 𐤗, 20 𐤘, 100 𐤙; written right to left.
-        Dim n As Integer = CInt(Val(s))
-        out = ""
-        If n >= 100 Then out = Repeat((n \ 100).ToString, {Utf(&H10916)}) & Utf(&H10919) : n = n Mod 100
-        out &= String.Concat(Enumerable.Repeat(Utf(&H10918), n \ 20)) & If((n Mod 20) >= 10, Utf(&H10917), "") & String.Concat(Enumerable.Repeat(Utf(&H10916), n Mod 10))
+        Dim signs() As String = {"𐤖 𐤚 𐤛 𐤗 𐤘 𐤙", "𐡘 𐡙 𐡚 𐡛 𐡜 𐡝 𐡞 𐡟", "𐭘 𐭙 𐭚 𐭛 𐭜 𐭝 𐭞 𐭟", "𐭸 𐭹 𐭺 𐭻 𐭼 𐭽 𐭾 𐭿", "𐮩 𐮪 𐮫 𐮬 𐮭 𐮮 𐮯",
+                                 "𐩀 𐩁 𐩂 𐩃 𐩄 𐩅 𐩆 𐩇", "𐡹 𐡺 𐡻 𐡼 𐡽 𐡾 𐡿", If(Lvs(4) = 1, "𐢧 𐢨 𐢩 𐢫 𐢬 𐢭 𐢮 𐢯", "𐢧 𐢨 𐢩 𐢪 𐢬 𐢭 𐢮 𐢯"), "𐣻 𐣼 𐣽 𐣾 𐣿", "𐫫 𐫬 𐫭 𐫮 𐫯"}
+        Dim values() As String = {"1 2 3 10 20 100", "1 2 3 10 20 100 1000 10000", "1 2 3 4 10 20 100 1000", "1 2 3 4 10 20 100 1000", "1 2 3 4 10 20 100",
+                                  "1 2 3 4 10 20 100 1000", "1 2 3 4 5 10 20", "1 2 3 4 5 10 20 100", "1 5 10 20 100", "1 5 10 20 100"}
+        Dim k As Integer = Math.Max(0, Math.Min(Lvs(0), 9))
+        Dim sg() As String = signs(k).Split(" "c)
+        Dim vl() As Long = values(k).Split(" "c).Select(Function(v) CLng(v)).ToArray()
+        Dim lst As New List(Of String)
+        LevantineAdd(CLng(Val(s)), sg, vl, lst)
+        lst.Reverse()
+        out = String.Concat(lst)
+    End Sub
+
+    Private Shared Sub LevantineAdd(ByVal n As Long, ByVal sg() As String, ByVal vl() As Long, ByVal lst As List(Of String))
+        For i As Integer = vl.Length - 1 To 0 Step -1
+            Dim c As Long = n \ vl(i)
+            n -= c * vl(i)
+            If c > 0 And vl(i) >= 100 Then
+                LevantineAdd(c, sg, vl, lst) : lst.Add(sg(i))
+            ElseIf c > 0 Then
+                lst.AddRange(Enumerable.Repeat(sg(i), CInt(c)))
+            End If
+        Next
     End Sub
 
     Public Sub OldArabiansStyle(ByVal s As String, ByRef out As String, ByVal RBstyles() As Integer)
-        ' Old South Arabian: 1 𐩽, 10 𐩾, 50 𐩿, 100 𐩳, 1000 𐩱.
+        ' RBstyles(5) 0: Old South Arabian, 1 𐩽, 5 𐩭, 10 𐩲, 50 𐩾, 100 𐩣, 1000 𐩱; RBstyles(3) writes 10,000 as
+        ' 𐩲𐩱 (1) or as ten 𐩱. RBstyles(5) 1: Old North Arabian, 1 𐪝, 10 𐪞, 20 𐪟 (RBstyles(4): the gaiji signs).
         Dim n As Integer = CInt(Val(s))
-        Dim thousands As String = String.Concat(Enumerable.Repeat(Utf(&H10A71), n \ 1000)) : n = n Mod 1000
-        Dim hundreds As String = String.Concat(Enumerable.Repeat(Utf(&H10A73), n \ 100)) : n = n Mod 100
-        Dim tens As String = If(n >= 50, Utf(&H10A7F), "") & String.Concat(Enumerable.Repeat(Utf(&H10A7E), (n Mod 50) \ 10))
-        out = thousands & hundreds & tens & String.Concat(Enumerable.Repeat(Utf(&H10A7D), n Mod 10))
+        Dim r = Function(c As String, k As Integer) String.Concat(Enumerable.Repeat(c, k))
+        If RBstyles(5) = 1 Then
+            Dim g() As String = If(RBstyles(4) = 1, {ChrW(&HE310), ChrW(&HE311), ChrW(&HE312)}, {Utf(&H10A9D), Utf(&H10A9E), Utf(&H10A9F)})
+            out = r(g(2), n \ 20) & r(g(1), (n Mod 20) \ 10) & r(g(0), n Mod 10)
+            Return
+        End If
+        out = r(If(RBstyles(3) = 1, Utf(&H10A72) & Utf(&H10A71), r(Utf(&H10A71), 10)), n \ 10000) & r(Utf(&H10A71), (n Mod 10000) \ 1000) & r(Utf(&H10A63), (n Mod 1000) \ 100)
+        n = n Mod 100
+        out &= r(Utf(&H10A7E), n \ 50) & r(Utf(&H10A72), (n Mod 50) \ 10) & r(Utf(&H10A6D), (n Mod 10) \ 5) & r(Utf(&H10A7D), n Mod 5)
     End Sub
 
+    ''' <summary>
+    ''' Each pair of digits is one syllable: a consonant gives the value (क-म 1-25, य-ह 30-100), the vowel the
+    ''' power of hundred; [37] is य्छ ([30]+[7]). Arys(3) 1 leaves out the virama; Arys(4) orders the
+    ''' syllables [AB-CD-EF], [BA-DC-FE] (the letters of each turned round), [EF-CD-AB] or [FE-DC-BA].
+    ''' </summary>
     Public Sub AryabhataStyle(ByVal s As String, ByRef out As String, ByVal Arys() As Integer)
-        ' Consonants give the value (ka-ma 1-25, ya-ha 30-100), vowels the power of hundred.
-        Dim vargas() As String = "k kh g gh ṅ c ch j jh ñ ṭ ṭh ḍ ḍh ṇ t th d dh n p ph b bh m".Split(" "c)
-        Dim avargas() As String = "y r l v ś ṣ s h".Split(" "c)
-        Dim vowels() As String = "a i u ṛ ḷ e ai o au".Split(" "c)
+        Dim vargas() As String = "क ख ग घ ङ च छ ज झ ञ ट ठ ड ढ ण त थ द ध न प फ ब भ म".Split(" "c)
+        Dim avargas() As String = "य र ल व श ष स ह".Split(" "c)
+        Dim vowels() As String = {"", "ि", "ु", "ृ", "ॢ", "े", "ै", "ो", "ौ"}
         Dim n As Long = CLng(Val(s))
         Dim syl As New List(Of String)
         Dim p As Integer = 0
         Do While n > 0 And p < vowels.Length
             Dim two As Integer = CInt(n Mod 100)
             Dim t As Integer = two \ 10, u As Integer = two Mod 10
-            If u > 0 Then syl.Add(vargas(u - 1) & vowels(p))
-            If t > 0 Then syl.Add(If(t >= 3, avargas(t - 3), vargas(t * 10 - 1)) & vowels(p))
+            Dim c() As String = {}
+            If two >= 1 And two <= 25 Then
+                c = {vargas(two - 1)}
+            ElseIf two > 25 Then
+                c = {If(t >= 3, avargas(t - 3), vargas(t * 10 - 1)), If(u > 0, vargas(u - 1), Nothing)}.Where(Function(x) x IsNot Nothing).ToArray()
+            End If
+            If Arys(4) Mod 2 = 1 Then Array.Reverse(c)
+            If c.Length > 0 Then syl.Insert(0, String.Join(If(Arys(3) = 1, "", "्"), c) & vowels(p))
             n \= 100 : p += 1
         Loop
+        If Arys(4) >= 2 Then syl.Reverse()
         out = String.Join("", syl)
     End Sub
 
     ''' <summary>
     ''' Script index of ComboKatapaya: the Indic block whose letters write the kaṭapayādi rows.
-    ''' Rows 0 to 3 are the ka, ṭa, pa and ya groups (digits 1 to 9), row 4 the letters for 0, row 5
+    ''' Rows 0 to 3 are the ka, ṭa, pa and ya groups (digits 1 to 9), row 4 the 24 letters for 0 (RBkp00 to
+    ''' RBkp0t: ña, na, ṟa, ḻa and the vowels; æ and ǣ have no letter here), row 5
     ''' the vowel signs (CBXkp items), row 6 the consonants (CBXkt items) and row 7 the virama.
     ''' </summary>
     Public Sub Katapaya_selector(ByVal idx As Integer, ByRef KPYDi()() As String)
@@ -259,7 +429,7 @@ Partial Public Class Form1
         KPYDi(1) = L({&H1F, &H20, &H21, &H22, &H23, &H24, &H25, &H26, &H27})
         KPYDi(2) = L({&H2A, &H2B, &H2C, &H2D, &H2E, -1, -1, -1, -1})
         KPYDi(3) = L({&H2F, &H30, &H32, &H35, &H36, &H37, &H38, &H39, &H33})
-        KPYDi(4) = L({&H1E, &H28, &H5, &H34})
+        KPYDi(4) = L({&H1E, &H28, &H31, &H34, &H5, &H6, &H7, &H8, &H9, &HA, &HE, &HF, &H12, &H13, &H10, &H14, -1, -1, &H2, &H3, &HB, &H60, &HC, &H61})
         KPYDi(5) = L({-1, &H3E, &H3F, &H40, &H41, &H42, &H43, &H44, &H62, &H63, &H45, &H46, &H47, &H47, &H48, &H49, &H4A, &H4B, &H4B, &H4C,
                       &H55, &H56, &H57, &H4E, &H4F, &H3A, &H3B, &H45, &H56, &H57, &H4A, &H4B, &H3, &H2, &H1, &H3C, &H3D, &H4D, &H64, &H65})
         KPYDi(6) = L({-1, &H15, &H16, &H17, &H18, &H19, &H1A, &H1B, &H1C, &H1D, &H1E, &H1F, &H20, &H21, &H22, &H23, &H24, &H25, &H26, &H27, &H28, &H29,
@@ -272,17 +442,21 @@ Partial Public Class Form1
         Dim KPYDi(7)() As String
         Katapaya_selector(kpds(0), KPYDi)
         out = ""
-        ' The digits are read from the units upwards.
-        For i As Integer = s.Length - 1 To 0 Step -1
-            Dim d As Integer = AscW(s(i)) - 48
+        ' The digits are read from the units upwards (kpds(31) 1, "←") or from the highest. As the letters
+        ' LBkt show, kpds(21..30) set a consonant and virama before the letter of digit 1..9 and 0, and
+        ' kpds(11..20) the vowel sign after it.
+        For k As Integer = 0 To s.Length - 1
+            Dim d As Integer = AscW(s(If(kpds(31) = 1, s.Length - 1 - k, k))) - 48
+            Dim c As String
             If d = 0 Then
-                out &= KPYDi(4)(Math.Min(kpds(10), 3))
+                c = KPYDi(4)(Math.Min(kpds(10), 23))
             Else
-                Dim g As Integer = kpds(d)
-                Dim c As String = KPYDi(Math.Min(g, 3))(d - 1)
+                c = KPYDi(Math.Min(kpds(d), 3))(d - 1)
                 If c = "" Then c = KPYDi(0)(d - 1)
-                out &= c
             End If
+            Dim vw As Integer = kpds(If(d = 0, 20, 10 + d))
+            Dim cn As Integer = kpds(If(d = 0, 30, 20 + d))
+            out &= If(cn > 0 And cn < KPYDi(6).Length, KPYDi(6)(cn) & KPYDi(7)(0), "") & c & If(vw > 0 And vw < KPYDi(5).Length, KPYDi(5)(vw), "")
         Next
     End Sub
 

@@ -1,0 +1,116 @@
+Imports Xunit
+
+''' <summary>The numeral previews of the settings dialog as their options change, as the user sets them.</summary>
+Public Class NumeralOptionsTests
+
+    <Fact>
+    Public Sub LevantinePreviewWritesTheChosenScriptsSigns()
+        Dim d = SettingsDialogTests.Settings()
+        d.RBlv10.Checked = True
+        Assert.Equal("[19,876]→　𐡚𐡚𐡛𐡜𐡜𐡜𐡝𐡙𐡚𐡚𐡞𐡚𐡚𐡚𐡟𐡘", d.LBlev.Text)
+        d.RBlv60.Checked = True
+        Assert.Equal("[198]→　𐡻𐡽𐡾𐡿𐡿𐡿𐡿𐡿𐡿𐡿𐡿𐡿", d.LBlev.Text)
+        d.RBlv80.Checked = True
+        Assert.Equal("[198]→　𐣻𐣻𐣻𐣼𐣽𐣾𐣾𐣾𐣾𐣿𐣻", d.LBlev.Text)
+        d.RBlv00.Checked = True
+        Assert.Equal("[198]→　𐤚𐤛𐤛𐤗𐤘𐤘𐤘𐤘𐤙𐤖", d.LBlev.Text)
+        Dim e As String = ""
+        SettingsDialogTests.F1.LevantinesStyle("4", e, {7, 0, 0, 0, 1})
+        Assert.Equal("𐢫", e)
+    End Sub
+
+    <Fact>
+    Public Sub ScriptChoicesPickTheirLetters()
+        Dim d = SettingsDialogTests.Settings()
+        d.RBbh01.Checked = True
+        Assert.Equal("[1,987]→　𑁧𑁯𑁮𑁭", d.LBbrh.Text)
+        d.RBbh10.Checked = True
+        Assert.Equal("[1,987]→　𑇴𑇳𑇩𑇱𑇧", d.LBbrh.Text)
+        d.RBbh00.Checked = True
+        Assert.Equal("[1,987]→　𑁥𑁤𑁚𑁢𑁘", d.LBbrh.Text)
+        d.RBoa10.Checked = True
+        Assert.Equal("[91]→　𐪟𐪟𐪟𐪟𐪞𐪝", d.LBoab.Text)
+        d.RBoa00.Checked = True
+        Assert.Equal("[1,987]→　𐩱𐩣𐩣𐩣𐩣𐩣𐩣𐩣𐩣𐩣𐩾𐩲𐩲𐩲𐩭𐩽𐩽", d.LBoab.Text)
+        d.RBggt0.Checked = True
+        Assert.Equal("[19,876]→　ႠჅჀႷႭႥ", d.LBgrg.Text)
+        d.RBggt2.Checked = True
+        Assert.Equal("[19,876]→　აჵჰყოვ", d.LBgrg.Text)
+        d.RBh01.Checked = True
+        Assert.Equal("[1,987]→　א׳ץפ״ז", d.LBheb.Text)
+        d.RBh10.Checked = True
+        Assert.Equal("[1,987]→　תתרץפ״ז", d.LBheb.Text)
+        d.RBh00.Checked = True
+        d.RBh11.Checked = True
+        d.RBa31.Checked = True
+        Assert.Equal("[1,987]→　شغفز", d.LBabj.Text)
+        d.RBa30.Checked = True
+        Assert.Equal("[1,987]→　غظفز", d.LBabj.Text)
+        d.RBc00.Checked = True
+        Assert.Equal("[198,765]→　҂РЧИѰѮЄ҃", d.LBcyr.Text)
+        d.RBc01.Checked = True
+        d.RBhg01.Checked = True
+        Assert.Equal("[1,987]→　𓆼" & String.Concat(Enumerable.Repeat("𓍢", 9)) & String.Concat(Enumerable.Repeat("𓎆", 8)) & String.Concat(Enumerable.Repeat("𓐄", 7)), d.LBhie.Text)
+        d.RBhg00.Checked = True
+        Dim hieratic As String = ChrW(&HE106) & ChrW(&HE117) & ChrW(&HE128) & ChrW(&HE130)
+        d.RBeg01.Checked = True
+        d.RBeg00.Checked = True
+        Assert.Equal("[1,987]→　" & hieratic, d.LBegy.Text)
+        d.RBeg11.Checked = True
+        Assert.Equal("[1,987]→　" & StrReverse(hieratic), d.LBegy.Text)
+        d.RBeg10.Checked = True
+        d.RBcp01.Checked = True
+        Assert.Equal("[1,987]→　ⲁ͇ⳁⲡⲍ", d.LBcpt.Text)
+        d.RBcp00.Checked = True
+        Assert.Equal("[1,987]→　Ⲁ͇ⳀⲠⲌ", d.LBcpt.Text)
+        d.RBcf01.Checked = True
+        Assert.Equal("[1,987]→　𒌍𒐈𒑂", d.LBcun.Text)
+        d.RBcf00.Checked = True
+        Assert.Equal("[1,987]→　𒌍𒐈𒑃", d.LBcun.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FormatOptionsShapeThePreview()
+        Dim d = SettingsDialogTests.Settings()
+        d.RBg50.Checked = True
+        d.RBgt0.Checked = True
+        Assert.Equal("[198,765]→　͵ΡϞΗΨΞΕʹ", d.LBgrI.Text)
+        d.RBg51.Checked = True
+        d.RBgt1.Checked = True
+        Assert.Equal("[198,765]→　͵ρϟηψξε", d.LBgrI.Text)
+        d.RBgtg0.Checked = True
+        Assert.Equal("[198]→　𐍂𐍁𐌷", d.LBgth.Text)
+        Assert.Equal(6, d.GothicLine(2))
+        d.RBgtg4.Checked = True
+        Assert.Equal("[198]→　•𐍂𐍁𐌷•", d.LBgth.Text)
+        d.RBay31.Checked = True
+        d.RBays2.Checked = True
+        Assert.Equal("[1,987]→　षछधि", d.LBary.Text)
+        d.RBay30.Checked = True
+        d.RBays0.Checked = True
+        Assert.Equal("[1,987]→　धिष्छ", d.LBary.Text)
+        d.CbxKatapayadi.Checked = False
+        Assert.Equal("[1,987]→　कझजछ", d.LBkpd.Text)
+        d.CbxKatapayadi.Checked = True
+        Assert.Equal("[1,987]→　छजझक", d.LBkpd.Text)
+        d.CbxHebrewGershaim.Checked = False
+        Assert.Equal("[1,987]→　א׳תתקפז", d.LBheb.Text)
+        d.CbxHebrewGershaim.Checked = True
+        d.RBep02.Checked = True
+        Assert.Equal("[1,987]→　𐋡𐋠̃̃𐋻̃𐋱̃𐋧̃", d.LBcpE.Text)
+        d.RBep00.Checked = True
+        Assert.Equal("[1,987]→　𐋡𐋠𐋻𐋱𐋧", d.LBcpE.Text)
+        d.RBrt4.Checked = True
+        Assert.Equal("[11,987]→　ⅩⅠⅭⅯⅬⅩⅩⅩⅦ", d.LBrom.Text)
+        d.CheckBoxRoman1.Checked = False
+        d.RBrt0.Checked = True
+        Assert.Equal("[11,987]→　XIDCCCCLXXXVII", d.LBrom.Text)
+        d.CheckBoxRoman1.Checked = True
+        d.CbxRumi2.Checked = False
+        Assert.Equal("[1,987]→　𐹠𐹺𐹰𐹦", d.LBrum.Text)
+        d.CbxRumi2.Checked = True
+        Assert.Equal("[1,987]→　𐹦𐹰𐹺𐹠", d.LBrum.Text)
+        Assert.Equal(6, d.RumiLine(3))
+    End Sub
+
+End Class
