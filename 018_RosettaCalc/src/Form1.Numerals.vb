@@ -287,42 +287,148 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Kanji numerals for kanji culture n with myriad grouping (万, 億, 兆, 京…); the fraction follows
-    ''' 点 digit by digit.
+    ''' The characters of Dialog2's kanji options, one row per RBkn group in the order of its radio
+    ''' buttons: digits 0-9, 十百千, the large units 万…大数 (13-31), 20/30/40 (32-34), 200 (35),
+    ''' 2000 (36), the small units 分…涅槃寂静 (37-60) and 50/60/70/80/90 (61-65).
+    ''' </summary>
+    Private Shared ReadOnly KNJ()() As String = Sets(
+        "0 〇 零 零 零 洞 〇 영 공 령 𥘶 空 環", "1 一 壱 壹 弌 壹 壹 幺 么 〡 일 𠬠 蜀 𠤪", "2 二 弐 貮 弍 貳 貳 贰 兩 两 〢 이 𠄩 雙 㒃 𢎐", "3 三 参 參 弎 參 叁 叄 〣 삼 𠀧 仨 𠫽 𠬙 𢦘 𣬛",
+        "4 四 肆 䦉 刀 肆 肆 亖 〤 사 𦊚 𠁤 𠃢 𦉭", "5 五 伍 伍 伍 〥 오 𠄼 𠄻 㠪 㐅 𠄡", "6 六 陸 陸 陆 〦 육 유 뉴 𦒹 𠫪", "7 七 漆 柒 質 漆 柒 柒 拐 〧 칠 𦉱 㭍 𠀁", "8 八 捌 捌 捌 杯 〨 팔 파 𠔭",
+        "9 九 玖 玖 玖 勾 鉤 〩 구 𠃩 廾", "十 拾 什 拾 拾 呀 〸 십 시 𨒒 𨔿", "百 陌 佰 佰 佰 百 백 𤾓", "千 阡 仟 仟 仟 千 천 𠦳", "万 萬 萬 萬 萬 만 팔", "億 亿 억 万万 億 億 亿", "兆 万亿 조 兆 𡊥",
+        "京 經 経 经 亿亿 경 万万亿", "垓 陔 該 顺 万亿亿 해 姟 嫁", "𥝱 杼 秭 柹 𥞑 𥞗 亿亿亿 자 秭", "穣 穰 壌 壤 万亿亿亿 양", "溝 冓 講 沟 亿亿亿亿 구", "澗 㵎 門 涧 万亿亿亿亿 간", "正 亿亿亿亿亿 정",
+        "載 载 万亿亿亿亿亿 재", "極 极 亿亿亿亿亿亿 극", "恒河沙 恆河沙 恆河砂 万亿亿亿亿亿亿 항하사", "阿僧祇 阿僧祗 阿僧衹 阿僧袛 阿僧秖 阿憎祇 阿曾祇 阿僧只 亿亿亿亿亿亿亿 아승기", "那由他 那由多 那田他 那山他 万亿亿亿亿亿亿亿 나유타",
+        "不可思議 不可思议 亿亿亿亿亿亿亿亿 불가사의", "無量大数 無量数 無量大數 無量數 无量大数 无量数 万亿亿亿亿亿亿亿亿 무량대수 무량수", "無量 无量 万亿亿亿亿亿亿亿亿 무량", "大数 大數 亿亿亿亿亿亿亿亿亿 대수", "- 廿 卄 念 念 〹 입 廾",
+        "- 卅 丗 〺 삽 𠦃", "- 卌 십 𠦌 𠦜", "- 皕 兩 两", "- 兩 两", "分 분 푼", "厘 釐 리 氂", "毛 毫 모 호", "糸 絲 丝 사", "忽 홀", "微 미", "繊 纖 纤 섬", "沙 사", "塵 尘 진", "埃 애",
+        "渺 묘", "漠 막", "模糊 모호", "逡巡 준순", "須臾 须臾 수유", "瞬息 순식", "弾指 彈指 弹指 탄지", "刹那 剎那 찰나", "六徳 六德 육덕", "虚空 虛空 空虚 空虛 허공 공허", "清浄 淸淨 清净 청정 淸靜 清静",
+        "阿頼耶 阿赖耶 아뢰야", "阿摩羅 阿摩罗 菴摩羅 아마라", "涅槃寂静 涅槃寂靜 열반적정", "- 圩 圩", "- 圓 圆", "- 進 进", "- 枯 枯", "- 樺 桦")
+    ''' <summary>The decimal points RBkd0-8; RBkd9x is the user's unit, exKJD.</summary>
+    Private Shared ReadOnly KNJdp() As String = {"・", ".", "点", "點", "점", "円", "圓", "元", "원"}
+
+    ''' <summary>
+    ''' Kanji numerals for kanji culture n with the options of that sphere: the characters chosen in
+    ''' iRBkn, the grouping iRBkc (千進 with 、, 万進, 万進 up to 極 then 万万進, 万万進), the decimal
+    ''' point iRBkd and the check boxes jCBkc (CBkc0, 1, … in Dialog2's CBkc order, "1" when on).
     ''' </summary>
     Public Sub KanjiBunkaKen(ByVal n As Integer, ByVal s As String, ByRef out As String, ByVal sw As Boolean,
                              ByVal iRBky() As Integer, ByVal iRBkc() As Integer, ByVal iRBkd() As Integer,
                              ByVal jCBkc()() As String, ByVal iRBkn()() As Integer)
-        Dim dg As String = "〇一二三四五六七八九"
-        Dim units() As String = {"", "十", "百", "千"}
-        Dim big() As String = {"", "万", "億", "兆", "京", "垓"}
-        If n = 1 Then big(1) = "萬"
+        Dim opt = Function(k As Integer) jCBkc IsNot Nothing AndAlso jCBkc(k) IsNot Nothing AndAlso jCBkc(k)(n) = "1"
+        Dim ch = Function(g As Integer) KNJ(g)(iRBkn(g)(n))
         Dim minus As Boolean = s.StartsWith("-")
         Dim p() As String = s.TrimStart("-"c).Split("."c)
         Dim ip As String = p(0).TrimStart("0"c)
-        out = ""
-        For g As Integer = 0 To (ip.Length - 1) \ 4
-            Dim e As Integer = ip.Length - g * 4
-            Dim grp As String = ip.Substring(Math.Max(0, e - 4), Math.Min(4, e))
-            Dim w As String = ""
-            For k As Integer = 0 To grp.Length - 1
-                Dim d As Integer = AscW(grp(k)) - 48
-                Dim u As Integer = grp.Length - 1 - k
-                If d > 0 Then w &= If(d = 1 And u > 0, "", dg(d).ToString) & units(u)
-            Next
-            If w <> "" Then out = w & big(Math.Min(g, big.Length - 1)) & out
+        Dim fp As String = If(p.Length > 1, p(1), "")
+        Dim L As Integer = ip.Length
+        Dim d = Function(q As Integer) If(q < L, AscW(ip(L - 1 - q)) - 48, 0)
+        Dim nz = Function(a As Integer, b As Integer) Enumerable.Range(a, Math.Max(0, b - a)).Any(Function(x) d(x) > 0)
+
+        ' The units above 千 by exponent, with the count of digits each one governs: 、 every three
+        ' digits, or 万, 億, 兆… every four up to top and from there one every eight from base with 万
+        ' between them. 無量大数 splits into 無量 and 大数 with CBkc7.
+        Dim big As New List(Of String)
+        For g As Integer = 13 To 31 : big.Add(ch(g)) : Next
+        If opt(7) Then big.RemoveAt(16) Else big.RemoveRange(17, 2)
+        Dim mode As Integer = iRBkc(n)
+        Dim top As Integer = {0, Integer.MaxValue, 48, 4}(mode), base As Integer = If(mode = 3, 0, 48)
+        Dim unit As New Dictionary(Of Integer, String), span As New Dictionary(Of Integer, Integer)
+        For e As Integer = 1 To L - 1
+            Dim k As Integer
+            If mode = 0 Then
+                If e Mod 3 = 0 Then unit(e) = "、" : span(e) = 3
+            ElseIf e Mod 4 = 0 Then
+                If e <= top Then
+                    k = e \ 4 - 1 : span(e) = 4
+                ElseIf (e - base) Mod 8 = 0 Then
+                    k = top \ 4 - 1 + (e - base) \ 8 : span(e) = 8
+                Else
+                    k = 0 : span(e) = 4
+                End If
+                unit(e) = If(k < big.Count, big(k), "")
+            End If
         Next
-        If out = "" Then out = "〇"
-        If p.Length > 1 AndAlso p(1) <> "" Then
-            out &= "点"
-            For Each c As Char In p(1) : out &= dg(AscW(c) - 48) : Next
+        Dim seg = Function(q As Integer) unit.Keys.Where(Function(x) x <= q).DefaultIfEmpty(0).Max()
+        span(0) = If(unit.Count > 0, unit.Keys.Min, L)
+
+        Dim w As String = "", zero As Boolean = False
+        Dim tens() As Integer = {32, 33, 34, 61, 62, 63, 64, 65}
+        For q As Integer = L - 1 To 0 Step -1
+            Dim dq As Integer = d(q), e0 As Integer = seg(q), sm As Integer = q - e0
+            Dim sp As Integer = span(e0)
+            If Not opt(0) Then
+                w &= ch(dq)
+            ElseIf Not opt(2) Then
+                ' Digits only, the 命数 marking each group (CBkc0 without CBkc2).
+                If mode = 0 OrElse nz(e0, e0 + sp) Then
+                    If Not (dq = 1 AndAlso sm = 0 AndAlso e0 > 0 AndAlso mode > 0 AndAlso Not opt(5) AndAlso Not nz(q + 1, e0 + sp)) Then w &= ch(dq)
+                End If
+            ElseIf dq = 0 Then
+                If w <> "" Then zero = True
+                If mode = 0 AndAlso sm = 0 AndAlso Not nz(e0, e0 + sp) Then w &= ch(0) : zero = False
+            Else
+                ' CBkc4 writes a run of zeros between digits once.
+                If zero AndAlso opt(4) Then w &= ch(0)
+                zero = False
+                Dim u As String = If(sm = 0, "", ch(9 + sm))
+                ' CBkc4 also drops the last small unit, [1,100]→[千一].
+                If opt(4) AndAlso sm > 0 AndAlso e0 = 0 AndAlso Not nz(0, q) AndAlso d(q + 1) > 0 AndAlso q + 1 < span(0) Then u = ""
+                Dim one As Boolean
+                If sm = 0 Then
+                    one = e0 = 0 OrElse mode = 0 OrElse opt(5) OrElse nz(q + 1, e0 + sp)
+                Else
+                    one = opt(3) OrElse (opt(17) AndAlso (sm > 1 OrElse w <> "")) OrElse (sm = 3 AndAlso opt(26))
+                    If sm = 3 AndAlso q < 4 AndAlso opt(44) Then one = False
+                End If
+                Dim t As String = If(dq = 1 AndAlso Not one, "", ch(dq)) & u
+                If sm = 1 AndAlso dq > 1 AndAlso iRBkn(tens(dq - 2))(n) > 0 Then t = ch(tens(dq - 2))
+                If sm = 2 AndAlso dq = 2 AndAlso iRBkn(35)(n) > 0 Then t = If(iRBkn(35)(n) = 1, ch(35), ch(35) & u)
+                If sm = 3 AndAlso dq = 2 AndAlso iRBkn(36)(n) > 0 Then t = ch(36) & u
+                w &= t
+            End If
+            If opt(0) AndAlso sm = 0 AndAlso e0 > 0 AndAlso (mode = 0 OrElse nz(e0, e0 + sp)) Then w &= unit(e0) : zero = False
+        Next
+        If w = "" Then w = ch(0)
+
+        ' The fraction: digit by digit, or with the small units (CBkc1), with 割, 角, 毛, 毫, 毫仙, 毫先
+        ' or 毫樞 put before them, or the first two places as one number of 銭, 錢 or 전 (CBkcW, Y, Z).
+        Dim f As String = ""
+        If fp.TrimEnd("0"c) = "5" AndAlso opt(31) Then
+            f = "半"
+        ElseIf opt(1) Then
+            Dim su As New List(Of String)
+            For g As Integer = 37 To 60
+                If (g = 56 AndAlso opt(10)) OrElse (g = 57 AndAlso opt(11)) Then su.AddRange(ch(g).Select(Function(c) c.ToString)) Else su.Add(ch(g))
+            Next
+            Dim ins() As Integer = {8, 9, 27, 37, 29, 30, 28, 33, 34, 35}
+            Dim insT() As String = {"割", "角", "毛", "毫", "毫 仙", "毫 先", "毫 樞", "銭", "錢", "전"}
+            Dim k0 As Integer = 0
+            For i As Integer = 0 To ins.Length - 1
+                If Not opt(ins(i)) Then Continue For
+                su.InsertRange(0, insT(i).Split(" "c))
+                If i < 7 Then Exit For
+                Dim v As Integer = CInt(fp.PadRight(2, "0"c).Substring(0, 2)), t As String = ""
+                If v > 0 Then
+                    KanjiBunkaKen(n, v.ToString, t, sw, iRBky, iRBkc, iRBkd, jCBkc, iRBkn)
+                    f = If(v < 10 AndAlso Not opt(36), ch(0), "") & t & su(0)
+                End If
+                k0 = 2 : su.Insert(0, "")
+                Exit For
+            Next
+            For k As Integer = k0 To Math.Min(fp.Length, su.Count) - 1
+                If fp(k) <> "0"c Then f &= ch(AscW(fp(k)) - 48) & su(k)
+            Next
+        Else
+            For Each c As Char In fp : f &= ch(AscW(c) - 48) : Next
         End If
+        out = w
+        If f <> "" Then out = If(L = 0 AndAlso opt(32), "", w & If(iRBkd(n) < 9, KNJdp(iRBkd(n)), exKJD(n))) & f
         If minus Then out = "マイナス" & out
     End Sub
 
     ''' <summary>
     ''' The 66 digit sets of Dialog2's RBxL list (0 to 9 each): Unicode decimal digits where the
-    ''' script has them, and the listed kanji, Suzhou, Hangul and Chu Nom forms.
+    ''' script has them, and the listed kanji, Suzhou, Hangul and Chu Nom forms. With bb "1" (特定外字,
+    ''' Dialog2.CheckBoxGaiji) the ten sets that TokuteiGaijiProc lists take the program's own
+    ''' private-use (gaiji) digits instead.
     ''' </summary>
     Public Sub SyoGengoDigits(ByRef SC()() As String, ByVal bb As String)
         Dim zeros() As Integer = {&H30, &H660, &H6F0, &HB66, &HCE6, &HAE6, &H17E0, &HA66, &HE50, &HBE6, &HF20, &H966, &HC66, &H11066, &H9E6, &HD66, &H1810, &HED0, &H7C0,
@@ -341,6 +447,12 @@ Partial Public Class Form1
                 ReDim SC(i)(9)
                 For d As Integer = 0 To 9 : SC(i)(d) = Utf(zeros(i) + d) : Next
             End If
+        Next
+        If bb <> "1" Then Exit Sub
+        Dim rows() As Integer = {50, 57, 58, 59, 60, 61, 62, 63, 64, 65}
+        Dim gaiji() As Integer = {&HE0B0, &HE360, &HE380, &HE370, &HE350, &HE3B0, &HE3C0, &HE390, &HE3D0, &HE470}
+        For i As Integer = 0 To rows.Length - 1
+            For d As Integer = 0 To 9 : SC(rows(i))(d) = ChrW(gaiji(i) + d) : Next
         Next
     End Sub
 
