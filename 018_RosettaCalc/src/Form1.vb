@@ -150,8 +150,8 @@ Partial Public Class Form1
         Using g As Graphics = Graphics.FromImage(bmp)
             g.CopyFromScreen(ScreenLocation, New Point(0, 0), GetPictureSize)
         End Using
+        ' The clipboard keeps the bitmap itself (Mono reads it when the picture is pasted).
         Clipboard.SetImage(bmp)
-        bmp.Dispose()
     End Sub
 
     ''' <summary>Reads a tab-separated UTF-16 file of FILES into rows of fields.</summary>

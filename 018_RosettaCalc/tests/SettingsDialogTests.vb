@@ -231,6 +231,78 @@ Public Class SettingsDialogTests
     End Sub
 
     <Fact>
+    Public Sub StringEditorSavesTextRichTextAndHtmlAndCopiesAPicture()
+        Started().Button_StringEditor.PerformClick()
+        Dim ed = Global.RosettaCalc.My.MyProject.Forms.DialogStringEditor
+        Assert.True(WaitFor(Function() ed.Visible))
+        Dim dir = Path.Combine(Path.GetTempPath(), "rosetta-save")
+        If Directory.Exists(dir) Then Directory.Delete(dir, True)
+        Directory.CreateDirectory(dir)
+        ed.CheckBoxRTB.Checked = False
+        ed.TextBox1.Text = "memo 1"
+        SaveAs(ed, Path.Combine(dir, "a.txt"), 0)
+        Assert.Equal("memo 1", File.ReadAllText(Path.Combine(dir, "a.txt"), Encoding.Unicode))
+        ed.CheckBoxRTB.Checked = True
+        ed.RichTextBox1.Text = "rich 2"
+        SaveAs(ed, Path.Combine(dir, "b.rtf"), 1)
+        Assert.StartsWith("{\rtf", File.ReadAllText(Path.Combine(dir, "b.rtf")))
+        ' The HTML choice writes the plain text.
+        SaveAs(ed, Path.Combine(dir, "c.html"), 2)
+        Assert.Equal("rich 2", File.ReadAllText(Path.Combine(dir, "c.html"), Encoding.Unicode))
+        Clipboard.Clear()
+        Press(ed.ButtonEx_CopyGraphicsRTB)
+        ' Mono hands no picture back to the same process; that one is on the clipboard is what it can tell.
+        Assert.True(Clipboard.ContainsImage())
+        Assert.Empty(Errors)
+        ed.Close()
+    End Sub
+
+    ''' <summary>Presses the editor's save key and answers the file dialog with a name and a file type.</summary>
+    Private Shared Sub SaveAs(ed As DialogStringEditor, name As String, type As Integer)
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim fd = Application.OpenForms.Cast(Of Form)().ToList().FirstOrDefault(Function(x) x.Visible AndAlso x.Text = "保存先のファイルを選択してください")
+                                If fd Is Nothing Then Return
+                                tm.Stop()
+                                Dim combos = AllControls(fd).OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox)).ToList()
+                                combos.First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDownList).SelectedIndex = type
+                                combos.First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = name
+                                AllControls(fd).OfType(Of Button)().First(Function(c) c.Text = "Save").PerformClick()
+                            End Sub
+        tm.Start()
+        Press(ed.ButtonEx_Save)
+        tm.Dispose()
+    End Sub
+
+    ''' <summary>Marks the second start of the ResetAndRestart scenario, which Application.Restart begins.</summary>
+    Private Shared ReadOnly RestartMark As String = Path.Combine(Path.GetTempPath(), "rosetta-restart")
+
+    ''' <summary>
+    ''' Child process: [再起動] with [リセット] checked, answered はい and ＯＫ. The user files come back
+    ''' from their install copies and the program starts again (the second start only notes itself).
+    ''' </summary>
+    Public Shared Sub ResetAndRestart()
+        If File.Exists(RestartMark) Then File.AppendAllText(RestartMark, "second start") : Return
+        File.WriteAllText(RestartMark, "")
+        Dim d = Settings()
+        Dim files = Path.Combine(DataDir, "FILES")
+        File.WriteAllText(Path.Combine(files, "UserDicI.txt"), "install copy", Encoding.Unicode)
+        d.CheckBoxResetter.Checked = True
+        Answer(DialogResult.Yes, DialogResult.OK)
+        Press(d.ButtonRestart)
+        Pump(500)
+    End Sub
+
+    <Fact>
+    Public Sub RestartWithResetRestoresTheUserFilesAndStartsAgain()
+        If File.Exists(RestartMark) Then File.Delete(RestartMark)
+        Assert.Equal(0, RunScenario(GetType(SettingsDialogTests).FullName, NameOf(ResetAndRestart)))
+        Dim files = Path.Combine(DataDir, "FILES")
+        Assert.Equal("install copy", File.ReadAllText(Path.Combine(files, "UserDic.txt"), Encoding.Unicode))
+        Assert.True(WaitFor(Function() File.ReadAllText(RestartMark).Contains("second start"), 30000))
+    End Sub
+
+    <Fact>
     Public Sub BrailleUnitsTableIsReadAndWritten()
         Dim d = Settings()
         Modal(Of DialogBrailleMan)(Sub() Press(d.ButtonBrailleMan1),
