@@ -18,7 +18,7 @@ Partial Public Class Dialog2
         Dim N As Integer
         For N = 0 To RBk.Length - 1
             If RBk(N).Checked Then
-                exKJD(N) = RBkd9x.Text
+                exKJD(N) = RBkd9x.Text : Form1.exKJD(N) = exKJD(N)
                 ' The label of row N is redrawn with the current iRBky, iRBkc, iRBkd, jCBkc and
                 ' iRBkn settings, so those must already be up to date when the text changes.
                 Form1.KanjiBunkaKen(N, "54321", LBk(N).Text, False, iRBky, iRBkc, iRBkd, jCBkc, iRBkn)

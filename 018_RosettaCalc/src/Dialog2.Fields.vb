@@ -7,6 +7,9 @@ Partial Public Class Dialog2
         ReDim RumiLine(5), RBcf(2), RBkn(65), iRBkn(65), iCBkc(44), exKJD(4)
         ReDim iRBkS(4), iRBky(4), iRBkc(4), iRBkd(4), iRBxw(4), iRBxL(4), iRBxc(4), iRBxp(4), iCBxL(4)
         For i As Integer = 0 To 4 : iCBxL(i) = "ja-JP" : Next
+        ' A new install starts each sphere on the designer's choices (RBky1, RBkc4 万進), with the
+        ' preset that its samples show.
+        iRBkS = {1, 0, 3, 17, 19} : iRBky = {1, 1, 1, 1, 1} : iRBkc = {1, 1, 1, 1, 1}
         InitializeComponent()
         dtSetGB.Tables.Add(dtTblGB)
         dtSetAD.Tables.Add(dtTblAD)

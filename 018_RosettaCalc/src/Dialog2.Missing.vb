@@ -336,6 +336,8 @@ Partial Public Class Dialog2
 
     ''' <summary>The kanji set of the selected sphere changed: save it and redraw the five samples.</summary>
     Private Sub RBkSet_Change()
+        ' RBKS_Change checks the preset of the sphere being shown: nothing to save then.
+        If CHGbyPG Then Exit Sub
         KNJNumbersSaving()
         For i As Integer = 0 To LBk.Length - 1
             Form1.KanjiBunkaKen(i, "54321", LBk(i).Text, False, iRBky, iRBkc, iRBkd, jCBkc, iRBkn)

@@ -48,7 +48,8 @@ Public Class KanjiOptionsTests
         Dim restore = KanjiTab(d)
         Dim other As String = d.LBk2.Text
         Try
-            d.RBkc4.Checked = True
+            ' The designer's 万進 is where a new install starts.
+            Assert.True(d.RBkc4.Checked)
             Assert.Equal("五万四千三百二十一", d.LBk1.Text)
             d.CBkc2.Checked = False
             Assert.Equal("五万四三二一", d.LBk1.Text)
