@@ -81,6 +81,8 @@ Partial Public Class Dialog2
 
     Private Sub SaveUserDic()
         DataGridView3.EndEdit()
+        ' A row added by 行追加 or left by 全消去 stays pending in the view until committed; the grid shows it, so it is saved.
+        If dtViewS1 IsNot Nothing Then BindingContext(dtViewS1).EndCurrentEdit()
         Dim sb As New System.Text.StringBuilder()
         Dim heads(dtTblS1.Columns.Count - 1) As String
         For j As Integer = 0 To heads.Length - 1 : heads(j) = dtTblS1.Columns(j).ColumnName : Next
@@ -390,6 +392,8 @@ Partial Public Class Dialog2
         mouseDownPoint = dgv.PointToClient(Control.MousePosition)
         dragR = e.RowIndex
         dragC = e.ColumnIndex
+        ' A press arms the drag: QueryContinueDrag cancels it and the DragDrop handlers ignore it while dragging is False.
+        dragging = True
         ' which is False for a drag from DataGridView2 and True for one from DataGridView3.
         which = (sender Is DataGridView3)
     End Sub
