@@ -59,7 +59,7 @@ Partial Public Class DialogKeyTop
             ' Clipboard.SetText rejects an empty string. An empty cell is still cleared, but the
             ' clipboard keeps its old content.
             If dtemp <> "" Then Clipboard.SetText(dtemp)
-            dgv(colNo, rowNo).Value = DBNull.Value
+            dgv(colNo, rowNo).Value = ""     ' an empty label: the TKNM copy below takes no DBNull
         End If
 
         For i As Integer = 0 To 9

@@ -57,6 +57,8 @@ Partial Class DialogKeyTop
         mouseDownPoint = CType(sender, DataGridView).PointToClient(Control.MousePosition)
         dragR = e.RowIndex
         dragC = e.ColumnIndex
+        ' QueryContinueDrag cancels and DragDrop ignores a drag unless dragging is set.
+        dragging = True
         ' which is True for a drag inside DataGridViewNB, False for one from DataGridViewSC.
         which = (sender Is DataGridViewNB)
     End Sub
