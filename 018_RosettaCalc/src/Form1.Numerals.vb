@@ -51,9 +51,20 @@ Partial Public Class Form1
         For i As Integer = 0 To n.Length - 1
             Dim k As Integer = Math.Min(n.Length - 1 - i, signs.Length - 1)
             Dim d As Integer = CInt(Val(n(i)))
-            If d > 0 Then out &= If(out = "", "", sep) & String.Concat(Enumerable.Repeat(signs(k), d))
+            If d > 0 Then out &= If(out = "", "", sep) & Times(signs(k), d)
         Next
         Return out
+    End Function
+
+    ''' <summary>The choice-th of the space-separated letters (the last one past the end).</summary>
+    Private Shared Function Pick(ByVal choice As Integer, ByVal letters As String) As String
+        Dim c() As String = letters.Split(" "c)
+        Return c(Math.Min(choice, c.Length - 1))
+    End Function
+
+    ''' <summary>The sign k times over.</summary>
+    Private Shared Function Times(ByVal sign As String, ByVal k As Integer) As String
+        Return String.Concat(Enumerable.Repeat(sign, k))
     End Function
 
     ''' <summary>Sets the combining mark after each letter (a surrogate pair is one letter), or after the first only.</summary>
@@ -105,8 +116,7 @@ Partial Public Class Form1
     Public Sub GreekStyleIonian(ByVal s As String, ByRef out As String, ByVal GreekStl() As Integer)
         ' GreekStl(1) to (3): the letter of 6, 90 and 900; (4) the thousands sign ʹ or ͵; (6) capitals (0)
         ' or small letters; (7) the keraia added (0) or left out.
-        Dim v = Function(i As Integer, c As String) c.Split(" "c)(Math.Min(GreekStl(i), c.Split(" "c).Length - 1))
-        out = Additive(s, Sets("α β γ δ ε " & v(1, "ϝ στ ϛ ς ͷ") & " ζ η θ", "ι κ λ μ ν ξ ο π " & v(2, "ϙ ϟ"), "ρ σ τ υ φ χ ψ ω " & v(3, "ͳ ϡ")), v(4, "ʹ ͵"))
+        out = Additive(s, Sets("α β γ δ ε " & Pick(GreekStl(1), "ϝ στ ϛ ς ͷ") & " ζ η θ", "ι κ λ μ ν ξ ο π " & Pick(GreekStl(2), "ϙ ϟ"), "ρ σ τ υ φ χ ψ ω " & Pick(GreekStl(3), "ͳ ϡ")), Pick(GreekStl(4), "ʹ ͵"))
         If GreekStl(7) = 0 Then out &= "ʹ"
         If GreekStl(6) = 0 Then out = out.ToUpper
     End Sub
@@ -165,9 +175,8 @@ Partial Public Class Form1
     ''' 10 (і ї), 90 (ч ҁ), 800 (ѡ ѿ), 900 (ц ѧ) and 400 (ѵ ѹ ꙋ). The titlo stands over the last letter.
     ''' </summary>
     Public Sub CyrillicStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
-        Dim v = Function(i As Integer, c As String) c.Split(" "c)(Math.Min(RBIndex(i), c.Split(" "c).Length - 1))
-        out = Additive(s, Sets("а в г д є " & v(1, "ѕ ꙃ") & " " & v(2, "з ꙁ") & " и ѳ", v(3, "і ї") & " к л м н ѯ о п " & v(4, "ч ҁ"),
-                               "р с т " & v(7, "ѵ ѹ ꙋ") & " ф х ѱ " & v(5, "ѡ ѿ") & " " & v(6, "ц ѧ")), "҂")
+        out = Additive(s, Sets("а в г д є " & Pick(RBIndex(1), "ѕ ꙃ") & " " & Pick(RBIndex(2), "з ꙁ") & " и ѳ", Pick(RBIndex(3), "і ї") & " к л м н ѯ о п " & Pick(RBIndex(4), "ч ҁ"),
+                               "р с т " & Pick(RBIndex(7), "ѵ ѹ ꙋ") & " ф х ѱ " & Pick(RBIndex(5), "ѡ ѿ") & " " & Pick(RBIndex(6), "ц ѧ")), "҂")
         If out.Length > 0 Then out &= "҃"
         If RBIndex(0) = 0 Then out = out.ToUpper
     End Sub
@@ -222,10 +231,9 @@ Partial Public Class Form1
         ' RBIndex(0): 5 and 10 as ه ي or ﻫ ی; (1): 20 as ك ک گ; (2): 2, 3, 7 as ب ج ز or پ چ ژ; (3): the eastern
         ' order (60 س, 90 ص, 300 ش, 800 ض, 900 ظ, 1000 غ) or the western (ص ض س ظ غ ش).
         Dim w As Boolean = RBIndex(3) = 1
-        Dim v = Function(i As Integer, c As String) c.Split(" "c)(Math.Min(RBIndex(i), c.Split(" "c).Length - 1))
         Dim k As String = If(w, "ش", "غ")
-        Dim u As String = "ا " & v(2, "ب پ") & " " & v(2, "ج چ") & " د " & v(0, "ه ﻫ") & " و " & v(2, "ز ژ") & " ح ط"
-        out = Additive(s, Sets(u, v(0, "ي ی") & " " & v(1, "ك ک گ") & " ل م ن " & If(w, "ص ع ف ض", "س ع ف ص"), If(w, "ق ر س ت ث خ ذ ظ غ", "ق ر ش ت ث خ ذ ض ظ"),
+        Dim u As String = "ا " & Pick(RBIndex(2), "ب پ") & " " & Pick(RBIndex(2), "ج چ") & " د " & Pick(RBIndex(0), "ه ﻫ") & " و " & Pick(RBIndex(2), "ز ژ") & " ح ط"
+        out = Additive(s, Sets(u, Pick(RBIndex(0), "ي ی") & " " & Pick(RBIndex(1), "ك ک گ") & " ل م ن " & If(w, "ص ع ف ض", "س ع ف ص"), If(w, "ق ر س ت ث خ ذ ظ غ", "ق ر ش ت ث خ ذ ض ظ"),
                                k & " " & String.Join(" ", u.Split(" "c).Skip(1).Select(Function(x) x & k))))
     End Sub
 
@@ -266,8 +274,8 @@ Partial Public Class Form1
         ' 𐏑 1, 𐏒 2, 𐏓 10, 𐏔 20, 𐏕 100
         ' The count of hundreds is written as the lower numbers are, before 𐏕.
         Dim n As Integer = CInt(Val(s))
-        Dim low = Function(x As Integer) String.Concat(Enumerable.Repeat(Utf(&H103D4), x \ 20)) & If((x Mod 20) >= 10, Utf(&H103D3), "") &
-                                         String.Concat(Enumerable.Repeat(Utf(&H103D2), (x Mod 10) \ 2)) & If(x Mod 2 = 1, Utf(&H103D1), "")
+        Dim low = Function(x As Integer) Times(Utf(&H103D4), x \ 20) & If((x Mod 20) >= 10, Utf(&H103D3), "") &
+                                         Times(Utf(&H103D2), (x Mod 10) \ 2) & If(x Mod 2 = 1, Utf(&H103D1), "")
         out = If(n >= 100, If(n \ 100 > 1, low(n \ 100), "") & Utf(&H103D5), "") & low(n Mod 100)
     End Sub
 
@@ -375,15 +383,14 @@ Partial Public Class Form1
         ' RBstyles(5) 0: Old South Arabian, 1 𐩽, 5 𐩭, 10 𐩲, 50 𐩾, 100 𐩣, 1000 𐩱; RBstyles(3) writes 10,000 as
         ' 𐩲𐩱 (1) or as ten 𐩱. RBstyles(5) 1: Old North Arabian, 1 𐪝, 10 𐪞, 20 𐪟 (RBstyles(4): the gaiji signs).
         Dim n As Integer = CInt(Val(s))
-        Dim r = Function(c As String, k As Integer) String.Concat(Enumerable.Repeat(c, k))
         If RBstyles(5) = 1 Then
             Dim g() As String = If(RBstyles(4) = 1, {ChrW(&HE310), ChrW(&HE311), ChrW(&HE312)}, {Utf(&H10A9D), Utf(&H10A9E), Utf(&H10A9F)})
-            out = r(g(2), n \ 20) & r(g(1), (n Mod 20) \ 10) & r(g(0), n Mod 10)
+            out = Times(g(2), n \ 20) & Times(g(1), (n Mod 20) \ 10) & Times(g(0), n Mod 10)
             Return
         End If
-        out = r(If(RBstyles(3) = 1, Utf(&H10A72) & Utf(&H10A71), r(Utf(&H10A71), 10)), n \ 10000) & r(Utf(&H10A71), (n Mod 10000) \ 1000) & r(Utf(&H10A63), (n Mod 1000) \ 100)
+        out = Times(If(RBstyles(3) = 1, Utf(&H10A72) & Utf(&H10A71), Times(Utf(&H10A71), 10)), n \ 10000) & Times(Utf(&H10A71), (n Mod 10000) \ 1000) & Times(Utf(&H10A63), (n Mod 1000) \ 100)
         n = n Mod 100
-        out &= r(Utf(&H10A7E), n \ 50) & r(Utf(&H10A72), (n Mod 50) \ 10) & r(Utf(&H10A6D), (n Mod 10) \ 5) & r(Utf(&H10A7D), n Mod 5)
+        out &= Times(Utf(&H10A7E), n \ 50) & Times(Utf(&H10A72), (n Mod 50) \ 10) & Times(Utf(&H10A6D), (n Mod 10) \ 5) & Times(Utf(&H10A7D), n Mod 5)
     End Sub
 
     ''' <summary>
