@@ -7,10 +7,6 @@ Imports Xunit
 ''' <summary>The ten-key editor's grids and the string editor's mark and control keys, as the main window opens them.</summary>
 Public Class EditorTests
 
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        c.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
     Private Shared Function Cells(g As DataGridView) As String
         Return String.Join("|", Enumerable.Range(0, 10).Select(Function(i) g(i, 0).Value.ToString()))
     End Function
@@ -25,7 +21,7 @@ Public Class EditorTests
         Dim p = New Point(a.X + a.Width \ 2, a.Y + a.Height \ 2)
         Cursor.Position = src.PointToScreen(p)
         Pump(100)
-        Raise(src, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
+        SettingsDialogTests.Raise(src, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
         Cursor.Position = dst.PointToScreen(New Point(b.X + b.Width \ 2, b.Y + b.Height \ 2))
         Dim wfa = GetType(Control).Assembly, msg = wfa.GetType("System.Windows.Forms.Msg")
         Dim post = wfa.GetType("System.Windows.Forms.XplatUI").GetMethods(BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).
@@ -38,7 +34,7 @@ Public Class EditorTests
                                     If n = 1 Or n = 8 Then post.Invoke(Nothing, {src.Handle, [Enum].ToObject(msg, If(n = 1, &H200, &H202)), IntPtr.Zero, IntPtr.Zero})
                                 End Sub
             tm.Start()
-            Raise(src, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, p.X + 40, p.Y + 40, 0))
+            SettingsDialogTests.Raise(src, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, p.X + 40, p.Y + 40, 0))
         End Using
     End Sub
 
@@ -76,7 +72,7 @@ Public Class EditorTests
                     Assert.Equal(String.Join("|", "X", b(2), b(3), b(4), "૩", b(5), b(6), b(7), b(8), b(9)), Cells(nb))
                     ' Delete cuts a label to the clipboard, and the menu's paste puts it in another cell.
                     nb.CurrentCell = nb(2, 0)
-                    Raise(nb, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                    SettingsDialogTests.Raise(nb, "OnKeyDown", New KeyEventArgs(Keys.Delete))
                     Assert.Equal(b(3), Clipboard.GetText())
                     nb.CurrentCell = nb(7, 0)
                     k.ToolStripMenuItemPaste.PerformClick()
@@ -120,8 +116,8 @@ Public Class EditorTests
             Assert.Equal(full, ed.RichTextBox1.Text)
             Assert.Equal(full, ed.TextBox1.Text)
             ' The delete-left key takes the character before the caret in both boxes.
-            Raise(ed.ButtonEx_DeleteL, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-            Raise(ed.ButtonEx_DeleteL, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            SettingsDialogTests.Raise(ed.ButtonEx_DeleteL, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            SettingsDialogTests.Raise(ed.ButtonEx_DeleteL, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
             Assert.Equal(full.Remove(4, 1), ed.RichTextBox1.Text)
             Assert.Equal(full.Remove(4, 1), ed.TextBox1.Text)
         Finally

@@ -1,6 +1,5 @@
 Imports System.Drawing
 Imports System.IO
-Imports System.Reflection
 Imports System.Text
 Imports System.Windows.Forms
 Imports RosettaCalc
@@ -12,14 +11,6 @@ Imports Xunit
 ''' the complement options of the binary preview.
 ''' </summary>
 Public Class GridTests
-
-    Private Shared Sub Raise(c As Object, name As String, e As EventArgs)
-        c.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
-    Private Shared Sub Press(b As Control)
-        SettingsDialogTests.Press(b)
-    End Sub
 
     Private Shared Function Cell(g As DataGridView, c As Integer, r As Integer) As Point
         Dim rc = g.GetCellDisplayRectangle(c, r, False)
@@ -33,7 +24,7 @@ Public Class GridTests
     Private Shared Sub Drag(g As DataGridView, c As Integer, r As Integer, target As DataGridView, tc As Integer, tr As Integer)
         Dim p = Cell(g, c, r)
         Cursor.Position = g.PointToScreen(p)
-        Raise(g, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
+        SettingsDialogTests.Raise(g, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
         Dim drop = target.PointToScreen(Cell(target, tc, tr))
         Cursor.Position = drop
         Dim released As Boolean = False
@@ -43,7 +34,7 @@ Public Class GridTests
                                                        End Sub
         AddHandler g.QueryContinueDrag, release
         p = g.PointToClient(drop)
-        Raise(g, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, p.X, p.Y, 0))
+        SettingsDialogTests.Raise(g, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, p.X, p.Y, 0))
         RemoveHandler g.QueryContinueDrag, release
         Pump(200)
         Cursor.Position = New Point(Screen.PrimaryScreen.Bounds.Right - 1, Screen.PrimaryScreen.Bounds.Bottom - 1)
@@ -63,7 +54,7 @@ Public Class GridTests
         Dim dic = Path.Combine(SettingsDialogTests.DataDir, "FILES", "UserDic.txt")
         File.WriteAllText(dic, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FILES", "UserDic.txt"), Encoding.UTF8), Encoding.Unicode)
         Answer(DialogResult.OK, DialogResult.OK)
-        Press(d.ButtonDicRecovery)
+        SettingsDialogTests.Press(d.ButtonDicRecovery)
         d.TabControl1.SelectedIndex = 6
         Pump(200)
         Return tab
@@ -84,13 +75,13 @@ Public Class GridTests
         Drag(g3, 1, 0, g2, 4, 0)
         Assert.Equal("甲", Value(g2, 4, 0))
         Assert.Equal("甲", Value(g3, 1, 0))
-        Press(d.OK_Button)
+        SettingsDialogTests.Press(d.OK_Button)
         Assert.Equal({"", "甲"}, Saved("UserDic.txt")(1).Split(ChrW(9)).Take(2))
         Assert.Contains("甲", Saved("UserADD.txt")(0).Split(ChrW(9)))
         Assert.Empty(SettingsDialogTests.Errors)
         d = SettingsDialogTests.Settings()
         d.DataGridView2(4, 0).Value = DBNull.Value
-        Press(d.OK_Button)
+        SettingsDialogTests.Press(d.OK_Button)
         d = SettingsDialogTests.Settings()
         d.TabControl1.SelectedIndex = tab
     End Sub
@@ -102,7 +93,7 @@ Public Class GridTests
         Dim g3 = d.DataGridView3, g2 = d.DataGridView2
         SettingsDialogTests.Type(g3, 0, 0, "乙")
         ' The menu acts on the grid the mouse is over, at the cell it was opened on.
-        Raise(g3, "OnCellMouseEnter", New DataGridViewCellEventArgs(0, 0))
+        SettingsDialogTests.Raise(g3, "OnCellMouseEnter", New DataGridViewCellEventArgs(0, 0))
         g3.CurrentCell = g3(0, 0)
         d.ToolStripMenuItemCopy.PerformClick()
         g3.CurrentCell = g3(2, 0)
@@ -112,16 +103,16 @@ Public Class GridTests
         d.ToolStripMenuItemCut.PerformClick()
         Assert.Equal("", Value(g3, 0, 0))
         g2.CurrentCell = g2(4, 1)
-        Raise(g2, "OnCellMouseEnter", New DataGridViewCellEventArgs(4, 1))
+        SettingsDialogTests.Raise(g2, "OnCellMouseEnter", New DataGridViewCellEventArgs(4, 1))
         d.ToolStripMenuItemPaste.PerformClick()
         Assert.Equal("乙", Value(g2, 4, 1))
         g2(4, 1).Value = DBNull.Value
-        Press(d.ButtonUserDicLineAdd)
+        SettingsDialogTests.Press(d.ButtonUserDicLineAdd)
         Answer(DialogResult.OK, DialogResult.OK)
-        Press(d.ButtonDicDeleteAll)
+        SettingsDialogTests.Press(d.ButtonDicDeleteAll)
         Assert.Equal(1, g3.RowCount)
         Assert.All(Enumerable.Range(0, g3.ColumnCount), Sub(c) Assert.Equal("", Value(g3, c, 0)))
-        Press(d.OK_Button)
+        SettingsDialogTests.Press(d.OK_Button)
         Dim dic = Saved("UserDic.txt")
         Assert.Equal(2, dic.Length)
         Assert.Equal("", dic(1).Replace(ChrW(9), ""))

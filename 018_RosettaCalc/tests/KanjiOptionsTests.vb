@@ -14,7 +14,7 @@ Public Class KanjiOptionsTests
         Dim tab As Integer = d.TabControl1.SelectedIndex
         d.TabControl1.SelectedIndex = 2
         d.RBk1.Checked = True
-        Dim all = Controls(d).ToList()
+        Dim all = SettingsDialogTests.AllControls(d).ToList()
         Dim boxes = all.OfType(Of CheckBox)().Select(Function(c) Tuple.Create(c, c.Checked)).ToList()
         Dim radios = all.OfType(Of RadioButton)().Where(Function(r) r.Checked).OrderBy(Function(r) r.Name.StartsWith("RBkS")).ToList()
         Return Sub()
@@ -23,15 +23,6 @@ Public Class KanjiOptionsTests
                    For Each r In radios : r.Checked = True : Next
                    d.TabControl1.SelectedIndex = tab
                End Sub
-    End Function
-
-    Private Shared Iterator Function Controls(c As Control) As IEnumerable(Of Control)
-        For Each x As Control In c.Controls
-            Yield x
-            For Each y In Controls(x)
-                Yield y
-            Next
-        Next
     End Function
 
     ''' <summary>The first tab's preview of the sphere, which is redrawn when that tab is chosen.</summary>

@@ -132,8 +132,7 @@ Public Class SettingsDialogTests
     Public Sub FontOfAScriptIsChosenInTheFontDialog()
         Dim d = Settings()
         ' A press with any key but the left one opens the font dialog for that script.
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(
-            d.ButtonCountingRodsNum, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+        Raise(d.ButtonCountingRodsNum, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
         Dim fd = Global.RosettaCalc.My.MyProject.Forms.DialogFont
         Assert.True(WaitFor(Function() fd.Visible))
         Dim pick As String = fd.ComboBox1.Items.Cast(Of Object)().Select(Function(o) o.ToString()).First(Function(n) n <> d.LBcrd.Font.Name)
@@ -335,7 +334,12 @@ Public Class SettingsDialogTests
 
     ''' <summary>Clicks a key as the user does (PerformClick skips keys that take no focus or sit on a hidden tab).</summary>
     Friend Shared Sub Press(b As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
+        Raise(b, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Raises an event as the control itself does, through its protected On... method.</summary>
+    Friend Shared Sub Raise(c As Object, name As String, e As EventArgs)
+        c.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
     ''' <summary>Types a value into a grid cell and leaves the row, as the user does.</summary>
@@ -347,7 +351,7 @@ Public Class SettingsDialogTests
         g.BindingContext(g.DataSource).EndCurrentEdit()
     End Sub
 
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+    Friend Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each x As Control In c.Controls
             Yield x
             For Each y In AllControls(x)
