@@ -201,10 +201,7 @@ Public Class InstallerTests
         RunAsNewUser(GetType(InstallerTests), NameOf(RunningAppScenario))
     End Sub
     Public Shared Sub RunningAppScenario()
-        Dim fake As String = Path.Combine(Home, "JalraNix")
-        File.Copy("/bin/sleep", fake)
-        Process.Start("chmod", "+x " & fake).WaitForExit()
-        Using p = Process.Start(fake, "60")
+        Using p = StartRunning("JalraNix")
             Dim f = Started(DialogResult.Cancel)
             Assert.True(WaitFor(Function() f.IsDisposed))
             p.Kill()

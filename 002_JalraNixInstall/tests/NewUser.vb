@@ -39,6 +39,14 @@ Public Module NewUser
         End Get
     End Property
 
+    ''' <summary>Starts a process named as the installed program, standing for it running (60 s).</summary>
+    Public Function StartRunning(name As String) As Process
+        Dim fake As String = Path.Combine(Home, name)
+        File.Copy("/bin/sleep", fake)
+        Process.Start("chmod", "+x " & fake).WaitForExit()
+        Return Process.Start(fake, "60")
+    End Function
+
     Public Function ShownText(part As String) As Boolean
         Return Shown.Any(Function(s) s.Contains(part))
     End Function
