@@ -33,6 +33,15 @@ Public Class JalraNixTests
 
     Private Shared ReadOnly Home As String = Environment.GetEnvironmentVariable("HOME")
 
+    ''' <summary>
+    ''' The test process opens its display connection before the first child starts. Its first
+    ''' connection, made only after eight child scenarios, failed now and then in full-suite runs
+    ''' ("Could not open display"), which failed every later test that builds a form here.
+    ''' </summary>
+    Shared Sub New()
+        Dim bounds = Screen.PrimaryScreen.Bounds
+    End Sub
+
     Private Shared Function Scenario(name As String) As MethodInfo
         Return GetType(JalraNixTests).GetMethod(name)
     End Function
