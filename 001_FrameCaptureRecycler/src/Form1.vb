@@ -36,6 +36,10 @@ Public Class Form1
 
         CreateD = IO.Directory.GetCreationTime(UserAppDataPath)
 
+        ' Set before the checks below: MyAppsWorking, MyAppConfigDelete and Uninstall all return at
+        ' once while this is False.
+        Initialized = True
+
         If Settings.regkeyExist() Then
             Settings.LoadFromRegistrySTR("00_Installed AppPath", _InstPath)
             Settings.LoadFromRegistrySTR("01_Installed Date", _InstDate)
@@ -71,10 +75,6 @@ Public Class Form1
         Else
             CheckBox1.Enabled = False
         End If
-
-        ' Set last. MyAppsWorking, MyAppConfigDelete and Uninstall all return at once while this
-        ' is False.
-        Initialized = True
     End Sub
 
     Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown

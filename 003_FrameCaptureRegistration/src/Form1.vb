@@ -45,6 +45,9 @@ Public Class Form1
         ' exception.
         InstDate = Directory.GetCreationTime(regkeyFolderPath)      'フォルダの作成日時を取得する
 
+        ' Set before the checks below, which call Uninstall; Uninstall does nothing while it is False.
+        Initialized = True
+
         If Settings.regkeyExist Then                                'レジストリが アクセッサsetting.vbを含めて正常であること
 
             Settings.LoadFromRegistrySTR("00_Installed AppPath", _InstPath)
@@ -77,12 +80,10 @@ Public Class Form1
                             "当処理は終了します。",
                              Application.ProductName & " 処理順序エラー",
                              MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Application.Exit()
+            Me.Close()
             '
 
         End If
-
-        Initialized = True
 
     End Sub
 
@@ -178,7 +179,7 @@ Public Class Form1
     End Sub
 
     Private Sub Uninstall()
-        ' Acts only once Form1_Load has reached its end and set Initialized.
+        ' Acts once Form1_Load has set Initialized, before its checks.
         If Initialized = False Then Exit Sub
 
         MessageBox.Show(
@@ -190,7 +191,7 @@ Public Class Form1
         ' branch even if the uninstall is abandoned.
         Settings.SaveToRegistrySTR("99_Condition", "HACKED")
         Dim pk As Process = Process.Start(myAppFolder + "\Uninstall.exe")
-        Application.Exit()
+        Me.Close()
     End Sub
 
     Private Sub MyValidKey(ByVal dt As DateTime, ByRef valiK As String)

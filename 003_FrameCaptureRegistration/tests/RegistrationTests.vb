@@ -6,21 +6,6 @@ Imports Xunit
 
 Public Class RegistrationTests
 
-    Public Const Serial As String = "【 Frame Capture_2016/01/04 10:20:30-ABCDEFGH 】"
-
-    ''' <summary>Writes the values that the installer writes for a new user's trial.</summary>
-    Public Shared Sub Install()
-        Dim dataDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "brabetro", "Frame Capture")
-        Directory.CreateDirectory(dataDir)
-        Registry.CurrentUser.DeleteSubKeyTree("Software\brabetro\Frame Capture", False)
-        Using key = Registry.CurrentUser.CreateSubKey("Software\brabetro\Frame Capture")
-            key.SetValue("00_Installed AppPath", "C:\Program Files\brabetro\Frame Capture\Frame Capture.exe")
-            key.SetValue("01_Installed Date", Directory.GetCreationTime(dataDir).ToString())
-            key.SetValue("02_Serial Number", Serial)
-            key.SetValue("99_Condition", "Trial")
-        End Using
-    End Sub
-
     Private Shared Function Started() As Form1
         Install()
         Return ShowForm(New Form1())
@@ -63,6 +48,32 @@ Public Class RegistrationTests
     <Fact>
     Public Sub ClosingWithoutCopyEndsWithCode0()
         Assert.Equal(0, RunScenario(GetType(RegistrationTests).FullName, NameOf(CloseWithoutCopy)))
+    End Sub
+
+    <Fact>
+    Public Sub WithoutTheRegistryKeyItSaysTheOrderIsWrongAndExits()
+        Assert.Equal(0, RunScenario(GetType(RegistrationTests).FullName, NameOf(StartWithoutTheKey)))
+    End Sub
+
+    <Fact>
+    Public Sub AWrongInstallDateIsRefusedInLoad()
+        Dim log = NewStubLog()
+        SiblingStandIn(GetType(Form1), "Uninstall.exe")
+        Assert.Equal(0, RunScenario(GetType(RegistrationTests).FullName, NameOf(StartWithAWrongDate)))
+        Assert.Equal("HACKED", Condition())
+        Assert.True(Logged(log, "Uninstall.exe"))
+    End Sub
+
+    Public Shared Sub StartWithoutTheKey()
+        Registry.CurrentUser.DeleteSubKeyTree(Key, False)
+        ShowForm(New Form1())
+        Environment.Exit(3)
+    End Sub
+
+    Public Shared Sub StartWithAWrongDate()
+        Install("2001/01/01 0:00:00")
+        ShowForm(New Form1())
+        Environment.Exit(3)
     End Sub
 
     Public Shared Sub CopyThenOK()

@@ -81,6 +81,9 @@ Public Class Form1
 
     createdDate = IO.Directory.GetCreationTime(regKeyPath)
 
+    ' Set before the checks below, which call Uninstall; Uninstall does nothing while it is False.
+    Initialized = True
+
     If Settings.regkeyExist() Then
       Settings.LoadFromRegistrySTR("00_Installed AppPath", _InstPath)
       Settings.LoadFromRegistrySTR("01_Installed Date", _InstDate)
@@ -102,8 +105,6 @@ Public Class Form1
                       MessageBoxIcon.Error)
       Application.Exit()
     End If
-
-    Initialized = True
 
   End Sub
 
@@ -183,6 +184,7 @@ Public Class Form1
 
     'ダイアログを表示する
     dlgResult = OpenFileDialog1.ShowDialog()
+    FormWaiting.Close()
 
     'K06:　登録キーファイルの名前にシリアル番号が使われている。
 

@@ -39,6 +39,19 @@ Public Class ActivationTests
     End Function
 
     <Fact>
+    Public Sub AWrongInstallDateIsRefusedInLoad()
+        Dim log = NewStubLog()
+        SiblingStandIn(GetType(Form1), "Uninstall.exe")
+        Install("2001/01/01 0:00:00")
+        Dim f = ShowForm(New Form1())
+        Assert.True(WaitFor(Function() Not f.Visible))
+        Assert.Contains(Shown, Function(s) s.Contains("不正行為を検出しました"))
+        Assert.Equal("HACKED", Condition())
+        Assert.True(Logged(log, "Uninstall.exe"))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub RadioButtonsPickDocumentsOrDownloads()
         ' Downloads is looked for beside the Documents folder, which Mono takes from HOME.
         Dim root = Path.Combine(Folder, "user")
@@ -67,6 +80,7 @@ Public Class ActivationTests
     Public Sub AFileWithoutTheShortNameIsRefused()
         Using f = Started()
             PickFile(f, KeyFile("Registered_Key.regkey", Serial, ""))
+            Assert.DoesNotContain(Application.OpenForms.OfType(Of FormWaiting)(), Function(w) w.Visible)
             Assert.Contains(Shown, Function(s) s.Contains("当アプリの登録キー以外は指定できません"))
             Assert.False(f.ButtonOK.Enabled)
         End Using

@@ -4,7 +4,7 @@ Imports Microsoft.Win32
 ''' <summary>
 ''' Writes what the Frame Capture installer (016, not built) writes for a new user's trial: the
 ''' data folder, and the install path, install date, serial and Condition "Trial" under
-''' HKCU\Software\brabetro\Frame Capture. Linked by the tests of 001, 006 and 012.
+''' HKCU\Software\brabetro\Frame Capture. Linked by the tests of 001, 003, 006 and 012.
 ''' </summary>
 Public Module TrialInstall
 
@@ -12,12 +12,13 @@ Public Module TrialInstall
     Public Const Key As String = "Software\brabetro\Frame Capture"
     Public ReadOnly DataDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "brabetro", "Frame Capture")
 
-    Public Sub Install()
+    ''' <summary>The trial values; a given install date stands for one changed after the install.</summary>
+    Public Sub Install(Optional installDate As String = Nothing)
         Directory.CreateDirectory(DataDir)
         Registry.CurrentUser.DeleteSubKeyTree(Key, False)
         Using k = Registry.CurrentUser.CreateSubKey(Key)
             k.SetValue("00_Installed AppPath", "C:\Program Files\brabetro\Frame Capture\Frame Capture.exe")
-            k.SetValue("01_Installed Date", Directory.GetCreationTime(DataDir).ToString())
+            k.SetValue("01_Installed Date", If(installDate, Directory.GetCreationTime(DataDir).ToString()))
             k.SetValue("02_Serial Number", Serial)
             k.SetValue("99_Condition", "Trial")
         End Using
@@ -28,6 +29,13 @@ Public Module TrialInstall
             Return CStr(k.GetValue("99_Condition"))
         End Using
     End Function
+
+    ''' <summary>Lays the stand-in (stubs/tools/standin) as a program that the tool starts from its own folder, such as Uninstall.exe.</summary>
+    Public Sub SiblingStandIn(tool As Type, exe As String)
+        Dim target = Path.Combine(Path.GetDirectoryName(tool.Assembly.Location), exe)
+        File.Copy(Path.Combine(Environment.GetEnvironmentVariable("STUBS_DIR"), "tools", "standin"), target, True)
+        Process.Start("chmod", "+x """ & target & """").WaitForExit()
+    End Sub
 
     ''' <summary>Points STUB_LOG (the stand-ins' log) at a new empty file and returns its path.</summary>
     Public Function NewStubLog() As String

@@ -46,8 +46,7 @@ Public Class UninstallTests
     Public Sub NoToTheRegistrationQuestionStartsRegistration()
         Dim log = NewStubLog()
         Dim registration = Path.Combine(AppFolder, "Registration.exe")
-        File.Copy(Path.Combine(Environment.GetEnvironmentVariable("STUBS_DIR"), "tools", "standin"), registration, True)
-        Process.Start("chmod", "+x """ & registration & """").WaitForExit()
+        SiblingStandIn(GetType(Form1), "Registration.exe")
         Try
             InstallWithData()
             Reset()
