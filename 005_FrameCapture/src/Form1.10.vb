@@ -49,6 +49,7 @@ Partial Public Class Form1
         optSELFxR = 0.3 : optSELFxG = 0.4 : optSELFxB = 0.5
         xR = 0.3086 : xG = 0.6094 : xB = 0.082
         optGammaValue = 2.2
+        optGammaMINUS = True : optGammaPLUS = True
         optSIKII = 0.5
         optJOSUU = 2
         optJoWAY = 2

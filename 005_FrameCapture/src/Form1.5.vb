@@ -345,7 +345,14 @@ Partial Public Class Form1
         Next
         settei(5) = Me.Location.X.ToString
         settei(6) = Me.Location.Y.ToString
-        ' The size is saved from SVsz, not Me.Size.
+        ' The size and splitter distances shown now are kept while the window is Normal.
+        If Me.WindowState = FormWindowState.Normal Then
+            SVsz = Me.Size
+            SVspd1 = SplitContainer_B.SplitterDistance
+            SVspd2 = SplitContainer_T.SplitterDistance
+            SVspd3 = SplitContainer_L.SplitterDistance
+            SVspd4 = SplitContainer_R.SplitterDistance
+        End If
         settei(7) = SVsz.Width.ToString
         settei(8) = SVsz.Height.ToString
         settei(9) = SVspd1.ToString

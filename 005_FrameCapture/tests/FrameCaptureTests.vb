@@ -364,6 +364,25 @@ Public Class FrameCaptureTests
     End Sub
 
     <Fact>
+    Public Sub OpeningAndCancellingTheOptionsLeavesTheAdjustmentsAsTheyWere()
+        Using f = Started(), red As New Bitmap(8, 8)
+            Graphics.FromImage(red).Clear(Color.Red)
+            f.DuplexSimul_proc(0, red, red.Size)
+            Dim d = Dialog()
+            Dim sepia = Function()
+                            d.ITP = 0
+                            d.ComboBoxAdjust.SelectedIndex = 4
+                            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.ComboBoxAdjust, {EventArgs.Empty})
+                            Return CType(f.ImageTbl(d.ITP), Bitmap).GetPixel(3, 3)
+                        End Function
+            Dim before = sepia()
+            WhenShown(Of FormOptions)(Sub(o) o.ButtonCancel.PerformClick())
+            f.ButtonOption1.PerformClick()
+            Assert.Equal(before, sepia())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DraggingTheTitleMovesTheFrame()
         Using f = Started()
             Dim loc = f.Location
@@ -383,6 +402,9 @@ Public Class FrameCaptureTests
         SaveTo(f)
         f.RadioButton_L1.Checked = True
         f.Location = New Point(40, 30)
+        f.Size = New Size(737, 479)
+        f.SplitContainer_L.SplitterDistance += 10
+        Dim spd = f.SplitContainer_L.SplitterDistance
         Dim licence As String = Nothing
         WhenShown(Of SplashScreen1)(Sub(sp)
                                         licence = sp.LabelLicence.Text
@@ -399,6 +421,8 @@ Public Class FrameCaptureTests
             Assert.True(g.RadioButton_L1.Checked)
             Assert.False(g.SplitContainerBase_L.Panel1Collapsed)
             Assert.Equal(New Point(40, 30), g.Location)
+            Assert.Equal(New Size(737, 479), g.Size)
+            Assert.Equal(spd, g.SplitContainer_L.SplitterDistance)
         End Using
     End Sub
 
