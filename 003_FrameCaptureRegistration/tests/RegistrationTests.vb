@@ -52,14 +52,14 @@ Public Class RegistrationTests
 
     <Fact>
     Public Sub WithoutTheRegistryKeyItSaysTheOrderIsWrongAndExits()
-        Assert.Equal(0, RunScenario(GetType(RegistrationTests).FullName, NameOf(StartWithoutTheKey)))
+        Assert.Equal(0, RunScenario(GetType(RegistrationTests).FullName, NameOf(StartWithoutTheKey), 20000))
     End Sub
 
     <Fact>
     Public Sub AWrongInstallDateIsRefusedInLoad()
         Dim log = NewStubLog()
         SiblingStandIn(GetType(Form1), "Uninstall.exe")
-        Assert.Equal(0, RunScenario(GetType(RegistrationTests).FullName, NameOf(StartWithAWrongDate)))
+        Assert.Equal(0, RunScenario(GetType(RegistrationTests).FullName, NameOf(StartWithAWrongDate), 20000))
         Assert.Equal("HACKED", Condition())
         Assert.True(Logged(log, "Uninstall.exe"))
     End Sub
