@@ -37,7 +37,6 @@ Public Class DialogExtract
         Dim myf = New System.Drawing.Font(System.Windows.Forms.SystemInformation.MenuFont.Name, 9.0, FontStyle.Bold)
         Label1.Font = myf
         Label1.Text = vbCrLf & "　　展開処理を準備しています。。。"
-        myf.Dispose()
         ' ログファイル出力
         _logFilePath = Form1.myLogFilePath
         ' ===============================

@@ -590,6 +590,10 @@ Partial Public Class Form1
             End If
         Next
 
+        ' Mono's grid raises no CellValueChanged for values set in the bound table, so the counts
+        ' are refreshed here, as the すべて handler does.
+        ChkCnt()
+
     End Sub
     ''' <summary>
     ''' Removes every trailing "_XXX" part made only of ASCII digits and capital letters, then

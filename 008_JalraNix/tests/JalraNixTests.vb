@@ -251,7 +251,7 @@ Public Class JalraNixTests
     End Sub
 
     <Fact>
-    Public Sub FontsAreSelectedByHandAllOrWhenNotInstalled()
+    Public Sub FontsAreSelectedByHandOrAll()
         Assert.Equal(0, RunChild(Scenario(NameOf(Selecting)), NewHome()))
     End Sub
 
@@ -262,11 +262,24 @@ Public Class JalraNixTests
         Tick(f, "Demo Symbols")
         Assert.Contains("対象件数 【 １ 件 】", f.LabelDispText.Text)
         Assert.True(f.ButtonStartDownload.Enabled)
+        f.CheckBoxALL.Checked = True
+        Assert.Contains("全 4 件のうち、対象件数 【 ４ 件 】", f.LabelDispText.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TickingTheFontsNotInstalledUpdatesTheCount()
+        Assert.Equal(0, RunChild(Scenario(NameOf(TickingNotInstalled)), NewHome()))
+    End Sub
+
+    Public Shared Sub TickingNotInstalled()
+        Dim f = StartOffline()
+        f.CheckBox1.Checked = True
+        Assert.False(f.ButtonStartDownload.Enabled)
         f.ButtonFontChecker.PerformClick()
         Assert.False(CBool(Row(f, "DejaVu Sans").Cells(0).Value))
         Assert.True(CBool(Row(f, "Demo Serif").Cells(0).Value))
-        f.CheckBoxALL.Checked = True
-        Assert.Contains("全 4 件のうち、対象件数 【 ４ 件 】", f.LabelDispText.Text)
+        Assert.Contains("全 4 件のうち、対象件数 【 ３ 件 】", f.LabelDispText.Text)
+        Assert.True(f.ButtonStartDownload.Enabled)
     End Sub
 
     <Fact>
