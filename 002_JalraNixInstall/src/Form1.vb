@@ -823,10 +823,11 @@ TitleCut3_String = TitleCut3_String.Remove(TitleCut3_String.IndexOf(" "), 1)
         ' set to 15.
         LogIncrement(InstalledSubPath1)
 
-        ' Ionic.Zip.dll のコピー
+        ' Ionic.Zip (DotNetZip.dll) のコピー
         Dim dllbuf As Byte() = My.Resources.Ionic_Zip
-        ' This is placed beside the executables, where .NET's default assembly probing looks.
-        Dim InstalledSubPath7 As String = TentativePath & "\Ionic.Zip.dll"
+        ' This is placed beside the executables, where .NET's default assembly probing looks, under
+        ' the file name of the assembly that JalraNix references (DotNetZip).
+        Dim InstalledSubPath7 As String = TentativePath & "\DotNetZip.dll"
         File.WriteAllBytes(InstalledSubPath7, dllbuf)
         LogIncrement(InstalledSubPath7)
         LabelIndicator.Text = "付属アプリを追加しました。"
