@@ -229,9 +229,24 @@ Public Class InstallerTests
         Dim dir As String = Path.Combine(pf, "brabetro/JalraNix")
         Assert.Equal("JalraNix", AssemblyName.GetAssemblyName(Path.Combine(dir, "JalraNix.exe")).Name)
         Assert.Equal("TOOLs", AssemblyName.GetAssemblyName(Path.Combine(dir, "TOOLs.exe")).Name)
-        For Each name In {"MiderixFntInstler.exe", "Ionic.Zip.dll", "Recycler.exe", "Uninstall.exe"}
+        For Each name In {"MiderixFntInstler.exe", "DotNetZip.dll", "Recycler.exe", "Uninstall.exe"}
             Assert.True(File.Exists(Path.Combine(dir, name)), name)
         Next
+        ' The installed JalraNix unpacks an archive with the zip library beside it (this test
+        ' process has none): its Form1, as its start makes it, runs its extract window.
+        Dim archive As String = Path.Combine(Home, "Demo.zip")
+        Using z As New Compression.ZipArchive(File.Create(archive), Compression.ZipArchiveMode.Create)
+            Using w As New StreamWriter(z.CreateEntry("DemoSerif/ReadMe.txt").Open())
+                w.Write("Demo Serif")
+            End Using
+        End Using
+        Dim jalraNix As Assembly = Assembly.LoadFrom(Path.Combine(dir, "JalraNix.exe"))
+        Dim forms As Object = jalraNix.GetType("JalraNix.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim main As Object = forms.GetType().GetProperty("Form1").GetValue(forms)
+        main.myLogFilePath = Path.Combine(Home, "JalraNix.log")
+        Dim extracted As String = Path.Combine(Home, "Demo")
+        main.GetType().GetMethod("MyExtraction", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, {archive, extracted})
+        Assert.Equal("Demo Serif", File.ReadAllText(Path.Combine(extracted, "DemoSerif/ReadMe.txt")))
         Dim data As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "brabetro")
         For Each name In {"TermsOfUse.txt", "ReadMe.txt"}
             Dim text As String = Path.Combine(data, "JalraNix", name)
