@@ -126,6 +126,19 @@ Public Class GaijiSupporterTests
     End Sub
 
     <Fact>
+    Public Sub LinksDumpGoesToTheClipboardAndNotepad()
+        Dim fonts = Setup()
+        Using f = Started()
+            f.TabControl1.SelectedIndex = 1
+            f.Button_LinkMEMO.PerformClick()
+            Dim memo = Clipboard.GetText()
+            Assert.StartsWith("# 外字サポーター", memo)
+            Assert.Contains(fonts(0) & vbNewLine & "●" & vbTab & "A" & vbNewLine & Path.Combine(EudcFolder, "A.TTE"), memo)
+        End Using
+        EndStarted("notepad")
+    End Sub
+
+    <Fact>
     Public Sub RenamesTheDefaultEudcFileAndItsLink()
         Setup()
         Using f = Started()
@@ -250,9 +263,6 @@ Public Class GaijiSupporterTests
             Pump(200)
             Dim row = f.DGVEx_EUDCfiles.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "A")
             f.DGVEx_EUDCfiles.CurrentCell = row.Cells(1)
-            ' Descriptions of all files: Mono moves the current cell while GetEUDC_Linkage clears
-            ' the grid, and the per-file choice then reads an empty row.
-            f.RadioButton_DescALL.Checked = True
             f.Button_DescFileOpen.PerformClick()
             Assert.True(File.Exists(txt))
             File.AppendAllText(txt, "U+E001;やまかんむり" & vbCrLf & "U+E002;さんずい" & vbCrLf)

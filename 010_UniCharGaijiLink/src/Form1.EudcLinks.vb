@@ -44,14 +44,15 @@ Partial Public Class Form1
         '-------------------------------------------------------------
         ' メモ帳まで待つ
         Dim b As Boolean = False
-        ' There is no timeout. The wait ends as soon as any process named notepad exists,
-        ' including one started earlier.
+        ' Both waits end after 5 seconds at the latest (under Mono, Responding is never True).
+        ' The first ends as soon as any process named notepad exists, including one started earlier.
+        Dim WaitLimit As Date = Now.AddSeconds(5)
         Do
             'メモ帳プロセスの起動を確認したらループを抜ける
             If System.Diagnostics.Process.GetProcessesByName("notepad").Length > 0 Then
                 b = True
             End If
-        Loop Until b
+        Loop Until b Or Now > WaitLimit
         '-------------------------------------------------------------
         ' メモ帳の参照
         np = System.Diagnostics.Process.GetProcessesByName("notepad")
@@ -70,13 +71,13 @@ Partial Public Class Form1
             notep = np(PN) '←目的のプロセスで置き換え。
             'メモ帳が起動したらループを抜ける
             b = False
-            ' Waits until the chosen process answers messages. After a 500 ms pause, Ctrl+V goes
-            ' to whichever window has focus at that moment.
+            ' Waits until the chosen process answers messages, or the time limit. After a 500 ms
+            ' pause, Ctrl+V goes to whichever window has focus at that moment.
             Do
                 If notep.Responding Then
                     b = True
                 End If
-            Loop Until b
+            Loop Until b Or Now > WaitLimit
             '-------------------------------------------------------------
             'ここまで、メモ帳処理の準備
             System.Threading.Thread.Sleep(500) '.5sec

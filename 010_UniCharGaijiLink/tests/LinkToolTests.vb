@@ -235,7 +235,7 @@ Public Class LinkToolTests
         Run(NameOf(Global.UniCharGaijiLink.AddReplaceRemove))
     End Sub
 
-    <Fact(Skip:="Mono 6.8: Process.Responding is always False, so the wait for notepad in Button_LinkMEMO_Click never ends (the notepad stand-in itself is in place)")>
+    <Fact>
     Public Sub DumpsTheLinksToNotepad()
         Run(NameOf(Global.UniCharGaijiLink.DumpToNotepad))
     End Sub
