@@ -243,7 +243,7 @@ Partial Public Class Form1
             ' Row 0 is used when no cell is current.
             If DGVEx_EUDCfiles.CurrentCell IsNot Nothing Then xCurrentRow = DGVEx_EUDCfiles.CurrentCell.RowIndex
             FileNoExt = DGVEx_EUDCfiles.Item(1, xCurrentRow).Value
-            ' Mono moves the current cell onto an emptied row while the grid is rebound; the rebound rows follow.
+            ' While the grid is rebound, Mono raises the current-cell event on an emptied row: nothing to show yet.
             If FileNoExt Is Nothing Then Exit Sub
             ' Single quotes are doubled because the name is placed inside a quoted DataView
             ' RowFilter literal. An apostrophe in a file name would otherwise end the literal
