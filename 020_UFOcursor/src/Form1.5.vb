@@ -276,7 +276,7 @@ Partial Public Class Form1
     ''' left, middle and right clicks; 4 to 6 are doubles. Click1 selects, Click2 changes mode,
     ''' Click3 ticks, Click4 opens settings, Click5 changes speed and Click6 runs the macro.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TableLayoutPanel1.MouseDown, Label_Message.MouseDown
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TableLayoutPanel1.MouseDown, Label_Message.MouseDown, MyBase.MouseDown
         ' While the settings form is open and end users may not use it, clicks only bring that
         ' form forward.
         If formSettingsAvail Then 'Form.Activate
@@ -420,7 +420,7 @@ Partial Public Class Form1
                 End Select
         End Select
     End Sub
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles TableLayoutPanel1.MouseUp, Label_Message.MouseUp
+    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles TableLayoutPanel1.MouseUp, Label_Message.MouseUp, MyBase.MouseUp
         If Not CBool(Label_ClickMouseUP.Text) Then
             Exit Sub
         End If

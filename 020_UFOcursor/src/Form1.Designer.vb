@@ -173,7 +173,6 @@ Partial Public Class Form1
         'Label_Message
         '
         Me.Label_Message.BackColor = System.Drawing.Color.Transparent
-        Me.Label_Message.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Label_Message.Font = New System.Drawing.Font("MS UI Gothic", 12.0!)
         Me.Label_Message.Name = "Label_Message"
         '

@@ -585,6 +585,7 @@ Partial Public Class FormMacro
         End If
         ' Beat 0 plays wavPath0 and beats 1 and 3 play wavPath1. Beat 2 plays wavPath0 only when
         ' CycleThird is 0, and beats past 3 are silent.
+        If MacroSoundSW Then
         Select Case cycle
 
             Case 0 : Form1.PlaySoundWave(Form1.wavPath0)
@@ -594,6 +595,7 @@ Partial Public Class FormMacro
                 End If
             Case 3 : Form1.PlaySoundWave(Form1.wavPath1)
         End Select
+        End If
     End Sub
 
     Private Sub TimerMili_selectionStart()

@@ -125,7 +125,7 @@ Partial Class FormSettings
     Private pointA As Point()
     Private pointB As Point()
     Private RP As Point()
-    Private MP As PointF()
+    Private MP As PointF() = {}
     Private mi As Integer
     Private txA As String
     Private txC As String

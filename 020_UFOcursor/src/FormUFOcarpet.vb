@@ -46,6 +46,7 @@ Public Class FormUFOcarpet
         CarpetSpeedmeterColor = Color.FromArgb(CInt(Form1.LabelCarpetSpeedMeterColor.Text))
         CycleMeter = CInt(Form1.LabelCycleMeter.Text.Substring(0, 1))
         CycleThird = CInt(Form1.LabelCycleMeter.Text.Substring(2, 1))
+        CarpetSoundSW = CBool(Form1.LabelCarpetSound.Text)
         Transmission = CInt(Form1.LabelTransmission.Text)
         CarpetSize_Reset()
         ' The label holds a percentage, for example "30" gives an opacity of 0.3.
@@ -399,23 +400,23 @@ Public Class FormUFOcarpet
         Select Case cycle
 
             Case 0
-                Form1.PlaySoundWave(Form1.wavPath0)
+                If CarpetSoundSW Then Form1.PlaySoundWave(Form1.wavPath0)
                 If swBlink = True Then
                     swBlink = False
                 Else
                     swBlink = True
                 End If
             Case 1
-                Form1.PlaySoundWave(Form1.wavPath1)
+                If CarpetSoundSW Then Form1.PlaySoundWave(Form1.wavPath1)
             Case 2
                 If CycleThird = 0 Then
-                    Form1.PlaySoundWave(Form1.wavPath0)
+                    If CarpetSoundSW Then Form1.PlaySoundWave(Form1.wavPath0)
                 Else
-                    Form1.PlaySoundWave(Form1.wavPath1)
+                    If CarpetSoundSW Then Form1.PlaySoundWave(Form1.wavPath1)
                 End If
 
             Case 3
-                Form1.PlaySoundWave(Form1.wavPath1)
+                If CarpetSoundSW Then Form1.PlaySoundWave(Form1.wavPath1)
         End Select
 
         If swBlink = False Then

@@ -72,7 +72,6 @@ Partial Class FormUFOscanner
         Me.MinimizeBox = False
         Me.Name = "FormUFOscanner"
         Me.Opacity = 0.75
-        Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual

@@ -382,10 +382,10 @@ Partial Public Class FormUFOshape
             Case 0
                 If arw8 = False Then
                     procCenter(p_Dock_Point, Achar)
-                    Form1.PlaySoundWave(Form1.wavPath0)
+                    If MetroSoundSW Then Form1.PlaySoundWave(Form1.wavPath0)
                 Else
                     procArrow(p_Dock_Point, Achar)
-                    Form1.PlaySoundWave(wavS)
+                    If MetroSoundSW Then Form1.PlaySoundWave(wavS)
                 End If
             Case 1
                 If arw8 = False Then
@@ -393,7 +393,7 @@ Partial Public Class FormUFOshape
                 Else
                     procArrow(p_Dock_Point, Achar)
                 End If
-                Form1.PlaySoundWave(Form1.wavPath1)
+                If MetroSoundSW Then Form1.PlaySoundWave(Form1.wavPath1)
             Case 2
                 If arw8 = False Then
                     procCenter(p_Dock_Point, Achar)
@@ -401,9 +401,9 @@ Partial Public Class FormUFOshape
                     procArrow(p_Dock_Point, Achar)
                 End If
                 If CycleThird = 0 Then
-                    Form1.PlaySoundWave(Form1.wavPath0)
+                    If MetroSoundSW Then Form1.PlaySoundWave(Form1.wavPath0)
                 Else
-                    Form1.PlaySoundWave(Form1.wavPath1)
+                    If MetroSoundSW Then Form1.PlaySoundWave(Form1.wavPath1)
                 End If
             Case 3
                 If arw8 = False Then
@@ -411,7 +411,7 @@ Partial Public Class FormUFOshape
                 Else
                     procArrow(p_Dock_Point, Achar)
                 End If
-                Form1.PlaySoundWave(Form1.wavPath1)
+                If MetroSoundSW Then Form1.PlaySoundWave(Form1.wavPath1)
         End Select
 
         ' Assigning a space first makes the second assignment a real change, even when the text

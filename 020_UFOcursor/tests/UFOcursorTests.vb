@@ -203,17 +203,17 @@ Public Class UFOcursorTests
     End Sub
 
     ''' <summary>
-    ''' The default mouse mapping (173627): right click moves the highlight, left click selects, right double-click
+    ''' The default mouse mapping (173627), clicked on the area itself: right click moves the highlight, left click selects, right double-click
     ''' opens the settings.
     ''' </summary>
     Public Shared Sub MouseButtonsScenario()
         Dim F1 = Forms.Form1
         Dim dc = SystemInformation.DoubleClickTime + 300
         Drive("70=Manual", AddressOf Started,
-              Function() Click(F1.Label_Message, MouseButtons.Right), Wait(dc),
-              Function() Click(F1.Label_Message, MouseButtons.Right), Wait(dc),
-              Function() Click(F1.Label_Message, MouseButtons.Left), Wait(dc),
-              Function() Report(CellOf(Cursor.Position, 2, 2)) AndAlso Click(F1.Label_Message, MouseButtons.Right, 2),
+              Function() Click(F1, MouseButtons.Right), Wait(dc),
+              Function() Click(F1, MouseButtons.Right), Wait(dc),
+              Function() Click(F1, MouseButtons.Left), Wait(dc),
+              Function() Report(CellOf(Cursor.Position, 2, 2)) AndAlso Click(F1, MouseButtons.Right, 2),
               Function() Shows(Forms.FormSettings))
     End Sub
 
@@ -345,9 +345,9 @@ Public Class UFOcursorTests
               Wait(500),
               Function() Key(Forms.FormUFOscanner, Keys.D1),
               Function() Add(seen, Cursor.Position) AndAlso seen.Distinct().Count() > 20,
-              Function() Key(Forms.FormUFOscanner, Keys.D1),
+              Function() Add(seen, New Point(Forms.FormUFOscanner.ClientSize)) AndAlso Key(Forms.FormUFOscanner, Keys.D1),
               Function() Not Forms.FormUFOscanner.Visible,
-              Function() Report(Forms.FormUFOcarpet.Bounds.ToString() & ";" & String.Join(" ", seen.Distinct())))
+              Function() Report(seen.Last().ToString() & ";" & Forms.FormUFOcarpet.Bounds.ToString() & ";" & String.Join(" ", seen.Take(seen.Count - 1).Distinct())))
     End Sub
 
     <Fact>
@@ -355,10 +355,12 @@ Public Class UFOcursorTests
         Dim r = Run(NameOf(ScannerScenario))
         Assert.Equal(0, r.Item1)
         Dim parts = r.Item2.Split(";"c)
-        Dim carpet = Rectangle.Inflate(ParseRect(parts(0)), 10, 10)
-        Dim points = parts(1).Split(" "c).Select(AddressOf ParsePoint).ToList()
-        Assert.All(points, Sub(p) Assert.True(carpet.Contains(p), p.ToString() & " outside " & parts(0)))
-        Assert.True(points.Select(Function(p) p.X).Distinct().Count() > 5, parts(1))
+        ' The marker's client is its whole 10 x 10 window (no dialog frame), so the pointer at its centre is on it.
+        Assert.Equal("{X=10,Y=10}", parts(0))
+        Dim carpet = Rectangle.Inflate(ParseRect(parts(1)), 10, 10)
+        Dim points = parts(2).Split(" "c).Select(AddressOf ParsePoint).ToList()
+        Assert.All(points, Sub(p) Assert.True(carpet.Contains(p), p.ToString() & " outside " & parts(1)))
+        Assert.True(points.Select(Function(p) p.X).Distinct().Count() > 5, parts(2))
     End Sub
 
     ''' <summary>
@@ -596,6 +598,69 @@ Public Class UFOcursorTests
         Dim r = Run(NameOf(AutostartScenario))
         Assert.Equal(0, r.Item1)
         Assert.Equal(GetType(UFOcursorTests).Assembly.Location & ";none", r.Item2)
+    End Sub
+
+    ''' <summary>
+    ''' Each settings tab in turn: a control on it is painted once the tab is selected (the area's message label no
+    ''' longer repaints itself without end), and the tab's sample runs for a second without ending the program.
+    ''' </summary>
+    Public Shared Sub SettingsTabsScenario()
+        Dim F1 = Forms.Form1
+        Dim painted As New List(Of Integer)
+        Dim steps As New List(Of Func(Of Boolean)) From {AddressOf Started, Function() Key(F1.Button1, Keys.S), Function() Shows(Forms.FormSettings)}
+        For i = 0 To 11
+            Dim tab = i
+            steps.Add(Function()
+                          For Each target As Control In Forms.FormSettings.TabControl1.TabPages(tab).Controls
+                              AddHandler target.Paint, Sub() If Not painted.Contains(tab) Then painted.Add(tab)
+                          Next
+                          Forms.FormSettings.TabControl1.SelectedIndex = tab
+                          Return True
+                      End Function)
+            steps.Add(Function() painted.Contains(tab))
+            steps.Add(Wait(1000))
+        Next
+        steps.Add(Function() Report(String.Join(",", painted)))
+        Drive("70=Manual", steps.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub EverySettingsTabIsPaintedAndOpens()
+        Dim r = Run(NameOf(SettingsTabsScenario))
+        Assert.Equal(0, r.Item1)
+        Assert.Equal("0,1,2,3,4,5,6,7,8,9,10,11", r.Item2)
+    End Sub
+
+    ''' <summary>Runs a screen for a few beats with the area sound off and reports whether any sound was played.</summary>
+    Public Shared Sub SoundScenario()
+        Dim F1 = Forms.Form1
+        Dim played = Function() Report(CStr(GetType(UFOcursor.Form1).GetField("waveBuffer", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(F1) IsNot Nothing))
+        Dim point = Function(p As Point) As Boolean
+                        Cursor.Position = p
+                        Raise(Forms.FormMacro, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0))
+                        Return Key(Forms.FormMacro, Keys.D1)
+                    End Function
+        Select Case Arg(1)
+            Case "cursor" : Drive(UFO & ";102=False;" & Arg(0), ToUFO(Wait(2000), played))
+            Case "carpet" : Drive("70=Manual;31=1;39=N;0=100;102=False;" & Arg(0), AddressOf Started, Function() Key(F1.Button1, Keys.D1),
+                                  Function() Shows(Forms.FormUFOcarpet), Wait(2000), played)
+            Case "macro" : Drive("70=Manual;0=100;93=True;102=False;" & Arg(0), AddressOf Started, Function() Shows(Forms.FormMacro),
+                                 Function() point(New Point(100, 100)), Function() point(New Point(300, 200)),
+                                 Function() Key(Forms.FormMacro, Keys.D3), Wait(2000), played)
+        End Select
+    End Sub
+
+    <Theory>
+    <InlineData("10=True", "cursor", "True")>
+    <InlineData("10=False", "cursor", "False")>
+    <InlineData("19=True", "carpet", "True")>
+    <InlineData("19=False", "carpet", "False")>
+    <InlineData("96=True", "macro", "True")>
+    <InlineData("96=False", "macro", "False")>
+    Public Sub EachScreenPlaysItsBeatOnlyWithItsSoundOn(changes As String, screen As String, played As String)
+        Dim r = Run(NameOf(SoundScenario), changes & "|" & screen)
+        Assert.Equal(0, r.Item1)
+        Assert.Equal(played, r.Item2)
     End Sub
 
     ''' <summary>The first start (no stored settings) opens the settings with the two-page guide.</summary>
