@@ -72,7 +72,6 @@ Partial Class FormMacro
         Me.MinimizeBox = False
         Me.Name = "FormMacro"
         Me.Opacity = 0.5R
-        Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
         Me.ResumeLayout(False)

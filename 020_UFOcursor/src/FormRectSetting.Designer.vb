@@ -48,7 +48,6 @@ Partial Class FormRectSetting
         Me.MinimizeBox = False
         Me.Name = "FormRectSetting"
         Me.Opacity = 0.5R
-        Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.ResumeLayout(False)
 

@@ -19,9 +19,10 @@ Partial Public Class FormSettings
         Dim diagonal_distance As Integer '対角線の間隔
 
         Dim cursor_width As Integer = label.Width
-        ' Type 1 joins each point to the previous one with a straight line.
-        Dim vertex As Byte() = {1, 1, 1, 1}
-        Dim vertex_8 As Byte() = {1, 1, 1, 1, 1, 1, 1, 1} '★8角形
+        ' Type 1 joins each point to the previous one with a straight line; &H81 also closes the
+        ' outline, without which libgdiplus makes an empty region.
+        Dim vertex As Byte() = {1, 1, 1, &H81}
+        Dim vertex_8 As Byte() = {1, 1, 1, 1, 1, 1, 1, &H81} '★8角形
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         'クリッピング
@@ -402,7 +403,7 @@ Partial Public Class FormSettings
         ' The shape is fitted to the label's current width, so the label is expected to be square.
         Dim cursor_width As Integer = label.Width
 
-        Dim vertex As Byte() = {1, 1, 1, 1}
+        Dim vertex As Byte() = {1, 1, 1, &H81}
 
 
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias

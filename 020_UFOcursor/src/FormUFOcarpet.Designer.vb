@@ -92,7 +92,6 @@ Partial Class FormUFOcarpet
         Me.MinimizeBox = False
         Me.Name = "FormUFOcarpet"
         Me.Opacity = 0.3R
-        Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.ResumeLayout(False)
         Me.PerformLayout()

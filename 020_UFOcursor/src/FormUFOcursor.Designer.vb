@@ -46,15 +46,14 @@ Partial Class FormUFOcursor
         Me.MMTimerDoubleClick.SynchronizingObject = Me
         '''''''''''''''''''''FormUFOcursor'''''''''''''''''''''
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.ClientSize = New System.Drawing.Size(50, 50)
         Me.ControlBox = False
         Me.Controls.Add(Me.LabelGiji)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.ClientSize = New System.Drawing.Size(50, 50)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "FormUFOcursor"
         Me.Opacity = 0.75R
-        Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual

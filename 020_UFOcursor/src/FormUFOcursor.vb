@@ -84,10 +84,11 @@ ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim gw As Integer = frm.Width
         border = 0
         gw3 = 0
-        ' A type byte of 1 marks a point as a line point. GraphicsPath needs one type per point,
+        ' A type byte of 1 marks a point as a line point; &H81 also closes the outline, without which
+        ' libgdiplus makes an empty region. GraphicsPath needs one type per point,
         ' so sp serves the 8-point outlines and sp2 the 4-point ones.
-        Dim sp As Byte() = {1, 1, 1, 1, 1, 1, 1, 1} 'ダミー
-        Dim sp2 As Byte() = {1, 1, 1, 1} 'ダミー
+        Dim sp As Byte() = {1, 1, 1, 1, 1, 1, 1, &H81} 'ダミー
+        Dim sp2 As Byte() = {1, 1, 1, &H81} 'ダミー
         Dim gp As System.Drawing.Drawing2D.GraphicsPath
         '描画品質
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias

@@ -16,11 +16,11 @@ Partial Public Class FormUFOshape
         Dim Pt As Point() 
         ' Each point-type array must have exactly as many entries as the outline it is used with,
         ' or the GraphicsPath constructor throws. bOne is for eight-point outlines, bCntrArc for
-        ' six and bCntrLine for four. Each 1 marks a line point, and the region fills the polygon
-        ' as if closed, so the last point need not repeat the first.
-        Dim bOne() As Byte = {1, 1, 1, 1, 1, 1, 1, 1}
-        Dim bCntrArc() As Byte = {1, 1, 1, 1, 1, 1}
-        Dim bCntrLine() As Byte = {1, 1, 1, 1}
+        ' six and bCntrLine for four. Each 1 marks a line point; the last, &H81, also closes the
+        ' polygon (libgdiplus makes an empty region of an open one), so it need not repeat the first.
+        Dim bOne() As Byte = {1, 1, 1, 1, 1, 1, 1, &H81}
+        Dim bCntrArc() As Byte = {1, 1, 1, 1, 1, &H81}
+        Dim bCntrLine() As Byte = {1, 1, 1, &H81}
         Dim Path As GraphicsPath
         Dim PathCntr As GraphicsPath
         Dim Path_ExUL As GraphicsPath

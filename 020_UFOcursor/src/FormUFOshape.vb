@@ -353,7 +353,6 @@ Partial Public Class FormUFOshape
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "FormUFOshape"
-        Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Tag = "1"
