@@ -23,8 +23,10 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Only the user's own close forgets the table; at the end of the program it stays open.
-        If e.CloseReason = CloseReason.UserClosing Then Form1.settei(17) = False.ToString
+        ' Only the user's own close forgets the table; at the end of the program it stays open, and
+        ' Form1, closed by then, is left alone (touching it would make a new one).
+        If e.CloseReason <> CloseReason.UserClosing Then Exit Sub
+        Form1.settei(17) = False.ToString
         Form1.F2Available = False
     End Sub
 

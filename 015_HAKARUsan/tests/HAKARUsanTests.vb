@@ -300,6 +300,21 @@ Public Class HAKARUsanTests
     End Sub
 
     <Fact>
+    Public Sub ExitsWithTheConversionTableOpen()
+        Assert.Equal(0, RunChild(Scenario(NameOf(ExitWithTable)), NewHome()))
+    End Sub
+
+    Public Shared Sub ExitWithTable()
+        Dim f = Start()
+        Click(f.換算表ToolStripMenuItem)
+        Click(f.ToolStripMenuItem_EXIT)
+        Assert.Empty(Application.OpenForms)
+        ' The closing table leaves the closed ruler alone: no new default Form1 is made.
+        Assert.Same(f, HAKARUsan.My.MyProject.Forms.m_Form1)
+        Assert.Equal("True", f.settei(17))
+    End Sub
+
+    <Fact>
     Public Sub SettingsAreKeptBetweenRuns()
         Dim h As String = NewHome()
         Assert.Equal(0, RunChild(Scenario(NameOf(ChangeSettingsAndClose)), h))
