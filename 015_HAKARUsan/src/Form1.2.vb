@@ -139,8 +139,8 @@ Partial Public Class Form1
 
         ' The form is made visible but fully transparent so that Shown runs. Shown sets 0.85 only
         ' after layout and centering are done.
-        Me.Visible = True
         Me.Opacity = 0
+        Me.Visible = True
 
     End Sub
 

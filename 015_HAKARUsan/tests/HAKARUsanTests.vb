@@ -65,6 +65,15 @@ Public Class HAKARUsanTests
     End Sub
 
     <Fact>
+    Public Sub RulerKeepsItsOpacity()
+        Assert.Equal(0, RunChild(Scenario(NameOf(Opacity)), NewHome()))
+    End Sub
+
+    Public Shared Sub Opacity()
+        Assert.Equal(0.85, Start().Opacity, 2)
+    End Sub
+
+    <Fact>
     Public Sub CalibrationScalesThePhysicalUnits()
         Assert.Equal(0, RunChild(Scenario(NameOf(Calibration)), NewHome()))
     End Sub
