@@ -80,6 +80,7 @@ Partial Public Class FormOptions
         Else
             RadioButton_Follow.Checked = True
         End If
+        RadioButton15.Checked = Form1.dmsw      ' 表示の種類: 図示 / 穴あき
 
         ' MainGUI OFF ののチェックボックス初期設定
         CheckBox_mgsw.Checked = Form1.mgsw
@@ -402,6 +403,9 @@ Partial Public Class FormOptions
             Form1.tmsw = True                   ' サブ画面チェック
             Form1.Timer1.Enabled = True         ' 画面の変化を見逃さず感知する
         End If
+        ' 表示の種類: 穴あき drops the drawn frame; Frame() cuts the holes again.
+        Form1.dmsw = RadioButton15.Checked
+        If Not Form1.dmsw Then Form1.PictureBox1.BackgroundImage = Nothing
 
         ' ■■■■■■■■■■■■■ MainGUI ON/OFF ■■■■■■■■■■■■■
         Form1.mgsw = CheckBox_mgsw.Checked

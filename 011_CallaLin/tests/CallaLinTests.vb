@@ -172,6 +172,20 @@ Public Class CallaLinTests
     End Sub
 
     <Fact>
+    Public Sub OptionsShowAndApplyHoleOrDrawnFrame()
+        Dim f = Started()
+        f.ToolStripMenuItem_OpCL.PerformClick()
+        Assert.True(WaitFor(Function() f.PictureBox1.BackgroundImage IsNot Nothing))
+        Dim o = ShowForm(Forms.FormOptions)
+        Assert.True(o.RadioButton15.Checked)
+        o.RadioButton16.Checked = True
+        o.ButtonOK.PerformClick()
+        Assert.False(f.dmsw)
+        Assert.Null(f.PictureBox1.BackgroundImage)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub OptionsRefuseOpacityBelowTwentyPercent()
         Dim f = Started()
         Dim o = ShowForm(Forms.FormOptions)
