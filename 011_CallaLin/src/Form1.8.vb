@@ -103,6 +103,8 @@ Partial Public Class Form1
         If (e.Button And System.Windows.Forms.MouseButtons.Left) = System.Windows.Forms.MouseButtons.Left Then
             mousePoint = New Point(e.X, e.Y)
         End If
+        ' クリックした窓枠がキー操作（PictureBox1_PreviewKeyDown）を受ける
+        PictureBox1.Focus()
     End Sub
 
 End Class

@@ -1,6 +1,7 @@
 Imports System.Drawing
 Imports System.IO
 Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
 Imports CallaLin
 Imports Xunit
@@ -34,8 +35,52 @@ Public Class CallaLinTests
                                    Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
-    Private Shared Sub Key(f As Form1, k As Keys)
-        Raise(f.PictureBox1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(k))
+    <DllImport("libX11.so.6")> Private Shared Function XOpenDisplay(name As IntPtr) As IntPtr
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XStringToKeysym(name As String) As IntPtr
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XKeysymToKeycode(display As IntPtr, keysym As IntPtr) As Byte
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XSendEvent(display As IntPtr, window As IntPtr, propagate As Boolean, mask As IntPtr, ev As Long()) As Integer
+    End Function
+    <DllImport("libX11.so.6")> Private Shared Function XCloseDisplay(display As IntPtr) As Integer
+    End Function
+
+    ''' <summary>Types on the X display, as the keyboard does, to the overlay's window: the keys (X names such as
+    ''' "Control_L", "r", "F2") are pressed in order and released in reverse. Mono hands them to the focused control.
+    ''' (Mono's SendKeys sends nothing without a window manager's active window, and types F2 as "q".)</summary>
+    Private Shared Sub Key(f As Form1, ParamArray keys As String())
+        Dim d = XOpenDisplay(IntPtr.Zero)
+        For Each type In {2, 3}
+            For Each k In If(type = 2, keys, keys.Reverse())
+                ' An XEvent holding an XKeyEvent: type (KeyPress 2, KeyRelease 3), ..., window, ..., state | keycode << 32, same_screen.
+                Dim ev(23) As Long
+                ev(0) = type : ev(4) = f.Handle.ToInt64() : ev(10) = CLng(XKeysymToKeycode(d, XStringToKeysym(k))) << 32 : ev(11) = 1
+                XSendEvent(d, f.Handle, False, IntPtr.Zero, ev)
+            Next
+        Next
+        XCloseDisplay(d)
+    End Sub
+
+    ''' <summary>Runs the steps, 150 ms apart, in the form's own message loop (Application.Run, as the program runs it):
+    ''' only that loop hands typed keys to PreviewKeyDown, which DoEvents skips. Then the form is closed.</summary>
+    Private Shared Sub InLoop(f As Form, ParamArray steps As Action())
+        Dim fault As Exception = Nothing
+        Dim i = 0
+        Using t As New Timer With {.Interval = 150}
+            AddHandler t.Tick, Sub()
+                                   Try
+                                       If i < steps.Length Then i += 1 : steps(i - 1)() : Return
+                                   Catch ex As Exception
+                                       fault = ex
+                                   End Try
+                                   t.Stop()
+                                   f.Close()
+                               End Sub
+            t.Start()
+            Application.Run(f)
+        End Using
+        If fault IsNot Nothing Then Throw fault
     End Sub
 
     Private Shared Function InRegion(f As Form1, screenPt As Point) As Boolean
@@ -92,20 +137,17 @@ Public Class CallaLinTests
     End Sub
 
     <Fact>
-    Public Sub KeysSwitchShapeAndSize()
+    Public Sub KeysTypedOnTheClickedOverlaySwitchShapeColoursAndSize()
         Using f = Started()
-            Key(f, Keys.F2)
-            Assert.False(f.wdsw)
-            Key(f, Keys.F2)
-            Key(f, Keys.F1)
-            Assert.True(f.elsw)
-            Key(f, Keys.F6)
-            Assert.Equal(New Size(800, 300), New Size(f.chou, f.tann))
-            Key(f, Keys.Space)
-            Assert.False(f.tmsw)
-            Key(f, Keys.Enter)
-            Assert.True(f.dmsw)
-            Assert.NotNull(f.PictureBox1.BackgroundImage)
+            Raise(f.PictureBox1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+            Raise(f.PictureBox1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+            InLoop(f, Sub() Key(f, "F1"), Sub() Assert.True(f.elsw),
+                   Sub() Key(f, "Control_L", "r"), Sub() Assert.Equal(Color.Red.ToArgb(), f.PictureBox1.BackColor.ToArgb()),
+                   Sub() Key(f, "Alt_L", "b"), Sub() Assert.Equal(Color.Blue.ToArgb(), f.wdcl.ToArgb()),
+                   Sub() Key(f, "F6"), Sub() Assert.Equal(New Size(800, 300), New Size(f.chou, f.tann)),
+                   Sub() Key(f, "F2"), Sub() Assert.False(f.wdsw),
+                   Sub() Key(f, "space"), Sub() Assert.False(f.tmsw),
+                   Sub() Key(f, "Return"), Sub() Assert.NotNull(f.PictureBox1.BackgroundImage))
         End Using
     End Sub
 
