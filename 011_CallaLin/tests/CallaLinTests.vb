@@ -62,12 +62,12 @@ Public Class CallaLinTests
         XCloseDisplay(d)
     End Sub
 
-    ''' <summary>Runs the steps, 150 ms apart, in the form's own message loop (Application.Run, as the program runs it):
+    ''' <summary>Runs the steps, 300 ms apart, in the form's own message loop (Application.Run, as the program runs it):
     ''' only that loop hands typed keys to PreviewKeyDown, which DoEvents skips. Then the form is closed.</summary>
     Private Shared Sub InLoop(f As Form, ParamArray steps As Action())
         Dim fault As Exception = Nothing
         Dim i = 0
-        Using t As New Timer With {.Interval = 150}
+        Using t As New Timer With {.Interval = 300}
             AddHandler t.Tick, Sub()
                                    Try
                                        If i < steps.Length Then i += 1 : steps(i - 1)() : Return
