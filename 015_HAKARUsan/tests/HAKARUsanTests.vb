@@ -65,6 +65,15 @@ Public Class HAKARUsanTests
     End Sub
 
     <Fact>
+    Public Sub RulerKeepsItsOpacity()
+        Assert.Equal(0, RunChild(Scenario(NameOf(Opacity)), NewHome()))
+    End Sub
+
+    Public Shared Sub Opacity()
+        Assert.Equal(0.85, Start().Opacity, 2)
+    End Sub
+
+    <Fact>
     Public Sub CalibrationScalesThePhysicalUnits()
         Assert.Equal(0, RunChild(Scenario(NameOf(Calibration)), NewHome()))
     End Sub
@@ -297,6 +306,21 @@ Public Class HAKARUsanTests
         t.Close()
         Assert.False(f.F2Available)
         Assert.Equal("False", f.settei(17))
+    End Sub
+
+    <Fact>
+    Public Sub ExitsWithTheConversionTableOpen()
+        Assert.Equal(0, RunChild(Scenario(NameOf(ExitWithTable)), NewHome()))
+    End Sub
+
+    Public Shared Sub ExitWithTable()
+        Dim f = Start()
+        Click(f.換算表ToolStripMenuItem)
+        Click(f.ToolStripMenuItem_EXIT)
+        Assert.Empty(Application.OpenForms)
+        ' The closing table leaves the closed ruler alone: no new default Form1 is made.
+        Assert.Same(f, HAKARUsan.My.MyProject.Forms.m_Form1)
+        Assert.Equal("True", f.settei(17))
     End Sub
 
     <Fact>
