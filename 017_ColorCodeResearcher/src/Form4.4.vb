@@ -188,17 +188,15 @@ Partial Public Class Form4
             .Filter = "Unicodeテキスト(.txt)|*.txt"
         End With
 
-        ' settei(20) holds the last used file path; it is split at the last backslash into the
+        ' settei(20) holds the last used file path; it is split into the
         ' starting folder and file name for the dialog.
         If Form1.settei(20) <> "" Then
             Dim path As String
             Dim file As String
-            Dim index As Integer
 
             Dim t As String = Form1.settei(20)
-            index = t.LastIndexOf("\")
-            path = t.Substring(0, index)
-            file = t.Substring(index + 1, t.Length - index - 1)
+            path = IO.Path.GetDirectoryName(t)
+            file = IO.Path.GetFileName(t)
             SaveFileDialog1.InitialDirectory = path
             SaveFileDialog1.FileName = file
         End If
@@ -229,12 +227,10 @@ Partial Public Class Form4
         If Form1.settei(20) <> "" Then
             Dim path As String
             Dim file As String
-            Dim index As Integer
 
             Dim t As String = Form1.settei(20)
-            index = t.LastIndexOf("\")
-            path = t.Substring(0, index)
-            file = t.Substring(index + 1, t.Length - index - 1)
+            path = IO.Path.GetDirectoryName(t)
+            file = IO.Path.GetFileName(t)
             OpenFileDialog1.InitialDirectory = path
             OpenFileDialog1.FileName = file
         End If

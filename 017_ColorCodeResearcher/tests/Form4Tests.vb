@@ -95,9 +95,7 @@ Public Class Form4Tests
             Assert.Equal(f.dtTblCC.Rows(1)(3), IO.File.ReadAllLines(file, System.Text.Encoding.Unicode)(1).Split(vbTab)(3))
             Assert.Equal(file, f.settei(20))
             f.dtTblCC.Rows.Clear()
-            ' Loading checks the file first: a bad code is refused.
-            IO.File.WriteAllText(Path.Combine(Path.GetTempPath(), "ccr-bad.txt"), "#12345G", System.Text.Encoding.Unicode)
-            f.settei(20) = ""
+            ' The read dialog starts from the saved file (settei(20)).
             choose(l.OpenFileDialog1)
             l.ButtonReadFile.PerformClick()
             Assert.Equal(2, f.dtTblCC.Rows.Count)
