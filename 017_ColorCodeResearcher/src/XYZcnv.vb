@@ -23,22 +23,22 @@ Public Class XYZcnv
 
         ' At or below 0.04045 the channel is linear, above it follows the power curve. For example
         ' 10 gives 0.0392, so 0.0392 / 12.92 ≈ 0.00304, while 128 gives ((0.502 + 0.055) /
-        ' 1.055)^2.2 ≈ 0.245. A negative input always takes the linear branch, so Math.Pow never
+        ' 1.055)^2.4 ≈ 0.216. A negative input always takes the linear branch, so Math.Pow never
         ' sees a negative base.
         If rComponent > 0.04045 Then
-            colorComponent_r = Math.Pow(((rComponent + 0.055) / 1.055), 2.2)
+            colorComponent_r = Math.Pow(((rComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_r = rComponent / 12.92
         End If
 
         If gComponent > 0.04045 Then
-            colorComponent_g = Math.Pow(((gComponent + 0.055) / 1.055), 2.2)
+            colorComponent_g = Math.Pow(((gComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_g = gComponent / 12.92
         End If
 
         If bComponent > 0.04045 Then
-            colorComponent_b = Math.Pow(((bComponent + 0.055) / 1.055), 2.2)
+            colorComponent_b = Math.Pow(((bComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_b = bComponent / 12.92
         End If
@@ -79,19 +79,19 @@ Public Class XYZcnv
         Dim colorComponent_b As Double = 0
 
         If rComponent > 0.04045 Then
-            colorComponent_r = Math.Pow(((rComponent + 0.055) / 1.055), 2.2)
+            colorComponent_r = Math.Pow(((rComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_r = rComponent / 12.92
         End If
 
         If gComponent > 0.04045 Then
-            colorComponent_g = Math.Pow(((gComponent + 0.055) / 1.055), 2.2)
+            colorComponent_g = Math.Pow(((gComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_g = gComponent / 12.92
         End If
 
         If bComponent > 0.04045 Then
-            colorComponent_b = Math.Pow(((bComponent + 0.055) / 1.055), 2.2)
+            colorComponent_b = Math.Pow(((bComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_b = bComponent / 12.92
         End If
@@ -125,19 +125,19 @@ Public Class XYZcnv
         Dim colorComponent_b As Double = 0
 
         If rComponent > 0.04045 Then
-            colorComponent_r = Math.Pow(((rComponent + 0.055) / 1.055), 2.2)
+            colorComponent_r = Math.Pow(((rComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_r = rComponent / 12.92
         End If
 
         If gComponent > 0.04045 Then
-            colorComponent_g = Math.Pow(((gComponent + 0.055) / 1.055), 2.2)
+            colorComponent_g = Math.Pow(((gComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_g = gComponent / 12.92
         End If
 
         If bComponent > 0.04045 Then
-            colorComponent_b = Math.Pow(((bComponent + 0.055) / 1.055), 2.2)
+            colorComponent_b = Math.Pow(((bComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_b = bComponent / 12.92
         End If
@@ -171,19 +171,19 @@ Public Class XYZcnv
         Dim colorComponent_b As Double = 0
 
         If rComponent > 0.04045 Then
-            colorComponent_r = Math.Pow(((rComponent + 0.055) / 1.055), 2.2)
+            colorComponent_r = Math.Pow(((rComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_r = rComponent / 12.92
         End If
 
         If gComponent > 0.04045 Then
-            colorComponent_g = Math.Pow(((gComponent + 0.055) / 1.055), 2.2)
+            colorComponent_g = Math.Pow(((gComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_g = gComponent / 12.92
         End If
 
         If bComponent > 0.04045 Then
-            colorComponent_b = Math.Pow(((bComponent + 0.055) / 1.055), 2.2)
+            colorComponent_b = Math.Pow(((bComponent + 0.055) / 1.055), 2.4)
         Else
             colorComponent_b = bComponent / 12.92
         End If

@@ -60,6 +60,11 @@ Public Class ConverterTests
         Assert.Equal(0.0, LabCnv.RGBtoLab_L(0, 0, 0), 6)
         Assert.True(LabCnv.RGBtoLab_a(255, 0, 0) > 60 And LabCnv.RGBtoLab_b(0, 0, 255) < -90)
         Assert.Equal({255, 255, 255}, {LabCnv.LabtoRGB_R(100, 0, 0), LabCnv.LabtoRGB_G(100, 0, 0), LabCnv.LabtoRGB_B(100, 0, 0)})
+        ' sRGB decodes as the inverse of its 1/2.4 encode: known Lab values, and back to the same colour.
+        Assert.Equal({67.05, 42.83, 74.03}, {LabCnv.RGBtoLab_L(255, 128, 0), LabCnv.RGBtoLab_a(255, 128, 0), LabCnv.RGBtoLab_b(255, 128, 0)}.Select(Function(v) Math.Round(v, 2)))
+        Dim L = LabCnv.RGBtoLab_L(51, 102, 153), a = LabCnv.RGBtoLab_a(51, 102, 153), b = LabCnv.RGBtoLab_b(51, 102, 153)
+        Assert.Equal({42.0, -32.8}, {Math.Round(L, 1), Math.Round(b, 1)})
+        Assert.Equal({51, 102, 153}, {LabCnv.LabtoRGB_R(L, a, b), LabCnv.LabtoRGB_G(L, a, b), LabCnv.LabtoRGB_B(L, a, b)})
         ' A colour outside sRGB is clipped to the channel range.
         Assert.Equal(0, LabCnv.LabtoRGB_G(50, 127, 0))
         Assert.Equal(255, LabCnv.LabtoRGB_R(50, 127, 0))
