@@ -438,7 +438,7 @@ Partial Public Class Form1
           New Point(CInt(x1), CInt(y1)), _
           New Point(CInt(x2), CInt(y2)), _
           New Point(CInt(x3), CInt(y3))}
-        gr.DrawImage(bmp, destinationPoints)
+        gr.DrawImage(New Bitmap(bmp), destinationPoints)
     End Sub
 
 #End Region

@@ -74,6 +74,30 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub TheFlippedHueCircleIsTheMirrorOfTheCircle()
+        Using f = T.Started()
+            f.CheckBoxGD.CheckState = CheckState.Checked
+            f.ComboBox2.SelectedItem = "12色相"
+            f.NumericUpDownRotate.Value = 0
+            f.CheckBoxReverser.Checked = False
+            Pump(200)
+            Dim plain = CType(CType(f.PictureBox1.Image, Bitmap).Clone(), Bitmap)
+            f.CheckBoxReverser.Checked = True
+            Pump(200)
+            Dim flipped = CType(f.PictureBox1.Image, Bitmap)
+            Dim h = plain.Height
+            Dim off = 0
+            For x = 0 To plain.Width - 1 Step 5
+                For y = 0 To h - 1 Step 5
+                    Dim a = plain.GetPixel(x, h - 1 - y), b = flipped.GetPixel(x, y)
+                    If Math.Abs(CInt(a.R) - b.R) + Math.Abs(CInt(a.G) - b.G) + Math.Abs(CInt(a.B) - b.B) > 60 Then off += 1
+                Next
+            Next
+            Assert.True(off < 20, off & " points differ")
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheColourSolidDrawsTheHueDiscAndFollowsTheHue()
         Using f = T.Started()
             ShowSecondPanel(f.Button5)
