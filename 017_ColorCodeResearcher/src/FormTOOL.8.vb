@@ -65,7 +65,7 @@ Partial Public Class FormTOOL
         If Not OperatingG Then
             TrackBar_ColorG.Value = RGB2
         End If
-        If Not OperatingR Then
+        If Not OperatingB Then
             TrackBar_ColorB.Value = RGB255
         End If
 

@@ -128,6 +128,27 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub TheAdjustToolsRowsFollowTheRgbTypedAfterAnHslEntry()
+        Using f = T.Started()
+            ShowSecondPanel(f.Button4)
+            f.Button4.PerformClick()
+            Pump(500)
+            Dim tool = Global.ColorCodeResearcher.My.MyProject.Forms.FormTOOL
+            ' Typed as Mono delivers it: KeyDown reaches the box, KeyUp only its text box.
+            Dim typeIn = Sub(box As NumericUpDown, value As Decimal)
+                             Dim text = box.Controls.OfType(Of TextBox)().First()
+                             T.Raise(text, "OnKeyDown", New KeyEventArgs(Keys.D1))
+                             box.Value = value
+                             T.Raise(text, "OnKeyUp", New KeyEventArgs(Keys.D1))
+                         End Sub
+            typeIn(tool.NumericUpDownHSL_H, 30)
+            typeIn(tool.NumericUpDown_R, 51) : typeIn(tool.NumericUpDown_G, 102) : typeIn(tool.NumericUpDown_B, 153)
+            Assert.Equal({210D, 210D, 50D, 40D, 210D}, {tool.NumericUpDownHSV_H.Value, tool.NumericUpDownHSL_H.Value, tool.NumericUpDownHSL_S.Value, tool.NumericUpDownHSL_L.Value, Math.Round(tool.NumericUpDownHSI_H.Value)})
+            tool.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheAdjustToolShowsTheColourInEverySpaceAndFormat()
         Using f = T.Started()
             ShowSecondPanel(f.Button4)
