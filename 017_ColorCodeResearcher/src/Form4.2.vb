@@ -34,7 +34,7 @@ Partial Public Class Form4
     Dim mouseDownPoint As Point
 
 #Region "セルの色掴み"
-    Private Sub DataGridViewCs_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDown, DataGridView2.CellMouseDown, DataGridView3.CellMouseDown, DataGridView4.CellMouseDown
+    Private Sub DataGridViewCs_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDown, DataGridView2.CellMouseDown, DataGridView3.CellMouseDown
 
         Dim DGVx As DataGridView = CType(sender, DataGridView)
         ' Only works if e.RowIndex and e.ColumnIndex are within range. (Use height = 0 in Column and Row headers)
@@ -68,7 +68,7 @@ Partial Public Class Form4
         End If
 
     End Sub
-    Private Sub DataGridViewCs_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMouseEnter, DataGridView2.CellMouseEnter, DataGridView3.CellMouseEnter, DataGridView4.CellMouseEnter
+    Private Sub DataGridViewCs_CellMouseEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellMouseEnter, DataGridView2.CellMouseEnter, DataGridView3.CellMouseEnter
         ' Hover events arriving before the form is shown are ignored, so they do not overwrite
         ' Form1's picking colour.
         If Not ShownCompleted Then Exit Sub
@@ -88,7 +88,7 @@ Partial Public Class Form4
             ToolTip1.SetToolTip(DGVx, "")
         End If
     End Sub
-    Private Sub DataGridViewCs_MouseDown(sender As Object, e As MouseEventArgs) Handles DataGridView1.MouseDown, DataGridView2.MouseDown, DataGridView3.MouseDown, DataGridView4.MouseDown
+    Private Sub DataGridViewCs_MouseDown(sender As Object, e As MouseEventArgs) Handles DataGridView1.MouseDown, DataGridView2.MouseDown, DataGridView3.MouseDown
 
         Dim DGVx As DataGridView = CType(sender, DataGridView)
 
@@ -107,7 +107,7 @@ Partial Public Class Form4
             End If
         End If
     End Sub
-    Private Sub DataGridViewCs_MouseEnter(sender As Object, e As System.EventArgs) Handles DataGridView1.MouseEnter, DataGridView2.MouseEnter, DataGridView3.MouseEnter, DataGridView4.MouseEnter
+    Private Sub DataGridViewCs_MouseEnter(sender As Object, e As System.EventArgs) Handles DataGridView1.MouseEnter, DataGridView2.MouseEnter, DataGridView3.MouseEnter
 
         Dim DGVx As DataGridView = CType(sender, DataGridView)
 

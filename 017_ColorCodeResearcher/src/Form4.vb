@@ -296,7 +296,7 @@ Partial Public Class Form4
     ''' <summary>
     ''' Every row pre-paint recolours all visible rows of the grid that raised it.
     ''' </summary>
-    Private Sub DataGridViewCs_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs) Handles DataGridView1.RowPrePaint, DataGridView2.RowPrePaint, DataGridView3.RowPrePaint, DataGridView4.RowPrePaint
+    Private Sub DataGridViewCs_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs) Handles DataGridView1.RowPrePaint, DataGridView2.RowPrePaint, DataGridView3.RowPrePaint
         Dim dgv = CType(sender, DataGridView)
         IroMihon(dgv)
     End Sub

@@ -45,6 +45,21 @@ Public Class Form4Tests
     End Sub
 
     <Fact>
+    Public Sub TheRgbColumnsTabShowsItsRampsAsSwatches()
+        Using f = T.Started()
+            Dim l = Lists(f)
+            l.TabControl1.SelectedIndex = 5
+            Assert.Equal({"RGB", "CMY"}, l.ListBox4.Items.Cast(Of String)())
+            l.ListBox4.SelectedIndex = 1
+            l.DataGridView4.Refresh()
+            Pump(200)
+            Assert.Equal(9, l.DataGridView4.RowCount)
+            Assert.Equal(Color.FromArgb(255, 0, 255), T.Rgb(l.DataGridView4(2, 8).Style.BackColor))
+            l.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheCollectionIsCopiedPastedEditedAndReordered()
         Using f = T.Started()
             Dim l = Lists(f)
