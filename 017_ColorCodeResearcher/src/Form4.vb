@@ -34,6 +34,7 @@ Partial Public Class Form4
     ''' </summary>
     Private Sub Form4_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Form1.IchranCNT -= 1
+        RemoveHandler Form1.dtTblCC.Columns.CollectionChanged, AddressOf DGVCC_rebind
     End Sub
 
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -216,6 +217,15 @@ Partial Public Class Form4
         Me.DataGridViewCC.ShowCellToolTips = False
         Form1.dtViewCC = New DataView(Form1.dtSetCL.Tables("コレクション"), "", "", DataViewRowState.CurrentRows)
 
+        Me.DataGridViewCC.DataSource = Form1.dtViewCC
+        AddHandler Form1.dtTblCC.Columns.CollectionChanged, AddressOf DGVCC_rebind
+    End Sub
+    ''' <summary>
+    ''' Mono's DataGridView keeps the columns that it had when it was bound, so a change of the
+    ''' collection's columns binds the grid again.
+    ''' </summary>
+    Private Sub DGVCC_rebind(sender As Object, e As System.ComponentModel.CollectionChangeEventArgs)
+        Me.DataGridViewCC.DataSource = Nothing
         Me.DataGridViewCC.DataSource = Form1.dtViewCC
     End Sub
 

@@ -81,12 +81,24 @@ Public Class Form4Tests
             Assert.Equal(3, f.dtTblCC.Rows.Count)
             l.ButtonAddColumn.PerformClick()
             Assert.Equal(5, f.dtTblCC.Columns.Count)
+            ' The grid follows the table's columns: added, copied, dropped, and read back by the maintenance.
+            Assert.Equal(5, cc.ColumnCount)
+            l.ButtonCopyLastColumn.PerformClick()
+            Assert.Equal(6, cc.ColumnCount)
+            l.ButtonDeleteLastColumn.PerformClick()
+            Assert.Equal(5, cc.ColumnCount)
             ' Dropping a colour on a cell puts it there.
             Dim target = cc.GetCellDisplayRectangle(2, 1, False)
             Dim p = cc.PointToScreen(New Point(target.X + 3, target.Y + 3))
             Dim data As New DataObject(GetType(String).FullName, "#112233")
             T.Raise(cc, "OnDragDrop", New DragEventArgs(data, 0, p.X, p.Y, DragDropEffects.All, DragDropEffects.Move))
             Assert.Equal("#112233", f.dtTblCC.Rows(1)(2))
+            Answer(DialogResult.Yes, DialogResult.Yes)
+            l.ButtonInitCollections.PerformClick()
+            cc.Refresh()
+            Pump(200)
+            Assert.Equal(4, cc.ColumnCount)
+            Assert.Equal("#FFFFFF", cc(3, 0).Value)
         End Using
     End Sub
 
