@@ -428,6 +428,7 @@ Partial Public Class Form1
                     ' Each file is first loaded into the long-lived collection pfc. AddFontFile
                     ' throws for files it cannot load, and those files get no rows.
                     pfc.AddFontFile(ofd.FileNames(fileIdx))
+                    MonoFontMapOfPfc(ofd.FileNames(fileIdx))
                 Catch ex As Exception
                     Console.WriteLine(ex.Message)
                     MessageBox.Show("利用できないフォントが指定されました。" & vbCrLf & vbCrLf & IO.Path.GetFileName(ofd.FileNames(fileIdx)) & vbCrLf & vbCrLf & "ヒント：" & vbCrLf & "OpenType のうち PostScript Outline フォント は利用できません。", "プライベートフォントに登録できません。", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -93,6 +93,24 @@ Partial Public Class Form1
     Private sysFont As Font = System.Windows.Forms.SystemInformation.MenuFont
     Private FntExp As Font
     Private pfc As New System.Drawing.Text.PrivateFontCollection
+    ''' <summary>
+    ''' Mono's libgdiplus lays out the fonts of a private collection through a Pango font map whose
+    ''' fontconfig has no settings, which gives them random heights (the sample labels then resize
+    ''' without end). Under Mono the added file also goes into the process's fontconfig, and pfc's
+    ''' font map (the third pointer of the native collection) is set to that configuration.
+    ''' </summary>
+    Private Sub MonoFontMapOfPfc(file As String)
+        If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        FcConfigAppFontAddFile(IntPtr.Zero, file)
+        Dim native As IntPtr = GetType(System.Drawing.Text.FontCollection).GetField("_nativeFontCollection", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(pfc)
+        Dim map As IntPtr = Marshal.ReadIntPtr(native, 2 * IntPtr.Size)
+        pango_fc_font_map_set_config(map, FcConfigGetCurrent())
+        pango_fc_font_map_config_changed(map)
+    End Sub
+    Private Declare Function FcConfigAppFontAddFile Lib "libfontconfig.so.1" (config As IntPtr, file As String) As Boolean
+    Private Declare Function FcConfigGetCurrent Lib "libfontconfig.so.1" () As IntPtr
+    Private Declare Sub pango_fc_font_map_set_config Lib "libpangoft2-1.0.so.0" (map As IntPtr, config As IntPtr)
+    Private Declare Sub pango_fc_font_map_config_changed Lib "libpangoft2-1.0.so.0" (map As IntPtr)
     Private AddFontPath As String = ""                                                                   'インストールされているか気にしないフォントが追加された時のフォントの保存先です。
     Private AddFontName As String = ""
     ''' <summary>

@@ -160,6 +160,45 @@ Public Class FontViewerTests
         Assert.Equal(15.4D, h.NumericUpDown1.Value)
     End Sub
 
+    <Fact>
+    Public Sub AnAddedFontFileShowsItsSamples()
+        Assert.Equal(0, RunScenario(GetType(FontViewerTests).FullName, NameOf(AddFontScenario)))
+    End Sub
+
+    ''' <summary>
+    ''' 試用追加 of a font file that no one has installed (a copy of DejaVu Serif named "Zeta Vuserif"),
+    ''' picked in the file dialog; exits 0 when the samples show it at their own size.
+    ''' </summary>
+    Public Shared Sub AddFontScenario()
+        Dim file = Path.Combine(Path.GetTempPath(), "dnfv-added.ttf")
+        Dim bytes = IO.File.ReadAllBytes("/usr/share/fonts/truetype/dejavu/DejaVuSerif.ttf")
+        For Each enc In {System.Text.Encoding.ASCII, System.Text.Encoding.BigEndianUnicode}
+            Dim from = enc.GetBytes("DejaVu Serif"), [to] = enc.GetBytes("Zeta Vuserif")
+            For i = 0 To bytes.Length - from.Length
+                If bytes.Skip(i).Take(from.Length).SequenceEqual(from) Then Array.Copy([to], 0, bytes, i, [to].Length)
+            Next
+        Next
+        IO.File.WriteAllBytes(file, bytes)
+        Dim f = Started()
+        f.rbExample3.Checked = True
+        f.rbEXP33.Checked = True
+        Dim filler As New Timer With {.Interval = 100}
+        AddHandler filler.Tick, Sub()
+                                    Dim form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
+                                    If form Is Nothing Then Return
+                                    filler.Stop()
+                                    Dim dlg = form.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form)
+                                    Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dlg)
+                                    CType(field("fileNameComboBox"), ComboBox).Text = file
+                                    CType(field("openSaveButton"), Button).PerformClick()
+                                End Sub
+        filler.Start()
+        f.Button1.PerformClick()
+        Pump(500)
+        Dim shown = f.rbFontUnInst.Checked AndAlso f.LabelEx11.Font.Name = "Zeta Vuserif" AndAlso f.LabelEx32.Font.Name = "Zeta Vuserif"
+        Environment.Exit(If(shown AndAlso f.LabelEx32.Height < 200, 0, 1))
+    End Sub
+
     Private Shared ReadOnly RestartMarker As String = Path.Combine(Path.GetTempPath(), "dnfv-restarted")
 
     <Fact>
