@@ -235,6 +235,8 @@ Public Class FontViewerTests
     <Fact>
     Public Sub ContextMenuOpensFontViewerAndExplorerOnTheFontFile()
         Dim f = Started()
+        ' A font whose file is known (the first row depends on the culture's sort order).
+        f.DataGridViewEx1.CurrentCell = f.DataGridViewEx1(0, RowOf(f.DataGridViewEx1, f.DataGridViewEx1.Columns(0).Name, "DejaVu Sans"))
         Dim before = StubLog().Length
         f.ToolStripMenuItem_FontViewer.PerformClick()
         f.ToolStripMenuItem_Explorer.PerformClick()
