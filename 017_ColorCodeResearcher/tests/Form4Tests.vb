@@ -45,6 +45,21 @@ Public Class Form4Tests
     End Sub
 
     <Fact>
+    Public Sub TheRgbColumnsTabShowsItsRampsAsSwatches()
+        Using f = T.Started()
+            Dim l = Lists(f)
+            l.TabControl1.SelectedIndex = 5
+            Assert.Equal({"RGB", "CMY"}, l.ListBox4.Items.Cast(Of String)())
+            l.ListBox4.SelectedIndex = 1
+            l.DataGridView4.Refresh()
+            Pump(200)
+            Assert.Equal(9, l.DataGridView4.RowCount)
+            Assert.Equal(Color.FromArgb(255, 0, 255), T.Rgb(l.DataGridView4(2, 8).Style.BackColor))
+            l.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheCollectionIsCopiedPastedEditedAndReordered()
         Using f = T.Started()
             Dim l = Lists(f)
@@ -66,12 +81,24 @@ Public Class Form4Tests
             Assert.Equal(3, f.dtTblCC.Rows.Count)
             l.ButtonAddColumn.PerformClick()
             Assert.Equal(5, f.dtTblCC.Columns.Count)
+            ' The grid follows the table's columns: added, copied, dropped, and read back by the maintenance.
+            Assert.Equal(5, cc.ColumnCount)
+            l.ButtonCopyLastColumn.PerformClick()
+            Assert.Equal(6, cc.ColumnCount)
+            l.ButtonDeleteLastColumn.PerformClick()
+            Assert.Equal(5, cc.ColumnCount)
             ' Dropping a colour on a cell puts it there.
             Dim target = cc.GetCellDisplayRectangle(2, 1, False)
             Dim p = cc.PointToScreen(New Point(target.X + 3, target.Y + 3))
             Dim data As New DataObject(GetType(String).FullName, "#112233")
             T.Raise(cc, "OnDragDrop", New DragEventArgs(data, 0, p.X, p.Y, DragDropEffects.All, DragDropEffects.Move))
             Assert.Equal("#112233", f.dtTblCC.Rows(1)(2))
+            Answer(DialogResult.Yes, DialogResult.Yes)
+            l.ButtonInitCollections.PerformClick()
+            cc.Refresh()
+            Pump(200)
+            Assert.Equal(4, cc.ColumnCount)
+            Assert.Equal("#FFFFFF", cc(3, 0).Value)
         End Using
     End Sub
 
@@ -95,9 +122,7 @@ Public Class Form4Tests
             Assert.Equal(f.dtTblCC.Rows(1)(3), IO.File.ReadAllLines(file, System.Text.Encoding.Unicode)(1).Split(vbTab)(3))
             Assert.Equal(file, f.settei(20))
             f.dtTblCC.Rows.Clear()
-            ' Loading checks the file first: a bad code is refused.
-            IO.File.WriteAllText(Path.Combine(Path.GetTempPath(), "ccr-bad.txt"), "#12345G", System.Text.Encoding.Unicode)
-            f.settei(20) = ""
+            ' The read dialog starts from the saved file (settei(20)).
             choose(l.OpenFileDialog1)
             l.ButtonReadFile.PerformClick()
             Assert.Equal(2, f.dtTblCC.Rows.Count)

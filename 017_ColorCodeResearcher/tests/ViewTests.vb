@@ -74,6 +74,30 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub TheFlippedHueCircleIsTheMirrorOfTheCircle()
+        Using f = T.Started()
+            f.CheckBoxGD.CheckState = CheckState.Checked
+            f.ComboBox2.SelectedItem = "12色相"
+            f.NumericUpDownRotate.Value = 0
+            f.CheckBoxReverser.Checked = False
+            Pump(200)
+            Dim plain = CType(CType(f.PictureBox1.Image, Bitmap).Clone(), Bitmap)
+            f.CheckBoxReverser.Checked = True
+            Pump(200)
+            Dim flipped = CType(f.PictureBox1.Image, Bitmap)
+            Dim h = plain.Height
+            Dim off = 0
+            For x = 0 To plain.Width - 1 Step 5
+                For y = 0 To h - 1 Step 5
+                    Dim a = plain.GetPixel(x, h - 1 - y), b = flipped.GetPixel(x, y)
+                    If Math.Abs(CInt(a.R) - b.R) + Math.Abs(CInt(a.G) - b.G) + Math.Abs(CInt(a.B) - b.B) > 60 Then off += 1
+                Next
+            Next
+            Assert.True(off < 20, off & " points differ")
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheColourSolidDrawsTheHueDiscAndFollowsTheHue()
         Using f = T.Started()
             ShowSecondPanel(f.Button5)
@@ -100,6 +124,27 @@ Public Class ViewTests
             Assert.NotNull(solid.PictureBox1.Image)
             solid.Close()
             Assert.False(f.form6sw)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheAdjustToolsRowsFollowTheRgbTypedAfterAnHslEntry()
+        Using f = T.Started()
+            ShowSecondPanel(f.Button4)
+            f.Button4.PerformClick()
+            Pump(500)
+            Dim tool = Global.ColorCodeResearcher.My.MyProject.Forms.FormTOOL
+            ' Typed as Mono delivers it: KeyDown reaches the box, KeyUp only its text box.
+            Dim typeIn = Sub(box As NumericUpDown, value As Decimal)
+                             Dim text = box.Controls.OfType(Of TextBox)().First()
+                             T.Raise(text, "OnKeyDown", New KeyEventArgs(Keys.D1))
+                             box.Value = value
+                             T.Raise(text, "OnKeyUp", New KeyEventArgs(Keys.D1))
+                         End Sub
+            typeIn(tool.NumericUpDownHSL_H, 30)
+            typeIn(tool.NumericUpDown_R, 51) : typeIn(tool.NumericUpDown_G, 102) : typeIn(tool.NumericUpDown_B, 153)
+            Assert.Equal({210D, 210D, 50D, 40D, 210D}, {tool.NumericUpDownHSV_H.Value, tool.NumericUpDownHSL_H.Value, tool.NumericUpDownHSL_S.Value, tool.NumericUpDownHSL_L.Value, Math.Round(tool.NumericUpDownHSI_H.Value)})
+            tool.Close()
         End Using
     End Sub
 
