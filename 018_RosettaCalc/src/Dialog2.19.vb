@@ -833,6 +833,15 @@ Partial Public Class Dialog2
             iRow += 1
         Next
 
+        ' Mono rebinds the grid when its tab is first shown and regenerates the automatic columns after
+        ' the combo columns (without 値1 to 値3): the grid's columns are made here, one a field.
+        DataGridView2.AutoGenerateColumns = False
+        For Each c As DataColumn In dtTblAD.Columns
+            Dim col As DataGridViewColumn = If(c.DataType Is GetType(Boolean), New DataGridViewCheckBoxColumn(), CType(New DataGridViewTextBoxColumn(), DataGridViewColumn))
+            col.Name = c.ColumnName : col.HeaderText = c.ColumnName : col.DataPropertyName = c.ColumnName
+            DataGridView2.Columns.Add(col)
+        Next
+
         Try
             ' This view likewise reads the table named "Addition" in dtSetAD. The empty sort keeps
             ' the rows in insertion order.

@@ -1,0 +1,94 @@
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports RosettaCalc
+Imports Xunit
+
+''' <summary>
+''' The settings dialog and the string editor as Mono lays them out and rebinds them: the additions
+''' grid's columns, the OK row, the 正/負 pairs and the editor's edit area after a mode switch.
+''' </summary>
+Public Class MonoLayoutTests
+
+    ''' <summary>The control that a click at the centre of c reaches, walking down from the form as the mouse does.</summary>
+    Private Shared Function HitAt(f As Form, c As Control) As Control
+        Dim p = f.PointToClient(c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2)))
+        Dim hit As Control = f
+        Do
+            Dim child = hit.GetChildAtPoint(hit.PointToClient(f.PointToScreen(p)))
+            If child Is Nothing Then Return hit
+            hit = child
+        Loop
+    End Function
+
+    <Fact>
+    Public Sub AdditionsGridKeepsItsColumnsWhenItsTabIsShown()
+        Dim d = SettingsDialogTests.Settings()
+        Dim tab As Integer = d.TabControl1.SelectedIndex
+        d.TabControl1.SelectedIndex = 6
+        Pump(200)
+        Try
+            Assert.Equal({"表示切替項目", "符号", "位置", "あき", "【左２】", "【左１】", "【右１】", "【右２】", "追加", "値1", "値2", "値3"},
+                         d.DataGridView2.Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(c) c.Index).Select(Function(c) c.Name))
+            Assert.False(String.IsNullOrEmpty(CStr(d.DataGridView2(0, 0).Value)))
+            Assert.IsType(Of DataGridViewCheckBoxColumn)(d.DataGridView2.Columns("追加"))
+        Finally
+            d.TabControl1.SelectedIndex = tab
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OkRowIsReachedByTheMouseAndKeepsAChange()
+        Dim d = SettingsDialogTests.Settings()
+        Assert.Equal(d.TabControl1.Width, d.TableLayoutPanel1.Width)
+        Assert.Same(d.OK_Button, HitAt(d, d.OK_Button))
+        Dim was As Boolean = d.CheckBoxAddThruInn.Checked
+        d.CheckBoxAddThruInn.Checked = Not was
+        SettingsDialogTests.Press(HitAt(d, d.OK_Button))
+        Assert.Equal("D2_OK", SettingsDialogTests.F1.LabelBG.Text)
+        d = SettingsDialogTests.Settings()
+        Assert.Equal(Not was, d.CheckBoxAddThruInn.Checked)
+        d.CheckBoxAddThruInn.Checked = was
+        SettingsDialogTests.Press(d.OK_Button)
+    End Sub
+
+    <Fact>
+    Public Sub ClickedSignOfThePairIsTheCheckedOne()
+        Dim d = SettingsDialogTests.Settings()
+        Dim tab As Integer = d.TabControl1.SelectedIndex
+        d.TabControl1.SelectedIndex = d.TabControl1.TabPages.IndexOf(d.TabControl1.TabPages.Cast(Of TabPage)().First(Function(t) t.Contains(d.rbdpRdixNEGATIVE)))
+        Pump(200)
+        Try
+            For Each rb In {d.rbdpRdixNEGATIVE, d.rbdpRdixPOSITIVE, d.rbdpRdixNEGATIVE}
+                Cursor.Position = rb.PointToScreen(New Point(rb.Width \ 2, rb.Height \ 2))
+                SettingsDialogTests.Press(rb)
+                Assert.True(rb.Checked, rb.Name)
+                Assert.Equal(rb Is d.rbdpRdixNEGATIVE, SettingsDialogTests.F1.RdixNEGA)
+            Next
+            Assert.False(d.rbdpRdixPOSITIVE.Checked)
+        Finally
+            Cursor.Position = Point.Empty
+            d.rbdpRdixPOSITIVE.Checked = True : d.rbdpRdixNEGATIVE.Checked = False
+            d.TabControl1.SelectedIndex = tab
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StringEditorKeepsAnEditAreaAfterEachModeSwitch()
+        SettingsDialogTests.Started().Button_StringEditor.PerformClick()
+        Dim ed = Global.RosettaCalc.My.MyProject.Forms.DialogStringEditor
+        Assert.True(WaitFor(Function() ed.Visible))
+        Try
+            For Each rtb In {False, True, False, True}
+                ed.CheckBoxRTB.Checked = rtb
+                Pump(100)
+                Dim area As Control = If(rtb, CType(ed.RichTextBox1, Control), ed.TextBox1)
+                Assert.True(area.Visible AndAlso area.Width > 0 AndAlso area.Height > 0, "rich " & rtb)
+                ' 画像コピー is on the rich view's key row.
+                Assert.Equal(rtb, ed.ButtonEx_CopyGraphicsRTB.Visible)
+            Next
+        Finally
+            ed.Close()
+        End Try
+    End Sub
+
+End Class
