@@ -510,7 +510,7 @@ Partial Class Dialog2
         Me.TableLayoutPanel44.ColumnCount = 1
         Me.TableLayoutPanel44.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel44.Controls.Add(Me.TableLayoutPanel1, 0, 1)
-        Me.TableLayoutPanel44.Controls.Add(Me.TabControl1, 1, 0)
+        Me.TableLayoutPanel44.Controls.Add(Me.TabControl1, 0, 0)
         Me.TableLayoutPanel44.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel44.Location = New System.Drawing.Point(0, 0)
         Me.TableLayoutPanel44.Margin = New System.Windows.Forms.Padding(0)
