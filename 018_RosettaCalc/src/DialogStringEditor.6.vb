@@ -166,7 +166,8 @@ Partial Public Class DialogStringEditor
             RichTextBox1.SelectionStart = TextBox1.SelectionStart
             RichTextBox1.SelectionLength = TextBox1.SelectionLength
 
-            'タブを切り替える
+            'タブを切り替える（Mono は両方のパネルを畳めるので、もう一方を先に開く）
+            SplitContainer1.Panel1Collapsed = False : SplitContainer2.Panel2Collapsed = False
             SplitContainer1.Panel2Collapsed = True
             SplitContainer2.Panel1Collapsed = True
         Else                                        'ワードパッド
@@ -185,7 +186,8 @@ Partial Public Class DialogStringEditor
             TextBox1.SelectionStart = RichTextBox1.SelectionStart
             TextBox1.SelectionLength = RichTextBox1.SelectionLength
 
-            'タブを切り替える
+            'タブを切り替える（もう一方のパネルを先に開く）
+            SplitContainer1.Panel2Collapsed = False : SplitContainer2.Panel1Collapsed = False
             SplitContainer1.Panel1Collapsed = True
             SplitContainer2.Panel2Collapsed = True
         End If
