@@ -135,9 +135,15 @@ Partial Public Class Form1
     ''' just clicked keeps its check and the other is cleared.
     ''' </summary>
     Public Sub NitakuRadioButtonS(ByVal rb0 As RadioButton, ByVal rb1 As RadioButton)
-        If rb0.Focused Or rb0.Capture Then
+        ' A mouse click is on the button under the pointer (under Mono the clicked button holds neither focus nor capture at Click).
+        Dim hit = Function(rb As RadioButton) rb.Capture OrElse rb.ClientRectangle.Contains(rb.PointToClient(Control.MousePosition))
+        If hit(rb0) Then
             rb0.Checked = True : rb1.Checked = False
-        ElseIf rb1.Focused Or rb1.Capture Then
+        ElseIf hit(rb1) Then
+            rb1.Checked = True : rb0.Checked = False
+        ElseIf rb0.Focused Then
+            rb0.Checked = True : rb1.Checked = False
+        ElseIf rb1.Focused Then
             rb1.Checked = True : rb0.Checked = False
         ElseIf rb0.Checked = rb1.Checked Then
             rb0.Checked = True : rb1.Checked = False
