@@ -413,6 +413,8 @@ label1:
     End Sub
 
     Private Sub Dialog2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+        ' Mono still hands this form, disabled under the units dialog's ShowDialog, a mouse move when that dialog opens.
+        If Me.Enabled = False Then Exit Sub
         DialogKanjiSyousuuten.Close()
         DialogKanjiSyousuuten.Dispose()
         Exit Sub

@@ -91,4 +91,32 @@ Public Class MonoLayoutTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UnitsDialogStaysOpenUnderThePointerAndItsChoiceIsTheUnit()
+        Dim d = SettingsDialogTests.Settings()
+        Dim tab As Integer = d.TabControl1.SelectedIndex
+        d.TabControl1.SelectedIndex = 2
+        Pump(200)
+        Dim was As String = d.RBkd9x.Text
+        Try
+            For Each opener As Control In {d.LabelKanjiDecimals, d.RBkd9x}
+                Cursor.Position = opener.PointToScreen(New Point(opener.Width \ 2, opener.Height \ 2))
+                SettingsDialogTests.Modal(Of DialogKanjiSyousuuten)(Sub() SettingsDialogTests.Press(opener),
+                                                                 Sub(k)
+                                                                     ' Mono hands the disabled settings dialog a mouse move as the units dialog opens.
+                                                                     Pump(500)
+                                                                     Assert.True(k.Visible)
+                                                                     SettingsDialogTests.Raise(k.RB03, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+                                                                 End Sub)
+                Assert.Equal(New DialogKanjiSyousuuten().RB03.Text, d.RBkd9x.Text)
+                Assert.True(d.RBkd9x.Checked)
+            Next
+        Finally
+            Cursor.Position = Point.Empty
+            d.RBkd9x.Text = was
+            d.RBkd0.Checked = True
+            d.TabControl1.SelectedIndex = tab
+        End Try
+    End Sub
+
 End Class
