@@ -184,7 +184,7 @@ Partial Public Class Dialog2
         ' Only an enabled text-box editor is committed on leave; combo box edits are committed
         ' when their list closes.
         If dgv2.EditingControl Is Nothing Then
-        ElseIf dgv2.EditingControl.Enabled = True AndAlso TypeOf dgv2.EditingControl Is DataGridViewTextBoxEditingControl Then
+        ElseIf dgv2.EditingControl.Enabled = True AndAlso TypeOf dgv2.EditingControl Is DataGridViewTextBoxEditingControl AndAlso Not OverEditor(dgv2) Then
             dgv2.EndEdit()
         End If
 
@@ -620,7 +620,7 @@ Partial Public Class Dialog2
     Private Sub DataGridView3_CellMouseLeave(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellMouseLeave
         If Initialized = False Then Exit Sub
         Dim dgv3 As DataGridView = CType(sender, DataGridView)
-        dgv3.EndEdit() 'データが再編集可能状態の時、このDataGridViewのデータを確定
+        If Not OverEditor(dgv3) Then dgv3.EndEdit() 'データが再編集可能状態の時、このDataGridViewのデータを確定
         If dgv3.CurrentCellAddress.X < 0 Or dgv3.CurrentCellAddress.Y < 0 Then Exit Sub
         If e.ColumnIndex >= 0 And e.RowIndex >= 0 Then
             Dim Xiew = e.ColumnIndex

@@ -100,7 +100,7 @@ Partial Public Class Dialog2
         Dim dgv As DataGridView = CType(sender, DataGridView)
 
         If dgv.EditingControl IsNot Nothing Then
-            If dgv.EditingControl.Enabled Then
+            If dgv.EditingControl.Enabled And Not OverEditor(dgv) Then
 
                 ' Ending the edit commits any pending text before focus can move away.
                 dgv.EndEdit()
@@ -119,6 +119,13 @@ Partial Public Class Dialog2
         End If
         DialogToolTipHide()
     End Sub
+    ''' <summary>
+    ''' True while the pointer is over the grid's editing control. Under Mono the grid reports a mouse
+    ''' leave as that control opens under the pointer, which is no leave of the cell being typed in.
+    ''' </summary>
+    Private Function OverEditor(ByVal dgv As DataGridView) As Boolean
+        Return dgv.EditingControl IsNot Nothing AndAlso dgv.EditingControl.RectangleToScreen(dgv.EditingControl.ClientRectangle).Contains(MousePosition)
+    End Function
     Private Sub DataGridView3_Keydown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView3.KeyDown
         If Initialized = False Then Exit Sub
 

@@ -119,4 +119,41 @@ Public Class MonoLayoutTests
         End Try
     End Sub
 
+    ''' <summary>Types into a cell with the pointer over it: key presses posted to the grid or its editor, as the X server hands them.</summary>
+    Private Shared Sub TypeOver(g As DataGridView, col As Integer, row As Integer, text As String)
+        g.Focus()
+        g.CurrentCell = g(col, row)
+        Dim rc = g.GetCellDisplayRectangle(col, row, False)
+        Cursor.Position = g.PointToScreen(New Point(rc.X + 5, rc.Y + 5))
+        Pump(300)
+        Dim wfa = GetType(Control).Assembly, msg = wfa.GetType("System.Windows.Forms.Msg")
+        Dim post = wfa.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).
+            First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4 AndAlso m.GetParameters()(0).ParameterType Is GetType(IntPtr))
+        For Each c As Char In text.ToUpper()
+            Dim target As Control = If(g.EditingControl, CType(g, Control))
+            ' WM_KEYDOWN, from which the loop makes the character, and WM_KEYUP.
+            post.Invoke(Nothing, {target.Handle, [Enum].ToObject(msg, &H100), CType(AscW(c), IntPtr), IntPtr.Zero})
+            post.Invoke(Nothing, {target.Handle, [Enum].ToObject(msg, &H101), CType(AscW(c), IntPtr), IntPtr.Zero})
+            Pump(150)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DictionaryKeepsTheWholeTypedEntry()
+        Dim d = SettingsDialogTests.Settings()
+        Dim tab As Integer = d.TabControl1.SelectedIndex
+        d.TabControl1.SelectedIndex = 6
+        Pump(200)
+        Try
+            TypeOver(d.DataGridView3, 0, 0, "abc")
+            SettingsDialogTests.Press(d.OK_Button)
+            Dim saved = IO.File.ReadAllLines(IO.Path.Combine(SettingsDialogTests.DataDir, "FILES", "UserDic.txt"), System.Text.Encoding.Unicode)
+            Assert.Equal("abc", saved(1).Split(ChrW(9))(0))
+        Finally
+            Cursor.Position = Point.Empty
+            d = SettingsDialogTests.Settings()
+            d.TabControl1.SelectedIndex = tab
+        End Try
+    End Sub
+
 End Class
