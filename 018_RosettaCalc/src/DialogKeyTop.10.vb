@@ -897,7 +897,8 @@ Partial Public Class DialogKeyTop
             e.ToolTipText = "( font: " & dgv.RowsDefaultCellStyle.Font.Name & ")"
         End If
     End Sub
-    Private Sub DataGridViewNB_CurrentCellDirtyStateChanged(sender As Object, e As System.EventArgs) Handles DataGridViewNB.CurrentCellDirtyStateChanged
+    Private Sub DataGridViewNB_CurrentCellDirtyStateChanged(sender As Object, e As System.EventArgs) Handles DataGridViewNB.CurrentCellDirtyStateChanged, DataGridViewNB.CellEndEdit
+        ' Mono marks no cell dirty while its editor is typed in: the edit's end also hands the cell to the keys.
         Dim dgv As DataGridView = CType(sender, DataGridView)
         ' コミット処理
         If dgv.IsCurrentCellDirty Then
@@ -921,6 +922,7 @@ Partial Public Class DialogKeyTop
                 TKNM(xx) = dgv(xx, 0).Value
             End If
         Next
+        Call RePresent()
 
     End Sub
     Private Sub DataGridViewNB_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNB.CellClick

@@ -156,4 +156,21 @@ Public Class MonoLayoutTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TenKeyTopsFollowTheCharactersTypedIntoTheGrid()
+        Dim f = SettingsDialogTests.Started()
+        SettingsDialogTests.Settings()
+        SettingsDialogTests.Modal(Of DialogKeyTop)(Sub() f.Button_KeyTop.PerformClick(),
+                                                   Sub(k)
+                                                       k.RadioButtonInput.Checked = True
+                                                       TypeOver(k.DataGridViewNB, 2, 0, "qz")
+                                                       ' The pointer leaves the cell, which ends the edit.
+                                                       Cursor.Position = Point.Empty
+                                                       Pump(300)
+                                                       Assert.Equal("qz", CStr(k.DataGridViewNB(2, 0).Value))
+                                                       Assert.Equal("qz", k.ExButtonL_2two.Text)
+                                                       SettingsDialogTests.Press(k.Cancel_Button)
+                                                   End Sub)
+    End Sub
+
 End Class
