@@ -112,6 +112,13 @@ Partial Public Class Dialog2
             ToolTip1.SetToolTip(B, tbl)
         Next
     End Sub
+
+    ''' <summary>The three 3-digit mapping keys open its settings screen; their tooltip then shows the saved table.</summary>
+    Private Sub BTN3WP_Click(sender As Object, e As EventArgs) Handles BTN3WP1.Click, BTN3WP2.Click, BTN3WP3.Click
+        DialogToolTipHide()
+        DialogWP3.ShowDialog(Me)
+        ReadUserWP3T()
+    End Sub
 #End Region
 
 #Region "マイナス符号"

@@ -159,7 +159,8 @@ Public Class MonoLayoutTests
     <Fact>
     Public Sub TenKeyTopsFollowTheCharactersTypedIntoTheGrid()
         Dim f = SettingsDialogTests.Started()
-        SettingsDialogTests.Settings()
+        ' The editor opens on its first layout (a layout restored in Shown may meet the character grid before its row, under Mono).
+        SettingsDialogTests.Settings().TenKeyTops = ""
         SettingsDialogTests.Modal(Of DialogKeyTop)(Sub() f.Button_KeyTop.PerformClick(),
                                                    Sub(k)
                                                        k.RadioButtonInput.Checked = True
@@ -171,6 +172,39 @@ Public Class MonoLayoutTests
                                                        Assert.Equal("qz", k.ExButtonL_2two.Text)
                                                        SettingsDialogTests.Press(k.Cancel_Button)
                                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MappingKeysEditTheThreeDigitTableByPartition()
+        Dim d = SettingsDialogTests.Settings()
+        Dim files = IO.Path.Combine(SettingsDialogTests.DataDir, "FILES")
+        Dim utf16 = System.Text.Encoding.Unicode
+        IO.File.WriteAllText(IO.Path.Combine(files, "UserWP3.txt"), "007" & vbTab & "なな" & vbCrLf, utf16)
+        IO.File.WriteAllText(IO.Path.Combine(files, "UserWP3I.txt"), "", utf16)
+        SettingsDialogTests.Modal(Of DialogWP3)(Sub() SettingsDialogTests.Press(d.BTN3WP2),
+                                               Sub(w)
+                                                   Assert.Equal("なな", w.DataGridViewWP3(1, 7).Value)
+                                                   w.ComboBoxKukaku.SelectedIndex = 1
+                                                   Assert.Equal(100, w.DataGridViewWP3.RowCount)
+                                                   Assert.Equal("123", w.DataGridViewWP3(0, 23).Value)
+                                                   SettingsDialogTests.Type(w.DataGridViewWP3, 1, 23, "ひふみ")
+                                                   SettingsDialogTests.Press(w.OK_Button)
+                                               End Sub)
+        Dim table = {"007" & vbTab & "なな", "123" & vbTab & "ひふみ"}
+        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3.txt"), utf16))
+        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3T.txt"), utf16))
+        Assert.Contains("123　ひふみ", d.ToolTip1.GetToolTip(d.BTN3WP1))
+        ' Shown again from the file; the reset takes the empty install copy, and キャンセル keeps the file.
+        SettingsDialogTests.Modal(Of DialogWP3)(Sub() SettingsDialogTests.Press(d.BTN3WP3),
+                                               Sub(w)
+                                                   w.ComboBoxKukaku.SelectedIndex = 1
+                                                   Assert.Equal("ひふみ", w.DataGridViewWP3(1, 23).Value)
+                                                   SettingsDialogTests.Press(w.ButtonWP3Initialize)
+                                                   Assert.Equal(DBNull.Value, w.DataGridViewWP3(1, 23).Value)
+                                                   SettingsDialogTests.Press(w.Cancel_Button)
+                                               End Sub)
+        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3.txt"), utf16))
+        Assert.Empty(SettingsDialogTests.Errors)
     End Sub
 
 End Class

@@ -177,7 +177,8 @@ Public Class SettingsDialogTests
                                              Dim combos = AllControls(k).OfType(Of ComboBox)().Where(Function(c) c.Items.Count > 0).ToList()
                                              Assert.NotEmpty(combos)
                                              Assert.Contains("厘", combos(0).Items.Cast(Of Object).Select(Function(o) o.ToString()))
-                                             k.Close()
+                                             ' Leaving its grid is the dialog's own way out, which disposes it.
+                                             Raise(k.TableLayoutPanel1, "OnMouseLeave", EventArgs.Empty)
                                          End Sub)
     End Sub
 
