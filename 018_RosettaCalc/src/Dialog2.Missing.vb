@@ -254,8 +254,16 @@ Partial Public Class Dialog2
         LateDigitsChanged(LBmnd, CBmnd, "MendeKikakui", e)
     End Sub
 
-    ''' <summary>The previews of the families that have no Form1 conversion, drawn once the dialog is loaded.</summary>
+    ''' <summary>
+    ''' Every preview, drawn once the dialog is loaded: the settings were imported while Initialized was
+    ''' False, when the previews drew their defaults.
+    ''' </summary>
     Private Sub LatePreviews()
+        RomanChanged() : AegeanChanged() : GreekAtticChanged() : GreekIonianChanged() : CopticChanged() : CopticScriptChanged()
+        CopticEpactChanged() : GothicChanged() : GeorgianChanged() : ArmenuanChanged() : CyrillicChanged() : GlagoliticChanged()
+        GeezChanged() : HebrewChanged() : AbjadChanged() : BrailleChanged() : HieroglyphsChanged() : EgyptianChanged() : RumiChanged()
+        OldArabiansChanged() : OldPercianChanged() : LevantineChanged() : BrahmisChanged() : AryabhataChanged() : KatapayadiChanged()
+        CuneiformChanged()
         CountingRodNumeralsChanged()
         DravidianChanged()
         MayaChanged()

@@ -113,4 +113,22 @@ Public Class NumeralOptionsTests
         Assert.Equal(6, d.RumiLine(3))
     End Sub
 
+    <Fact>
+    Public Sub SavedOptionsShowInThePreviewsWhenTheDialogOpensAgain()
+        Dim d = SettingsDialogTests.Settings()
+        d.RBrt4.Checked = True
+        Dim roman As String = d.LBrom.Text
+        SettingsDialogTests.Press(d.OK_Button)
+        ' Shown again, the dialog imports the saved settings as a restart does.
+        d.Hide()
+        d = SettingsDialogTests.Settings()
+        Try
+            Assert.Equal(roman, d.LBrom.Text)
+            Assert.StartsWith("[", d.LBgla.Text)
+        Finally
+            d.RBrt0.Checked = True
+            SettingsDialogTests.Press(d.OK_Button)
+        End Try
+    End Sub
+
 End Class
