@@ -303,12 +303,39 @@ Partial Public Class Form1
         Return out
     End Function
 
+    ''' <summary>
+    ''' Japanese braille digits after the number sign ⠼. RBIndex(0): a negative number starts with the word
+    ''' マイナス (0, 文字) or the minus sign ⠤ (1, 記号). RBIndex(1): the number in groups of four with the
+    ''' braille of 万, 億… from the user's table (BrailleManJP), each group after its own number sign, its
+    ''' leading zeros and the empty groups left out (0, 万・短縮) or every group below the first written with
+    ''' its four digits (1, 万・全長); the 位取り点 ⠄ every three digits from the units (2); or the digits alone (3).
+    ''' </summary>
     Public Sub BrailleStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer, ByVal flg As Boolean)
         Dim cells As String = "⠚⠁⠃⠉⠙⠑⠋⠛⠓⠊"
-        out = If(s.StartsWith("-"), "⠤", "") & "⠼"
-        For Each c As Char In s.TrimStart("-"c)
-            If Char.IsDigit(c) Then out &= cells(AscW(c) - 48)
-        Next
+        Dim n As String = String.Concat(s.Where(Function(c) Char.IsDigit(c))).TrimStart("0"c)
+        If n = "" Then n = "0"
+        Dim br = Function(d As String) String.Concat(d.Select(Function(c) cells(AscW(c) - 48)))
+        out = ""
+        If RBIndex(1) = 2 Then
+            For i As Integer = 0 To n.Length - 1
+                out &= If(i > 0 AndAlso (n.Length - i) Mod 3 = 0, "⠄", "") & cells(AscW(n(i)) - 48)
+            Next
+            out = "⠼" & out
+        ElseIf RBIndex(1) = 3 OrElse n.Length <= 4 Then
+            out = "⠼" & br(n)
+        Else
+            For e As Integer = ((n.Length - 1) \ 4) * 4 To 0 Step -4
+                Dim g As String = n.Substring(Math.Max(0, n.Length - e - 4), Math.Min(4, n.Length - e))
+                If RBIndex(1) = 0 Then g = g.TrimStart("0"c)
+                If g.Trim("0"c) = "" Then Continue For
+                Dim unit As String = ""
+                For Each r As String() In BrailleManJP
+                    If e > 0 AndAlso r.Length > 5 AndAlso r(1) = e.ToString Then unit = r(5)
+                Next
+                out &= "⠼" & br(g) & unit
+            Next
+        End If
+        If s.StartsWith("-") Then out = If(RBIndex(0) = 1, "⠤", "⠵⠃⠅⠹") & out
     End Sub
 
     Public Sub CuneiformStyle(ByVal s As String, ByRef out As String, ByVal CuneiOPT() As Integer, ByVal fontName As String)

@@ -131,4 +131,29 @@ Public Class NumeralOptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub BraillePreviewFollowsItsSignAndGroupingOptions()
+        Dim d = SettingsDialogTests.Settings()
+        Dim was = {d.RBbr00, d.RBbr01, d.RBbr10, d.RBbr11, d.RBbr12, d.RBbr13}.Where(Function(r) r.Checked).ToList()
+        Try
+            d.RBbr01.Checked = True
+            d.RBbr13.Checked = True
+            Assert.Equal("[-19,876]→　⠤⠼⠁⠊⠓⠛⠋", d.LBbri.Text)
+            ' The word マイナス, and the 位取り点 every three digits.
+            d.RBbr00.Checked = True
+            d.RBbr12.Checked = True
+            Assert.Equal("[-19,876]→　⠵⠃⠅⠹⠼⠁⠊⠄⠓⠛⠋", d.LBbri.Text)
+            ' 万 from the user's table, each group after its number sign.
+            d.RBbr10.Checked = True
+            Assert.Equal("[-19,876]→　⠵⠃⠅⠹⠼⠁⠵⠴⠼⠊⠓⠛⠋", d.LBbri.Text)
+            Dim e As String = ""
+            SettingsDialogTests.F1.BrailleStyle("100200030", e, {1, 0}, True)
+            Assert.Equal("⠼⠁⠊⠩⠼⠃⠚⠵⠴⠼⠉⠚", e)
+            SettingsDialogTests.F1.BrailleStyle("100200030", e, {1, 1}, True)
+            Assert.Equal("⠼⠁⠊⠩⠼⠚⠚⠃⠚⠵⠴⠼⠚⠚⠉⠚", e)
+        Finally
+            For Each r In was : r.Checked = True : Next
+        End Try
+    End Sub
+
 End Class
