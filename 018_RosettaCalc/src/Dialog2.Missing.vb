@@ -351,10 +351,63 @@ Partial Public Class Dialog2
         CType(Me.Controls.Find("RBkS" & suffix, True)(0), RadioButton).Checked = True
     End Sub
 
-    ''' <summary>The kanji set of the selected sphere changed: save it and redraw the five samples.</summary>
+    ''' <summary>
+    ''' The colours of each 推奨セット's characters (RBkS0 to RBkSQ, in RBkS order) on the kanji tab: a character
+    ''' group takes its button of the first of these colours that it has, else the general kanji (LightYellow).
+    ''' 萬 (PaleTurquoise) and the simplified units (LightSalmon) are not taken for the digits.
+    ''' </summary>
+    Private Shared ReadOnly KNJPresetColors()() As Color = {
+        New Color() {}, New Color() {}, New Color() {}, New Color() {Color.Yellow}, New Color() {Color.Yellow},
+        New Color() {Color.DarkKhaki, Color.Yellow, Color.PaleTurquoise}, New Color() {Color.PaleTurquoise}, New Color() {Color.PaleTurquoise},
+        New Color() {Color.PaleTurquoise}, New Color() {Color.PaleTurquoise}, New Color() {Color.PaleTurquoise}, New Color() {Color.DeepSkyBlue, Color.PaleTurquoise},
+        New Color() {Color.LightSalmon}, New Color() {Color.LightSalmon}, New Color() {Color.LightSalmon}, New Color() {Color.LightSalmon}, New Color() {Color.LightSalmon},
+        New Color() {Color.Tomato}, New Color() {Color.Plum}, New Color() {Color.YellowGreen}, New Color() {Color.YellowGreen}, New Color() {Color.YellowGreen},
+        New Color() {Color.YellowGreen}, New Color() {Color.YellowGreen}, New Color() {}, New Color() {Color.FromArgb(70, 170, 254), Color.DeepSkyBlue},
+        New Color() {Color.DodgerBlue, Color.RoyalBlue}}
+
+    ''' <summary>
+    ''' Sets the options of the 推奨セット k on the controls of the sphere shown: its characters, 廿 卅 卌 (RBkS2),
+    ''' 兩/两 for 200 and 2000 where its name has them, the decimal point of the currency in its brackets, and
+    ''' the Arabic digits with the 命数 but no 十百千 (RBkS0). 自分で選んだ書式 (RBkSZ) sets nothing.
+    ''' </summary>
+    Private Sub KNJPresetSetting(ByVal k As Integer)
+        If k >= KNJPresetColors.Length Then Exit Sub
+        Dim chain As New List(Of Color)(KNJPresetColors(k))
+        chain.Add(Color.LightYellow)
+        For g As Integer = 0 To RBkn.Length - 1
+            Dim pick As RadioButton = RBkn(g)(0)
+            For Each c As Color In chain
+                If g > 31 OrElse (g < 10 AndAlso (c = Color.PaleTurquoise OrElse c = Color.LightSalmon)) Then Continue For
+                Dim found As RadioButton = RBkn(g).FirstOrDefault(Function(r) r.BackColor.ToArgb = c.ToArgb)
+                If found IsNot Nothing Then pick = found : Exit For
+            Next
+            If k = 0 AndAlso g < 10 Then pick = RBkn(g)(0)
+            If k = 2 AndAlso g >= 32 AndAlso g <= 34 Then pick = RBkn(g)(1)
+            Dim two As Integer = If(RBkS(k).Text.Contains("兩"), 1, If(RBkS(k).Text.Contains("两"), 2, 0))
+            If two > 0 AndAlso g = 35 Then pick = RBkn(g)(two + 1)
+            If two > 0 AndAlso g = 36 Then pick = RBkn(g)(two)
+            pick.Checked = True
+        Next
+        Dim cur As Integer = Array.FindIndex(RBkS(k).Text.ToCharArray(), Function(c) "円圓元원".Contains(c))
+        If cur >= 0 Then RBkd(5 + "円圓元원".IndexOf(RBkS(k).Text(cur))).Checked = True
+        If k <= 17 OrElse (k >= 19 AndAlso k <= 25) Then
+            CBkc(0).Checked = True
+            CBkc(2).Checked = (k > 0)
+        End If
+    End Sub
+
+    ''' <summary>The kanji set of the selected sphere changed: set the options of a newly chosen 推奨セット, save them and redraw the five samples.</summary>
     Private Sub RBkSet_Change()
         ' RBKS_Change checks the preset of the sphere being shown: nothing to save then.
         If CHGbyPG Then Exit Sub
+        Dim isel As Integer = Math.Max(0, Array.FindIndex(RBk, Function(r) r.Checked))
+        Dim k As Integer = Array.FindIndex(RBkS, Function(r) r.Checked)
+        ' Other options call this after saving themselves; only a preset other than the sphere's saved one is set.
+        If k >= 0 AndAlso k <> iRBkS(isel) Then
+            CHGbyPG = True
+            KNJPresetSetting(k)
+            CHGbyPG = False
+        End If
         KNJNumbersSaving()
         For i As Integer = 0 To LBk.Length - 1
             Form1.KanjiBunkaKen(i, "54321", LBk(i).Text, False, iRBky, iRBkc, iRBkd, jCBkc, iRBkn)

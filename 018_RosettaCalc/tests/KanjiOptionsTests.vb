@@ -110,4 +110,28 @@ Public Class KanjiOptionsTests
         Assert.Empty(SettingsDialogTests.Errors)
     End Sub
 
+    <Fact>
+    Public Sub PresetSetsItsCharactersAndDecimalPoint()
+        Dim d = SettingsDialogTests.Settings()
+        Dim restore = KanjiTab(d)
+        Try
+            d.RBkS5.Checked = True
+            Assert.Equal("伍萬肆阡參陌貮拾壹", d.LBk1.Text)
+            d.RBkSH.Checked = True
+            Assert.Equal("伍萬肆仟叁佰贰拾壹", d.LBk1.Text)
+            ' 【贰元角分】: the point is 元.
+            Assert.True(d.RBkd7.Checked)
+            d.RBkS0.Checked = True
+            Assert.Equal("5万4321", d.LBk1.Text)
+            ' Another option keeps the preset's other choices.
+            d.CBkc2.Checked = True
+            Assert.Equal("5万4千3百2十1", d.LBk1.Text)
+        Finally
+            ' The first pass checks the saved preset again, which sets its options; the second puts the others back.
+            restore()
+            restore()
+        End Try
+        Assert.Empty(SettingsDialogTests.Errors)
+    End Sub
+
 End Class
