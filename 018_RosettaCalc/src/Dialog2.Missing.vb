@@ -176,7 +176,8 @@ Partial Public Class Dialog2
         If CbxCountingRods.Checked Then
             MinusFugou(e, 57, e)
         End If
-        Dim head As String = "[1,987]→　"
+        ' CbxCountingRods shows the negative example [-1,987].
+        Dim head As String = If(CbxCountingRods.Checked, "[-1,987]→　", "[1,987]→　")
         CntgRodLine(0) = head.Length : CntgRodLine(1) = 0 : CntgRodLine(2) = 0 : CntgRodLine(3) = 0
         LBcrd.Text = head & e
         ToolTip1.SetToolTip(LBcrd, e)
@@ -199,12 +200,16 @@ Partial Public Class Dialog2
         ToolTip1.SetToolTip(CBdra, e)
     End Sub
 
-    ''' <summary>マヤ数字: base 20, 1,987 = 4·400 + 19·20 + 7.</summary>
+    ''' <summary>
+    ''' マヤ数字: base 20, 1,987 = 4·400 + 19·20 + 7. The signs are the 特定外字 of E (横式, U+E240) or F (縦式,
+    ''' U+E260), else the Unicode digits (U+1D2E0).
+    ''' </summary>
     Private Sub MayaChanged()
         LBmay.Tag = "Maya" : CBmay.Tag = "Maya"
+        Dim zero As Integer = If(RBmay4.Checked, &HE240, If(RBmay5.Checked, &HE260, &H1D2E0))
         Dim n As Integer = 1987, e As String = ""
         Do
-            e = U(&H1D2E0 + n Mod 20) & e : n \= 20
+            e = U(zero + n Mod 20) & e : n \= 20
         Loop While n > 0
         LBmay.Text = "[1,987]→　" & e
         ToolTip1.SetToolTip(LBmay, e)

@@ -513,7 +513,7 @@ Partial Public Class Form1
     Private Shared ReadOnly KNJdp() As String = {"・", ".", "点", "點", "점", "円", "圓", "元", "원"}
 
     ''' <summary>
-    ''' Kanji numerals for kanji culture n with the options of that sphere: the characters chosen in
+    ''' Kanji numerals for kanji culture n with the options of that sphere: the style iRBky, the characters chosen in
     ''' iRBkn, the grouping iRBkc (千進 with 、, 万進, 万進 up to 極 then 万万進, 万万進), the decimal
     ''' point iRBkd and the check boxes jCBkc (CBkc0, 1, … in Dialog2's CBkc order, "1" when on).
     ''' </summary>
@@ -615,7 +615,7 @@ Partial Public Class Form1
                 If i < 7 Then Exit For
                 Dim v As Integer = CInt(fp.PadRight(2, "0"c).Substring(0, 2)), t As String = ""
                 If v > 0 Then
-                    KanjiBunkaKen(n, v.ToString, t, sw, iRBky, iRBkc, iRBkd, jCBkc, iRBkn)
+                    KanjiBunkaKen(n, v.ToString, t, sw, Nothing, iRBkc, iRBkd, jCBkc, iRBkn)
                     f = If(v < 10 AndAlso Not opt(36), ch(0), "") & t & su(0)
                 End If
                 k0 = 2 : su.Insert(0, "")
@@ -627,8 +627,11 @@ Partial Public Class Form1
         Else
             For Each c As Char In fp : f &= ch(AscW(c) - 48) : Next
         End If
+        Dim point As String = If(iRBkd(n) < 9, KNJdp(iRBkd(n)), exKJD(n))
         out = w
-        If f <> "" Then out = If(L = 0 AndAlso opt(32), "", w & If(iRBkd(n) < 9, KNJdp(iRBkd(n)), exKJD(n))) & f
+        If f <> "" Then out = If(L = 0 AndAlso opt(32), "", w & point) & f
+        ' The style 単位 (iRBky 2) always writes the point, or the unit chosen for it, after the number.
+        If f = "" AndAlso iRBky IsNot Nothing AndAlso iRBky(n) = 2 Then out = w & point
         If minus Then out = "マイナス" & out
     End Sub
 

@@ -134,4 +134,21 @@ Public Class KanjiOptionsTests
         Assert.Empty(SettingsDialogTests.Errors)
     End Sub
 
+    <Fact>
+    Public Sub UnitStyleWritesThePointAfterEveryNumber()
+        Dim d = SettingsDialogTests.Settings()
+        Dim restore = KanjiTab(d)
+        Try
+            d.RBkd2.Checked = True
+            d.RBky1.Checked = True
+            Dim plain As String = d.LBk1.Text
+            Assert.DoesNotContain("点", plain)
+            d.RBky2.Checked = True
+            Assert.Equal(plain & "点", d.LBk1.Text)
+        Finally
+            restore()
+        End Try
+        Assert.Empty(SettingsDialogTests.Errors)
+    End Sub
+
 End Class

@@ -156,4 +156,25 @@ Public Class NumeralOptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MayaAndCountingRodPreviewsFollowTheirOptions()
+        Dim d = SettingsDialogTests.Settings()
+        Dim maya = {d.RBmay0, d.RBmay1, d.RBmay2, d.RBmay3, d.RBmay4, d.RBmay5, d.RBmay6}.FirstOrDefault(Function(r) r.Checked)
+        Dim rods As Boolean = d.CbxCountingRods.Checked
+        Try
+            ' E and F take the 特定外字 of the horizontal and the vertical signs.
+            d.RBmay4.Checked = True
+            Assert.Equal("[1,987]→　" & ChrW(&HE244) & ChrW(&HE253) & ChrW(&HE247), d.LBmay.Text)
+            d.RBmay5.Checked = True
+            Assert.Equal("[1,987]→　" & ChrW(&HE264) & ChrW(&HE273) & ChrW(&HE267), d.LBmay.Text)
+            d.CbxCountingRods.Checked = False
+            Assert.StartsWith("[1,987]→　", d.LBcrd.Text)
+            d.CbxCountingRods.Checked = True
+            Assert.StartsWith("[-1,987]→　", d.LBcrd.Text)
+        Finally
+            If maya IsNot Nothing Then maya.Checked = True
+            d.CbxCountingRods.Checked = rods
+        End Try
+    End Sub
+
 End Class
