@@ -205,8 +205,10 @@ Partial Public Class Form1
         out = Additive(s, Sets(Run9(&H10330), Run9(&H10339), Run9(&H10342)))
         GothicLine10 = 0 : GothicLine1L = If(GothicStl = 0, out.Length, 0)
         If GothicStl = 4 Then out = "•" & out & "•"
-        ' Style 3 sets the combining dot above on each letter.
+        ' Style 3 sets the combining dot above on each letter; styles 1 and 2 the overline as a combining mark,
+        ' right over each letter (macron) or joined from letter to letter (overline).
         If GothicStl = 3 Then out = LetterMarks(out, "̇", False)
+        If GothicStl = 1 Or GothicStl = 2 Then out = LetterMarks(out, If(GothicStl = 1, ChrW(&H304), ChrW(&H305)), False)
     End Sub
 
     Public Sub GeezStyle(ByVal s As String, ByRef out As String, ByVal RBIndex As Integer)
@@ -422,7 +424,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Each pair of digits is one syllable: a consonant gives the value (क-म 1-25, य-ह 30-100), the vowel the
-    ''' power of hundred; [37] is य्छ ([30]+[7]). Arys(3) 1 leaves out the virama; Arys(4) orders the
+    ''' power of hundred; [37] is य्छ ([30]+[7]). Arys(2) 1 writes [11] to [25] with two letters; Arys(3) 1 leaves out the virama; Arys(4) orders the
     ''' syllables [AB-CD-EF], [BA-DC-FE] (the letters of each turned round), [EF-CD-AB] or [FE-DC-BA].
     ''' </summary>
     Public Sub AryabhataStyle(ByVal s As String, ByRef out As String, ByVal Arys() As Integer)
@@ -436,9 +438,10 @@ Partial Public Class Form1
             Dim two As Integer = CInt(n Mod 100)
             Dim t As Integer = two \ 10, u As Integer = two Mod 10
             Dim c() As String = {}
-            If two >= 1 And two <= 25 Then
+            ' Arys(2) 1 writes 11 to 25 (but 20) as 26 to 99 are written, [11] = [10] + [1].
+            If two >= 1 And two <= 25 And Not (Arys(2) = 1 And two > 10 And u > 0) Then
                 c = {vargas(two - 1)}
-            ElseIf two > 25 Then
+            ElseIf two > 10 Then
                 c = {If(t >= 3, avargas(t - 3), vargas(t * 10 - 1)), If(u > 0, vargas(u - 1), Nothing)}.Where(Function(x) x IsNot Nothing).ToArray()
             End If
             If Arys(4) Mod 2 = 1 Then Array.Reverse(c)

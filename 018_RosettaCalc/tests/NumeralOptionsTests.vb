@@ -177,4 +177,24 @@ Public Class NumeralOptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub GothicOverlineMarksAndAryabhataTwoLetterTeens()
+        Dim d = SettingsDialogTests.Settings()
+        Try
+            ' The combining macron over each letter, or the overline joined from letter to letter.
+            d.RBgtg1.Checked = True
+            Assert.Equal("[198]→　𐍂" & ChrW(&H304) & "𐍁" & ChrW(&H304) & "𐌷" & ChrW(&H304), d.LBgth.Text)
+            d.RBgtg2.Checked = True
+            Assert.Equal("[198]→　𐍂" & ChrW(&H305) & "𐍁" & ChrW(&H305) & "𐌷" & ChrW(&H305), d.LBgth.Text)
+            ' [19] as [10] + [9].
+            d.RBay31.Checked = True
+            d.RBays0.Checked = True
+            d.RBay21.Checked = True
+            Assert.Equal("[1,987]→　ञझिषछ", d.LBary.Text)
+        Finally
+            d.RBgtg4.Checked = True
+            d.RBay20.Checked = True
+        End Try
+    End Sub
+
 End Class
