@@ -260,12 +260,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' RBIndex(0): the sign of 1 (𓏺 𓐄 𓃉); RBIndex(1): the sign of 100,000 (𓆐 𓆏); RBIndex(4) 1 (set Ｂ): the
+    ''' RBIndex(0): the sign of 1 (𓏺 𓐄 𓃉); RBIndex(1): the sign of 100,000 (𓆐 𓆏); RBIndex(2) 0: right to left; RBIndex(4) 1 (set Ｂ): the
     ''' gaiji of each sign at U+E000 plus its place in the hieroglyph block.
     ''' </summary>
     Public Sub HieroglyphStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
         Dim cps() As Integer = {{&H133FA, &H13404, &H130C9}(Math.Min(RBIndex(0), 2)), &H13386, &H13362, &H131BC, &H130AD, If(RBIndex(1) = 1, &H1318F, &H13190), &H13068}
-        out = Repeat(s, cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray())
+        ' RBIndex(2) 0 (←) writes the places from the units, the highest on the right.
+        out = Repeat(s, cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray(), If(RBIndex(2) = 0, vbNullChar, ""))
+        If RBIndex(2) = 0 Then out = String.Concat(out.Split(vbNullChar(0)).Reverse())
     End Sub
 
     Public Sub AegeanStyle(ByVal s As String, ByRef out As String)

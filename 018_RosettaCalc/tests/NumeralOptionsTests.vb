@@ -197,4 +197,17 @@ Public Class NumeralOptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub HieroglyphsRunRightToLeftWhenAsked()
+        Dim d = SettingsDialogTests.Settings()
+        Try
+            d.RBhg01.Checked = True
+            d.RBhg20.Checked = True
+            Assert.Equal("[1,987]→　" & String.Concat(Enumerable.Repeat("𓐄", 7)) & String.Concat(Enumerable.Repeat("𓎆", 8)) & String.Concat(Enumerable.Repeat("𓍢", 9)) & "𓆼", d.LBhie.Text)
+        Finally
+            d.RBhg25.Checked = True
+            d.RBhg00.Checked = True
+        End Try
+    End Sub
+
 End Class
