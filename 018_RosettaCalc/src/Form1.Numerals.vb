@@ -111,6 +111,12 @@ Partial Public Class Form1
         Dim tail As Integer = If(k = 4 Or k = 5, Additive(v.ToString, tbl).Length, 0)
         out = String.Concat(out.Select(Function(c) {"IVXLCDM", "ivxlcdm", "ＩＶＸＬＣＤＭ", "ｉｖｘｌｃｄｍ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ"}(k)("IVXLCDM".IndexOf(c))))
         If tail > 0 Then out = out.Substring(0, out.Length - tail) & ChrW(If(k = 4, &H2160, &H2170) + v - 1)
+        ' RomStyle(3) 1 and 2 write the overline of the thousands as combining marks, right over each letter
+        ' (macron) or joined from letter to letter (overline), where 0 has it drawn.
+        If RomStyle(3) > 0 AndAlso RomanLine1L > 0 Then
+            out = LetterMarks(out.Substring(0, RomanLine1L), If(RomStyle(3) = 1, ChrW(&H304), ChrW(&H305)), False) & out.Substring(RomanLine1L)
+            RomanLine1L = 0
+        End If
     End Sub
 
     Public Sub GreekStyleIonian(ByVal s As String, ByRef out As String, ByVal GreekStl() As Integer)

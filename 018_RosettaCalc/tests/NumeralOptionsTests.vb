@@ -210,4 +210,19 @@ Public Class NumeralOptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub RomanThousandsTakeTheOverlineAsCombiningMarks()
+        Dim d = SettingsDialogTests.Settings()
+        Try
+            d.RBrg1.Checked = True
+            Assert.Equal("[11,987]→　X" & ChrW(&H304) & "I" & ChrW(&H304) & "CMLXXXVII", d.LBrom.Text)
+            d.RBrg2.Checked = True
+            Assert.Equal("[11,987]→　X" & ChrW(&H305) & "I" & ChrW(&H305) & "CMLXXXVII", d.LBrom.Text)
+            Assert.Equal(0, d.RomanLine(8))
+        Finally
+            d.RBrg0.Checked = True
+        End Try
+        Assert.Equal(2, d.RomanLine(8))
+    End Sub
+
 End Class
