@@ -111,6 +111,12 @@ Partial Public Class Form1
         Dim tail As Integer = If(k = 4 Or k = 5, Additive(v.ToString, tbl).Length, 0)
         out = String.Concat(out.Select(Function(c) {"IVXLCDM", "ivxlcdm", "ＩＶＸＬＣＤＭ", "ｉｖｘｌｃｄｍ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ"}(k)("IVXLCDM".IndexOf(c))))
         If tail > 0 Then out = out.Substring(0, out.Length - tail) & ChrW(If(k = 4, &H2160, &H2170) + v - 1)
+        ' RomStyle(3) 1 and 2 write the overline of the thousands as combining marks, right over each letter
+        ' (macron) or joined from letter to letter (overline), where 0 has it drawn.
+        If RomStyle(3) > 0 AndAlso RomanLine1L > 0 Then
+            out = LetterMarks(out.Substring(0, RomanLine1L), If(RomStyle(3) = 1, ChrW(&H304), ChrW(&H305)), False) & out.Substring(RomanLine1L)
+            RomanLine1L = 0
+        End If
     End Sub
 
     Public Sub GreekStyleIonian(ByVal s As String, ByRef out As String, ByVal GreekStl() As Integer)
@@ -205,8 +211,10 @@ Partial Public Class Form1
         out = Additive(s, Sets(Run9(&H10330), Run9(&H10339), Run9(&H10342)))
         GothicLine10 = 0 : GothicLine1L = If(GothicStl = 0, out.Length, 0)
         If GothicStl = 4 Then out = "•" & out & "•"
-        ' Style 3 sets the combining dot above on each letter.
+        ' Style 3 sets the combining dot above on each letter; styles 1 and 2 the overline as a combining mark,
+        ' right over each letter (macron) or joined from letter to letter (overline).
         If GothicStl = 3 Then out = LetterMarks(out, "̇", False)
+        If GothicStl = 1 Or GothicStl = 2 Then out = LetterMarks(out, If(GothicStl = 1, ChrW(&H304), ChrW(&H305)), False)
     End Sub
 
     Public Sub GeezStyle(ByVal s As String, ByRef out As String, ByVal RBIndex As Integer)
@@ -258,12 +266,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' RBIndex(0): the sign of 1 (𓏺 𓐄 𓃉); RBIndex(1): the sign of 100,000 (𓆐 𓆏); RBIndex(4) 1 (set Ｂ): the
+    ''' RBIndex(0): the sign of 1 (𓏺 𓐄 𓃉); RBIndex(1): the sign of 100,000 (𓆐 𓆏); RBIndex(2) 0: right to left; RBIndex(4) 1 (set Ｂ): the
     ''' gaiji of each sign at U+E000 plus its place in the hieroglyph block.
     ''' </summary>
     Public Sub HieroglyphStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
         Dim cps() As Integer = {{&H133FA, &H13404, &H130C9}(Math.Min(RBIndex(0), 2)), &H13386, &H13362, &H131BC, &H130AD, If(RBIndex(1) = 1, &H1318F, &H13190), &H13068}
-        out = Repeat(s, cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray())
+        ' RBIndex(2) 0 (←) writes the places from the units, the highest on the right.
+        out = Repeat(s, cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray(), If(RBIndex(2) = 0, vbNullChar, ""))
+        If RBIndex(2) = 0 Then out = String.Concat(out.Split(vbNullChar(0)).Reverse())
     End Sub
 
     Public Sub AegeanStyle(ByVal s As String, ByRef out As String)
@@ -303,12 +313,39 @@ Partial Public Class Form1
         Return out
     End Function
 
+    ''' <summary>
+    ''' Japanese braille digits after the number sign ⠼. RBIndex(0): a negative number starts with the word
+    ''' マイナス (0, 文字) or the minus sign ⠤ (1, 記号). RBIndex(1): the number in groups of four with the
+    ''' braille of 万, 億… from the user's table (BrailleManJP), each group after its own number sign, its
+    ''' leading zeros and the empty groups left out (0, 万・短縮) or every group below the first written with
+    ''' its four digits (1, 万・全長); the 位取り点 ⠄ every three digits from the units (2); or the digits alone (3).
+    ''' </summary>
     Public Sub BrailleStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer, ByVal flg As Boolean)
         Dim cells As String = "⠚⠁⠃⠉⠙⠑⠋⠛⠓⠊"
-        out = If(s.StartsWith("-"), "⠤", "") & "⠼"
-        For Each c As Char In s.TrimStart("-"c)
-            If Char.IsDigit(c) Then out &= cells(AscW(c) - 48)
-        Next
+        Dim n As String = String.Concat(s.Where(Function(c) Char.IsDigit(c))).TrimStart("0"c)
+        If n = "" Then n = "0"
+        Dim br = Function(d As String) String.Concat(d.Select(Function(c) cells(AscW(c) - 48)))
+        out = ""
+        If RBIndex(1) = 2 Then
+            For i As Integer = 0 To n.Length - 1
+                out &= If(i > 0 AndAlso (n.Length - i) Mod 3 = 0, "⠄", "") & cells(AscW(n(i)) - 48)
+            Next
+            out = "⠼" & out
+        ElseIf RBIndex(1) = 3 OrElse n.Length <= 4 Then
+            out = "⠼" & br(n)
+        Else
+            For e As Integer = ((n.Length - 1) \ 4) * 4 To 0 Step -4
+                Dim g As String = n.Substring(Math.Max(0, n.Length - e - 4), Math.Min(4, n.Length - e))
+                If RBIndex(1) = 0 Then g = g.TrimStart("0"c)
+                If g.Trim("0"c) = "" Then Continue For
+                Dim unit As String = ""
+                For Each r As String() In BrailleManJP
+                    If e > 0 AndAlso r.Length > 5 AndAlso r(1) = e.ToString Then unit = r(5)
+                Next
+                out &= "⠼" & br(g) & unit
+            Next
+        End If
+        If s.StartsWith("-") Then out = If(RBIndex(0) = 1, "⠤", "⠵⠃⠅⠹") & out
     End Sub
 
     Public Sub CuneiformStyle(ByVal s As String, ByRef out As String, ByVal CuneiOPT() As Integer, ByVal fontName As String)
@@ -395,7 +432,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Each pair of digits is one syllable: a consonant gives the value (क-म 1-25, य-ह 30-100), the vowel the
-    ''' power of hundred; [37] is य्छ ([30]+[7]). Arys(3) 1 leaves out the virama; Arys(4) orders the
+    ''' power of hundred; [37] is य्छ ([30]+[7]). Arys(2) 1 writes [11] to [25] with two letters; Arys(3) 1 leaves out the virama; Arys(4) orders the
     ''' syllables [AB-CD-EF], [BA-DC-FE] (the letters of each turned round), [EF-CD-AB] or [FE-DC-BA].
     ''' </summary>
     Public Sub AryabhataStyle(ByVal s As String, ByRef out As String, ByVal Arys() As Integer)
@@ -409,9 +446,10 @@ Partial Public Class Form1
             Dim two As Integer = CInt(n Mod 100)
             Dim t As Integer = two \ 10, u As Integer = two Mod 10
             Dim c() As String = {}
-            If two >= 1 And two <= 25 Then
+            ' Arys(2) 1 writes 11 to 25 (but 20) as 26 to 99 are written, [11] = [10] + [1].
+            If two >= 1 And two <= 25 And Not (Arys(2) = 1 And two > 10 And u > 0) Then
                 c = {vargas(two - 1)}
-            ElseIf two > 25 Then
+            ElseIf two > 10 Then
                 c = {If(t >= 3, avargas(t - 3), vargas(t * 10 - 1)), If(u > 0, vargas(u - 1), Nothing)}.Where(Function(x) x IsNot Nothing).ToArray()
             End If
             If Arys(4) Mod 2 = 1 Then Array.Reverse(c)
@@ -486,7 +524,7 @@ Partial Public Class Form1
     Private Shared ReadOnly KNJdp() As String = {"・", ".", "点", "點", "점", "円", "圓", "元", "원"}
 
     ''' <summary>
-    ''' Kanji numerals for kanji culture n with the options of that sphere: the characters chosen in
+    ''' Kanji numerals for kanji culture n with the options of that sphere: the style iRBky, the characters chosen in
     ''' iRBkn, the grouping iRBkc (千進 with 、, 万進, 万進 up to 極 then 万万進, 万万進), the decimal
     ''' point iRBkd and the check boxes jCBkc (CBkc0, 1, … in Dialog2's CBkc order, "1" when on).
     ''' </summary>
@@ -588,7 +626,7 @@ Partial Public Class Form1
                 If i < 7 Then Exit For
                 Dim v As Integer = CInt(fp.PadRight(2, "0"c).Substring(0, 2)), t As String = ""
                 If v > 0 Then
-                    KanjiBunkaKen(n, v.ToString, t, sw, iRBky, iRBkc, iRBkd, jCBkc, iRBkn)
+                    KanjiBunkaKen(n, v.ToString, t, sw, Nothing, iRBkc, iRBkd, jCBkc, iRBkn)
                     f = If(v < 10 AndAlso Not opt(36), ch(0), "") & t & su(0)
                 End If
                 k0 = 2 : su.Insert(0, "")
@@ -600,8 +638,11 @@ Partial Public Class Form1
         Else
             For Each c As Char In fp : f &= ch(AscW(c) - 48) : Next
         End If
+        Dim point As String = If(iRBkd(n) < 9, KNJdp(iRBkd(n)), exKJD(n))
         out = w
-        If f <> "" Then out = If(L = 0 AndAlso opt(32), "", w & If(iRBkd(n) < 9, KNJdp(iRBkd(n)), exKJD(n))) & f
+        If f <> "" Then out = If(L = 0 AndAlso opt(32), "", w & point) & f
+        ' The style 単位 (iRBky 2) always writes the point, or the unit chosen for it, after the number.
+        If f = "" AndAlso iRBky IsNot Nothing AndAlso iRBky(n) = 2 Then out = w & point
         If minus Then out = "マイナス" & out
     End Sub
 

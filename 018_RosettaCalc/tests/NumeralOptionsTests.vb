@@ -113,4 +113,116 @@ Public Class NumeralOptionsTests
         Assert.Equal(6, d.RumiLine(3))
     End Sub
 
+    <Fact>
+    Public Sub SavedOptionsShowInThePreviewsWhenTheDialogOpensAgain()
+        Dim d = SettingsDialogTests.Settings()
+        d.RBrt4.Checked = True
+        Dim roman As String = d.LBrom.Text
+        SettingsDialogTests.Press(d.OK_Button)
+        ' Shown again, the dialog imports the saved settings as a restart does.
+        d.Hide()
+        d = SettingsDialogTests.Settings()
+        Try
+            Assert.Equal(roman, d.LBrom.Text)
+            Assert.StartsWith("[", d.LBgla.Text)
+        Finally
+            d.RBrt0.Checked = True
+            SettingsDialogTests.Press(d.OK_Button)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BraillePreviewFollowsItsSignAndGroupingOptions()
+        Dim d = SettingsDialogTests.Settings()
+        Dim was = {d.RBbr00, d.RBbr01, d.RBbr10, d.RBbr11, d.RBbr12, d.RBbr13}.Where(Function(r) r.Checked).ToList()
+        Try
+            d.RBbr01.Checked = True
+            d.RBbr13.Checked = True
+            Assert.Equal("[-19,876]→　⠤⠼⠁⠊⠓⠛⠋", d.LBbri.Text)
+            ' The word マイナス, and the 位取り点 every three digits.
+            d.RBbr00.Checked = True
+            d.RBbr12.Checked = True
+            Assert.Equal("[-19,876]→　⠵⠃⠅⠹⠼⠁⠊⠄⠓⠛⠋", d.LBbri.Text)
+            ' 万 from the user's table, each group after its number sign.
+            d.RBbr10.Checked = True
+            Assert.Equal("[-19,876]→　⠵⠃⠅⠹⠼⠁⠵⠴⠼⠊⠓⠛⠋", d.LBbri.Text)
+            Dim e As String = ""
+            SettingsDialogTests.F1.BrailleStyle("100200030", e, {1, 0}, True)
+            Assert.Equal("⠼⠁⠊⠩⠼⠃⠚⠵⠴⠼⠉⠚", e)
+            SettingsDialogTests.F1.BrailleStyle("100200030", e, {1, 1}, True)
+            Assert.Equal("⠼⠁⠊⠩⠼⠚⠚⠃⠚⠵⠴⠼⠚⠚⠉⠚", e)
+        Finally
+            For Each r In was : r.Checked = True : Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MayaAndCountingRodPreviewsFollowTheirOptions()
+        Dim d = SettingsDialogTests.Settings()
+        Dim maya = {d.RBmay0, d.RBmay1, d.RBmay2, d.RBmay3, d.RBmay4, d.RBmay5, d.RBmay6}.FirstOrDefault(Function(r) r.Checked)
+        Dim rods As Boolean = d.CbxCountingRods.Checked
+        Try
+            ' E and F take the 特定外字 of the horizontal and the vertical signs.
+            d.RBmay4.Checked = True
+            Assert.Equal("[1,987]→　" & ChrW(&HE244) & ChrW(&HE253) & ChrW(&HE247), d.LBmay.Text)
+            d.RBmay5.Checked = True
+            Assert.Equal("[1,987]→　" & ChrW(&HE264) & ChrW(&HE273) & ChrW(&HE267), d.LBmay.Text)
+            d.CbxCountingRods.Checked = False
+            Assert.StartsWith("[1,987]→　", d.LBcrd.Text)
+            d.CbxCountingRods.Checked = True
+            Assert.StartsWith("[-1,987]→　", d.LBcrd.Text)
+        Finally
+            If maya IsNot Nothing Then maya.Checked = True
+            d.CbxCountingRods.Checked = rods
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GothicOverlineMarksAndAryabhataTwoLetterTeens()
+        Dim d = SettingsDialogTests.Settings()
+        Try
+            ' The combining macron over each letter, or the overline joined from letter to letter.
+            d.RBgtg1.Checked = True
+            Assert.Equal("[198]→　𐍂" & ChrW(&H304) & "𐍁" & ChrW(&H304) & "𐌷" & ChrW(&H304), d.LBgth.Text)
+            d.RBgtg2.Checked = True
+            Assert.Equal("[198]→　𐍂" & ChrW(&H305) & "𐍁" & ChrW(&H305) & "𐌷" & ChrW(&H305), d.LBgth.Text)
+            ' [19] as [10] + [9].
+            d.RBay31.Checked = True
+            d.RBays0.Checked = True
+            d.RBay21.Checked = True
+            Assert.Equal("[1,987]→　ञझिषछ", d.LBary.Text)
+        Finally
+            d.RBgtg4.Checked = True
+            d.RBay20.Checked = True
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HieroglyphsRunRightToLeftWhenAsked()
+        Dim d = SettingsDialogTests.Settings()
+        Try
+            d.RBhg01.Checked = True
+            d.RBhg20.Checked = True
+            Assert.Equal("[1,987]→　" & String.Concat(Enumerable.Repeat("𓐄", 7)) & String.Concat(Enumerable.Repeat("𓎆", 8)) & String.Concat(Enumerable.Repeat("𓍢", 9)) & "𓆼", d.LBhie.Text)
+        Finally
+            d.RBhg25.Checked = True
+            d.RBhg00.Checked = True
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RomanThousandsTakeTheOverlineAsCombiningMarks()
+        Dim d = SettingsDialogTests.Settings()
+        Try
+            d.RBrg1.Checked = True
+            Assert.Equal("[11,987]→　X" & ChrW(&H304) & "I" & ChrW(&H304) & "CMLXXXVII", d.LBrom.Text)
+            d.RBrg2.Checked = True
+            Assert.Equal("[11,987]→　X" & ChrW(&H305) & "I" & ChrW(&H305) & "CMLXXXVII", d.LBrom.Text)
+            Assert.Equal(0, d.RomanLine(8))
+        Finally
+            d.RBrg0.Checked = True
+        End Try
+        Assert.Equal(2, d.RomanLine(8))
+    End Sub
+
 End Class
