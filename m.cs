@@ -1,1 +1,0 @@
-class S { static void Main(string[] a) { var p = System.Diagnostics.Process.Start("/work/main/stubs/MultiReStarter/bin/Release/MultiReStarter.exe", "\"" + a[0] + "\" \"3000\" /bin/sh -c \"echo restarted >> /tmp/g1fi/rs.txt\""); p.WaitForExit(); System.Console.WriteLine("exit " + p.ExitCode); } }
