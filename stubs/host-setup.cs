@@ -1,6 +1,7 @@
 // Host stand-in step, run by stubs/env (compiled once by mcs into stubs/bin/host-setup.exe).
-// It sets up the registry keys that every Windows has and the programs read, when they are
-// missing: HKCU EUDC\<default code page> (the EUDC link key, empty), HKCU
+// It sets up the folders and registry keys that every Windows has and the programs use, when they
+// are missing: the user's Desktop, Fonts and Pictures folders, HKCU EUDC\<default code page> (the
+// EUDC link key, holding SystemDefaultEUDCFont = EUDC.TTE as a new Windows does), HKCU
 // Software\Microsoft\Windows\CurrentVersion\Run (the autostart key, empty), and HKLM
 // SOFTWARE\Microsoft\Windows NT\CurrentVersion\Fonts filled from this machine's fonts (fc-list):
 // one value "Family Style (TrueType)" or "(OpenType)" per face, holding the font file's path.
@@ -15,9 +16,14 @@ class HostSetup
 
     static void Main()
     {
+        foreach (var folder in new[] { Environment.SpecialFolder.DesktopDirectory, Environment.SpecialFolder.Fonts,
+                                       Environment.SpecialFolder.MyPictures })
+            Directory.CreateDirectory(Environment.GetFolderPath(folder));
         string eudc = @"EUDC\" + System.Text.Encoding.Default.CodePage;
         using (RegistryKey key = Registry.CurrentUser.OpenSubKey(eudc))
-            if (key == null) Registry.CurrentUser.CreateSubKey(eudc).Close();
+            if (key == null)
+                using (RegistryKey created = Registry.CurrentUser.CreateSubKey(eudc))
+                    created.SetValue("SystemDefaultEUDCFont", "EUDC.TTE");
         string run = @"Software\Microsoft\Windows\CurrentVersion\Run";
         using (RegistryKey key = Registry.CurrentUser.OpenSubKey(run))
             if (key == null) Registry.CurrentUser.CreateSubKey(run).Close();
