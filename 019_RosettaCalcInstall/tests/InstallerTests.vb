@@ -82,6 +82,14 @@ Public Class InstallerTests
         RemoveToolsShortcut("RosettaCalc")
     End Sub
 
+    ''' <summary>Whether a top-level window of this title is shown on the display (xdotool), from whichever process.</summary>
+    Private Shared Function ShowsWindow(title As String) As Boolean
+        Using p = Process.Start(New ProcessStartInfo("xdotool", "search --maxdepth 1 --onlyvisible --name ^" & title & "$") With {
+                                    .UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd().Trim() <> ""
+        End Using
+    End Function
+
     <Fact> Public Sub PagesGoForwardAndBackInOrder()
         RunAsNewUser(GetType(InstallerTests), NameOf(PagesScenario))
     End Sub
@@ -287,6 +295,8 @@ Public Class InstallerTests
         Dim launched = WatchForStart("RosettaCalc\RosettaCalc.exe")
         f.Button_OK.PerformClick()
         Assert.True(WaitFor(Function() f.IsDisposed))
+        ' The installed copy, with nothing beside it but what the install laid out, shows its main window.
+        Assert.True(WaitFor(Function() ShowsWindow("RosettaCalc"), 30000))
         AssertStartedAndEnd(launched)
         Assert.True(ShownText("試用期間は只今より【３０日間】です"))
         Assert.True(ShownText("リンクの設定も追加されました"))
