@@ -88,34 +88,100 @@ Partial Public Class Form1
         Return String.Join(" ", r)
     End Function
 
+    ''' <summary>
+    ''' Writes v with the letters L, from I upwards in pairs of one and five (the last, a one, repeats). With
+    ''' subtraction, 4 and 9 of a place are the letter before the next five or ten (IV, XC); the abbreviations
+    ''' 1 to 4 (略記法) let up to that many smaller letters be subtracted instead, as far as the value allows
+    ''' (987: LMXXXVII; 495: VD with 3; 499: ID with 4).
+    ''' </summary>
+    Private Shared Function RomanDigits(ByVal v As Long, ByVal L() As String, ByVal subtract As Boolean, ByVal abbr As Integer) As String
+        Dim top As Integer = ((L.Length - 1) \ 2) * 2
+        Dim val = Function(j As Integer) CLng(10 ^ (j \ 2)) * If(j Mod 2 = 1, 5, 1)
+        Dim out As String = Times(L(top), CInt(v \ val(top)))
+        v = v Mod val(top)
+        For i As Integer = top - 2 To 0 Step -2
+            Dim d As Integer = CInt(v \ val(i))
+            If subtract And d Mod 5 = 4 Then
+                Dim hi As Integer = If(d = 4, i + 1, i + 2), lo As Integer = i
+                For k As Integer = 1 To abbr
+                    If lo > 0 AndAlso val(hi) - val(lo - 1) <= v Then lo -= 1 Else Exit For
+                Next
+                out &= L(lo) & L(hi)
+                v -= val(hi) - val(lo)
+            Else
+                out &= If(d > 4, L(i + 1), "") & Times(L(i), d Mod 5)
+                v = v Mod val(i)
+            End If
+        Next
+        Return out
+    End Function
+
     Public Sub RomanStyle(ByVal s As String, ByRef out As String, ByVal RomStyle() As Integer)
-        Dim n As Integer = CInt(Val(s))
-        Dim th As Integer = n \ 1000
-        ' RomStyle(5) 0 (減算則 off) writes 4 and 9 by addition: IIII, VIIII.
-        Dim tbl = If(RomStyle(5) = 0, Sets("I II III IIII V VI VII VIII VIIII", "X XX XXX XXXX L LX LXX LXXX LXXXX", "C CC CCC CCCC D DC DCC DCCC DCCCC"),
-                     Sets("I II III IV V VI VII VIII IX", "X XX XXX XL L LX LXX LXXX XC", "C CC CCC CD D DC DCC DCCC CM"))
+        Dim n As Long = CLng(Val(s))
+        Dim th As Long = n \ 1000
+        ' RomStyle(5) 0 (減算則 off) writes 4 and 9 by addition: IIII, VIIII; RomStyle(1) the abbreviations.
+        Dim subtract As Boolean = RomStyle(5) = 1
+        Dim abbr As Integer = If(subtract, RomStyle(1), 0)
+        Dim basic() As String = "I V X L C D M".Split(" "c)
+        Dim low As String = RomanDigits(n Mod 1000, basic, subtract, abbr)
         RomanLine10 = 0 : RomanLineS0 = 0 : RomanLine20 = 0 : RomanLineD0 = 0
         RomanLine1L = 0 : RomanLineSL = 0 : RomanLine2L = 0 : RomanLineDL = 0
-        If th >= 4 Then
-            ' The thousands are written with an overline (vinculum) over their letters.
-            Dim hi As String = Additive(th.ToString, tbl)
-            RomanLine10 = 0 : RomanLine1L = hi.Length
-            out = hi & Additive((n Mod 1000).ToString, tbl)
-        Else
-            out = New String("M"c, th) & Additive((n Mod 1000).ToString, tbl)
+        ' RomStyle(2), the forms of the large numbers: 0 M repeated; 1 to 4 the letters of C and reversed C
+        ' (Ↄ), or their single signs, for 500 and up; 5 and 6 the thousands under an overline (written here
+        ' in small letters until the marks are set); 7 the thousands before •M; 8 each 1,000 after a $.
+        Select Case RomStyle(2)
+            Case 0
+                out = RomanDigits(n, basic, subtract, abbr)
+            Case 1 To 4
+                Dim sets() As String = {"IↃ CIↃ IↃↃ CCIↃↃ IↃↃↃ CCCIↃↃↃ", "Ⅾ ↀ ↁ ↂ IↃↃↃ CCCIↃↃↃ", "D M ↁ ↂ ↇ ↂ", "Ⅾ ↀ ↁ ↂ ↇ ↈ"}
+                out = RomanDigits(n, basic.Take(5).Concat(sets(RomStyle(2) - 1).Split(" "c)).ToArray(), subtract, abbr)
+            Case 7
+                out = If(th > 0, RomanDigits(th, basic, subtract, abbr) & "•M " & low, low).Trim()
+            Case 8
+                Dim g As New List(Of String)
+                Do
+                    g.Insert(0, RomanDigits(n Mod 1000, basic, subtract, abbr)) : n \= 1000
+                Loop While n > 0
+                out = String.Join(" $ ", g)
+            Case Else
+                ' RomStyle(4), the boundary: A the overline from 1,000, B only past what M can write (3,999,
+                ' 4,999 without subtraction), C with M wherever I̅ would stand.
+                If th = 0 OrElse (RomStyle(4) = 1 AndAlso n <= If(subtract, 3999, 4999)) Then
+                    out = RomanDigits(n, basic, subtract, abbr)
+                Else
+                    Dim hi As String = RomanDigits(th, basic, subtract, abbr).ToLower
+                    out = If(RomStyle(4) = 2, hi.Replace("i", "M"), hi) & low
+                End If
+        End Select
+        ' RomStyle(6) (間隔) sets a space between the overlined and the plain letters, and after every ten M.
+        If RomStyle(6) = 1 Then
+            Dim sp As String = ""
+            For i As Integer = 0 To out.Length - 1
+                If i > 0 AndAlso Char.IsLower(out(i)) <> Char.IsLower(out(i - 1)) AndAlso out(i - 1) <> " "c AndAlso out(i) <> " "c Then sp &= " "
+                If i Mod 10 = 0 AndAlso i > 0 AndAlso out.Substring(0, i + 1).All(Function(c) c = "M"c) Then sp &= " "
+                sp &= out(i)
+            Next
+            out = sp
         End If
+        ' The overlined runs, the first two of them drawn.
+        Dim runs = System.Text.RegularExpressions.Regex.Matches(out, "[a-z]+")
+        If runs.Count > 0 Then RomanLine10 = runs(0).Index : RomanLine1L = runs(0).Length
+        If runs.Count > 1 Then RomanLine20 = runs(1).Index : RomanLine2L = runs(1).Length
         ' RomStyle(0): ASCII, fullwidth, Unicode ligatures (Ⅶ: the last 1 to 12 in one sign) or Unicode
         ' single letters, each in capitals and small letters.
         Dim k As Integer = Math.Max(0, Math.Min(RomStyle(0), 7))
-        Dim v As Integer = If(n Mod 100 <= 12, n Mod 100, n Mod 10)
-        Dim tail As Integer = If(k = 4 Or k = 5, Additive(v.ToString, tbl).Length, 0)
-        out = String.Concat(out.Select(Function(c) {"IVXLCDM", "ivxlcdm", "ＩＶＸＬＣＤＭ", "ｉｖｘｌｃｄｍ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ"}(k)("IVXLCDM".IndexOf(c))))
-        If tail > 0 Then out = out.Substring(0, out.Length - tail) & ChrW(If(k = 4, &H2160, &H2170) + v - 1)
-        ' RomStyle(3) 1 and 2 write the overline of the thousands as combining marks, right over each letter
-        ' (macron) or joined from letter to letter (overline), where 0 has it drawn.
-        If RomStyle(3) > 0 AndAlso RomanLine1L > 0 Then
-            out = LetterMarks(out.Substring(0, RomanLine1L), If(RomStyle(3) = 1, ChrW(&H304), ChrW(&H305)), False) & out.Substring(RomanLine1L)
-            RomanLine1L = 0
+        Dim v As Integer = CInt(If(Val(s) Mod 100 <= 12, Val(s) Mod 100, Val(s) Mod 10))
+        Dim tail As String = If(k = 4 Or k = 5, RomanDigits(v, basic, subtract, 0), "")
+        Dim lig As Boolean = tail <> "" AndAlso out.EndsWith(tail)
+        out = String.Concat(out.ToUpper.Select(Function(c) If("IVXLCDM".IndexOf(c) < 0, c, {"IVXLCDM", "ivxlcdm", "ＩＶＸＬＣＤＭ", "ｉｖｘｌｃｄｍ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ"}(k)("IVXLCDM".IndexOf(c)))))
+        If lig Then out = out.Substring(0, out.Length - tail.Length) & ChrW(If(k = 4, &H2160, &H2170) + v - 1)
+        ' RomStyle(3) 1 and 2 write the overline as combining marks, right over each letter (macron) or
+        ' joined from letter to letter (overline), where 0 has it drawn.
+        If RomStyle(3) > 0 Then
+            For r As Integer = runs.Count - 1 To 0 Step -1
+                out = out.Substring(0, runs(r).Index) & LetterMarks(out.Substring(runs(r).Index, runs(r).Length), If(RomStyle(3) = 1, ChrW(&H304), ChrW(&H305)), False) & out.Substring(runs(r).Index + runs(r).Length)
+            Next
+            RomanLine1L = 0 : RomanLine2L = 0
         End If
     End Sub
 

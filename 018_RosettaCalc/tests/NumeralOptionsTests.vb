@@ -101,10 +101,10 @@ Public Class NumeralOptionsTests
         d.RBep00.Checked = True
         Assert.Equal("[1,987]→　𐋡𐋠𐋻𐋱𐋧", d.LBcpE.Text)
         d.RBrt4.Checked = True
-        Assert.Equal("[11,987]→　ⅩⅠⅭⅯⅬⅩⅩⅩⅦ", d.LBrom.Text)
+        Assert.Equal("[11,987]→　ⅩⅠ ⅭⅯⅬⅩⅩⅩⅦ", d.LBrom.Text)
         d.CheckBoxRoman1.Checked = False
         d.RBrt0.Checked = True
-        Assert.Equal("[11,987]→　XIDCCCCLXXXVII", d.LBrom.Text)
+        Assert.Equal("[11,987]→　XI DCCCCLXXXVII", d.LBrom.Text)
         d.CheckBoxRoman1.Checked = True
         d.CbxRumi2.Checked = False
         Assert.Equal("[1,987]→　𐹠𐹺𐹰𐹦", d.LBrum.Text)
@@ -215,14 +215,47 @@ Public Class NumeralOptionsTests
         Dim d = SettingsDialogTests.Settings()
         Try
             d.RBrg1.Checked = True
-            Assert.Equal("[11,987]→　X" & ChrW(&H304) & "I" & ChrW(&H304) & "CMLXXXVII", d.LBrom.Text)
+            Assert.Equal("[11,987]→　X" & ChrW(&H304) & "I" & ChrW(&H304) & " CMLXXXVII", d.LBrom.Text)
             d.RBrg2.Checked = True
-            Assert.Equal("[11,987]→　X" & ChrW(&H305) & "I" & ChrW(&H305) & "CMLXXXVII", d.LBrom.Text)
+            Assert.Equal("[11,987]→　X" & ChrW(&H305) & "I" & ChrW(&H305) & " CMLXXXVII", d.LBrom.Text)
             Assert.Equal(0, d.RomanLine(8))
         Finally
             d.RBrg0.Checked = True
         End Try
         Assert.Equal(2, d.RomanLine(8))
+    End Sub
+
+    <Fact>
+    Public Sub RomanPreviewFollowsItsAbbreviationFormsBoundaryAndSpacing()
+        Dim d = SettingsDialogTests.Settings()
+        d.RBrt0.Checked = True
+        Try
+            ' 略記法１: 950 is 1,000 less 50.
+            d.RBro1.Checked = True
+            Assert.Equal("[11,987]→　XI LMXXXVII", d.LBrom.Text)
+            d.RBro0.Checked = True
+            ' Ｃ: M wherever I̅ would stand.
+            d.RBrz2.Checked = True
+            Assert.Equal("[11,987]→　X MCMLXXXVII", d.LBrom.Text)
+            Assert.Equal(1, d.RomanLine(8))
+            d.RBrz0.Checked = True
+            d.RBrx7.Checked = True
+            Assert.Equal("[11,987]→　XI•M CMLXXXVII", d.LBrom.Text)
+            d.RBrx8.Checked = True
+            Assert.Equal("[11,987]→　XI $ CMLXXXVII", d.LBrom.Text)
+            d.RBrx4.Checked = True
+            Assert.Equal("[11,987]→　ↂↀCↀLXXXVII", d.LBrom.Text)
+            ' Without 間隔 the ten M run on.
+            d.RBrx0.Checked = True
+            Assert.Equal("[11,987]→　MMMMMMMMMM MCMLXXXVII", d.LBrom.Text)
+            d.CbxRoman2.Checked = False
+            Assert.Equal("[11,987]→　MMMMMMMMMMMCMLXXXVII", d.LBrom.Text)
+        Finally
+            d.RBro0.Checked = True
+            d.RBrz0.Checked = True
+            d.RBrx6.Checked = True
+            d.CbxRoman2.Checked = True
+        End Try
     End Sub
 
 End Class

@@ -124,7 +124,7 @@ Public Class SettingsDialogTests
         d.RBdv00.Checked = True
         Assert.Equal("[1,987]→　௲௯௱௮௰௭", d.LBdra.Text)
         ' Thousands past 3 are written with an overline, whose span goes to the tooltip.
-        Assert.Equal("[11,987]→　XICMLXXXVII", d.LBrom.Text)
+        Assert.Equal("[11,987]→　XI CMLXXXVII", d.LBrom.Text)
         Assert.Equal(2, d.RomanLine(8))
     End Sub
 
