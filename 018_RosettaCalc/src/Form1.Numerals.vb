@@ -194,10 +194,17 @@ Partial Public Class Form1
     End Sub
 
     Public Sub GreekStyleAttic(ByVal s As String, ByRef out As String, ByVal GreekStl() As Integer)
-        ' Acrophonic: Ι 1, Π 5, Δ 10, 𐅄 50, Η 100, 𐅅 500, Χ 1000, 𐅆 5000, Μ 10000; GreekStl(0) 1 writes 5 as 𐅃.
-        out = If(GreekStl(0) = 1, "𐅃", "Π")
-        out = Additive(s, Sets("Ι ΙΙ ΙΙΙ ΙΙΙΙ Π ΠΙ ΠΙΙ ΠΙΙΙ ΠΙΙΙΙ".Replace("Π", out), "Δ ΔΔ ΔΔΔ ΔΔΔΔ 𐅄 𐅄Δ 𐅄ΔΔ 𐅄ΔΔΔ 𐅄ΔΔΔΔ",
-                                "Η ΗΗ ΗΗΗ ΗΗΗΗ 𐅅 𐅅Η 𐅅ΗΗ 𐅅ΗΗΗ 𐅅ΗΗΗΗ", "Χ ΧΧ ΧΧΧ ΧΧΧΧ 𐅆 𐅆Χ 𐅆ΧΧ 𐅆ΧΧΧ 𐅆ΧΧΧΧ"))
+        ' Acrophonic: the signs of 1, 5, 10, 50, 100, 500, 1000 and 5000 of the set GreekStl(8), as its
+        ' button shows them (Ａ Attic: Ι 𐅃 Δ 𐅄 Η 𐅅 Χ 𐅆, Ｂ Messenian … Ｑ Cyrenaic); GreekStl(0) 0 writes the 5 𐅃 as Π.
+        Dim g() As String = {"Ι 𐅃 Δ 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅃 𐅣 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅬 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅯 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅰 Χ 𐅆", "𐅚 𐅃 𐅢 𐅨 Η 𐅅 Χ 𐅆",
+                             "Ι 𐅟 𐅡 𐅦 Η 𐅭 Χ 𐅆", "Ι 𐅟 𐅠 𐅧 Η 𐅭 Χ 𐅆", "𐅙 𐅃 𐅤 𐅩 𐅪 𐅮 𐅱 𐅲", "Ι 𐅈 𐅉 𐅊 𐅋 𐅌 𐅍 𐅎", "Ι 𐅏 𐅐 𐅑 𐅒 𐅓 𐅔 𐅆",
+                             "𐅘 𐅃 Δ 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅃 𐅗 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅳 𐅗 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅃 𐅗 𐅴 Η 𐅅 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅬 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅅 Χ 𐅆"}(Math.Max(0, Math.Min(GreekStl(8), 16))).Split(" "c)
+        If GreekStl(0) = 0 And g(1) = "𐅃" Then g(1) = "Π"
+        Dim rows(3) As String
+        For p As Integer = 0 To 3
+            rows(p) = "1 11 111 1111 5 51 511 5111 51111".Replace("1", g(2 * p)).Replace("5", g(2 * p + 1))
+        Next
+        out = Additive(s, Sets(rows))
     End Sub
 
     ''' <summary>

@@ -258,4 +258,19 @@ Public Class NumeralOptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AtticPreviewWritesTheChosenSetsSigns()
+        Dim d = SettingsDialogTests.Settings()
+        Dim five = If(d.RBgA0.Checked, d.RBgA0, d.RBgA1)
+        Try
+            ' Ｂ (Messenian) has its own 10; Π stands for the 5 𐅃.
+            d.RBgA0.Checked = True
+            d.RBgAb.Checked = True
+            Assert.Equal("[1,987]→　Χ𐅅ΗΗΗΗ𐅄𐅣𐅣𐅣ΠΙΙ", d.LBgrA.Text)
+        Finally
+            d.RBgAa.Checked = True
+            five.Checked = True
+        End Try
+    End Sub
+
 End Class
