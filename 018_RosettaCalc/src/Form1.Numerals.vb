@@ -343,10 +343,28 @@ Partial Public Class Form1
     ''' gaiji of each sign at U+E000 plus its place in the hieroglyph block.
     ''' </summary>
     Public Sub HieroglyphStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
+        ' The signs of 1, 10 … 1,000,000; RBIndex(0) and (1) pick those of 1 and 100,000. RBIndex(4): Ｃ takes the
+        ' vendor gaiji of plane 15 for 100,000 and Ｄ those its buttons show (1, 10, 100, 10,000, 100,000).
         Dim cps() As Integer = {{&H133FA, &H13404, &H130C9}(Math.Min(RBIndex(0), 2)), &H13386, &H13362, &H131BC, &H130AD, If(RBIndex(1) = 1, &H1318F, &H13190), &H13068}
-        ' RBIndex(2) 0 (←) writes the places from the units, the highest on the right.
-        out = Repeat(s, cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray(), If(RBIndex(2) = 0, vbNullChar, ""))
-        If RBIndex(2) = 0 Then out = String.Concat(out.Split(vbNullChar(0)).Reverse())
+        If RBIndex(4) = 2 Then cps(5) = If(RBIndex(1) = 1, &HF4156, &HF413B)
+        If RBIndex(4) = 3 Then cps = {{&HF4C66, &HF4C70, &HF4C79}(Math.Min(RBIndex(0), 2)), &HF4A6C, &HF4A3E, &H131BC, &HF3734, If(RBIndex(1) = 1, &HF3EB3, &HF3E90), &H13068}
+        Dim signs() As String = cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray()
+        Dim n As String = s.TrimStart("0"c)
+        ' The places from the highest.
+        Dim parts As List(Of String) = Enumerable.Range(0, n.Length).Select(Function(i) Times(signs(Math.Min(n.Length - 1 - i, signs.Length - 1)), CInt(Val(n(i))))).ToList()
+        ' RBIndex(2): 0 (←) from the units, the highest on the right; 2 and 3 (↓) one place a line; 1 (↲) and
+        ' 4 (↳) the same, with the tens and units in one line, the units on the left or the right; 5 (→).
+        Select Case RBIndex(2)
+            Case 0
+                parts.Reverse()
+            Case 1, 4
+                If parts.Count >= 2 Then
+                    Dim L As Integer = parts.Count
+                    parts(L - 2) = If(RBIndex(2) = 4, parts(L - 2) & parts(L - 1), parts(L - 1) & parts(L - 2))
+                    parts.RemoveAt(L - 1)
+                End If
+        End Select
+        out = String.Join(If(RBIndex(2) >= 1 And RBIndex(2) <= 4, vbCrLf, ""), parts.Where(Function(x) x <> ""))
     End Sub
 
     Public Sub AegeanStyle(ByVal s As String, ByRef out As String)

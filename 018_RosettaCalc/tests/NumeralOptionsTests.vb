@@ -211,6 +211,26 @@ Public Class NumeralOptionsTests
     End Sub
 
     <Fact>
+    Public Sub HieroglyphsRunDownAndTakeTheVendorSetsSigns()
+        Dim d = SettingsDialogTests.Settings()
+        Dim R = Function(c As String, k As Integer) String.Concat(Enumerable.Repeat(c, k))
+        Try
+            d.RBhg01.Checked = True
+            ' ↳: a place a line, the tens and then the units in the last.
+            d.RBhg24.Checked = True
+            Assert.Equal("[1,987]→　𓆼" & vbCrLf & R("𓍢", 9) & vbCrLf & R("𓎆", 8) & R("𓐄", 7), d.LBhie.Text)
+            ' Ｄ: the plane-15 signs of its buttons for 1, 10 and 100.
+            d.RBhg25.Checked = True
+            d.RBhg43.Checked = True
+            Assert.Equal("[1,987]→　𓆼" & R(Char.ConvertFromUtf32(&HF4A3E), 9) & R(Char.ConvertFromUtf32(&HF4A6C), 8) & R(Char.ConvertFromUtf32(&HF4C70), 7), d.LBhie.Text)
+        Finally
+            d.RBhg40.Checked = True
+            d.RBhg25.Checked = True
+            d.RBhg00.Checked = True
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RomanThousandsTakeTheOverlineAsCombiningMarks()
         Dim d = SettingsDialogTests.Settings()
         Try
