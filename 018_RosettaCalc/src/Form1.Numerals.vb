@@ -538,7 +538,14 @@ Partial Public Class Form1
             Dim t As Integer = two \ 10, u As Integer = two Mod 10
             Dim c() As String = {}
             ' Arys(2) 1 writes 11 to 25 (but 20) as 26 to 99 are written, [11] = [10] + [1].
-            If two >= 1 And two <= 25 And Not (Arys(2) = 1 And two > 10 And u > 0) Then
+            If two = 0 AndAlso (n \ 100) Mod 100 = 1 AndAlso (Arys(1) = 0 OrElse p = vowels.Length - 1) Then
+                ' Arys(1) 0 writes [100] with the last consonant, ह, in its own place; 1 carries it to the next
+                ' (कि), but for 10 to the 18th, which has no next place.
+                c = {"ह"} : n -= 100
+            ElseIf two = 37 And Arys(0) = 1 Then
+                ' Arys(0) 1: [37] as [21] + [16], as Aryabhata's sine table has it.
+                c = {vargas(20), vargas(15)}
+            ElseIf two >= 1 And two <= 25 And Not (Arys(2) = 1 And two > 10 And u > 0) Then
                 c = {vargas(two - 1)}
             ElseIf two > 10 Then
                 c = {If(t >= 3, avargas(t - 3), vargas(t * 10 - 1)), If(u > 0, vargas(u - 1), Nothing)}.Where(Function(x) x IsNot Nothing).ToArray()

@@ -198,6 +198,17 @@ Public Class NumeralOptionsTests
     End Sub
 
     <Fact>
+    Public Sub AryabhataWritesThirtySevenAndAHundredAsChosen()
+        SettingsDialogTests.Settings()
+        Dim e As String = ""
+        ' [10,000], a [100] of hundreds, with ह in its place (हि), or carried on as कु; [37] as [30] + [7] or as [21] + [16].
+        SettingsDialogTests.F1.AryabhataStyle("10037", e, {0, 0, 0, 0, 0})
+        Assert.Equal("हिय्छ", e)
+        SettingsDialogTests.F1.AryabhataStyle("10037", e, {1, 1, 0, 0, 0})
+        Assert.Equal("कुप्त", e)
+    End Sub
+
+    <Fact>
     Public Sub HieroglyphsRunRightToLeftWhenAsked()
         Dim d = SettingsDialogTests.Settings()
         Try
