@@ -708,9 +708,12 @@ Partial Public Class Form1
         ' The fraction: digit by digit, or with the small units (CBkc1), with 割, 角, 毛, 毫, 毫仙, 毫先
         ' or 毫樞 put before them, or the first two places as one number of 銭, 錢 or 전 (CBkcW, Y, Z).
         Dim f As String = ""
+        ' The style 通貨 (iRBky 0) writes the fraction of a currency point, 円 圓 元 or 원, in its
+        ' smaller money, 銭 錢 角 or 전.
+        Dim cur As Integer = If(iRBky IsNot Nothing AndAlso iRBky(n) = 0 AndAlso iRBkd(n) >= 5 AndAlso iRBkd(n) <= 8, {7, 8, 1, 9}(iRBkd(n) - 5), -1)
         If fp.TrimEnd("0"c) = "5" AndAlso opt(31) Then
             f = "半"
-        ElseIf opt(1) Then
+        ElseIf opt(1) OrElse cur >= 0 Then
             Dim su As New List(Of String)
             For g As Integer = 37 To 60
                 If (g = 56 AndAlso opt(10)) OrElse (g = 57 AndAlso opt(11)) Then su.AddRange(ch(g).Select(Function(c) c.ToString)) Else su.Add(ch(g))
@@ -719,7 +722,7 @@ Partial Public Class Form1
             Dim insT() As String = {"割", "角", "毛", "毫", "毫 仙", "毫 先", "毫 樞", "銭", "錢", "전"}
             Dim k0 As Integer = 0
             For i As Integer = 0 To ins.Length - 1
-                If Not opt(ins(i)) Then Continue For
+                If Not opt(ins(i)) AndAlso i <> cur Then Continue For
                 su.InsertRange(0, insT(i).Split(" "c))
                 If i < 7 Then Exit For
                 Dim v As Integer = CInt(fp.PadRight(2, "0"c).Substring(0, 2)), t As String = ""
@@ -727,7 +730,7 @@ Partial Public Class Form1
                     KanjiBunkaKen(n, v.ToString, t, sw, Nothing, iRBkc, iRBkd, jCBkc, iRBkn)
                     f = If(v < 10 AndAlso Not opt(36), ch(0), "") & t & su(0)
                 End If
-                k0 = 2 : su.Insert(0, "")
+                k0 = 2
                 Exit For
             Next
             For k As Integer = k0 To Math.Min(fp.Length, su.Count) - 1
@@ -739,8 +742,8 @@ Partial Public Class Form1
         Dim point As String = If(iRBkd(n) < 9, KNJdp(iRBkd(n)), exKJD(n))
         out = w
         If f <> "" Then out = If(L = 0 AndAlso opt(32), "", w & point) & f
-        ' The style 単位 (iRBky 2) always writes the point, or the unit chosen for it, after the number.
-        If f = "" AndAlso iRBky IsNot Nothing AndAlso iRBky(n) = 2 Then out = w & point
+        ' The style 単位 (iRBky 2) always writes the point, or the unit chosen for it, after the number; 通貨 its currency.
+        If f = "" AndAlso iRBky IsNot Nothing AndAlso (iRBky(n) = 2 OrElse cur >= 0) Then out = w & point
         If minus Then out = "マイナス" & out
     End Sub
 

@@ -151,4 +151,20 @@ Public Class KanjiOptionsTests
         Assert.Empty(SettingsDialogTests.Errors)
     End Sub
 
+    <Fact>
+    Public Sub CurrencyStyleWritesYenAndSen()
+        Dim d = SettingsDialogTests.Settings()
+        Dim restore = KanjiTab(d)
+        Try
+            d.RBkd5.Checked = True
+            d.RBky0.Checked = True
+            Assert.Equal("五万四千三百二十一円", d.LBk1.Text)
+            ' The first two places are one number of 銭, the third is 厘.
+            Assert.Equal("一億二千三百四十五万六千七百八十九円〇一銭二厘", FirstTabPreview(d))
+        Finally
+            restore()
+        End Try
+        Assert.Empty(SettingsDialogTests.Errors)
+    End Sub
+
 End Class
