@@ -248,14 +248,19 @@ Partial Public Class Dialog2
         LateDigitsChanged(LBphm, CBphm, "PahawhHmong", e)
     End Sub
 
-    ''' <summary>Each digit 1-9 takes the combining mark of its power (tens U+1E8D1, hundreds U+1E8D2, thousands U+1E8D3).</summary>
+    ''' <summary>
+    ''' Each digit 1-9 takes the combining mark of its power (tens U+1E8D1, hundreds U+1E8D2, thousands U+1E8D3),
+    ''' after it, or before it with 上位前置 (CbxMendeCombi). The 特定外字 (CbxMendeKikakui) have the one thousand
+    ''' composed in its mark.
+    ''' </summary>
     Private Sub MendeKikakuiChanged()
         Dim s As String = "1987", e As String = ""
         For i As Integer = 0 To s.Length - 1
             Dim d As Integer = AscW(s(i)) - 48, p As Integer = s.Length - 1 - i
-            If d > 0 Then e &= U(&H1E8C7 + d - 1) & If(p > 0, U(&H1E8D0 + p), "")
+            Dim m As String = If(p > 0, U(&H1E8D0 + p), "")
+            If d > 0 Then e &= If(CbxMendeCombi.Checked, m & U(&H1E8C7 + d - 1), U(&H1E8C7 + d - 1) & m)
         Next
-        If CbxMendeKikakui.Checked Or CbxMendeCombi.Checked Then e = e.Replace(U(&H1E8C7) & U(&H1E8D3), U(&H1E8D3))
+        If CbxMendeKikakui.Checked Then e = e.Replace(U(&H1E8C7) & U(&H1E8D3), U(&H1E8D3)).Replace(U(&H1E8D3) & U(&H1E8C7), U(&H1E8D3))
         LateDigitsChanged(LBmnd, CBmnd, "MendeKikakui", e)
     End Sub
 

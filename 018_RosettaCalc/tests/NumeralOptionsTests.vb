@@ -304,4 +304,22 @@ Public Class NumeralOptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MendeMarksStandBeforeTheirDigitsWithJoinedFirst()
+        Dim d = SettingsDialogTests.Settings()
+        Dim was = {d.CbxMendeKikakui.Checked, d.CbxMendeCombi.Checked}
+        Dim U = Function(c As Integer) Char.ConvertFromUtf32(c)
+        Try
+            d.CbxMendeKikakui.Checked = False
+            d.CbxMendeCombi.Checked = False
+            Assert.Equal("[1,987]→　" & U(&H1E8C7) & U(&H1E8D3) & U(&H1E8CF) & U(&H1E8D2) & U(&H1E8CE) & U(&H1E8D1) & U(&H1E8CD), d.LBmnd.Text)
+            ' 上位前置: the mark of the power before its digit.
+            d.CbxMendeCombi.Checked = True
+            Assert.Equal("[1,987]→　" & U(&H1E8D3) & U(&H1E8C7) & U(&H1E8D2) & U(&H1E8CF) & U(&H1E8D1) & U(&H1E8CE) & U(&H1E8CD), d.LBmnd.Text)
+        Finally
+            d.CbxMendeKikakui.Checked = was(0)
+            d.CbxMendeCombi.Checked = was(1)
+        End Try
+    End Sub
+
 End Class
