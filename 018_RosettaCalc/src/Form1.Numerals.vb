@@ -89,7 +89,7 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Writes v with the letters L, from I upwards in pairs of one and five (the last, a one, repeats). With
+    ''' Writes v with the letters L, from I upwards in pairs of one and five (the highest repeat). With
     ''' subtraction, 4 and 9 of a place are the letter before the next five or ten (IV, XC); the abbreviations
     ''' 1 to 4 (略記法) let up to that many smaller letters be subtracted instead, as far as the value allows
     ''' (987: LMXXXVII; 495: VD with 3; 499: ID with 4).
@@ -97,7 +97,9 @@ Partial Public Class Form1
     Private Shared Function RomanDigits(ByVal v As Long, ByVal L() As String, ByVal subtract As Boolean, ByVal abbr As Integer) As String
         Dim top As Integer = ((L.Length - 1) \ 2) * 2
         Dim val = Function(j As Integer) CLng(10 ^ (j \ 2)) * If(j Mod 2 = 1, 5, 1)
-        Dim out As String = Times(L(top), CInt(v \ val(top)))
+        ' A five above the last one counts its fives.
+        Dim c0 As Integer = CInt(v \ val(top))
+        Dim out As String = If(L.Length > top + 1, Times(L(top + 1), c0 \ 5) & Times(L(top), c0 Mod 5), Times(L(top), c0))
         v = v Mod val(top)
         For i As Integer = top - 2 To 0 Step -2
             Dim d As Integer = CInt(v \ val(i))
@@ -133,7 +135,7 @@ Partial Public Class Form1
             Case 0
                 out = RomanDigits(n, basic, subtract, abbr)
             Case 1 To 4
-                Dim sets() As String = {"IↃ CIↃ IↃↃ CCIↃↃ IↃↃↃ CCCIↃↃↃ", "Ⅾ ↀ ↁ ↂ IↃↃↃ CCCIↃↃↃ", "D M ↁ ↂ ↇ ↂ", "Ⅾ ↀ ↁ ↂ ↇ ↈ"}
+                Dim sets() As String = {"IↃ CIↃ IↃↃ CCIↃↃ IↃↃↃ CCCIↃↃↃ", "Ⅾ ↀ ↁ ↂ IↃↃↃ CCCIↃↃↃ", "D M ↁ ↂ ↇ", "Ⅾ ↀ ↁ ↂ ↇ ↈ"}
                 out = RomanDigits(n, basic.Take(5).Concat(sets(RomStyle(2) - 1).Split(" "c)).ToArray(), subtract, abbr)
             Case 7
                 out = If(th > 0, RomanDigits(th, basic, subtract, abbr) & "•M " & low, low).Trim()
