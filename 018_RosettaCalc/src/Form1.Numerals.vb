@@ -88,34 +88,102 @@ Partial Public Class Form1
         Return String.Join(" ", r)
     End Function
 
+    ''' <summary>
+    ''' Writes v with the letters L, from I upwards in pairs of one and five (the highest repeat). With
+    ''' subtraction, 4 and 9 of a place are the letter before the next five or ten (IV, XC); the abbreviations
+    ''' 1 to 4 (略記法) let up to that many smaller letters be subtracted instead, as far as the value allows
+    ''' (987: LMXXXVII; 495: VD with 3; 499: ID with 4).
+    ''' </summary>
+    Private Shared Function RomanDigits(ByVal v As Long, ByVal L() As String, ByVal subtract As Boolean, ByVal abbr As Integer) As String
+        Dim top As Integer = ((L.Length - 1) \ 2) * 2
+        Dim val = Function(j As Integer) CLng(10 ^ (j \ 2)) * If(j Mod 2 = 1, 5, 1)
+        ' A five above the last one counts its fives.
+        Dim c0 As Integer = CInt(v \ val(top))
+        Dim out As String = If(L.Length > top + 1, Times(L(top + 1), c0 \ 5) & Times(L(top), c0 Mod 5), Times(L(top), c0))
+        v = v Mod val(top)
+        For i As Integer = top - 2 To 0 Step -2
+            Dim d As Integer = CInt(v \ val(i))
+            If subtract And d Mod 5 = 4 Then
+                Dim hi As Integer = If(d = 4, i + 1, i + 2), lo As Integer = i
+                For k As Integer = 1 To abbr
+                    If lo > 0 AndAlso val(hi) - val(lo - 1) <= v Then lo -= 1 Else Exit For
+                Next
+                out &= L(lo) & L(hi)
+                v -= val(hi) - val(lo)
+            Else
+                out &= If(d > 4, L(i + 1), "") & Times(L(i), d Mod 5)
+                v = v Mod val(i)
+            End If
+        Next
+        Return out
+    End Function
+
     Public Sub RomanStyle(ByVal s As String, ByRef out As String, ByVal RomStyle() As Integer)
-        Dim n As Integer = CInt(Val(s))
-        Dim th As Integer = n \ 1000
-        ' RomStyle(5) 0 (減算則 off) writes 4 and 9 by addition: IIII, VIIII.
-        Dim tbl = If(RomStyle(5) = 0, Sets("I II III IIII V VI VII VIII VIIII", "X XX XXX XXXX L LX LXX LXXX LXXXX", "C CC CCC CCCC D DC DCC DCCC DCCCC"),
-                     Sets("I II III IV V VI VII VIII IX", "X XX XXX XL L LX LXX LXXX XC", "C CC CCC CD D DC DCC DCCC CM"))
+        Dim n As Long = CLng(Val(s))
+        Dim th As Long = n \ 1000
+        ' RomStyle(5) 0 (減算則 off) writes 4 and 9 by addition: IIII, VIIII; RomStyle(1) the abbreviations.
+        Dim subtract As Boolean = RomStyle(5) = 1
+        Dim abbr As Integer = If(subtract, RomStyle(1), 0)
+        Dim basic() As String = "I V X L C D M".Split(" "c)
+        Dim low As String = RomanDigits(n Mod 1000, basic, subtract, abbr)
         RomanLine10 = 0 : RomanLineS0 = 0 : RomanLine20 = 0 : RomanLineD0 = 0
         RomanLine1L = 0 : RomanLineSL = 0 : RomanLine2L = 0 : RomanLineDL = 0
-        If th >= 4 Then
-            ' The thousands are written with an overline (vinculum) over their letters.
-            Dim hi As String = Additive(th.ToString, tbl)
-            RomanLine10 = 0 : RomanLine1L = hi.Length
-            out = hi & Additive((n Mod 1000).ToString, tbl)
-        Else
-            out = New String("M"c, th) & Additive((n Mod 1000).ToString, tbl)
+        ' RomStyle(2), the forms of the large numbers: 0 M repeated; 1 to 4 the letters of C and reversed C
+        ' (Ↄ), or their single signs, for 500 and up; 5 and 6 the thousands under an overline (written here
+        ' in small letters until the marks are set); 7 the thousands before •M; 8 each 1,000 after a $.
+        Select Case RomStyle(2)
+            Case 0
+                out = RomanDigits(n, basic, subtract, abbr)
+            Case 1 To 4
+                Dim sets() As String = {"IↃ CIↃ IↃↃ CCIↃↃ IↃↃↃ CCCIↃↃↃ", "Ⅾ ↀ ↁ ↂ IↃↃↃ CCCIↃↃↃ", "D M ↁ ↂ ↇ", "Ⅾ ↀ ↁ ↂ ↇ ↈ"}
+                out = RomanDigits(n, basic.Take(5).Concat(sets(RomStyle(2) - 1).Split(" "c)).ToArray(), subtract, abbr)
+            Case 7
+                out = If(th > 0, RomanDigits(th, basic, subtract, abbr) & "•M " & low, low).Trim()
+            Case 8
+                Dim g As New List(Of String)
+                Do
+                    g.Insert(0, RomanDigits(n Mod 1000, basic, subtract, abbr)) : n \= 1000
+                Loop While n > 0
+                out = String.Join(" $ ", g)
+            Case Else
+                ' RomStyle(4), the boundary: A the overline from 1,000, B only past what M can write (3,999,
+                ' 4,999 without subtraction), C with M wherever I̅ would stand.
+                If th = 0 OrElse (RomStyle(4) = 1 AndAlso n <= If(subtract, 3999, 4999)) Then
+                    out = RomanDigits(n, basic, subtract, abbr)
+                Else
+                    Dim hi As String = RomanDigits(th, basic, subtract, abbr).ToLower
+                    out = If(RomStyle(4) = 2, hi.Replace("i", "M"), hi) & low
+                End If
+        End Select
+        ' RomStyle(6) (間隔) sets a space between the overlined and the plain letters, and after every ten M.
+        If RomStyle(6) = 1 Then
+            Dim sp As String = ""
+            For i As Integer = 0 To out.Length - 1
+                If i > 0 AndAlso Char.IsLower(out(i)) <> Char.IsLower(out(i - 1)) AndAlso out(i - 1) <> " "c AndAlso out(i) <> " "c Then sp &= " "
+                If i Mod 10 = 0 AndAlso i > 0 AndAlso out.Substring(0, i + 1).All(Function(c) c = "M"c) Then sp &= " "
+                sp &= out(i)
+            Next
+            out = sp
         End If
+        ' The overlined runs, the first two of them drawn.
+        Dim runs = System.Text.RegularExpressions.Regex.Matches(out, "[a-z]+")
+        If runs.Count > 0 Then RomanLine10 = runs(0).Index : RomanLine1L = runs(0).Length
+        If runs.Count > 1 Then RomanLine20 = runs(1).Index : RomanLine2L = runs(1).Length
         ' RomStyle(0): ASCII, fullwidth, Unicode ligatures (Ⅶ: the last 1 to 12 in one sign) or Unicode
         ' single letters, each in capitals and small letters.
         Dim k As Integer = Math.Max(0, Math.Min(RomStyle(0), 7))
-        Dim v As Integer = If(n Mod 100 <= 12, n Mod 100, n Mod 10)
-        Dim tail As Integer = If(k = 4 Or k = 5, Additive(v.ToString, tbl).Length, 0)
-        out = String.Concat(out.Select(Function(c) {"IVXLCDM", "ivxlcdm", "ＩＶＸＬＣＤＭ", "ｉｖｘｌｃｄｍ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ"}(k)("IVXLCDM".IndexOf(c))))
-        If tail > 0 Then out = out.Substring(0, out.Length - tail) & ChrW(If(k = 4, &H2160, &H2170) + v - 1)
-        ' RomStyle(3) 1 and 2 write the overline of the thousands as combining marks, right over each letter
-        ' (macron) or joined from letter to letter (overline), where 0 has it drawn.
-        If RomStyle(3) > 0 AndAlso RomanLine1L > 0 Then
-            out = LetterMarks(out.Substring(0, RomanLine1L), If(RomStyle(3) = 1, ChrW(&H304), ChrW(&H305)), False) & out.Substring(RomanLine1L)
-            RomanLine1L = 0
+        Dim v As Integer = CInt(If(Val(s) Mod 100 <= 12, Val(s) Mod 100, Val(s) Mod 10))
+        Dim tail As String = If(k = 4 Or k = 5, RomanDigits(v, basic, subtract, 0), "")
+        Dim lig As Boolean = tail <> "" AndAlso out.EndsWith(tail)
+        out = String.Concat(out.ToUpper.Select(Function(c) If("IVXLCDM".IndexOf(c) < 0, c, {"IVXLCDM", "ivxlcdm", "ＩＶＸＬＣＤＭ", "ｉｖｘｌｃｄｍ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ", "ⅠⅤⅩⅬⅭⅮⅯ", "ⅰⅴⅹⅼⅽⅾⅿ"}(k)("IVXLCDM".IndexOf(c)))))
+        If lig Then out = out.Substring(0, out.Length - tail.Length) & ChrW(If(k = 4, &H2160, &H2170) + v - 1)
+        ' RomStyle(3) 1 and 2 write the overline as combining marks, right over each letter (macron) or
+        ' joined from letter to letter (overline), where 0 has it drawn.
+        If RomStyle(3) > 0 Then
+            For r As Integer = runs.Count - 1 To 0 Step -1
+                out = out.Substring(0, runs(r).Index) & LetterMarks(out.Substring(runs(r).Index, runs(r).Length), If(RomStyle(3) = 1, ChrW(&H304), ChrW(&H305)), False) & out.Substring(runs(r).Index + runs(r).Length)
+            Next
+            RomanLine1L = 0 : RomanLine2L = 0
         End If
     End Sub
 
@@ -128,10 +196,17 @@ Partial Public Class Form1
     End Sub
 
     Public Sub GreekStyleAttic(ByVal s As String, ByRef out As String, ByVal GreekStl() As Integer)
-        ' Acrophonic: Ι 1, Π 5, Δ 10, 𐅄 50, Η 100, 𐅅 500, Χ 1000, 𐅆 5000, Μ 10000; GreekStl(0) 1 writes 5 as 𐅃.
-        out = If(GreekStl(0) = 1, "𐅃", "Π")
-        out = Additive(s, Sets("Ι ΙΙ ΙΙΙ ΙΙΙΙ Π ΠΙ ΠΙΙ ΠΙΙΙ ΠΙΙΙΙ".Replace("Π", out), "Δ ΔΔ ΔΔΔ ΔΔΔΔ 𐅄 𐅄Δ 𐅄ΔΔ 𐅄ΔΔΔ 𐅄ΔΔΔΔ",
-                                "Η ΗΗ ΗΗΗ ΗΗΗΗ 𐅅 𐅅Η 𐅅ΗΗ 𐅅ΗΗΗ 𐅅ΗΗΗΗ", "Χ ΧΧ ΧΧΧ ΧΧΧΧ 𐅆 𐅆Χ 𐅆ΧΧ 𐅆ΧΧΧ 𐅆ΧΧΧΧ"))
+        ' Acrophonic: the signs of 1, 5, 10, 50, 100, 500, 1000 and 5000 of the set GreekStl(8), as its
+        ' button shows them (Ａ Attic: Ι 𐅃 Δ 𐅄 Η 𐅅 Χ 𐅆, Ｂ Messenian … Ｑ Cyrenaic); GreekStl(0) 0 writes the 5 𐅃 as Π.
+        Dim g() As String = {"Ι 𐅃 Δ 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅃 𐅣 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅬 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅯 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅰 Χ 𐅆", "𐅚 𐅃 𐅢 𐅨 Η 𐅅 Χ 𐅆",
+                             "Ι 𐅟 𐅡 𐅦 Η 𐅭 Χ 𐅆", "Ι 𐅟 𐅠 𐅧 Η 𐅭 Χ 𐅆", "𐅙 𐅃 𐅤 𐅩 𐅪 𐅮 𐅱 𐅲", "Ι 𐅈 𐅉 𐅊 𐅋 𐅌 𐅍 𐅎", "Ι 𐅏 𐅐 𐅑 𐅒 𐅓 𐅔 𐅆",
+                             "𐅘 𐅃 Δ 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅃 𐅗 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅳 𐅗 𐅄 Η 𐅅 Χ 𐅆", "Ι 𐅃 𐅗 𐅴 Η 𐅅 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅬 Χ 𐅆", "Ι 𐅃 Δ 𐅄 Η 𐅅 Χ 𐅆"}(Math.Max(0, Math.Min(GreekStl(8), 16))).Split(" "c)
+        If GreekStl(0) = 0 And g(1) = "𐅃" Then g(1) = "Π"
+        Dim rows(3) As String
+        For p As Integer = 0 To 3
+            rows(p) = "1 11 111 1111 5 51 511 5111 51111".Replace("1", g(2 * p)).Replace("5", g(2 * p + 1))
+        Next
+        out = Additive(s, Sets(rows))
     End Sub
 
     ''' <summary>
@@ -270,10 +345,28 @@ Partial Public Class Form1
     ''' gaiji of each sign at U+E000 plus its place in the hieroglyph block.
     ''' </summary>
     Public Sub HieroglyphStyle(ByVal s As String, ByRef out As String, ByVal RBIndex() As Integer)
+        ' The signs of 1, 10 … 1,000,000; RBIndex(0) and (1) pick those of 1 and 100,000. RBIndex(4): Ｃ takes the
+        ' vendor gaiji of plane 15 for 100,000 and Ｄ those its buttons show (1, 10, 100, 10,000, 100,000).
         Dim cps() As Integer = {{&H133FA, &H13404, &H130C9}(Math.Min(RBIndex(0), 2)), &H13386, &H13362, &H131BC, &H130AD, If(RBIndex(1) = 1, &H1318F, &H13190), &H13068}
-        ' RBIndex(2) 0 (←) writes the places from the units, the highest on the right.
-        out = Repeat(s, cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray(), If(RBIndex(2) = 0, vbNullChar, ""))
-        If RBIndex(2) = 0 Then out = String.Concat(out.Split(vbNullChar(0)).Reverse())
+        If RBIndex(4) = 2 Then cps(5) = If(RBIndex(1) = 1, &HF4156, &HF413B)
+        If RBIndex(4) = 3 Then cps = {{&HF4C66, &HF4C70, &HF4C79}(Math.Min(RBIndex(0), 2)), &HF4A6C, &HF4A3E, &H131BC, &HF3734, If(RBIndex(1) = 1, &HF3EB3, &HF3E90), &H13068}
+        Dim signs() As String = cps.Select(Function(c) If(RBIndex(4) = 1, ChrW(c - &H13000 + &HE000).ToString, Utf(c))).ToArray()
+        Dim n As String = s.TrimStart("0"c)
+        ' The places from the highest.
+        Dim parts As List(Of String) = Enumerable.Range(0, n.Length).Select(Function(i) Times(signs(Math.Min(n.Length - 1 - i, signs.Length - 1)), CInt(Val(n(i))))).ToList()
+        ' RBIndex(2): 0 (←) from the units, the highest on the right; 2 and 3 (↓) one place a line; 1 (↲) and
+        ' 4 (↳) the same, with the tens and units in one line, the units on the left or the right; 5 (→).
+        Select Case RBIndex(2)
+            Case 0
+                parts.Reverse()
+            Case 1, 4
+                If parts.Count >= 2 Then
+                    Dim L As Integer = parts.Count
+                    parts(L - 2) = If(RBIndex(2) = 4, parts(L - 2) & parts(L - 1), parts(L - 1) & parts(L - 2))
+                    parts.RemoveAt(L - 1)
+                End If
+        End Select
+        out = String.Join(If(RBIndex(2) >= 1 And RBIndex(2) <= 4, vbCrLf, ""), parts.Where(Function(x) x <> ""))
     End Sub
 
     Public Sub AegeanStyle(ByVal s As String, ByRef out As String)
@@ -447,7 +540,14 @@ Partial Public Class Form1
             Dim t As Integer = two \ 10, u As Integer = two Mod 10
             Dim c() As String = {}
             ' Arys(2) 1 writes 11 to 25 (but 20) as 26 to 99 are written, [11] = [10] + [1].
-            If two >= 1 And two <= 25 And Not (Arys(2) = 1 And two > 10 And u > 0) Then
+            If two = 0 AndAlso (n \ 100) Mod 100 = 1 AndAlso (Arys(1) = 0 OrElse p = vowels.Length - 1) Then
+                ' Arys(1) 0 writes [100] with the last consonant, ह, in its own place; 1 carries it to the next
+                ' (कि), but for 10 to the 18th, which has no next place.
+                c = {"ह"} : n -= 100
+            ElseIf two = 37 And Arys(0) = 1 Then
+                ' Arys(0) 1: [37] as [21] + [16], as Aryabhata's sine table has it.
+                c = {vargas(20), vargas(15)}
+            ElseIf two >= 1 And two <= 25 And Not (Arys(2) = 1 And two > 10 And u > 0) Then
                 c = {vargas(two - 1)}
             ElseIf two > 10 Then
                 c = {If(t >= 3, avargas(t - 3), vargas(t * 10 - 1)), If(u > 0, vargas(u - 1), Nothing)}.Where(Function(x) x IsNot Nothing).ToArray()
@@ -610,9 +710,12 @@ Partial Public Class Form1
         ' The fraction: digit by digit, or with the small units (CBkc1), with 割, 角, 毛, 毫, 毫仙, 毫先
         ' or 毫樞 put before them, or the first two places as one number of 銭, 錢 or 전 (CBkcW, Y, Z).
         Dim f As String = ""
+        ' The style 通貨 (iRBky 0) writes the fraction of a currency point, 円 圓 元 or 원, in its
+        ' smaller money, 銭 錢 角 or 전.
+        Dim cur As Integer = If(iRBky IsNot Nothing AndAlso iRBky(n) = 0 AndAlso iRBkd(n) >= 5 AndAlso iRBkd(n) <= 8, {7, 8, 1, 9}(iRBkd(n) - 5), -1)
         If fp.TrimEnd("0"c) = "5" AndAlso opt(31) Then
             f = "半"
-        ElseIf opt(1) Then
+        ElseIf opt(1) OrElse cur >= 0 Then
             Dim su As New List(Of String)
             For g As Integer = 37 To 60
                 If (g = 56 AndAlso opt(10)) OrElse (g = 57 AndAlso opt(11)) Then su.AddRange(ch(g).Select(Function(c) c.ToString)) Else su.Add(ch(g))
@@ -621,7 +724,7 @@ Partial Public Class Form1
             Dim insT() As String = {"割", "角", "毛", "毫", "毫 仙", "毫 先", "毫 樞", "銭", "錢", "전"}
             Dim k0 As Integer = 0
             For i As Integer = 0 To ins.Length - 1
-                If Not opt(ins(i)) Then Continue For
+                If Not opt(ins(i)) AndAlso i <> cur Then Continue For
                 su.InsertRange(0, insT(i).Split(" "c))
                 If i < 7 Then Exit For
                 Dim v As Integer = CInt(fp.PadRight(2, "0"c).Substring(0, 2)), t As String = ""
@@ -629,7 +732,7 @@ Partial Public Class Form1
                     KanjiBunkaKen(n, v.ToString, t, sw, Nothing, iRBkc, iRBkd, jCBkc, iRBkn)
                     f = If(v < 10 AndAlso Not opt(36), ch(0), "") & t & su(0)
                 End If
-                k0 = 2 : su.Insert(0, "")
+                k0 = 2
                 Exit For
             Next
             For k As Integer = k0 To Math.Min(fp.Length, su.Count) - 1
@@ -641,8 +744,8 @@ Partial Public Class Form1
         Dim point As String = If(iRBkd(n) < 9, KNJdp(iRBkd(n)), exKJD(n))
         out = w
         If f <> "" Then out = If(L = 0 AndAlso opt(32), "", w & point) & f
-        ' The style 単位 (iRBky 2) always writes the point, or the unit chosen for it, after the number.
-        If f = "" AndAlso iRBky IsNot Nothing AndAlso iRBky(n) = 2 Then out = w & point
+        ' The style 単位 (iRBky 2) always writes the point, or the unit chosen for it, after the number; 通貨 its currency.
+        If f = "" AndAlso iRBky IsNot Nothing AndAlso (iRBky(n) = 2 OrElse cur >= 0) Then out = w & point
         If minus Then out = "マイナス" & out
     End Sub
 

@@ -101,10 +101,10 @@ Public Class NumeralOptionsTests
         d.RBep00.Checked = True
         Assert.Equal("[1,987]→　𐋡𐋠𐋻𐋱𐋧", d.LBcpE.Text)
         d.RBrt4.Checked = True
-        Assert.Equal("[11,987]→　ⅩⅠⅭⅯⅬⅩⅩⅩⅦ", d.LBrom.Text)
+        Assert.Equal("[11,987]→　ⅩⅠ ⅭⅯⅬⅩⅩⅩⅦ", d.LBrom.Text)
         d.CheckBoxRoman1.Checked = False
         d.RBrt0.Checked = True
-        Assert.Equal("[11,987]→　XIDCCCCLXXXVII", d.LBrom.Text)
+        Assert.Equal("[11,987]→　XI DCCCCLXXXVII", d.LBrom.Text)
         d.CheckBoxRoman1.Checked = True
         d.CbxRumi2.Checked = False
         Assert.Equal("[1,987]→　𐹠𐹺𐹰𐹦", d.LBrum.Text)
@@ -198,6 +198,17 @@ Public Class NumeralOptionsTests
     End Sub
 
     <Fact>
+    Public Sub AryabhataWritesThirtySevenAndAHundredAsChosen()
+        SettingsDialogTests.Settings()
+        Dim e As String = ""
+        ' [10,000], a [100] of hundreds, with ह in its place (हि), or carried on as कु; [37] as [30] + [7] or as [21] + [16].
+        SettingsDialogTests.F1.AryabhataStyle("10037", e, {0, 0, 0, 0, 0})
+        Assert.Equal("हिय्छ", e)
+        SettingsDialogTests.F1.AryabhataStyle("10037", e, {1, 1, 0, 0, 0})
+        Assert.Equal("कुप्त", e)
+    End Sub
+
+    <Fact>
     Public Sub HieroglyphsRunRightToLeftWhenAsked()
         Dim d = SettingsDialogTests.Settings()
         Try
@@ -211,18 +222,104 @@ Public Class NumeralOptionsTests
     End Sub
 
     <Fact>
+    Public Sub HieroglyphsRunDownAndTakeTheVendorSetsSigns()
+        Dim d = SettingsDialogTests.Settings()
+        Dim R = Function(c As String, k As Integer) String.Concat(Enumerable.Repeat(c, k))
+        Try
+            d.RBhg01.Checked = True
+            ' ↳: a place a line, the tens and then the units in the last.
+            d.RBhg24.Checked = True
+            Assert.Equal("[1,987]→　𓆼" & vbCrLf & R("𓍢", 9) & vbCrLf & R("𓎆", 8) & R("𓐄", 7), d.LBhie.Text)
+            ' Ｄ: the plane-15 signs of its buttons for 1, 10 and 100.
+            d.RBhg25.Checked = True
+            d.RBhg43.Checked = True
+            Assert.Equal("[1,987]→　𓆼" & R(Char.ConvertFromUtf32(&HF4A3E), 9) & R(Char.ConvertFromUtf32(&HF4A6C), 8) & R(Char.ConvertFromUtf32(&HF4C70), 7), d.LBhie.Text)
+        Finally
+            d.RBhg40.Checked = True
+            d.RBhg25.Checked = True
+            d.RBhg00.Checked = True
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RomanThousandsTakeTheOverlineAsCombiningMarks()
         Dim d = SettingsDialogTests.Settings()
         Try
             d.RBrg1.Checked = True
-            Assert.Equal("[11,987]→　X" & ChrW(&H304) & "I" & ChrW(&H304) & "CMLXXXVII", d.LBrom.Text)
+            Assert.Equal("[11,987]→　X" & ChrW(&H304) & "I" & ChrW(&H304) & " CMLXXXVII", d.LBrom.Text)
             d.RBrg2.Checked = True
-            Assert.Equal("[11,987]→　X" & ChrW(&H305) & "I" & ChrW(&H305) & "CMLXXXVII", d.LBrom.Text)
+            Assert.Equal("[11,987]→　X" & ChrW(&H305) & "I" & ChrW(&H305) & " CMLXXXVII", d.LBrom.Text)
             Assert.Equal(0, d.RomanLine(8))
         Finally
             d.RBrg0.Checked = True
         End Try
         Assert.Equal(2, d.RomanLine(8))
+    End Sub
+
+    <Fact>
+    Public Sub RomanPreviewFollowsItsAbbreviationFormsBoundaryAndSpacing()
+        Dim d = SettingsDialogTests.Settings()
+        d.RBrt0.Checked = True
+        Try
+            ' 略記法１: 950 is 1,000 less 50.
+            d.RBro1.Checked = True
+            Assert.Equal("[11,987]→　XI LMXXXVII", d.LBrom.Text)
+            d.RBro0.Checked = True
+            ' Ｃ: M wherever I̅ would stand.
+            d.RBrz2.Checked = True
+            Assert.Equal("[11,987]→　X MCMLXXXVII", d.LBrom.Text)
+            Assert.Equal(1, d.RomanLine(8))
+            d.RBrz0.Checked = True
+            d.RBrx7.Checked = True
+            Assert.Equal("[11,987]→　XI•M CMLXXXVII", d.LBrom.Text)
+            d.RBrx8.Checked = True
+            Assert.Equal("[11,987]→　XI $ CMLXXXVII", d.LBrom.Text)
+            d.RBrx4.Checked = True
+            Assert.Equal("[11,987]→　ↂↀCↀLXXXVII", d.LBrom.Text)
+            ' Without 間隔 the ten M run on.
+            d.RBrx0.Checked = True
+            Assert.Equal("[11,987]→　MMMMMMMMMM MCMLXXXVII", d.LBrom.Text)
+            d.CbxRoman2.Checked = False
+            Assert.Equal("[11,987]→　MMMMMMMMMMMCMLXXXVII", d.LBrom.Text)
+        Finally
+            d.RBro0.Checked = True
+            d.RBrz0.Checked = True
+            d.RBrx6.Checked = True
+            d.CbxRoman2.Checked = True
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AtticPreviewWritesTheChosenSetsSigns()
+        Dim d = SettingsDialogTests.Settings()
+        Dim five = If(d.RBgA0.Checked, d.RBgA0, d.RBgA1)
+        Try
+            ' Ｂ (Messenian) has its own 10; Π stands for the 5 𐅃.
+            d.RBgA0.Checked = True
+            d.RBgAb.Checked = True
+            Assert.Equal("[1,987]→　Χ𐅅ΗΗΗΗ𐅄𐅣𐅣𐅣ΠΙΙ", d.LBgrA.Text)
+        Finally
+            d.RBgAa.Checked = True
+            five.Checked = True
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MendeMarksStandBeforeTheirDigitsWithJoinedFirst()
+        Dim d = SettingsDialogTests.Settings()
+        Dim was = {d.CbxMendeKikakui.Checked, d.CbxMendeCombi.Checked}
+        Dim U = Function(c As Integer) Char.ConvertFromUtf32(c)
+        Try
+            d.CbxMendeKikakui.Checked = False
+            d.CbxMendeCombi.Checked = False
+            Assert.Equal("[1,987]→　" & U(&H1E8C7) & U(&H1E8D3) & U(&H1E8CF) & U(&H1E8D2) & U(&H1E8CE) & U(&H1E8D1) & U(&H1E8CD), d.LBmnd.Text)
+            ' 上位前置: the mark of the power before its digit.
+            d.CbxMendeCombi.Checked = True
+            Assert.Equal("[1,987]→　" & U(&H1E8D3) & U(&H1E8C7) & U(&H1E8D2) & U(&H1E8CF) & U(&H1E8D1) & U(&H1E8CE) & U(&H1E8CD), d.LBmnd.Text)
+        Finally
+            d.CbxMendeKikakui.Checked = was(0)
+            d.CbxMendeCombi.Checked = was(1)
+        End Try
     End Sub
 
 End Class
