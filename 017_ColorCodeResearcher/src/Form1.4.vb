@@ -438,7 +438,10 @@ Partial Public Class Form1
           New Point(CInt(x1), CInt(y1)), _
           New Point(CInt(x2), CInt(y2)), _
           New Point(CInt(x3), CInt(y3))}
-        gr.DrawImage(New Bitmap(bmp), destinationPoints)
+        ' Drawn from a copy: bmp may be the image that gr draws on.
+        Using copy As New Bitmap(bmp)
+            gr.DrawImage(copy, destinationPoints)
+        End Using
     End Sub
 
 #End Region

@@ -36,13 +36,15 @@ Partial Public Class FormTOOL
 
         ' Mono's NumericUpDown raises KeyDown but no KeyUp for the keys typed into its text box, and
         ' the KeyUp handlers end each box's *_Operation mark: the text box's KeyUp is handed on.
-        Dim boxes As New Stack(Of Control)(Controls.Cast(Of Control)())
-        While boxes.Count > 0 AndAlso Type.GetType("Mono.Runtime") IsNot Nothing
-            Dim box As Control = boxes.Pop()
-            For Each child As Control In box.Controls : boxes.Push(child) : Next
-            If TypeOf box Is NumericUpDown Then AddHandler box.Controls.OfType(Of TextBox)().First().KeyUp,
-                Sub(s, k) GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {k})
-        End While
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim onKeyUp = GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim boxes As New Stack(Of Control)(Controls.Cast(Of Control)())
+            While boxes.Count > 0
+                Dim box As Control = boxes.Pop()
+                For Each child As Control In box.Controls : boxes.Push(child) : Next
+                If TypeOf box Is NumericUpDown Then AddHandler box.Controls.OfType(Of TextBox)().First().KeyUp, Sub(s, k) onKeyUp.Invoke(box, {k})
+            End While
+        End If
 
         ControlSett1()
     End Sub
