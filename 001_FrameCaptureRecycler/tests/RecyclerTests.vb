@@ -26,15 +26,7 @@ Public Class RecyclerTests
 
     <Fact>
     Public Sub AWrongInstallDateIsRefusedInLoad()
-        Dim log = NewStubLog()
-        SiblingStandIn(GetType(Form1), "Uninstall.exe")
-        Install("2001/01/01 0:00:00")
-        Dim f = ShowForm(New Form1())
-        Assert.True(WaitFor(Function() Not f.Visible))
-        Assert.Contains(Shown, Function(s) s.Contains("不正行為を検出しました"))
-        Assert.Equal("HACKED", Condition())
-        Assert.True(Logged(log, "Uninstall.exe"))
-        f.Dispose()
+        AssertAWrongInstallDateIsRefused(Of Form1)()
     End Sub
 
     <Fact>

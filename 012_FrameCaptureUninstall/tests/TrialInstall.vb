@@ -1,5 +1,7 @@
 Imports System.IO
+Imports System.Windows.Forms
 Imports Microsoft.Win32
+Imports Xunit
 
 ''' <summary>
 ''' Writes what the Frame Capture installer (016, not built) writes for a new user's trial: the
@@ -35,6 +37,22 @@ Public Module TrialInstall
         Dim target = Path.Combine(Path.GetDirectoryName(tool.Assembly.Location), exe)
         File.Copy(Path.Combine(Environment.GetEnvironmentVariable("STUBS_DIR"), "tools", "standin"), target, True)
         Process.Start("chmod", "+x """ & target & """").WaitForExit()
+    End Sub
+
+    ''' <summary>
+    ''' The tool's Load with an install date other than the data folder's (as 001's and 006's do alike): it says so and
+    ''' closes, marks the install HACKED and starts Uninstall.exe from its own folder.
+    ''' </summary>
+    Public Sub AssertAWrongInstallDateIsRefused(Of TForm As {Form, New})()
+        Dim log = NewStubLog()
+        SiblingStandIn(GetType(TForm), "Uninstall.exe")
+        Install("2001/01/01 0:00:00")
+        Dim f = ShowForm(New TForm())
+        Assert.True(WaitFor(Function() Not f.Visible))
+        Assert.Contains(Shown, Function(s) s.Contains("不正行為を検出しました"))
+        Assert.Equal("HACKED", Condition())
+        Assert.True(Logged(log, "Uninstall.exe"))
+        f.Dispose()
     End Sub
 
     ''' <summary>Points STUB_LOG (the stand-ins' log) at a new empty file and returns its path.</summary>
