@@ -130,10 +130,7 @@ Public Class ViewTests
     <Fact>
     Public Sub TheAdjustToolsRowsFollowTheRgbTypedAfterAnHslEntry()
         Using f = T.Started()
-            ShowSecondPanel(f.Button4)
-            f.Button4.PerformClick()
-            Pump(500)
-            Dim tool = Global.ColorCodeResearcher.My.MyProject.Forms.FormTOOL
+            Dim tool = Opened(Of FormTOOL)(f.Button4)
             ' Typed as Mono delivers it: KeyDown reaches the box, KeyUp only its text box.
             Dim typeIn = Sub(box As NumericUpDown, value As Decimal)
                              Dim text = box.Controls.OfType(Of TextBox)().First()
