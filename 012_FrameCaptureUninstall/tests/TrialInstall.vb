@@ -32,12 +32,13 @@ Public Module TrialInstall
         End Using
     End Function
 
-    ''' <summary>Lays the stand-in (stubs/tools/standin) as a program that the tool starts from its own folder, such as Uninstall.exe.</summary>
-    Public Sub SiblingStandIn(tool As Type, exe As String)
+    ''' <summary>Lays the stand-in (stubs/tools/standin) as a program that the tool starts from its own folder, such as Uninstall.exe; returns its path.</summary>
+    Public Function SiblingStandIn(tool As Type, exe As String) As String
         Dim target = Path.Combine(Path.GetDirectoryName(tool.Assembly.Location), exe)
         File.Copy(Path.Combine(Environment.GetEnvironmentVariable("STUBS_DIR"), "tools", "standin"), target, True)
         Process.Start("chmod", "+x """ & target & """").WaitForExit()
-    End Sub
+        Return target
+    End Function
 
     ''' <summary>
     ''' The tool's Load with an install date other than the data folder's (as 001's and 006's do alike): it says so and

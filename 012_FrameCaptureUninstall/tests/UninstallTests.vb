@@ -45,8 +45,7 @@ Public Class UninstallTests
     <Fact>
     Public Sub NoToTheRegistrationQuestionStartsRegistration()
         Dim log = NewStubLog()
-        Dim registration = Path.Combine(AppFolder, "Registration.exe")
-        SiblingStandIn(GetType(Form1), "Registration.exe")
+        Dim registration = SiblingStandIn(GetType(Form1), "Registration.exe")
         Try
             InstallWithData()
             Reset()
