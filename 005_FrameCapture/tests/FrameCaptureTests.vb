@@ -110,6 +110,12 @@ Public Class FrameCaptureTests
         Return Global.FrameCapture.My.MyProject.Forms.DialogPicture
     End Function
 
+    ''' <summary>Picks an adjustment in the preview's list as the user does (SelectionChangeCommitted).</summary>
+    Private Shared Sub Adjust(d As DialogPicture, index As Integer)
+        d.ComboBoxAdjust.SelectedIndex = index
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.ComboBoxAdjust, {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub ShotWithoutAutoSaveShowsThePreviewAndItsSaveButtonSavesIt()
         Using f = Started()
@@ -371,8 +377,7 @@ Public Class FrameCaptureTests
             Dim d = Dialog()
             Dim sepia = Function()
                             d.ITP = 0
-                            d.ComboBoxAdjust.SelectedIndex = 4
-                            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.ComboBoxAdjust, {EventArgs.Empty})
+                            Adjust(d, 4)
                             Return CType(f.ImageTbl(d.ITP), Bitmap).GetPixel(3, 3)
                         End Function
             Dim before = sepia()
@@ -431,8 +436,7 @@ Public Class FrameCaptureTests
         Using f = Started()
             f.Shutter_proc()
             Dim d = Dialog()
-            d.ComboBoxAdjust.SelectedIndex = 5
-            GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d.ComboBoxAdjust, {EventArgs.Empty})
+            Adjust(d, 5)
             Assert.Equal(1, f.ITL)
             Assert.Equal(1, d.ITP)
             Dim orig = CType(f.ImageTbl(0), Bitmap).GetPixel(3, 3)
