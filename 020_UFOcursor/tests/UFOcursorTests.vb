@@ -413,6 +413,13 @@ Public Class UFOcursorTests
         Assert.Equal("False;True;2000;True", r.Item2)
     End Sub
 
+    ''' <summary>Moves the pointer to the point over the macro window and records it there (key 1).</summary>
+    Private Shared Function MacroPoint(p As Point) As Boolean
+        Cursor.Position = p
+        Raise(Forms.FormMacro, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0))
+        Return Key(Forms.FormMacro, Keys.D1)
+    End Function
+
     ''' <summary>
     ''' The macro window that the start opens: key 1 records the pointer twice, 3 plays the points back (warp), 2 clears
     ''' the last. (Key 5 would bring it up from minimized, a state that Xvfb without a window manager never reports.)
@@ -420,14 +427,9 @@ Public Class UFOcursorTests
     Public Shared Sub MacroScenario()
         Dim F1 = Forms.Form1
         Dim seen As New List(Of String)
-        Dim point = Function(p As Point) As Boolean
-                        Cursor.Position = p
-                        Raise(Forms.FormMacro, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0))
-                        Return Key(Forms.FormMacro, Keys.D1)
-                    End Function
         Drive("70=Manual;0=100;93=True", AddressOf Started,
               Function() Shows(Forms.FormMacro),
-              Function() point(New Point(100, 100)), Function() point(New Point(300, 200)),
+              Function() MacroPoint(New Point(100, 100)), Function() MacroPoint(New Point(300, 200)),
               Function() Add(seen, F1.LabelMacroPoints.Text),
               Function()
                   Cursor.Position = New Point(600, 600)
@@ -635,17 +637,12 @@ Public Class UFOcursorTests
     Public Shared Sub SoundScenario()
         Dim F1 = Forms.Form1
         Dim played = Function() Report(CStr(GetType(UFOcursor.Form1).GetField("waveBuffer", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(F1) IsNot Nothing))
-        Dim point = Function(p As Point) As Boolean
-                        Cursor.Position = p
-                        Raise(Forms.FormMacro, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0))
-                        Return Key(Forms.FormMacro, Keys.D1)
-                    End Function
         Select Case Arg(1)
             Case "cursor" : Drive(UFO & ";102=False;" & Arg(0), ToUFO(Wait(2000), played))
             Case "carpet" : Drive("70=Manual;31=1;39=N;0=100;102=False;" & Arg(0), AddressOf Started, Function() Key(F1.Button1, Keys.D1),
                                   Function() Shows(Forms.FormUFOcarpet), Wait(2000), played)
             Case "macro" : Drive("70=Manual;0=100;93=True;102=False;" & Arg(0), AddressOf Started, Function() Shows(Forms.FormMacro),
-                                 Function() point(New Point(100, 100)), Function() point(New Point(300, 200)),
+                                 Function() MacroPoint(New Point(100, 100)), Function() MacroPoint(New Point(300, 200)),
                                  Function() Key(Forms.FormMacro, Keys.D3), Wait(2000), played)
         End Select
     End Sub
