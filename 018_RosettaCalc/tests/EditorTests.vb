@@ -23,15 +23,12 @@ Public Class EditorTests
         Pump(100)
         SettingsDialogTests.Raise(src, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
         Cursor.Position = dst.PointToScreen(New Point(b.X + b.Width \ 2, b.Y + b.Height \ 2))
-        Dim wfa = GetType(Control).Assembly, msg = wfa.GetType("System.Windows.Forms.Msg")
-        Dim post = wfa.GetType("System.Windows.Forms.XplatUI").GetMethods(BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).
-            First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4 AndAlso m.GetParameters()(0).ParameterType Is GetType(IntPtr))
         Dim n = 0
         Using tm As New Timer With {.Interval = 100}
             AddHandler tm.Tick, Sub()
                                     n += 1
                                     ' WM_MOUSEMOVE, then WM_LBUTTONUP once the target has answered.
-                                    If n = 1 Or n = 8 Then post.Invoke(Nothing, {src.Handle, [Enum].ToObject(msg, If(n = 1, &H200, &H202)), IntPtr.Zero, IntPtr.Zero})
+                                    If n = 1 Or n = 8 Then SettingsDialogTests.Post(src, If(n = 1, &H200, &H202), IntPtr.Zero)
                                 End Sub
             tm.Start()
             SettingsDialogTests.Raise(src, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, p.X + 40, p.Y + 40, 0))

@@ -126,14 +126,11 @@ Public Class MonoLayoutTests
         Dim rc = g.GetCellDisplayRectangle(col, row, False)
         Cursor.Position = g.PointToScreen(New Point(rc.X + 5, rc.Y + 5))
         Pump(300)
-        Dim wfa = GetType(Control).Assembly, msg = wfa.GetType("System.Windows.Forms.Msg")
-        Dim post = wfa.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).
-            First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4 AndAlso m.GetParameters()(0).ParameterType Is GetType(IntPtr))
         For Each c As Char In text.ToUpper()
             Dim target As Control = If(g.EditingControl, CType(g, Control))
             ' WM_KEYDOWN, from which the loop makes the character, and WM_KEYUP.
-            post.Invoke(Nothing, {target.Handle, [Enum].ToObject(msg, &H100), CType(AscW(c), IntPtr), IntPtr.Zero})
-            post.Invoke(Nothing, {target.Handle, [Enum].ToObject(msg, &H101), CType(AscW(c), IntPtr), IntPtr.Zero})
+            SettingsDialogTests.Post(target, &H100, CType(AscW(c), IntPtr))
+            SettingsDialogTests.Post(target, &H101, CType(AscW(c), IntPtr))
             Pump(150)
         Next
     End Sub

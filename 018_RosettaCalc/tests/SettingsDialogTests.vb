@@ -343,6 +343,14 @@ Public Class SettingsDialogTests
         c.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
+    ''' <summary>Posts a window message (WM_...) to the control's queue, as the X server hands it, through Mono's XplatUI.</summary>
+    Friend Shared Sub Post(c As Control, message As Integer, wParam As IntPtr)
+        Dim wfa = GetType(Control).Assembly
+        Dim post = wfa.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).
+            First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4 AndAlso m.GetParameters()(0).ParameterType Is GetType(IntPtr))
+        post.Invoke(Nothing, {c.Handle, [Enum].ToObject(wfa.GetType("System.Windows.Forms.Msg"), message), wParam, IntPtr.Zero})
+    End Sub
+
     ''' <summary>Types a value into a grid cell and leaves the row, as the user does.</summary>
     Friend Shared Sub Type(g As DataGridView, col As Integer, row As Integer, value As String)
         g.CurrentCell = g(col, row)
