@@ -384,6 +384,7 @@ Partial Public Class Dialog2
         If k >= KNJPresetColors.Length Then Exit Sub
         Dim chain As New List(Of Color)(KNJPresetColors(k))
         chain.Add(Color.LightYellow)
+        Dim two As Integer = If(RBkS(k).Text.Contains("兩"), 1, If(RBkS(k).Text.Contains("两"), 2, 0))
         For g As Integer = 0 To RBkn.Length - 1
             Dim pick As RadioButton = RBkn(g)(0)
             For Each c As Color In chain
@@ -393,7 +394,6 @@ Partial Public Class Dialog2
             Next
             If k = 0 AndAlso g < 10 Then pick = RBkn(g)(0)
             If k = 2 AndAlso g >= 32 AndAlso g <= 34 Then pick = RBkn(g)(1)
-            Dim two As Integer = If(RBkS(k).Text.Contains("兩"), 1, If(RBkS(k).Text.Contains("两"), 2, 0))
             If two > 0 AndAlso g = 35 Then pick = RBkn(g)(two + 1)
             If two > 0 AndAlso g = 36 Then pick = RBkn(g)(two)
             pick.Checked = True
