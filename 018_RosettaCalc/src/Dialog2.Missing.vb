@@ -398,7 +398,7 @@ Partial Public Class Dialog2
             If two > 0 AndAlso g = 36 Then pick = RBkn(g)(two)
             pick.Checked = True
         Next
-        Dim cur As Integer = Array.FindIndex(RBkS(k).Text.ToCharArray(), Function(c) "円圓元원".Contains(c))
+        Dim cur As Integer = RBkS(k).Text.IndexOfAny("円圓元원".ToCharArray())
         If cur >= 0 Then RBkd(5 + "円圓元원".IndexOf(RBkS(k).Text(cur))).Checked = True
         If k <= 17 OrElse (k >= 19 AndAlso k <= 25) Then
             CBkc(0).Checked = True
