@@ -3,6 +3,11 @@ Imports Xunit
 ''' <summary>The numeral previews of the settings dialog as their options change, as the user sets them.</summary>
 Public Class NumeralOptionsTests
 
+    ''' <summary>The sign k times over.</summary>
+    Private Shared Function Times(sign As String, k As Integer) As String
+        Return String.Concat(Enumerable.Repeat(sign, k))
+    End Function
+
     <Fact>
     Public Sub LevantinePreviewWritesTheChosenScriptsSigns()
         Dim d = SettingsDialogTests.Settings()
@@ -50,7 +55,7 @@ Public Class NumeralOptionsTests
         Assert.Equal("[198,765]→　҂РЧИѰѮЄ҃", d.LBcyr.Text)
         d.RBc01.Checked = True
         d.RBhg01.Checked = True
-        Assert.Equal("[1,987]→　𓆼" & String.Concat(Enumerable.Repeat("𓍢", 9)) & String.Concat(Enumerable.Repeat("𓎆", 8)) & String.Concat(Enumerable.Repeat("𓐄", 7)), d.LBhie.Text)
+        Assert.Equal("[1,987]→　𓆼" & Times("𓍢", 9) & Times("𓎆", 8) & Times("𓐄", 7), d.LBhie.Text)
         d.RBhg00.Checked = True
         Dim hieratic As String = ChrW(&HE106) & ChrW(&HE117) & ChrW(&HE128) & ChrW(&HE130)
         d.RBeg01.Checked = True
@@ -214,7 +219,7 @@ Public Class NumeralOptionsTests
         Try
             d.RBhg01.Checked = True
             d.RBhg20.Checked = True
-            Assert.Equal("[1,987]→　" & String.Concat(Enumerable.Repeat("𓐄", 7)) & String.Concat(Enumerable.Repeat("𓎆", 8)) & String.Concat(Enumerable.Repeat("𓍢", 9)) & "𓆼", d.LBhie.Text)
+            Assert.Equal("[1,987]→　" & Times("𓐄", 7) & Times("𓎆", 8) & Times("𓍢", 9) & "𓆼", d.LBhie.Text)
         Finally
             d.RBhg25.Checked = True
             d.RBhg00.Checked = True
@@ -224,16 +229,15 @@ Public Class NumeralOptionsTests
     <Fact>
     Public Sub HieroglyphsRunDownAndTakeTheVendorSetsSigns()
         Dim d = SettingsDialogTests.Settings()
-        Dim R = Function(c As String, k As Integer) String.Concat(Enumerable.Repeat(c, k))
         Try
             d.RBhg01.Checked = True
             ' ↳: a place a line, the tens and then the units in the last.
             d.RBhg24.Checked = True
-            Assert.Equal("[1,987]→　𓆼" & vbCrLf & R("𓍢", 9) & vbCrLf & R("𓎆", 8) & R("𓐄", 7), d.LBhie.Text)
+            Assert.Equal("[1,987]→　𓆼" & vbCrLf & Times("𓍢", 9) & vbCrLf & Times("𓎆", 8) & Times("𓐄", 7), d.LBhie.Text)
             ' Ｄ: the plane-15 signs of its buttons for 1, 10 and 100.
             d.RBhg25.Checked = True
             d.RBhg43.Checked = True
-            Assert.Equal("[1,987]→　𓆼" & R(Char.ConvertFromUtf32(&HF4A3E), 9) & R(Char.ConvertFromUtf32(&HF4A6C), 8) & R(Char.ConvertFromUtf32(&HF4C70), 7), d.LBhie.Text)
+            Assert.Equal("[1,987]→　𓆼" & Times(Char.ConvertFromUtf32(&HF4A3E), 9) & Times(Char.ConvertFromUtf32(&HF4A6C), 8) & Times(Char.ConvertFromUtf32(&HF4C70), 7), d.LBhie.Text)
         Finally
             d.RBhg40.Checked = True
             d.RBhg25.Checked = True
