@@ -44,10 +44,6 @@ Public Class GridTests
         Return If(IsDBNull(g(c, r).Value) OrElse g(c, r).Value Is Nothing, "", CStr(g(c, r).Value))
     End Function
 
-    Private Shared Function Saved(name As String) As String()
-        Return File.ReadAllLines(Path.Combine(SettingsDialogTests.DataDir, "FILES", name), Encoding.Unicode)
-    End Function
-
     ''' <summary>Opens the grids' tab with the installed dictionary (four columns, one blank row), taken back by 復元.</summary>
     Private Shared Function GridTab(d As Dialog2) As Integer
         Dim tab As Integer = d.TabControl1.SelectedIndex
@@ -76,8 +72,8 @@ Public Class GridTests
         Assert.Equal("甲", Value(g2, 4, 0))
         Assert.Equal("甲", Value(g3, 1, 0))
         SettingsDialogTests.Press(d.OK_Button)
-        Assert.Equal({"", "甲"}, Saved("UserDic.txt")(1).Split(ChrW(9)).Take(2))
-        Assert.Contains("甲", Saved("UserADD.txt")(0).Split(ChrW(9)))
+        Assert.Equal({"", "甲"}, SettingsDialogTests.Saved("UserDic.txt")(1).Split(ChrW(9)).Take(2))
+        Assert.Contains("甲", SettingsDialogTests.Saved("UserADD.txt")(0).Split(ChrW(9)))
         Assert.Empty(SettingsDialogTests.Errors)
         d = SettingsDialogTests.Settings()
         d.DataGridView2(4, 0).Value = DBNull.Value
@@ -113,7 +109,7 @@ Public Class GridTests
         Assert.Equal(1, g3.RowCount)
         Assert.All(Enumerable.Range(0, g3.ColumnCount), Sub(c) Assert.Equal("", Value(g3, c, 0)))
         SettingsDialogTests.Press(d.OK_Button)
-        Dim dic = Saved("UserDic.txt")
+        Dim dic = SettingsDialogTests.Saved("UserDic.txt")
         Assert.Equal(2, dic.Length)
         Assert.Equal("", dic(1).Replace(ChrW(9), ""))
         Assert.Empty(SettingsDialogTests.Errors)

@@ -144,7 +144,7 @@ Public Class MonoLayoutTests
         Try
             TypeOver(d.DataGridView3, 0, 0, "abc")
             SettingsDialogTests.Press(d.OK_Button)
-            Dim saved = IO.File.ReadAllLines(IO.Path.Combine(SettingsDialogTests.DataDir, "FILES", "UserDic.txt"), System.Text.Encoding.Unicode)
+            Dim saved = SettingsDialogTests.Saved("UserDic.txt")
             Assert.Equal("abc", saved(1).Split(ChrW(9))(0))
         Finally
             Cursor.Position = Point.Empty
@@ -188,8 +188,8 @@ Public Class MonoLayoutTests
                                                    SettingsDialogTests.Press(w.OK_Button)
                                                End Sub)
         Dim table = {"007" & vbTab & "なな", "123" & vbTab & "ひふみ"}
-        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3.txt"), utf16))
-        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3T.txt"), utf16))
+        Assert.Equal(table, SettingsDialogTests.Saved("UserWP3.txt"))
+        Assert.Equal(table, SettingsDialogTests.Saved("UserWP3T.txt"))
         Assert.Contains("123　ひふみ", d.ToolTip1.GetToolTip(d.BTN3WP1))
         ' Shown again from the file; the reset takes the empty install copy, and キャンセル keeps the file.
         SettingsDialogTests.Modal(Of DialogWP3)(Sub() SettingsDialogTests.Press(d.BTN3WP3),
@@ -200,7 +200,7 @@ Public Class MonoLayoutTests
                                                    Assert.Equal(DBNull.Value, w.DataGridViewWP3(1, 23).Value)
                                                    SettingsDialogTests.Press(w.Cancel_Button)
                                                End Sub)
-        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3.txt"), utf16))
+        Assert.Equal(table, SettingsDialogTests.Saved("UserWP3.txt"))
         Assert.Empty(SettingsDialogTests.Errors)
     End Sub
 

@@ -165,8 +165,7 @@ Public Class SettingsDialogTests
         Assert.Equal(rows, d.DataGridView3.RowCount)
         Type(d.DataGridView3, 0, 0, "円")
         Press(d.OK_Button)
-        Dim saved = File.ReadAllLines(Path.Combine(DataDir, "FILES", "UserDic.txt"), Encoding.Unicode)
-        Assert.StartsWith("円", saved(1))
+        Assert.StartsWith("円", Saved("UserDic.txt")(1))
     End Sub
 
     <Fact>
@@ -350,6 +349,11 @@ Public Class SettingsDialogTests
             First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4 AndAlso m.GetParameters()(0).ParameterType Is GetType(IntPtr))
         post.Invoke(Nothing, {c.Handle, [Enum].ToObject(wfa.GetType("System.Windows.Forms.Msg"), message), wParam, IntPtr.Zero})
     End Sub
+
+    ''' <summary>The lines of a user file (UTF-16) in the program's FILES folder, as the program saved it.</summary>
+    Friend Shared Function Saved(name As String) As String()
+        Return File.ReadAllLines(Path.Combine(DataDir, "FILES", name), Encoding.Unicode)
+    End Function
 
     ''' <summary>Types a value into a grid cell and leaves the row, as the user does.</summary>
     Friend Shared Sub Type(g As DataGridView, col As Integer, row As Integer, value As String)
