@@ -384,6 +384,7 @@ Partial Public Class Dialog2
         If k >= KNJPresetColors.Length Then Exit Sub
         Dim chain As New List(Of Color)(KNJPresetColors(k))
         chain.Add(Color.LightYellow)
+        Dim two As Integer = If(RBkS(k).Text.Contains("兩"), 1, If(RBkS(k).Text.Contains("两"), 2, 0))
         For g As Integer = 0 To RBkn.Length - 1
             Dim pick As RadioButton = RBkn(g)(0)
             For Each c As Color In chain
@@ -393,12 +394,11 @@ Partial Public Class Dialog2
             Next
             If k = 0 AndAlso g < 10 Then pick = RBkn(g)(0)
             If k = 2 AndAlso g >= 32 AndAlso g <= 34 Then pick = RBkn(g)(1)
-            Dim two As Integer = If(RBkS(k).Text.Contains("兩"), 1, If(RBkS(k).Text.Contains("两"), 2, 0))
             If two > 0 AndAlso g = 35 Then pick = RBkn(g)(two + 1)
             If two > 0 AndAlso g = 36 Then pick = RBkn(g)(two)
             pick.Checked = True
         Next
-        Dim cur As Integer = Array.FindIndex(RBkS(k).Text.ToCharArray(), Function(c) "円圓元원".Contains(c))
+        Dim cur As Integer = RBkS(k).Text.IndexOfAny("円圓元원".ToCharArray())
         If cur >= 0 Then RBkd(5 + "円圓元원".IndexOf(RBkS(k).Text(cur))).Checked = True
         If k <= 17 OrElse (k >= 19 AndAlso k <= 25) Then
             CBkc(0).Checked = True

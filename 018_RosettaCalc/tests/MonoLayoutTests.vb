@@ -126,14 +126,11 @@ Public Class MonoLayoutTests
         Dim rc = g.GetCellDisplayRectangle(col, row, False)
         Cursor.Position = g.PointToScreen(New Point(rc.X + 5, rc.Y + 5))
         Pump(300)
-        Dim wfa = GetType(Control).Assembly, msg = wfa.GetType("System.Windows.Forms.Msg")
-        Dim post = wfa.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).
-            First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4 AndAlso m.GetParameters()(0).ParameterType Is GetType(IntPtr))
         For Each c As Char In text.ToUpper()
             Dim target As Control = If(g.EditingControl, CType(g, Control))
             ' WM_KEYDOWN, from which the loop makes the character, and WM_KEYUP.
-            post.Invoke(Nothing, {target.Handle, [Enum].ToObject(msg, &H100), CType(AscW(c), IntPtr), IntPtr.Zero})
-            post.Invoke(Nothing, {target.Handle, [Enum].ToObject(msg, &H101), CType(AscW(c), IntPtr), IntPtr.Zero})
+            SettingsDialogTests.Post(target, &H100, CType(AscW(c), IntPtr))
+            SettingsDialogTests.Post(target, &H101, CType(AscW(c), IntPtr))
             Pump(150)
         Next
     End Sub
@@ -147,7 +144,7 @@ Public Class MonoLayoutTests
         Try
             TypeOver(d.DataGridView3, 0, 0, "abc")
             SettingsDialogTests.Press(d.OK_Button)
-            Dim saved = IO.File.ReadAllLines(IO.Path.Combine(SettingsDialogTests.DataDir, "FILES", "UserDic.txt"), System.Text.Encoding.Unicode)
+            Dim saved = SettingsDialogTests.Saved("UserDic.txt")
             Assert.Equal("abc", saved(1).Split(ChrW(9))(0))
         Finally
             Cursor.Position = Point.Empty
@@ -191,8 +188,8 @@ Public Class MonoLayoutTests
                                                    SettingsDialogTests.Press(w.OK_Button)
                                                End Sub)
         Dim table = {"007" & vbTab & "なな", "123" & vbTab & "ひふみ"}
-        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3.txt"), utf16))
-        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3T.txt"), utf16))
+        Assert.Equal(table, SettingsDialogTests.Saved("UserWP3.txt"))
+        Assert.Equal(table, SettingsDialogTests.Saved("UserWP3T.txt"))
         Assert.Contains("123　ひふみ", d.ToolTip1.GetToolTip(d.BTN3WP1))
         ' Shown again from the file; the reset takes the empty install copy, and キャンセル keeps the file.
         SettingsDialogTests.Modal(Of DialogWP3)(Sub() SettingsDialogTests.Press(d.BTN3WP3),
@@ -203,7 +200,7 @@ Public Class MonoLayoutTests
                                                    Assert.Equal(DBNull.Value, w.DataGridViewWP3(1, 23).Value)
                                                    SettingsDialogTests.Press(w.Cancel_Button)
                                                End Sub)
-        Assert.Equal(table, IO.File.ReadAllLines(IO.Path.Combine(files, "UserWP3.txt"), utf16))
+        Assert.Equal(table, SettingsDialogTests.Saved("UserWP3.txt"))
         Assert.Empty(SettingsDialogTests.Errors)
     End Sub
 
