@@ -107,7 +107,6 @@ Partial Public Class Dialog2
         Dim fileName As String = Form1.AppRoamPath & "\FILES\UserWP3T.txt"
         If System.IO.File.Exists(fileName) = False Then Exit Sub
         Dim tbl As String = System.IO.File.ReadAllText(fileName, System.Text.Encoding.GetEncoding("UTF-16")).Replace(Chr(9), "　").TrimEnd()
-        If tbl = "" Then Exit Sub
         For Each B As Button In {BTN3WP1, BTN3WP2, BTN3WP3}
             ToolTip1.SetToolTip(B, tbl)
         Next

@@ -201,6 +201,14 @@ Public Class MonoLayoutTests
                                                    SettingsDialogTests.Press(w.Cancel_Button)
                                                End Sub)
         Assert.Equal(table, SettingsDialogTests.Saved("UserWP3.txt"))
+        ' A reset kept with OK saves the empty table, and the keys' tooltip shows it.
+        SettingsDialogTests.Modal(Of DialogWP3)(Sub() SettingsDialogTests.Press(d.BTN3WP1),
+                                               Sub(w)
+                                                   SettingsDialogTests.Press(w.ButtonWP3Initialize)
+                                                   SettingsDialogTests.Press(w.OK_Button)
+                                               End Sub)
+        Assert.Empty(SettingsDialogTests.Saved("UserWP3T.txt"))
+        Assert.Equal("", d.ToolTip1.GetToolTip(d.BTN3WP1))
         Assert.Empty(SettingsDialogTests.Errors)
     End Sub
 
