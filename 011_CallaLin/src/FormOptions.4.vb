@@ -433,17 +433,15 @@ Partial Public Class FormOptions
             Form1.wdct = wdtct - 4          ' 現在の位置を保存
         End If
 
-        ' 値を返して閉じる
-        DialogResult = System.Windows.Forms.DialogResult.OK ' ＯＫ したので
-        ' The lines after Close still run, so the caution message appears once the dialog has been
-        ' dismissed.
-        Me.Close() 'ウィンドウを閉じる
-
         ' 設定変更時の注意書き
         If MSGCHK = False Then
             ' 設定の変更で おそらく画面が操作出来ないので設定を戻す 銓書
             Form1.MessagegCaution()
         End If
+
+        ' 値を返して閉じる
+        DialogResult = System.Windows.Forms.DialogResult.OK ' ＯＫ したので
+        Me.Close() 'ウィンドウを閉じる
     End Sub
 
     Private Sub FormOptions_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

@@ -228,6 +228,28 @@ Public Class CallaLinTests
     End Sub
 
     <Fact>
+    Public Sub OptionsOkWithHoleUnderFollowCautionsAndReturns()
+        Assert.Equal(0, RunScenario(GetType(CallaLinTests).FullName, NameOf(HoleUnderFollowScenario), 30000))
+    End Sub
+
+    ''' <summary>Under 追尾 with 図示, 設定画面 → 穴あき → OK; exits 0 when the caution was shown and the dialog has returned.</summary>
+    Public Shared Sub HoleUnderFollowScenario()
+        Dim f = Started()
+        f.ToolStripMenuItem_OpCL.PerformClick()
+        Dim ok As New Timer With {.Interval = 100}
+        AddHandler ok.Tick, Sub()
+                                Dim o = Application.OpenForms.OfType(Of FormOptions)().FirstOrDefault(Function(x) x.Visible)
+                                If o Is Nothing Then Return
+                                ok.Stop()
+                                o.RadioButton16.Checked = True
+                                o.ButtonOK.PerformClick()
+                            End Sub
+        ok.Start()
+        f.ToolStripMenuItem_Settings.PerformClick()
+        Environment.Exit(If(Shown.Any(Function(s) s.Contains("［追尾］中のご注意")), 0, 1))
+    End Sub
+
+    <Fact>
     Public Sub OptionsRefuseOpacityBelowTwentyPercent()
         Dim f = Started()
         Dim o = ShowForm(Forms.FormOptions)
