@@ -11,6 +11,7 @@ Partial Class Form1
         '
         'DGVEx_PUA
         '
+        Me.DGVEx_PUA.AllowUserToAddRows = False
         Me.DGVEx_PUA.Location = New System.Drawing.Point(0, 0)
         Me.DGVEx_PUA.Margin = New System.Windows.Forms.Padding(0)
         Me.DGVEx_PUA.MultiSelect = False

@@ -254,6 +254,18 @@ Public Class GaijiSupporterTests
     End Sub
 
     <Fact>
+    Public Sub PrivateUseGridCtrlEndReachesTheLastCode()
+        Setup()
+        Using f = Started()
+            f.TabControl1.SelectedIndex = 3
+            Pump(200)
+            f.DGVEx_PUA.CurrentCell = f.DGVEx_PUA(1, 0)
+            Raise(f.DGVEx_PUA, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.End))
+            Assert.Equal("U+F8FF", f.Label_Unicode.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DescriptionTextIsCreatedReadAndSearched()
         Setup()
         Dim txt = Path.Combine(AppRoam, "UserDescriptionTexts", "A.txt")
