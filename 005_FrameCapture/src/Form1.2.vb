@@ -390,7 +390,7 @@ Partial Public Class Form1
         RadioButton_T1.Padding = New Padding(0, 2, 0, 0)
         RadioButton_T1.Size = New Size(71, 20)
         RadioButton_T1.TabIndex = 15
-        RadioButton_T1.TabStop = True
+        RadioButton_T1.TabStop = False
         RadioButton_T1.TextAlign = ContentAlignment.TopCenter
         ToolTip1.SetToolTip(RadioButton_T1, "コントロール部は" & vbCrLf & "この上段に配置されます。")
         RadioButton_T1.UseVisualStyleBackColor = True
@@ -422,6 +422,7 @@ Partial Public Class Form1
         RadioButton_T2.Padding = New Padding(0, 2, 0, 0)
         RadioButton_T2.Size = New Size(74, 20)
         RadioButton_T2.TabIndex = 4
+        RadioButton_T2.TabStop = False
         RadioButton_T2.TextAlign = ContentAlignment.TopCenter
         ToolTip1.SetToolTip(RadioButton_T2, "コントロール部は" & vbCrLf & "この上段に配置されます。")
         RadioButton_T2.UseVisualStyleBackColor = True
@@ -515,6 +516,7 @@ Partial Public Class Form1
         RadioButton_L2.Padding = New Padding(2, 0, 0, 0)
         RadioButton_L2.Size = New Size(20, 51)
         RadioButton_L2.TabIndex = 6
+        RadioButton_L2.TabStop = False
         ToolTip1.SetToolTip(RadioButton_L2, "コントロール部は" & vbCrLf & "この左側に配置されます。")
         RadioButton_L2.UseVisualStyleBackColor = True
         '
@@ -613,7 +615,7 @@ Partial Public Class Form1
         RadioButton_L1.Padding = New Padding(2, 0, 0, 0)
         RadioButton_L1.Size = New Size(20, 48)
         RadioButton_L1.TabIndex = 21
-        RadioButton_L1.TabStop = True
+        RadioButton_L1.TabStop = False
         ToolTip1.SetToolTip(RadioButton_L1, "コントロール部は" & vbCrLf & "この左側に配置されます。")
         RadioButton_L1.UseVisualStyleBackColor = True
         '
@@ -711,6 +713,7 @@ Partial Public Class Form1
         RadioButton_R2.Padding = New Padding(0, 0, 2, 0)
         RadioButton_R2.Size = New Size(20, 51)
         RadioButton_R2.TabIndex = 8
+        RadioButton_R2.TabStop = False
         RadioButton_R2.TextAlign = ContentAlignment.MiddleRight
         ToolTip1.SetToolTip(RadioButton_R2, "コントロール部は" & vbCrLf & "この右側に配置されます。")
         RadioButton_R2.UseVisualStyleBackColor = True
@@ -811,7 +814,7 @@ Partial Public Class Form1
         RadioButton_R1.Padding = New Padding(0, 0, 2, 0)
         RadioButton_R1.Size = New Size(20, 48)
         RadioButton_R1.TabIndex = 17
-        RadioButton_R1.TabStop = True
+        RadioButton_R1.TabStop = False
         RadioButton_R1.TextAlign = ContentAlignment.MiddleRight
         ToolTip1.SetToolTip(RadioButton_R1, "コントロール部は" & vbCrLf & "この右側に配置されます。")
         RadioButton_R1.UseVisualStyleBackColor = True

@@ -266,6 +266,24 @@ Public Class FrameCaptureTests
         End Using
     End Sub
 
+    ''' <summary>Hands the control a mouse message as the X11 driver does (Mono selects on WM_LBUTTONDOWN).</summary>
+    Private Shared Sub Mouse(c As Control, msg As Integer, x As Integer, y As Integer)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {Message.Create(c.Handle, msg, New IntPtr(If(msg = &H202, 0, 1)), New IntPtr(y << 16 Or x))})
+    End Sub
+
+    <Fact>
+    Public Sub DraggingASplitterResizesTheFrameAndLeavesTheStrip()
+        Using f = Started()
+            Dim sc = f.SplitContainer_T, d = sc.SplitterDistance, y = sc.SplitterRectangle.Y + 1
+            Mouse(sc, &H201, 100, y)
+            Mouse(sc, &H200, 100, y - 20)
+            Mouse(sc, &H202, 100, y - 20)
+            Assert.Equal(d - 20, sc.SplitterDistance)
+            Assert.True(f.RadioButton_B1.Checked)
+            Assert.True(f.SplitContainerBase_R.Panel2Collapsed)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub NudgesMoveTheFrameAndEdgeButtonsResizeIt()
         Using f = Started()
