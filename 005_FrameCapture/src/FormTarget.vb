@@ -18,7 +18,7 @@ Partial Public Class FormTarget
 
         Me.Opacity = Form1.optTargetOpacity
         '初期位置
-        Dim MyPoint As Point = Me.PointToClient(Form1.FrameScreenLocation)
+        Dim MyPoint As Point = Me.PointToClient(Form1.PictureBox1.PointToScreen(Point.Empty))
         MyPoint = New Point(MyPoint.X - 2, MyPoint.Y - 2)
         PictureBox1.Location = MyPoint
         PictureBox1.Size = New Size(Form1.PictureBox1.Width + 2, Form1.PictureBox1.Height + 2)

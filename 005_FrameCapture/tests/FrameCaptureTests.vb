@@ -359,6 +359,19 @@ Public Class FrameCaptureTests
     End Sub
 
     <Fact>
+    Public Sub TheSightCoversTheFramedAreaAfterAMove()
+        Using f = Started()
+            f.Location = New Point(f.Left + 40, f.Top + 30)
+            Pump(300)
+            f.ButtonTargetScope1.PerformClick()
+            Dim t = Application.OpenForms.OfType(Of FormTarget)().Single()
+            Pump(300)
+            Assert.Equal(f.PictureBox1.PointToScreen(New Point(-2, -2)), t.PointToScreen(t.PictureBox1.Location))
+            f.ButtonTargetScope1.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheOptionsDialogSetsBurstModeAndItsPreviewAdjustsThePicture()
         Using f = Started()
             f.Shutter_proc()
