@@ -10,8 +10,9 @@ Partial Public Class Form1
         'Validation By Class Validatings
         ValidationMethod(Validity, Trial, TriPeriod)
         If Validity = False Then
-            ' Application.Exit returns to this method, so the lines below still run.
-            Application.Exit()
+            ' Ends the process here: Shown can run inside Load (a saved strip side shows the form
+            ' again), and Load would go on with the closed form.
+            Environment.Exit(0)
         End If
 
         MyWindowState = Me.WindowState

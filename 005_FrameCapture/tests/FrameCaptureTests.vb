@@ -463,6 +463,25 @@ Public Class FrameCaptureTests
     End Sub
 
     <Fact>
+    Public Sub ARefusalWithTheStripOnTheRightEndsCleanlyAndStartsUninstall()
+        Dim log = NewStubLog()
+        SiblingStandIn(GetType(Form1), "Uninstall.exe")
+        Assert.Equal(0, RunScenario(GetType(FrameCaptureTests).FullName, NameOf(RefuseWithTheStripOnTheRight)))
+        Assert.True(Logged(log, "Uninstall.exe"))
+    End Sub
+
+    ''' <summary>Closes with the strip on the right, then starts as the program does with a changed install date.</summary>
+    Public Shared Sub RefuseWithTheStripOnTheRight()
+        Dim f = Started()
+        f.RadioButton_R1.Checked = True
+        WhenShown(Of SplashScreen1)(Sub(sp) sp.Close())
+        f.Close()
+        Registry.CurrentUser.CreateSubKey("Software\brabetro\Frame Capture").SetValue("01_Installed Date", "2001/01/01 0:00:00")
+        Global.FrameCapture.My.MyProject.Forms.Form1 = Nothing
+        Application.Run(Global.FrameCapture.My.MyProject.Forms.Form1)
+    End Sub
+
+    <Fact>
     Public Sub ThePreviewAddsAnAdjustedCopyDuplicatesAndDeletes()
         Using f = Started()
             f.Shutter_proc()
