@@ -266,6 +266,24 @@ Public Class FrameCaptureTests
         End Using
     End Sub
 
+    ''' <summary>Hands the control a mouse message as the X11 driver does (Mono selects on WM_LBUTTONDOWN).</summary>
+    Private Shared Sub Mouse(c As Control, msg As Integer, x As Integer, y As Integer)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {Message.Create(c.Handle, msg, New IntPtr(If(msg = &H202, 0, 1)), New IntPtr(y << 16 Or x))})
+    End Sub
+
+    <Fact>
+    Public Sub DraggingASplitterResizesTheFrameAndLeavesTheStrip()
+        Using f = Started()
+            Dim sc = f.SplitContainer_T, d = sc.SplitterDistance, y = sc.SplitterRectangle.Y + 1
+            Mouse(sc, &H201, 100, y)
+            Mouse(sc, &H200, 100, y - 20)
+            Mouse(sc, &H202, 100, y - 20)
+            Assert.Equal(d - 20, sc.SplitterDistance)
+            Assert.True(f.RadioButton_B1.Checked)
+            Assert.True(f.SplitContainerBase_R.Panel2Collapsed)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub NudgesMoveTheFrameAndEdgeButtonsResizeIt()
         Using f = Started()
@@ -337,6 +355,19 @@ Public Class FrameCaptureTests
             f.ButtonTargetScope1.PerformClick()
             Assert.Empty(Application.OpenForms.OfType(Of FormTarget)())
             Assert.Equal("照準を" & vbNewLine & "表示", f.ButtonTargetScope2.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSightCoversTheFramedAreaAfterAMove()
+        Using f = Started()
+            f.Location = New Point(f.Left + 40, f.Top + 30)
+            Pump(300)
+            f.ButtonTargetScope1.PerformClick()
+            Dim t = Application.OpenForms.OfType(Of FormTarget)().Single()
+            Pump(300)
+            Assert.Equal(f.PictureBox1.PointToScreen(New Point(-2, -2)), t.PointToScreen(t.PictureBox1.Location))
+            f.ButtonTargetScope1.PerformClick()
         End Using
     End Sub
 
@@ -429,6 +460,25 @@ Public Class FrameCaptureTests
             Assert.Equal(New Size(737, 479), g.Size)
             Assert.Equal(spd, g.SplitContainer_L.SplitterDistance)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ARefusalWithTheStripOnTheRightEndsCleanlyAndStartsUninstall()
+        Dim log = NewStubLog()
+        SiblingStandIn(GetType(Form1), "Uninstall.exe")
+        Assert.Equal(0, RunScenario(GetType(FrameCaptureTests).FullName, NameOf(RefuseWithTheStripOnTheRight)))
+        Assert.True(Logged(log, "Uninstall.exe"))
+    End Sub
+
+    ''' <summary>Closes with the strip on the right, then starts as the program does with a changed install date.</summary>
+    Public Shared Sub RefuseWithTheStripOnTheRight()
+        Dim f = Started()
+        f.RadioButton_R1.Checked = True
+        WhenShown(Of SplashScreen1)(Sub(sp) sp.Close())
+        f.Close()
+        Registry.CurrentUser.CreateSubKey("Software\brabetro\Frame Capture").SetValue("01_Installed Date", "2001/01/01 0:00:00")
+        Global.FrameCapture.My.MyProject.Forms.Form1 = Nothing
+        Application.Run(Global.FrameCapture.My.MyProject.Forms.Form1)
     End Sub
 
     <Fact>
