@@ -6,7 +6,7 @@ Imports Xunit
 ''' <summary>
 ''' Writes what the Frame Capture installer (016, not built) writes for a new user's trial: the
 ''' data folder, and the install path, install date, serial and Condition "Trial" under
-''' HKCU\Software\brabetro\Frame Capture. Linked by the tests of 001, 003, 006 and 012.
+''' HKCU\Software\brabetro\Frame Capture. Linked by the tests of 001, 003, 005, 006 and 012.
 ''' </summary>
 Public Module TrialInstall
 
