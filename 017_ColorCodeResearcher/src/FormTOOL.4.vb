@@ -35,14 +35,21 @@ Partial Public Class FormTOOL
         End If
 
         ' Mono's NumericUpDown raises KeyDown but no KeyUp for the keys typed into its text box, and
-        ' the KeyUp handlers end each box's *_Operation mark: the text box's KeyUp is handed on.
+        ' the KeyUp handlers end each box's *_Operation mark: the text box's KeyUp is handed on. Their
+        ' reading of Value rewrites the text ("2" becomes "2.00") and Mono then leaves the caret at 0,
+        ' so the caret is put back where the typing left it.
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
             Dim onKeyUp = GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Dim boxes As New Stack(Of Control)(Controls.Cast(Of Control)())
             While boxes.Count > 0
                 Dim box As Control = boxes.Pop()
                 For Each child As Control In box.Controls : boxes.Push(child) : Next
-                If TypeOf box Is NumericUpDown Then AddHandler box.Controls.OfType(Of TextBox)().First().KeyUp, Sub(s, k) onKeyUp.Invoke(box, {k})
+                If TypeOf box Is NumericUpDown Then AddHandler box.Controls.OfType(Of TextBox)().First().KeyUp,
+                    Sub(s, k)
+                        Dim text As String = s.Text, caret As Integer = s.SelectionStart
+                        onKeyUp.Invoke(box, {k})
+                        If s.Text <> text Then s.SelectionStart = caret
+                    End Sub
             End While
         End If
 

@@ -146,6 +146,28 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub NumbersTypedIntoTheAdjustToolsDecimalBoxesComeOutAsTyped()
+        Using f = T.Started()
+            Dim tool = Opened(Of FormTOOL)(f.Button4)
+            ' Ctrl+A, then each digit and Enter as the keyboard's window messages reach its text box.
+            Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim typeIn = Function(box As NumericUpDown, digits As String)
+                             Dim text = box.Controls.OfType(Of TextBox)().First()
+                             text.SelectAll()
+                             For Each c In digits & vbCr
+                                 For Each msg In {&H100, &H102, &H101}
+                                     wndProc.Invoke(text, {Message.Create(text.Handle, msg, New IntPtr(AscW(c)), IntPtr.Zero)})
+                                 Next
+                             Next
+                             Return box.Value
+                         End Function
+            Assert.Equal({25D, 50D, 60D, 240D}, {typeIn(tool.NumericUpDownHSL_L, "25"), typeIn(tool.NumericUpDownHSV_V, "50"), typeIn(tool.NumericUpDownCMYK_C, "60"), typeIn(tool.NumericUpDownHSV_H, "240")})
+            Assert.Equal({240D, 25D, 240D}, {tool.NumericUpDownHSL_H.Value, Math.Round(tool.NumericUpDownHSL_L.Value), Math.Round(tool.NumericUpDownHSI_H.Value)})
+            tool.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheAdjustToolShowsTheColourInEverySpaceAndFormat()
         Using f = T.Started()
             ShowSecondPanel(f.Button4)
