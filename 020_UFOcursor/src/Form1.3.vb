@@ -29,6 +29,7 @@ Partial Public Class Form1
         ' FuseiBoushi is checked right after the settings read. It ends the application before
         ' Initialized is reset and before any helper window is shown.
         If FuseiBoushi Then
+            RemoveHandler Me.Shown, AddressOf Form1_Shown
             Me.Close()
             Application.Exit()
             Exit Sub

@@ -237,6 +237,8 @@ Partial Public Class FormSettings
         End Select
 
         Me.LabelScannerCursorMoveSample.Location = p1
+        ' The macro sample's four points go round the corners of its label, the far ones 10 in like Pb.
+        RP = {New Point(0, 0), New Point(LabelMacroSample.Width - 10, 0), New Point(LabelMacroSample.Width - 10, LabelMacroSample.Height - 10), New Point(0, LabelMacroSample.Height - 10)}
 
     End Sub
 

@@ -63,10 +63,7 @@ Public Class UFOcursorTests
     Private Shared Sub Drive(changes As String, ParamArray steps As Func(Of Boolean)())
         Install(changes)
         Dim n = 0, busy = False, sw = Stopwatch.StartNew()
-        AddHandler Application.ThreadException, Sub(s, e)
-                                                    Console.WriteLine(e.Exception.ToString())
-                                                    Environment.Exit(50)
-                                                End Sub
+        ExitOnException()
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                If busy Then Return
@@ -83,6 +80,26 @@ Public Class UFOcursorTests
         t.Start()
         UFOcursor.My.MyProject.Application.Run(New String() {})
         Environment.Exit(100 + n)
+    End Sub
+
+    Private Shared Sub ExitOnException()
+        AddHandler Application.ThreadException, Sub(s, e)
+                                                    Console.WriteLine(e.Exception.ToString())
+                                                    Environment.Exit(50)
+                                                End Sub
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program on a new user's install (with changes, as in Install) that alter spoils; its refusal is answered with the default button.
+    ''' Reports the message boxes shown. Exit code: 100 when the program ended its loop; 50 on an exception in the program.
+    ''' </summary>
+    Private Shared Sub Refused(changes As String, alter As Action)
+        Install(changes)
+        alter()
+        ExitOnException()
+        UFOcursor.My.MyProject.Application.Run(New String() {})
+        Report(String.Join("|", Shown))
+        Environment.Exit(100)
     End Sub
 
     ''' <summary>Raises a control's event the way Windows Forms does, through its protected On... method.</summary>
@@ -658,6 +675,54 @@ Public Class UFOcursorTests
         Dim r = Run(NameOf(SoundScenario), changes & "|" & screen)
         Assert.Equal(0, r.Item1)
         Assert.Equal(played, r.Item2)
+    End Sub
+
+    ''' <summary>The 巡回マクロ tab: its sample records its four points (rounds 1 to 4) and replays them.</summary>
+    Public Shared Sub MacroTabScenario()
+        Dim repeat = GetType(UFOcursor.FormSettings).GetField("repeat", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Drive("70=Manual;0=300", AddressOf Started, Function() Key(Forms.Form1.Button1, Keys.S), Function() Shows(Forms.FormSettings),
+              Function()
+                  Forms.FormSettings.TabControl1.SelectedIndex = 10
+                  Return True
+              End Function,
+              Function() CInt(repeat.GetValue(Forms.FormSettings)) = 6)
+    End Sub
+
+    <Fact>
+    Public Sub TheMacroTabSampleRecordsAndReplaysItsPoints()
+        Assert.Equal(0, Run(NameOf(MacroTabScenario)).Item1)
+    End Sub
+
+    Public Shared Sub MissingDataFileScenario()
+        Refused(Nothing, Sub() File.Delete(Path.Combine(DataDir, "FILES", "settei_init.xml")))
+    End Sub
+
+    <Fact>
+    Public Sub TheMissingDataFileRefusalEndsTheProgram()
+        Dim r = Run(NameOf(MissingDataFileScenario))
+        Assert.Equal(100, r.Item1)
+        Assert.Contains("必要なファイルがありません", r.Item2)
+    End Sub
+
+    Public Shared Sub NoTrialValuesScenario()
+        Refused("70=Manual", Sub() Registry.CurrentUser.DeleteSubKeyTree("Software\brabetro\UFOcursor"))
+    End Sub
+
+    ''' <summary>Without the trial values the licence refusal starts the Uninstall beside the program and ends it.</summary>
+    <Fact>
+    Public Sub TheLicenceRefusalStartsTheUninstallAndEnds()
+        Dim log = Path.Combine(Path.GetTempPath(), "ufocursor-started.log")
+        Dim saved = Environment.GetEnvironmentVariable("STUB_LOG")
+        File.Delete(log)
+        Environment.SetEnvironmentVariable("STUB_LOG", log)
+        Try
+            Dim r = Run(NameOf(NoTrialValuesScenario))
+            Assert.Equal(100, r.Item1)
+            Assert.Contains("不正行為を検出しました", r.Item2)
+            Assert.True(WaitFor(Function() File.Exists(log) AndAlso File.ReadAllText(log).StartsWith("Uninstall.exe")))
+        Finally
+            Environment.SetEnvironmentVariable("STUB_LOG", saved)
+        End Try
     End Sub
 
     ''' <summary>The first start (no stored settings) opens the settings with the two-page guide.</summary>
