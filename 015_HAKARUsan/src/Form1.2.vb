@@ -9,6 +9,13 @@ Partial Public Class Form1
 
     Private WithEvents TimerAttatch As Timer
 
+    ' The window is made before the first Show: under Mono, Load runs inside the creation of a window made
+    ' visible, and its ShowInTaskbar (a new window) would leave the form without one.
+    Public Sub New()
+        InitializeComponent()
+        CreateHandle()
+    End Sub
+
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
@@ -155,7 +162,8 @@ Partial Public Class Form1
 
         CenterPositioning()
 
-        If settei(17) <> "" AndAlso CBool(settei(17)) Then Visible = False
+        ' Under Mono Shown runs inside the first Show, which then shows the form again: the hide waits for it.
+        If settei(17) <> "" AndAlso CBool(settei(17)) Then BeginInvoke(New MethodInvoker(AddressOf Hide))
 
         Me.Opacity = 0.85
 

@@ -350,4 +350,27 @@ Public Class HAKARUsanTests
         Assert.True(HAKARUsan.My.MyProject.Forms.Form2.Visible)
     End Sub
 
+    <Fact>
+    Public Sub RulerComesBackFromTheRestoredTable()
+        Dim h As String = NewHome()
+        Assert.Equal(0, RunChild(Scenario(NameOf(ChangeSettingsAndClose)), h))
+        Assert.Equal(0, RunChild(Scenario(NameOf(RulerFromTheTable)), h))
+    End Sub
+
+    Public Shared Sub RulerFromTheTable()
+        Dim f = Start()
+        ' (600, 450) lies in the ruler's saved bounds, clear of the table; with no window there the screen is black.
+        Dim onScreen As Func(Of Boolean) = Function()
+                                               Using b As New Drawing.Bitmap(1, 1), g = Graphics.FromImage(b)
+                                                   g.CopyFromScreen(600, 450, 0, 0, New Drawing.Size(1, 1))
+                                                   Return b.GetPixel(0, 0).ToArgb() <> Color.Black.ToArgb()
+                                               End Using
+                                           End Function
+        Assert.False(f.Visible OrElse onScreen())
+        HAKARUsan.My.MyProject.Forms.Form2.Button_Teigi.PerformClick()
+        Pump(200)
+        Assert.True(f.Visible AndAlso onScreen())
+        Assert.Equal(New Drawing.Rectangle(20, 30, 640, 480), f.Bounds)
+    End Sub
+
 End Class
