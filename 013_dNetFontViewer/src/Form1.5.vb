@@ -197,7 +197,7 @@ Partial Public Class Form1
     Private Sub rbGDIs_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbGDInorm.CheckedChanged, rbGDIplus.CheckedChanged
         Dim rb As RadioButton = CType(sender, RadioButton)
         If Not rb.Checked Then Return
-        Me.Refresh()
+        cbGDIs_CheckedChanged(sender, e)
     End Sub
 
     Private Sub rbExampleS_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbExample1.CheckedChanged, rbExample5.CheckedChanged, rbExample3.CheckedChanged, rbExample2.CheckedChanged

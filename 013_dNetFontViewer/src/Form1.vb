@@ -98,10 +98,12 @@ Partial Public Class Form1
     ''' fontconfig has no settings, which gives them random heights (the sample labels then resize
     ''' without end). Under Mono the added file also goes into the process's fontconfig, and pfc's
     ''' font map (the third pointer of the native collection) is set to that configuration.
+    ''' libgdiplus takes a file that is no font without an error; fontconfig refuses it, and this
+    ''' throws then, as AddFontFile does under Windows.
     ''' </summary>
     Private Sub MonoFontMapOfPfc(file As String)
         If Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
-        FcConfigAppFontAddFile(IntPtr.Zero, file)
+        If Not FcConfigAppFontAddFile(IntPtr.Zero, file) Then Throw New ArgumentException(file)
         Dim native As IntPtr = GetType(System.Drawing.Text.FontCollection).GetField("_nativeFontCollection", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(pfc)
         Dim map As IntPtr = Marshal.ReadIntPtr(native, 2 * IntPtr.Size)
         pango_fc_font_map_set_config(map, FcConfigGetCurrent())

@@ -126,6 +126,20 @@ Public Class FontViewerTests
     End Sub
 
     <Fact>
+    Public Sub GdiPlusSwitchRedrawsTheZoomAtOnce()
+        Dim f = Started()
+        f.rbExample5.Checked = True
+        f.Refresh()
+        Pump(500)
+        f.DataGridViewExUni.CurrentCell = f.DataGridViewExUni(3, &H304)
+        Pump(100)
+        f.rbGDIplus.Checked = True
+        Pump(300)
+        ' The zoom's Paint handler names the mode it drew in the tooltip.
+        Assert.Contains("グラフィクスモード(GDI+", f.ToolTip1.GetToolTip(f.LabelUniZOOM))
+    End Sub
+
+    <Fact>
     Public Sub CodeSearchMovesToTheCodeAndRejectsBadInput()
         Dim f = Started()
         f.rbExample5.Checked = True
@@ -182,6 +196,15 @@ Public Class FontViewerTests
         Dim f = Started()
         f.rbExample3.Checked = True
         f.rbEXP33.Checked = True
+        PickInFileDialog(file)
+        f.Button1.PerformClick()
+        Pump(500)
+        Dim shown = f.rbFontUnInst.Checked AndAlso f.LabelEx11.Font.Name = "Zeta Vuserif" AndAlso f.LabelEx32.Font.Name = "Zeta Vuserif"
+        Environment.Exit(If(shown AndAlso f.LabelEx32.Height < 200, 0, 1))
+    End Sub
+
+    ''' <summary>Picks the file in the next file dialog that opens.</summary>
+    Private Shared Sub PickInFileDialog(file As String)
         Dim filler As New Timer With {.Interval = 100}
         AddHandler filler.Tick, Sub()
                                     Dim form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
@@ -193,10 +216,18 @@ Public Class FontViewerTests
                                     CType(field("openSaveButton"), Button).PerformClick()
                                 End Sub
         filler.Start()
+    End Sub
+
+    <Fact>
+    Public Sub AFileThatIsNoFontIsRefused()
+        Dim file = Path.Combine(Path.GetTempPath(), "dnfv-broken.ttf")
+        IO.File.WriteAllText(file, "no font")
+        Dim f = Started()
+        PickInFileDialog(file)
         f.Button1.PerformClick()
-        Pump(500)
-        Dim shown = f.rbFontUnInst.Checked AndAlso f.LabelEx11.Font.Name = "Zeta Vuserif" AndAlso f.LabelEx32.Font.Name = "Zeta Vuserif"
-        Environment.Exit(If(shown AndAlso f.LabelEx32.Height < 200, 0, 1))
+        Pump(300)
+        Assert.Contains(Shown, Function(s) s.Contains("利用できないフォントが指定されました。") AndAlso s.Contains("dnfv-broken.ttf"))
+        Assert.Equal(0, f.DataGridViewEx2.RowCount)
     End Sub
 
     Private Shared ReadOnly RestartMarker As String = Path.Combine(Path.GetTempPath(), "dnfv-restarted")
