@@ -223,6 +223,31 @@ Public Class HAKARUsanTests
     End Sub
 
     <Fact>
+    Public Sub CtrlCOnTheRulerCopiesTheMeasurement()
+        Assert.Equal(0, RunChild(Scenario(NameOf(CtrlC)), NewHome()))
+    End Sub
+
+    ''' <summary>A click on the ruler and Ctrl+C from the X keyboard (xdotool), 300 ms apart, in the form's own message
+    ''' loop (Application.Run, as the program runs it): only that loop hands typed keys to PreviewKeyDown.</summary>
+    Public Shared Sub CtrlC()
+        Dim f = Start()
+        Clipboard.SetText("-")
+        Dim steps As New Queue(Of String)({"mousemove 100 60 click 1", "key ctrl+c"})
+        Dim copied As String = Nothing
+        Using t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   If steps.Count > 0 Then Process.Start("xdotool", steps.Dequeue()).WaitForExit() : Return
+                                   t.Stop()
+                                   copied = Clipboard.GetText()
+                                   f.Close()
+                               End Sub
+            t.Start()
+            Application.Run(f)
+        End Using
+        Assert.StartsWith("縦 300.000 px", copied)
+    End Sub
+
+    <Fact>
     Public Sub LocationAndSizeSubmenusMoveAndResize()
         Assert.Equal(0, RunChild(Scenario(NameOf(Submenus)), NewHome()))
     End Sub
