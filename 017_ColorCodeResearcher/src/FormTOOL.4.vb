@@ -37,7 +37,8 @@ Partial Public Class FormTOOL
         ' Mono's NumericUpDown raises KeyDown but no KeyUp for the keys typed into its text box, and
         ' the KeyUp handlers end each box's *_Operation mark: the text box's KeyUp is handed on. Their
         ' reading of Value rewrites the text ("2" becomes "2.00") and Mono then leaves the caret at 0,
-        ' so the caret is put back where the typing left it.
+        ' so the caret is put back where the typing left it. Deleting is not handed on: that reading
+        ' would put an emptied text's old value back, or "25.00" back for "25.".
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
             Dim onKeyUp = GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Dim boxes As New Stack(Of Control)(Controls.Cast(Of Control)())
@@ -46,6 +47,7 @@ Partial Public Class FormTOOL
                 For Each child As Control In box.Controls : boxes.Push(child) : Next
                 If TypeOf box Is NumericUpDown Then AddHandler box.Controls.OfType(Of TextBox)().First().KeyUp,
                     Sub(s, k)
+                        If k.KeyCode = Keys.Back OrElse k.KeyCode = Keys.Delete OrElse s.Text = "" Then Exit Sub
                         Dim text As String = s.Text, caret As Integer = s.SelectionStart
                         onKeyUp.Invoke(box, {k})
                         If s.Text <> text Then s.SelectionStart = caret

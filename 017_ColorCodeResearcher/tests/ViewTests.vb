@@ -145,24 +145,37 @@ Public Class ViewTests
         End Using
     End Sub
 
+    ''' <summary>Ctrl+A (or End), then each key and Enter as the keyboard's window messages reach the box's text box.</summary>
+    Private Shared Function TypedIn(box As NumericUpDown, keys As String, Optional atEnd As Boolean = False) As Decimal
+        Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim text = box.Controls.OfType(Of TextBox)().First()
+        If atEnd Then text.Select(text.TextLength, 0) Else text.SelectAll()
+        For Each c In keys & vbCr
+            For Each msg In {&H100, &H102, &H101}
+                wndProc.Invoke(text, {Message.Create(text.Handle, msg, New IntPtr(AscW(c)), IntPtr.Zero)})
+            Next
+        Next
+        Return box.Value
+    End Function
+
     <Fact>
     Public Sub NumbersTypedIntoTheAdjustToolsDecimalBoxesComeOutAsTyped()
         Using f = T.Started()
             Dim tool = Opened(Of FormTOOL)(f.Button4)
-            ' Ctrl+A, then each digit and Enter as the keyboard's window messages reach its text box.
-            Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-            Dim typeIn = Function(box As NumericUpDown, digits As String)
-                             Dim text = box.Controls.OfType(Of TextBox)().First()
-                             text.SelectAll()
-                             For Each c In digits & vbCr
-                                 For Each msg In {&H100, &H102, &H101}
-                                     wndProc.Invoke(text, {Message.Create(text.Handle, msg, New IntPtr(AscW(c)), IntPtr.Zero)})
-                                 Next
-                             Next
-                             Return box.Value
-                         End Function
-            Assert.Equal({25D, 50D, 60D, 240D}, {typeIn(tool.NumericUpDownHSL_L, "25"), typeIn(tool.NumericUpDownHSV_V, "50"), typeIn(tool.NumericUpDownCMYK_C, "60"), typeIn(tool.NumericUpDownHSV_H, "240")})
+            Assert.Equal({25D, 50D, 60D, 240D}, {TypedIn(tool.NumericUpDownHSL_L, "25"), TypedIn(tool.NumericUpDownHSV_V, "50"), TypedIn(tool.NumericUpDownCMYK_C, "60"), TypedIn(tool.NumericUpDownHSV_H, "240")})
             Assert.Equal({240D, 25D, 240D}, {tool.NumericUpDownHSL_H.Value, Math.Round(tool.NumericUpDownHSL_L.Value), Math.Round(tool.NumericUpDownHSI_H.Value)})
+            tool.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NumbersTypedAfterBackSpacesInTheAdjustToolComeOutAsTyped()
+        Using f = T.Started()
+            Dim tool = Opened(Of FormTOOL)(f.Button4)
+            Assert.Equal(32D, TypedIn(tool.NumericUpDown_G, StrDup(3, vbBack) & "32", True))
+            Assert.Equal(32, tool.TrackBar_ColorG.Value)
+            Assert.Equal(40D, TypedIn(tool.NumericUpDownHSL_L, StrDup(6, vbBack) & "40", True))
+            Assert.Equal(40, tool.TrackBarHSL_L.Value)
             tool.Close()
         End Using
     End Sub
