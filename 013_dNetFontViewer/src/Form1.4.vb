@@ -126,6 +126,7 @@ Partial Public Class Form1
                 ' The Unicode grid takes the new font, then the zoom view is rebuilt at its
                 ' current cell, which must exist.
                 dgv2.RowsDefaultCellStyle.Font = FntExp
+                dgv2.Invalidate()
                 UDGV_Zoom(dgv2, dgv2.CurrentCell.ColumnIndex, dgv2.CurrentCell.RowIndex)
         End Select
         Me.Refresh()

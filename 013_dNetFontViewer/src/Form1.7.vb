@@ -475,6 +475,16 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
+    ''' Mono draws a cell's text only when its line fits in the row less 4 px, and it does not size the rows
+    ''' to the font (AutoSizeRowsMode): under Mono the characters are drawn here, centred in the cell.
+    ''' </summary>
+    Private Sub DataGridViewExUni_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles DataGridViewExUni.CellPainting, DataGridViewExUnx.CellPainting
+        If Type.GetType("Mono.Runtime") Is Nothing Or e.RowIndex < 0 Or e.ColumnIndex < 0 Then Exit Sub
+        e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+        TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, e.CellBounds, If((e.State And DataGridViewElementStates.Selected) <> 0, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        e.Handled = True
+    End Sub
+    ''' <summary>
     ''' Colors a row before it is painted. With rbUnicodeBW checked, rows outside Uni_cdA..Uni_cdZ
     ''' are grayed. Every cell is then reset to the row colors except the one at mvCR, so the red
     ''' hover mark survives repaints.
@@ -597,6 +607,8 @@ Partial Public Class Form1
 
         mmZoomSW = False
 
+        ' A row that a search has just scrolled to gets its header when it is painted.
+        DGV.Update()
         If DGV.Rows(R).HeaderCell.Value Is Nothing Then Exit Sub
 
         Dim strV As String = Replace(DGV.Rows(R).HeaderCell.Value.ToString, "U+", "")

@@ -125,6 +125,38 @@ Public Class FontViewerTests
         Assert.True(f.LabelUniZOOM.Font.Size > size)
     End Sub
 
+    ''' <summary>Dark pixels on screen inside the grid's cell.</summary>
+    Private Shared Function Ink(dgv As DataGridView, column As Integer, row As Integer) As Integer
+        Dim r = dgv.RectangleToScreen(dgv.GetCellDisplayRectangle(column, row, False))
+        Using shot As New Bitmap(r.Width, r.Height), g = Graphics.FromImage(shot)
+            g.CopyFromScreen(r.Location, Point.Empty, r.Size)
+            Return (From x In Enumerable.Range(2, r.Width - 4), y In Enumerable.Range(2, r.Height - 4)
+                    Where shot.GetPixel(x, y).GetBrightness() < 0.4F).Count()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub UnicodeGridShowsItsCharactersAtTheDefaultSize()
+        Dim f = Started()
+        f.rbExample5.Checked = True
+        f.Refresh()
+        Pump(500)
+        ' "Q" (U+0051): row 5, column "1".
+        Assert.True(Ink(f.DataGridViewExUni, 2, 5) > 20)
+    End Sub
+
+    <Fact>
+    Public Sub SizeChoiceRepaintsTheUnicodeGridAtOnce()
+        Dim f = Started()
+        f.rbExample5.Checked = True
+        f.Refresh()
+        Pump(500)
+        Dim before = Ink(f.DataGridViewExUni, 2, 5)
+        f.ListBox2.SelectedItem = "10"
+        Pump(300)
+        Assert.True(Ink(f.DataGridViewExUni, 2, 5) < before)
+    End Sub
+
     <Fact>
     Public Sub GdiPlusSwitchRedrawsTheZoomAtOnce()
         Dim f = Started()
@@ -152,6 +184,9 @@ Public Class FontViewerTests
         Assert.Equal(&H4E0, f.DataGridViewExUni.CurrentCell.RowIndex)
         Assert.Contains("U+4E00", f.LabelZoomComment.Text)
         Assert.Contains("CJK統合漢字", f.LabelZoomComment.Text)
+        ' The block list and the zoom's colours follow the found code, whose row was not yet painted.
+        Assert.Equal("U+4E00", f.DataGridViewEx5("CODE", f.DataGridViewEx5.CurrentCell.RowIndex).Value)
+        Assert.Equal(Color.FromKnownColor(If(f.cbZoomNegaPosi.Checked, KnownColor.ControlText, KnownColor.Window)), f.LabelUniZOOM.BackColor)
         f.TextBox2.Text = "XYZ"
         keyDown.Invoke(f, {f.TextBox2, New KeyEventArgs(Keys.Enter)})
         Assert.Contains(Shown, Function(s) s.Contains("Unicodeの妥当性チェック"))
