@@ -17,6 +17,9 @@ Partial Public Class Form1
 
         MyWindowState = Me.WindowState
 
+        'splitconteiner setting again, now that the form has its shown height (Mono)
+        If settei(9) <> "" Then SplitContainer_B.SplitterDistance = CInt(settei(9))
+
         'ボタン選択
         ButtonShutterSelector()
 

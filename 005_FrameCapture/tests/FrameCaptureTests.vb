@@ -463,6 +463,17 @@ Public Class FrameCaptureTests
     End Sub
 
     <Fact>
+    Public Sub ARestartWithTheStripAtTheBottomShowsTheFrameAtItsClosingSize()
+        Dim f = Started()
+        Dim frame = f.PictureBox1.Size
+        WhenShown(Of SplashScreen1)(Sub(sp) sp.Close())
+        f.Close()
+        Using g = Started(install:=False)
+            Assert.Equal(frame, g.PictureBox1.Size)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ARefusalWithTheStripOnTheRightEndsCleanlyAndStartsUninstall()
         Dim log = NewStubLog()
         SiblingStandIn(GetType(Form1), "Uninstall.exe")
