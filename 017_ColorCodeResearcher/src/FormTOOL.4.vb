@@ -38,7 +38,8 @@ Partial Public Class FormTOOL
         ' the KeyUp handlers end each box's *_Operation mark: the text box's KeyUp is handed on. Their
         ' reading of Value rewrites the text ("2" becomes "2.00") and Mono then leaves the caret at 0,
         ' so the caret is put back where the typing left it. Deleting is not handed on: that reading
-        ' would put an emptied text's old value back, or "25.00" back for "25.".
+        ' would put an emptied text's old value back, or "25.00" back for "25."; leaving the box hands
+        ' a KeyUp on instead, so that a delete's mark ends there too.
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
             Dim onKeyUp = GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Dim boxes As New Stack(Of Control)(Controls.Cast(Of Control)())
@@ -52,6 +53,7 @@ Partial Public Class FormTOOL
                         onKeyUp.Invoke(box, {k})
                         If s.Text <> text Then s.SelectionStart = caret
                     End Sub
+                If TypeOf box Is NumericUpDown Then AddHandler box.Leave, Sub() onKeyUp.Invoke(box, {New KeyEventArgs(Keys.None)})
             End While
         End If
 

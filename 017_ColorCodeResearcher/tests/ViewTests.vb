@@ -145,12 +145,12 @@ Public Class ViewTests
         End Using
     End Sub
 
-    ''' <summary>Ctrl+A (or End), then each key and Enter as the keyboard's window messages reach the box's text box.</summary>
-    Private Shared Function TypedIn(box As NumericUpDown, keys As String, Optional atEnd As Boolean = False) As Decimal
+    ''' <summary>Ctrl+A (or End), then each key and Enter (or the given ending) as the keyboard's window messages reach the box's text box.</summary>
+    Private Shared Function TypedIn(box As NumericUpDown, keys As String, Optional atEnd As Boolean = False, Optional ending As String = vbCr) As Decimal
         Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Dim text = box.Controls.OfType(Of TextBox)().First()
         If atEnd Then text.Select(text.TextLength, 0) Else text.SelectAll()
-        For Each c In keys & vbCr
+        For Each c In keys & ending
             For Each msg In {&H100, &H102, &H101}
                 wndProc.Invoke(text, {Message.Create(text.Handle, msg, New IntPtr(AscW(c)), IntPtr.Zero)})
             Next
@@ -176,6 +176,19 @@ Public Class ViewTests
             Assert.Equal(32, tool.TrackBar_ColorG.Value)
             Assert.Equal(40D, TypedIn(tool.NumericUpDownHSL_L, StrDup(6, vbBack) & "40", True))
             Assert.Equal(40, tool.TrackBarHSL_L.Value)
+            tool.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheAdjustToolsRowsFollowTheColourAfterABoxLeftWithItsTextDeleted()
+        Using f = T.Started()
+            Dim tool = Opened(Of FormTOOL)(f.Button4)
+            tool.NumericUpDownHSL_L.Select()
+            TypedIn(tool.NumericUpDownHSL_L, vbBack, True, "")
+            tool.NumericUpDown_G.Select() ' left as Tab or a click leaves it, with no KeyUp
+            TypedIn(tool.NumericUpDown_G, "128")
+            Assert.Equal({60D, 25D}, {Math.Round(tool.NumericUpDownHSL_H.Value), Math.Round(tool.NumericUpDownHSL_L.Value)})
             tool.Close()
         End Using
     End Sub
