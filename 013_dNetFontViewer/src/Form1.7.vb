@@ -251,6 +251,9 @@ Partial Public Class Form1
             ' The grid shows the table named ユニコード in dtSetUnx, sorted by 十進. Rows filled into
             ' dtTblUnx show only if it is that table.
             dtViewUnx = New DataView(dtSetUnx.Tables("ユニコード"), "", "十進", DataViewRowState.CurrentRows)
+            ' The grid is still hidden on the first switch. Mono's DataGridView binds anew when its
+            ' window is made, which would undo the column settings below, so the window is made first.
+            If Not .IsHandleCreated Then Dim hWnd As IntPtr = .Handle
             .DataSource = dtViewUnx '<<この場所の順番が整理済みの+17が示すコラムとソートのためのカラム十進の参照順番に注意
 
             .TopLeftHeaderCell.Value = "CODE"

@@ -193,6 +193,19 @@ Public Class FontViewerTests
     End Sub
 
     <Fact>
+    Public Sub FirstSwitchToTheBlockOnlyGridHidesItsCodeColumnsAndKeepsItUnsorted()
+        Dim f = Started()
+        f.rbExample5.Checked = True
+        f.Refresh()
+        Pump(500)
+        f.rbUnicodeBLOCK.Checked = True
+        Pump(300)
+        Dim cols = f.DataGridViewExUnx.Columns
+        Assert.False(cols(0).Visible Or cols(17).Visible)
+        Assert.All(cols.Cast(Of DataGridViewColumn)(), Sub(c) Assert.Equal(DataGridViewColumnSortMode.NotSortable, c.SortMode))
+    End Sub
+
+    <Fact>
     Public Sub ResetBoxesMoveTogetherAndSkipSavedSettings()
         Dim f = Started()
         f.NumericUpDown1.Value = 22
