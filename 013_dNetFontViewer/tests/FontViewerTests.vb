@@ -125,6 +125,15 @@ Public Class FontViewerTests
         Assert.True(f.LabelUniZOOM.Font.Size > size)
     End Sub
 
+    ''' <summary>Started, with the Unicode区画 grid chosen and painted.</summary>
+    Private Shared Function OnTheUnicodeGrid() As Form1
+        Dim f = Started()
+        f.rbExample5.Checked = True
+        f.Refresh()
+        Pump(500)
+        Return f
+    End Function
+
     ''' <summary>Dark pixels on screen inside the grid's cell.</summary>
     Private Shared Function Ink(dgv As DataGridView, column As Integer, row As Integer) As Integer
         Dim r = dgv.RectangleToScreen(dgv.GetCellDisplayRectangle(column, row, False))
@@ -137,20 +146,14 @@ Public Class FontViewerTests
 
     <Fact>
     Public Sub UnicodeGridShowsItsCharactersAtTheDefaultSize()
-        Dim f = Started()
-        f.rbExample5.Checked = True
-        f.Refresh()
-        Pump(500)
+        Dim f = OnTheUnicodeGrid()
         ' "Q" (U+0051): row 5, column "1".
         Assert.True(Ink(f.DataGridViewExUni, 2, 5) > 20)
     End Sub
 
     <Fact>
     Public Sub SizeChoiceRepaintsTheUnicodeGridAtOnce()
-        Dim f = Started()
-        f.rbExample5.Checked = True
-        f.Refresh()
-        Pump(500)
+        Dim f = OnTheUnicodeGrid()
         Dim before = Ink(f.DataGridViewExUni, 2, 5)
         f.ListBox2.SelectedItem = "10"
         Pump(300)
@@ -159,10 +162,7 @@ Public Class FontViewerTests
 
     <Fact>
     Public Sub GdiPlusSwitchRedrawsTheZoomAtOnce()
-        Dim f = Started()
-        f.rbExample5.Checked = True
-        f.Refresh()
-        Pump(500)
+        Dim f = OnTheUnicodeGrid()
         f.DataGridViewExUni.CurrentCell = f.DataGridViewExUni(3, &H304)
         Pump(100)
         f.rbGDIplus.Checked = True
@@ -173,10 +173,7 @@ Public Class FontViewerTests
 
     <Fact>
     Public Sub CodeSearchMovesToTheCodeAndRejectsBadInput()
-        Dim f = Started()
-        f.rbExample5.Checked = True
-        f.Refresh()
-        Pump(500)
+        Dim f = OnTheUnicodeGrid()
         Dim keyDown = GetType(Form1).GetMethod("TextBox2_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
         f.TextBox2.Text = "4E00"
         keyDown.Invoke(f, {f.TextBox2, New KeyEventArgs(Keys.Enter)})
@@ -194,10 +191,7 @@ Public Class FontViewerTests
 
     <Fact>
     Public Sub FirstSwitchToTheBlockOnlyGridHidesItsCodeColumnsAndKeepsItUnsorted()
-        Dim f = Started()
-        f.rbExample5.Checked = True
-        f.Refresh()
-        Pump(500)
+        Dim f = OnTheUnicodeGrid()
         f.rbUnicodeBLOCK.Checked = True
         Pump(300)
         Dim cols = f.DataGridViewExUnx.Columns
