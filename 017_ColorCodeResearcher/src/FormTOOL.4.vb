@@ -46,14 +46,16 @@ Partial Public Class FormTOOL
             While boxes.Count > 0
                 Dim box As Control = boxes.Pop()
                 For Each child As Control In box.Controls : boxes.Push(child) : Next
-                If TypeOf box Is NumericUpDown Then AddHandler box.Controls.OfType(Of TextBox)().First().KeyUp,
-                    Sub(s, k)
-                        If k.KeyCode = Keys.Back OrElse k.KeyCode = Keys.Delete OrElse s.Text = "" Then Exit Sub
-                        Dim text As String = s.Text, caret As Integer = s.SelectionStart
-                        onKeyUp.Invoke(box, {k})
-                        If s.Text <> text Then s.SelectionStart = caret
-                    End Sub
-                If TypeOf box Is NumericUpDown Then AddHandler box.Leave, Sub() onKeyUp.Invoke(box, {New KeyEventArgs(Keys.None)})
+                If TypeOf box Is NumericUpDown Then
+                    AddHandler box.Controls.OfType(Of TextBox)().First().KeyUp,
+                        Sub(s, k)
+                            If k.KeyCode = Keys.Back OrElse k.KeyCode = Keys.Delete OrElse s.Text = "" Then Exit Sub
+                            Dim text As String = s.Text, caret As Integer = s.SelectionStart
+                            onKeyUp.Invoke(box, {k})
+                            If s.Text <> text Then s.SelectionStart = caret
+                        End Sub
+                    AddHandler box.Leave, Sub() onKeyUp.Invoke(box, {New KeyEventArgs(Keys.None)})
+                End If
             End While
         End If
 
