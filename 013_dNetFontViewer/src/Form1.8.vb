@@ -331,8 +331,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cbZoomNegaPosi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbZoomNegaPosi.CheckedChanged
-        If Me.DataGridViewExUni.CurrentCell Is Nothing Then Exit Sub
-        UDGV_Zoom(Me.DataGridViewExUni, Me.DataGridViewExUni.CurrentCell.ColumnIndex, Me.DataGridViewExUni.CurrentCell.RowIndex)
+        Dim dgv As DataGridView = If(rbUnicodeBLOCK.Checked, DataGridViewExUnx, DataGridViewExUni)
+        If dgv.CurrentCell Is Nothing Then Exit Sub
+        UDGV_Zoom(dgv, dgv.CurrentCell.ColumnIndex, dgv.CurrentCell.RowIndex)
         Me.Refresh()
     End Sub
 
@@ -342,8 +343,9 @@ Partial Public Class Form1
     ''' cell.
     ''' </summary>
     Private Sub cbGDIs_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbGDIplusColorLIME.CheckedChanged, cbGDIplusOverGDI.CheckedChanged, cbGDIplusWithGDI.CheckedChanged, cbGDIplusGuideLine.CheckedChanged
-        If Me.DataGridViewExUni.CurrentCell Is Nothing Then Exit Sub
-        UDGV_Zoom(Me.DataGridViewExUni, Me.DataGridViewExUni.CurrentCell.ColumnIndex, Me.DataGridViewExUni.CurrentCell.RowIndex)
+        Dim dgv As DataGridView = If(rbUnicodeBLOCK.Checked, DataGridViewExUnx, DataGridViewExUni)
+        If dgv.CurrentCell Is Nothing Then Exit Sub
+        UDGV_Zoom(dgv, dgv.CurrentCell.ColumnIndex, dgv.CurrentCell.RowIndex)
         Me.Refresh()
     End Sub
 
@@ -352,11 +354,12 @@ Partial Public Class Form1
         Me.Refresh()
         ' NumericUpDown2 keeps focus after a change, so focus is moved back to the grid
         ' afterwards.
-        If Me.DataGridViewExUni.CurrentCell Is Nothing Then Exit Sub
-        UDGV_Zoom(Me.DataGridViewExUni, Me.DataGridViewExUni.CurrentCell.ColumnIndex, Me.DataGridViewExUni.CurrentCell.RowIndex)
+        Dim dgv As DataGridView = If(rbUnicodeBLOCK.Checked, DataGridViewExUnx, DataGridViewExUni)
+        If dgv.CurrentCell Is Nothing Then Exit Sub
+        UDGV_Zoom(dgv, dgv.CurrentCell.ColumnIndex, dgv.CurrentCell.RowIndex)
         'フォーカスを移しておく。
-        Me.DataGridViewExUni.Select()
-        Me.DataGridViewExUni.Focus()
+        dgv.Select()
+        dgv.Focus()
         Me.Refresh()
 
     End Sub

@@ -491,8 +491,9 @@ Partial Public Class Form1
 
         ' The search runs after the block and scroll position are restored, so the found code can
         ' move the selection and scroll away from the saved row.
+        ' A saved code that the Enter path would refuse stays in the box unsearched.
         TextBox2.Text = settei(18)
-        UnicodeSearch()
+        If UnicodeCheck() Then UnicodeSearch()
 
         Dim dgv As DataGridView = DataGridViewEx1
         For row = 0 To dgv.Rows.Count - 1

@@ -200,6 +200,23 @@ Public Class FontViewerTests
     End Sub
 
     <Fact>
+    Public Sub ZoomOptionsInTheBlockOnlyGridRedrawItsSelectedCharacter()
+        Dim f = OnTheUnicodeGrid()
+        f.rbUnicodeBLOCK.Checked = True
+        Pump(300)
+        ' "A" (U+0041): row 4, column "1" of Basic Latin.
+        f.DataGridViewExUnx.CurrentCell = f.DataGridViewExUnx(2, 4)
+        Pump(100)
+        f.cbZoomNegaPosi.Checked = Not f.cbZoomNegaPosi.Checked
+        Assert.Equal("A", f.LabelUniZOOM.Text)
+        f.rbGDIplus.Checked = True
+        Assert.Equal("A", f.LabelUniZOOM.Text)
+        f.NumericUpDown2.Value = f.NumericUpDown2.Value + 1
+        Assert.Equal("A", f.LabelUniZOOM.Text)
+        Assert.Contains("U+0041", f.LabelZoomComment.Text)
+    End Sub
+
+    <Fact>
     Public Sub ResetBoxesMoveTogetherAndSkipSavedSettings()
         Dim f = Started()
         f.NumericUpDown1.Value = 22
@@ -303,6 +320,21 @@ Public Class FontViewerTests
         Assert.True(g.rbExample5.Checked)
         Assert.True(g.cbZoomNegaPosi.Checked)
         Assert.Equal(18D, g.NumericUpDown1.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ARefusedCodeLeftInTheSearchBoxDoesNotStopTheNextStart()
+        Dim f = Started()
+        f.TextBox2.Text = "zz"
+        f.Close()
+        ' The program ends on an exception in Load; here Application.ThreadException gets it.
+        Dim errors As New List(Of Exception)
+        Dim caught As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
+        AddHandler Application.ThreadException, caught
+        Dim g = Started(keepSettings:=True)
+        RemoveHandler Application.ThreadException, caught
+        Assert.Empty(errors)
+        Assert.Equal("zz", g.TextBox2.Text)
     End Sub
 
     <Fact>
