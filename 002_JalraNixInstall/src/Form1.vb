@@ -98,11 +98,11 @@ Public Class Form1
         ' ＯＳ Version を調べる
         Dim Version_OS As OperatingSystem = System.Environment.OSVersion
         With Version_OS
-            ' Major >= 6 and Minor >= 2 must both hold. For example 6.2 and 6.3 pass, and 6.1 does
-            ' not.
+            ' Major above 6, or Major 6 with Minor >= 2, passes. For example 6.2, 6.3 and 10.0
+            ' pass, and 6.1 does not.
             If .Platform = System.PlatformID.Win32NT AndAlso
-                .Version.Major >= 6 AndAlso
-                .Version.Minor >= 2 Then
+                (.Version.Major > 6 OrElse
+                (.Version.Major = 6 AndAlso .Version.Minor >= 2)) Then
                 ' Windows 8 以降の場合
                 Win8L = True
                 ' On Windows 8 and later, the all-programs shortcut is forced on and locked. The
