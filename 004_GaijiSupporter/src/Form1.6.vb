@@ -406,13 +406,13 @@ Partial Public Class Form1
 
             ' Only ● links are listed, meaning the file exists and the font is installed. A file
             ' linked to several fonts appears once, because its full path is compared with every
-            ' earlier slot, including the default.
+            ' earlier listed slot, including the default.
             For i = 1 To EUDC_Link.Length - 1
                 If EUDC_Link(i)(2) = "●" Then
 
                     sw = False
                     For j = 0 To i - 1
-                        If EUDC_Link(j)(1) = EUDC_Link(i)(1) Then
+                        If EUDC_Link(j)(1) = EUDC_Link(i)(1) AndAlso (j = 0 OrElse EUDC_Link(j)(2) = "●") Then
                             sw = True
                             Exit For
                         End If
