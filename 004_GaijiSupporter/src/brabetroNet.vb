@@ -93,11 +93,14 @@ Public Class brabetroNet
         Dim neturl As String = "http://app-author.example/DataTexts/" & filename & ".txt"
 
         Dim wc As WebClient = New WebClient
-        wc.Encoding = System.Text.Encoding.UTF8
-        ' Text is decoded as UTF-8. DownloadString throws on HTTP or network errors, and those
-        ' propagate to the caller.
-        nettext = wc.DownloadString(neturl)
-        wc.Dispose()
+        Try
+            wc.Encoding = System.Text.Encoding.UTF8
+            ' Text is decoded as UTF-8. DownloadString throws on HTTP or network errors, and those
+            ' propagate to the caller.
+            nettext = wc.DownloadString(neturl)
+        Finally
+            wc.Dispose()
+        End Try
 
     End Sub
 
@@ -185,11 +188,12 @@ Public Class brabetroNet
                                 MessageBox.Show("HIT!")
                             End If
 
-                            ' Versions are compared as strings, not numbers, so server values must
-                            ' keep the same digit count as the local ones.
-                            Select Case myitems(1)
-                                Case Is < vMaj.ToString
-                                Case Is = vMaj.ToString
+                            ' The major version is compared as a number. The minor version is
+                            ' compared as a string, so server minor values must keep the same
+                            ' digit count as the local ones.
+                            Select Case Val(myitems(1))
+                                Case Is < vMaj
+                                Case Is = vMaj
                                     Select Case myitems(2)
                                         ' The local minor is padded to two digits (5 becomes
                                         ' "05"), so the server's minor field must also be two
@@ -200,7 +204,7 @@ Public Class brabetroNet
                                             NewVerFlg = True
                                         Case Else
                                     End Select
-                                Case Is > vMaj.ToString
+                                Case Is > vMaj
                                     NewVerFlg = True
                                 Case Else
                             End Select
