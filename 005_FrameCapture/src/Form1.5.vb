@@ -112,6 +112,7 @@ Partial Public Class Form1
         splash.Timer1.Start()
         ' Modal, so closing does not go on until the splash is closed.
         splash.ShowDialog()
+        splash.Dispose()
     End Sub
 
 
