@@ -88,7 +88,9 @@ Partial Public Class Form1
         grC.Dispose()
 
         '作成したImageを表示する
+        Dim oldC As Image = Label_ControlClose.Image
         Label_ControlClose.Image = bmpBtC
+        If oldC IsNot Nothing Then oldC.Dispose()
 
         '描画先とするImageオブジェクトからGraphicsオブジェクトを作成する
         Dim grN As Graphics = Graphics.FromImage(bmpBtN)
@@ -104,7 +106,9 @@ Partial Public Class Form1
         '後 始 末
         grN.Dispose()
         '作成したImageを表示する
+        Dim oldN As Image = Label_ControlMinimize.Image
         Label_ControlMinimize.Image = bmpBtN
+        If oldN IsNot Nothing Then oldN.Dispose()
 
         Dim grM As Graphics = Graphics.FromImage(bmpBtM)
         'アンチエイリアスで描画されるようにする
@@ -142,7 +146,7 @@ Partial Public Class Form1
             Dim xsqd2d4 As New Point(Label_ControlMaximize.Width - margin, _
                         Label_ControlMaximize.Height - margin - vv)
 
-            Dim xsqd2d5 As New Point(margin + vv, vv)
+            Dim xsqd2d5 As New Point(margin + vv, margin + vv)
             Dim xsqd2d6 As New Point(Label_ControlMaximize.Width - margin - vv, _
                         Label_ControlMaximize.Height - margin - vv)
 
@@ -182,7 +186,9 @@ Partial Public Class Form1
         '後 始 末
         grM.Dispose()
         '作成したImageを表示する
+        Dim oldM As Image = Label_ControlMaximize.Image
         Label_ControlMaximize.Image = bmpBtM
+        If oldM IsNot Nothing Then oldM.Dispose()
 
         p1.Dispose()
         p2.Dispose()
