@@ -124,8 +124,8 @@ Partial Public Class Form1
             Next i
             ImageTbl(p + 1) = img
             ImgSzTbl(p + 1) = siz
+            ITL = ITL + 1
         End If
-        ITL = ITL + 1
     End Sub
     '---------------------------------------------------------------------------------------
     ' NumericUpDown1～4 Get Focus
@@ -193,9 +193,13 @@ Partial Public Class Form1
     '--------------------------------------
     Public Shared Function CreateImage(ByVal filename As String) As Image
         ' FileMode.Open throws if the file does not exist.
-        Dim fs As New System.IO.FileStream(filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-        Dim img As Image = Image.FromStream(fs)
-        fs.Close()
+        Dim img As Image
+        Using fs As New System.IO.FileStream(filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            Dim ms As New System.IO.MemoryStream()
+            fs.CopyTo(ms)
+            ms.Position = 0
+            img = Image.FromStream(ms)
+        End Using
         Return img
     End Function
 
@@ -309,11 +313,11 @@ Partial Public Class Form1
             wrk2 = New Point(PictureBox1.Right, PictureBox1.Top)
             d1_PPP1 = New Point(PictureBox1.Left, PictureBox1.Bottom)
             d1_PPP2 = New Point(PictureBox1.Right, PictureBox1.Bottom)
-            ' Corners are turned into screen coordinates with PictureBox1.PointToScreen.
-            wrk1 = PictureBox1.PointToScreen(wrk1)
-            wrk2 = PictureBox1.PointToScreen(wrk2)
-            d1_PPP1 = PictureBox1.PointToScreen(d1_PPP1)
-            d1_PPP2 = PictureBox1.PointToScreen(d1_PPP2)
+            ' Corners are turned into screen coordinates with PictureBox1.Parent.PointToScreen.
+            wrk1 = PictureBox1.Parent.PointToScreen(wrk1)
+            wrk2 = PictureBox1.Parent.PointToScreen(wrk2)
+            d1_PPP1 = PictureBox1.Parent.PointToScreen(d1_PPP1)
+            d1_PPP2 = PictureBox1.Parent.PointToScreen(d1_PPP2)
         End If
 
         ' The size text always comes from LabelSize1, whichever size label is hovered.
