@@ -251,7 +251,7 @@ Partial Public Class FormOptions
     ''' </summary>
     Private Sub NumericUpDown_A_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles NumericUpDown_A.MouseWheel
         TrackBar_ColorA.Value = CInt(NumericUpDown_A.Value)
-        nv2RGB()
+        nv2OPA()
     End Sub
 
     Private Sub NumericUpDown_R_MouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs) Handles NumericUpDown_R.MouseWheel
@@ -294,7 +294,7 @@ Partial Public Class FormOptions
     Private Sub NumericUpDown_A_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles NumericUpDown_A.KeyUp
         If NumericA_Operation Then
             TrackBar_ColorA.Value = CInt(NumericUpDown_A.Value)
-            nv2RGB()
+            nv2OPA()
         End If
         NumericA_Operation = False
     End Sub
@@ -358,7 +358,7 @@ Partial Public Class FormOptions
     Private Sub NumericUpDown_A_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NumericUpDown_A.Leave
         If NumericA_Operation Then
             TrackBar_ColorA.Value = CInt(NumericUpDown_A.Value)
-            nv2RGB()
+            nv2OPA()
         End If
         NumericA_Operation = False
     End Sub
