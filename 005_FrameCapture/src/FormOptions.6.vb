@@ -142,6 +142,10 @@ Partial Public Class FormOptions
                 ' attached once.
                 Dim targetThreadProcessId As Integer =
                     GetWindowThreadProcessId(targetWindowHandle, Nothing)
+                If OldWindowHandle <> System.IntPtr.Zero Then
+                    AttachThreadInput(
+                        myThreadProcessId, GetWindowThreadProcessId(OldWindowHandle, Nothing), False)
+                End If
                 AttachThreadInput(
                     myThreadProcessId, targetThreadProcessId, True)
                 OldWindowHandle = targetWindowHandle
@@ -182,6 +186,10 @@ Partial Public Class FormOptions
         Else
             TimerAttatch.Stop()
             SetForegroundWindow(myHandle)
+            If OldWindowHandle <> System.IntPtr.Zero Then
+                AttachThreadInput(
+                    myThreadProcessId, GetWindowThreadProcessId(OldWindowHandle, Nothing), False)
+            End If
         End If
 
     End Sub
@@ -197,6 +205,8 @@ Partial Public Class FormOptions
         ' tick and enter this method again while a dialog is open.
         TimerAttatch.Stop()
         SetForegroundWindow(myHandle)
+        AttachThreadInput(
+            myThreadProcessId, GetWindowThreadProcessId(targetWindowHandle, Nothing), False)
         Dim targetRect As Rectangle
         Dim rectAdjust As Rectangle
         Dim errMSG As String = "撮影対象域のサイズ変更に選択されたウインドウのサイズのため" & vbCrLf &
@@ -551,6 +561,7 @@ Partial Public Class FormOptions
             Form1.optReadFileName = Path.GetFileName(ofdL.FileName)
             Form1.optReadFilterIndex = ofdL.FilterIndex
             GETpic(pIMG.Size, pIMG)
+            pIMG.Dispose()
         End If
     End Sub
 
@@ -591,6 +602,7 @@ Partial Public Class FormOptions
             Form1.optReadFilterIndex = ofdL.FilterIndex
             NumericUpDownSizeWidth.Value = pIMG.Size.Width
             NumericUpDownSizeHeight.Value = pIMG.Size.Height
+            pIMG.Dispose()
         End If
     End Sub
 
@@ -653,10 +665,13 @@ Partial Public Class FormOptions
         Dim brush As SolidBrush = New SolidBrush(e.ForeColor)
         Select Case colorNo
             Case 1
+                brush.Dispose()
                 brush = New SolidBrush(Color.Orange)
             Case 2
+                brush.Dispose()
                 brush = New SolidBrush(Color.Red)
             Case 9
+                fontL.Dispose()
                 fontL = New Font(cb.Font.Name,
                     cb.Font.Size, FontStyle.Bold Or FontStyle.Underline)
         End Select
