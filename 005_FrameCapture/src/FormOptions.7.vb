@@ -599,6 +599,7 @@ Partial Public Class FormOptions
         destRect = New Rectangle(0, 0, srcRect.Width, srcRect.Height)
         gr.DrawImage(img2, destRect, srcRect, GraphicsUnit.Pixel)
         gr.Dispose()
+        img2.Dispose()
         Return BMP
     End Function
 
