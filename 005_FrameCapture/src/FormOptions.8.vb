@@ -15,8 +15,7 @@ Partial Public Class FormOptions
     ''' </summary>
     Private Sub PictureBoxS_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove, PictureBox2.MouseMove
         Dim pbox As PictureBox = DirectCast(sender, PictureBox)
-        Dim pMap As New Bitmap(pbox.Width, pbox.Height)
-        pMap = DirectCast(pbox.Image, Bitmap)
+        Dim pMap As Bitmap = DirectCast(pbox.Image, Bitmap)
         Dim Offset As New Point(System.Windows.Forms.Cursor.Position.X, System.Windows.Forms.Cursor.Position.Y)
         Dim MyPos As Point = pbox.PointToClient(Offset)
 
