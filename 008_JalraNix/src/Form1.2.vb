@@ -231,9 +231,9 @@ Partial Public Class Form1
             Else
                 'データが取り出せたらネット側へのアクセスを再試行しない。
                 netCheckSkip = True
-                ' The bundled resource uses CRLF. Turning LF into CRLF lets an LF-only download
-                ' with the same content compare equal, so no checks or prompts follow.
-                RFfromNet = RFfromNet.Replace(vbLf, vbCrLf)
+                ' The bundled resource uses CRLF. Turning every LF or CRLF ending into CRLF lets a
+                ' download with the same content compare equal, so no checks or prompts follow.
+                RFfromNet = RFfromNet.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
                 If recommendedFonts <> RFfromNet Then
                     'ネットからのデータとアプリ保有のデータが異なる場合
                     If netRecommendCheck(RFfromNet) Then
