@@ -562,8 +562,9 @@ Partial Public Class Form1
         Dim FamilyList() As FontFamily
 
         '現在のシステムにインストールされているフォントのコレクションを取得する
-        Dim fonts As New System.Drawing.Text.InstalledFontCollection()
-        FamilyList = fonts.Families
+        Using fonts As New System.Drawing.Text.InstalledFontCollection()
+            FamilyList = fonts.Families
+        End Using
 
         ' Second pass, only for rows whose file was not found. Such a row counts as installed if
         ' an installed family name equals the column 5 name or its fnEDic or fn2Dic entry. Each
