@@ -263,9 +263,9 @@ Partial Public Class Form1
                     ' メッセージボックスを表示し、結果のDialogResultを取得する
                     If result = DialogResult.Yes Then
                         sw = False
-                        ' The retry URL is the backup base plus the bare file name. It does not go
+                        ' The retry URL is the backup base plus the file name, which goes
                         ' through the brabetroFileName mapping used for the all-backup option.
-                        StrDlURL = brabetroURL + StrDlFile
+                        StrDlURL = brabetroURL + brabetroFileName(StrDlFile)
                         Try
                             My.Computer.Network.DownloadFile( _
                                         StrDlURL, localFP, _
@@ -374,7 +374,7 @@ Partial Public Class Form1
                     If result = DialogResult.Yes Then
                         sw = False
                         ' はい にすると必要に応じて、予備と差し替えてフローを再開する
-                        pdfDlURL = brabetroURL + pdfDlFile
+                        pdfDlURL = brabetroURL + brabetroFileName(pdfDlFile)
                         Try
                             My.Computer.Network.DownloadFile(pdfDlURL, ExFDiP, "", "", True, 60000, True, FileIO.UICancelOption.ThrowException)
                         Catch ex As Exception
@@ -798,7 +798,12 @@ Partial Public Class Form1
             ' The log is opened and given time to become idle before the work folder window is
             ' opened.
             Dim procZ As Process = System.Diagnostics.Process.Start(myLogFilePath)
-            procZ.WaitForInputIdle()
+            If procZ IsNot Nothing Then
+                Try
+                    procZ.WaitForInputIdle()
+                Catch ex As InvalidOperationException
+                End Try
+            End If
             Dim procY As Process = System.Diagnostics.Process.Start(UserWorkPath)
         End If
         '############### エンディングメッセージ ここまで ###############
