@@ -488,7 +488,7 @@ Partial Class Form1
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 34.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 41.0!))
-        Me.TableLayoutPanel5.Controls.Add(Me.Button4, 0, 1)
+        Me.TableLayoutPanel5.Controls.Add(Me.Button4, 1, 1)
         Me.TableLayoutPanel5.Controls.Add(Me.Button3, 0, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.Button2, 0, 1)
         Me.TableLayoutPanel5.Controls.Add(Me.Button1, 1, 0)
