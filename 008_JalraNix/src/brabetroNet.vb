@@ -83,11 +83,11 @@ Public Class brabetroNet
         '最初にデータを読み込む
         'レスポンスのメッセージボディをダウンロードする
         Dim uriStr = "http://brabetro.jp/DataTexts/" & filename & ".txt" '製作者サイトの呼び出し元
-        Dim wc As New System.Net.WebClient()
-        wc.Encoding = System.Text.Encoding.UTF8 '★UTF-8で読みこむ時は、この1行が必要！
-        ' A download failure throws from here and is not caught in this method.
-        nettext = wc.DownloadString(uriStr)
-        wc.Dispose()
+        Using wc As New System.Net.WebClient()
+            wc.Encoding = System.Text.Encoding.UTF8 '★UTF-8で読みこむ時は、この1行が必要！
+            ' A download failure throws from here and is not caught in this method.
+            nettext = wc.DownloadString(uriStr)
+        End Using
     End Sub
 
     ''' <summary>
@@ -194,18 +194,18 @@ Public Class brabetroNet
                             If QvTxt = True Then
                                 MessageBox.Show("HIT!")
                             End If
-                            ' Versions are compared as text. Minor uses the "00" form, so a
-                            ' published "07" is newer than a running 1.05.
-                            Select Case en_VersionTags(1)
-                                Case Is < myAppVersionMajor.ToString
-                                Case myAppVersionMajor.ToString
+                            ' The major is compared as a number and the minor as text. Minor
+                            ' uses the "00" form, so a published "07" is newer than a running 1.05.
+                            Select Case Val(en_VersionTags(1))
+                                Case Is < myAppVersionMajor
+                                Case myAppVersionMajor
                                     Select Case en_VersionTags(2)
                                         Case Is < myAppVersionMinor.ToString("00")
                                         Case myAppVersionMinor.ToString("00")
                                         Case Is > myAppVersionMinor.ToString("00")
                                             CorrectVer = True
                                     End Select
-                                Case Is > myAppVersionMajor.ToString
+                                Case Is > myAppVersionMajor
                                     CorrectVer = True
                             End Select
                             ' Shown in the dialog, e.g. fields "1" and "07" become "1.07".
