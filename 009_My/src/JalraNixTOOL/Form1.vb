@@ -187,18 +187,34 @@ Public Class Form1
     Private Sub Proc5()
         TextsBasePath = AppRoamPath + "\ReadMe.txt"
         ' The file is made read-only before it is opened, so the editor cannot save over it.
-        ' WaitForExit blocks this form until the editor closes. Only then is the attribute reset.
+        ' When a process is returned, WaitForExit blocks this form until the editor closes. Then the attribute is reset.
         ' Normal also clears any other attributes the file had.
         File.SetAttributes(TextsBasePath, FileAttributes.ReadOnly)
-        Process.Start(TextsBasePath).WaitForExit()
-        File.SetAttributes(TextsBasePath, FileAttributes.Normal)
+        Try
+            Dim editor5 As Process = Process.Start(TextsBasePath)
+            If editor5 IsNot Nothing Then
+                editor5.WaitForExit()
+            End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MessageBox.Show(ex.Message, System.Windows.Forms.Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            File.SetAttributes(TextsBasePath, FileAttributes.Normal)
+        End Try
     End Sub
 
     Private Sub Proc6()
         TextsBasePath = AppRoamPath + "\TermsOfUse.txt"
         File.SetAttributes(TextsBasePath, FileAttributes.ReadOnly)
-        Process.Start(TextsBasePath).WaitForExit()
-        File.SetAttributes(TextsBasePath, FileAttributes.Normal)
+        Try
+            Dim editor6 As Process = Process.Start(TextsBasePath)
+            If editor6 IsNot Nothing Then
+                editor6.WaitForExit()
+            End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MessageBox.Show(ex.Message, System.Windows.Forms.Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            File.SetAttributes(TextsBasePath, FileAttributes.Normal)
+        End Try
     End Sub
 
     Private Sub PictureBoxH0_Click(sender As Object, e As EventArgs) Handles PictureBoxH0.Click
