@@ -453,7 +453,7 @@ Partial Public Class Form1
                     ' slot 0. The match is on the exact path string, so paths differing only in
                     ' case are listed twice.
                     For c = 0 To (r - 1)
-                        If EUDC_Link(c)(1) = EUDC_Link(r)(1) Then
+                        If EUDC_Link(c)(1) = EUDC_Link(r)(1) AndAlso (EUDC_Link(c)(2) = "●" OrElse EUDC_Link(c)(2) = "★") Then
                             sw3 = True
                             Exit For
                         End If
