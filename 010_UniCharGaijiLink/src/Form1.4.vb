@@ -81,6 +81,7 @@ Partial Public Class Form1
                         Next
                     End If
                 Next
+                ifc.Dispose()
             Case "★"
                 Button2.Text = "すべてのフォント"
                 Button2.Enabled = False
@@ -97,6 +98,7 @@ Partial Public Class Form1
                         Next
                     End If
                 Next
+                ifc.Dispose()
             Case Else
                 Button2.Text = "変更/解除"
                 Button2.Enabled = True
@@ -346,13 +348,16 @@ Partial Public Class Form1
         End If
         ' Both files are written while EUDC is disabled in GDI, then EUDC is enabled again.
         EUDC_Reset.Disabled()
+        Try
         b = My.Resources.UniCharFinderSampleGaiji1
         Dim eudcTP As String = defaultEudcFolder & "\" & "UniCharFinderSampleGaiji.EUF"
         IO.File.WriteAllBytes(eudcTP, b)
         b2 = My.Resources.UniCharFinderSampleGaiji2
         Dim targetTP As String = defaultEudcFolder & "\" & "UniCharFinderSampleGaiji.TTE"
         IO.File.WriteAllBytes(targetTP, b2)
-        EUDC_Reset.Enabled()
+        Finally
+            EUDC_Reset.Enabled()
+        End Try
         MessageBox.Show( _
         "外字ファイルの" & sRe & "インストールが完了しました。", _
         "処理完了", _
@@ -382,7 +387,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Structure SHFILEINFO
         Public hIcon As IntPtr
-        Public iIcon As IntPtr
+        Public iIcon As Integer
         Public dwAttributes As Integer
         <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=260)> _
         Public szDisplayName As String
