@@ -152,6 +152,10 @@ Partial Public Class Settings
         Dim regKey As String = "EUDC\" & DefaultCodePage()
         Dim eudcRegkey As Microsoft.Win32.RegistryKey = _
             Registry.CurrentUser.OpenSubKey(regKey, False)
+        If eudcRegkey Is Nothing Then
+            str = Nothing
+            Exit Sub
+        End If
         ' A missing value gives Nothing. A non-string value makes DirectCast throw.
         str = DirectCast(eudcRegkey.GetValue(valueName), String)
         eudcRegkey.Close()
@@ -162,6 +166,9 @@ Partial Public Class Settings
         Dim regKey As String = "EUDC\" & DefaultCodePage()
         Dim eudcRegkey As Microsoft.Win32.RegistryKey = _
             Registry.CurrentUser.OpenSubKey(regKey, False)
+        If eudcRegkey Is Nothing Then
+            Exit Sub
+        End If
         Dim valueName As String
         Dim valueNames() As String = eudcRegkey.GetValueNames()
         Dim i As Integer = 0
@@ -275,10 +282,14 @@ Partial Public Class Settings
             'ファイルを開く
             Dim fs As New FileStream( _
                 settingFile, FileMode.Open, FileAccess.Read)
-            'XMLシリアル化オブジェクトを作成
-            Dim xmlFormatter As New XmlSerializer(GetType(Settings))
-            Dim conf As Object = xmlFormatter.Deserialize(fs)
-            fs.Close()
+            Dim conf As Object
+            Try
+                'XMLシリアル化オブジェクトを作成
+                Dim xmlFormatter As New XmlSerializer(GetType(Settings))
+                conf = xmlFormatter.Deserialize(fs)
+            Finally
+                fs.Close()
+            End Try
             Instance = DirectCast(conf, Settings)
             ' sts is False on any failure, and Instance is then left as it was.
             sts = True '正しく読み込めた
@@ -301,11 +312,14 @@ Partial Public Class Settings
         '書き込むファイルが既に存在している場合は、上書きする
         fs = New FileStream( _
             settingFile, FileMode.Create, FileAccess.Write)
-        'XMLシリアル化オブジェクトを作成
-        Dim xmlFormatter As New XmlSerializer(GetType(Settings))
-        'XMLシリアル化して保存
-        xmlFormatter.Serialize(fs, Instance)
-        fs.Close()
+        Try
+            'XMLシリアル化オブジェクトを作成
+            Dim xmlFormatter As New XmlSerializer(GetType(Settings))
+            'XMLシリアル化して保存
+            xmlFormatter.Serialize(fs, Instance)
+        Finally
+            fs.Close()
+        End Try
     End Sub
 
 End Class
