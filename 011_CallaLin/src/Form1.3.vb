@@ -327,7 +327,9 @@ Partial Public Class Form1
         G_TR.DrawLine(sb, tr_p4, tr_p2)
         ' Each Graphics is disposed before its bitmap becomes the label image.
         G_TR.Dispose()
+        Dim oldTR As Image = Me.Label_ControlClose.Image
         Me.Label_ControlClose.Image = TR
+        If oldTR IsNot Nothing Then oldTR.Dispose()
 
         'minimizebox-------------------------------- 
         G_MI = Graphics.FromImage(MI)
@@ -338,7 +340,9 @@ Partial Public Class Form1
         tr_Ipm3 = New Point(tr_Ipm3.X - ppadrMI, tr_Ipm3.Y - ppadlMI)
         G_MI.DrawLine(sd, tr_Ipm4, tr_Ipm3)
         G_MI.Dispose()
+        Dim oldMI As Image = Me.Label_ControlMinimize.Image
         Me.Label_ControlMinimize.Image = MI
+        If oldMI IsNot Nothing Then oldMI.Dispose()
 
         'maximizebox--------------------------------
         G_MA = Graphics.FromImage(MA)
@@ -371,7 +375,7 @@ Partial Public Class Form1
             realM_P4 = New Point(hpad + mb, Me.Label_ControlMaximize.Height - tpad - mb)
             realM_P2 = New Point(Me.Label_ControlMaximize.Width - hpad, tpad)
             realM_P3 = New Point(Me.Label_ControlMaximize.Width - hpad, Me.Label_ControlMaximize.Height - tpad - mb)
-            realM_P5 = New Point(hpad + mb, mb)
+            realM_P5 = New Point(hpad + mb, tpad + mb)
             realM_P6 = New Point(Me.Label_ControlMaximize.Width - hpad - mb, Me.Label_ControlMaximize.Height - tpad - mb)
 
             realM_P1 = New Point(realM_P1.X, realM_P1.Y + ppadtMA)
@@ -404,7 +408,9 @@ Partial Public Class Form1
             G_MA.DrawLine(sd, trs_pm1, trs_pm2)
         End If
         G_MA.Dispose()
+        Dim oldMA As Image = Me.Label_ControlMaximize.Image
         Me.Label_ControlMaximize.Image = MA
+        If oldMA IsNot Nothing Then oldMA.Dispose()
 
         ' Only the pens are disposed; the brushes come from the shared Brushes and SystemBrushes
         ' sets.
