@@ -276,8 +276,8 @@ Partial Public Class Form1
         tann += 10
     End Sub
     Private Sub WindowReduce10px()
-        If chou > WdMinSz.Width Then chou -= 10
-        If tann > WdMinSz.Height Then tann -= 10
+        If chou > WdMinSz.Width Then chou = Math.Max(chou - 10, WdMinSz.Width)
+        If tann > WdMinSz.Height Then tann = Math.Max(tann - 10, WdMinSz.Height)
     End Sub
 
 
