@@ -155,7 +155,9 @@ Partial Public Class Form2
             End If
 
             GMB.Dispose()
+            Dim oldImg_ As Image = Me.Label1.BackgroundImage
             Me.Label1.BackgroundImage = MB
+            If oldImg_ IsNot Nothing Then oldImg_.Dispose()
             Label1.Refresh()
         End With
     End Sub
