@@ -132,6 +132,8 @@ Partial Public Class FormOptions
         Else
             ' そうじゃなかった場合 って→ 設定画面の生成でフォームの初期設定の大きさ
             CheckBoxSIZE.Checked = Form1.optCHKsz
+            chksiz.Width = Form1.Width
+            chksiz.Height = Form1.Height
             NumericUpDownSizeWidth.Value = Form1.Width
             NumericUpDownSizeHeight.Value = Form1.Height
         End If
