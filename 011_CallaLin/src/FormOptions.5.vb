@@ -104,7 +104,9 @@ Partial Public Class FormOptions
             g.Dispose()
             ' g is disposed before the bitmap is assigned, so all drawing is finished when the
             ' button uses the image.
+            Dim oldImage As Image = rbs(y).BackgroundImage
             rbs(y).BackgroundImage = bm
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             If rbs(y).Checked Then
                 flag = y
             End If
@@ -129,7 +131,9 @@ Partial Public Class FormOptions
                 End If
             End If
             g.Dispose()
+            Dim oldImage As Image = .BackgroundImage
             .BackgroundImage = bm
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End With
 
         Dim p2 As New Pen(sb_on, 2)
@@ -180,7 +184,10 @@ Partial Public Class FormOptions
 
         End Select
         g2.Dispose()
+        p2.Dispose()
+        Dim oldImage2 As Image = GroupBox4.BackgroundImage
         GroupBox4.BackgroundImage = bm2
+        If oldImage2 IsNot Nothing Then oldImage2.Dispose()
 
     End Sub
 
@@ -452,7 +459,7 @@ Partial Public Class FormOptions
         ' The wheel path syncs without checking the flag, since a wheel turn needs no MouseDown or
         ' KeyDown first.
         TrackBar_ColorA.Value = Convert.ToInt32(NumericUpDown_A.Value)
-        nv2RGB()
+        nv2OPA()
     End Sub
     Private Sub NumericUpDown_R_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDown_R.MouseWheel
         NumericUpDown_Rx.Value = NumericUpDown_R.Value
