@@ -17,49 +17,49 @@ Partial Public Class FormOptions
         ' face.
         Select Case bt.Tag
             Case Nothing
-                sb = New SolidBrush(Color.DarkGray)
+                sb.Dispose() : sb = New SolidBrush(Color.DarkGray)
                 e.Graphics.FillRectangle(sb, rect.X + 1, rect.Y + 1, rect.Width - 2, rect.Height - 2)
-                sb = New SolidBrush(bt.ForeColor)
+                sb.Dispose() : sb = New SolidBrush(bt.ForeColor)
                 str = "⏋" & vbCrLf & "連" & vbCrLf & "┤" & vbCrLf & "動" & vbCrLf & "⏌"
                 rect = New Rectangle(rect.X + 2, rect.Y + 1, rect.Width - 4, rect.Height - 2)
                 e.Graphics.DrawString(str, font, sb, rect, sf)
             Case "RGB"
-                sb = New SolidBrush(Color.GreenYellow)
+                sb.Dispose() : sb = New SolidBrush(Color.GreenYellow)
                 e.Graphics.FillRectangle(sb, rect.X + 1, rect.Y + 1, rect.Width - 2, rect.Height - 2)
-                sb = New SolidBrush(Color.Red)
+                sb.Dispose() : sb = New SolidBrush(Color.Red)
                 str = "⏋" & vbCrLf & "連" & vbCrLf & "┤" & vbCrLf & "動" & vbCrLf & "⏌"
                 rect = New Rectangle(rect.X + 2, rect.Y + 1, rect.Width - 4, rect.Height - 2)
                 e.Graphics.DrawString(str, font, sb, rect, sf)
             Case "RG"
-                sb = New SolidBrush(Color.Gray)
+                sb.Dispose() : sb = New SolidBrush(Color.Gray)
                 e.Graphics.FillRectangle(sb, rect.X + 1, rect.Y + 1, rect.Width - 2, rect.Height - 2)
-                sb = New SolidBrush(Color.GreenYellow)
+                sb.Dispose() : sb = New SolidBrush(Color.GreenYellow)
                 e.Graphics.FillRectangle(sb, rect.X + 1, rect.Y + 1, rect.Width \ 4 * 3, rect.Height \ 3 * 2)
                 e.Graphics.DrawRectangle(lineP, rect.X, rect.Y, rect.Width \ 4 * 3, rect.Height \ 3 * 2)
                 sf.Alignment = StringAlignment.Center
-                sb = New SolidBrush(Color.Red)
+                sb.Dispose() : sb = New SolidBrush(Color.Red)
                 str = "連" & vbCrLf & "動"
                 rect = New Rectangle(rect.X + 2, rect.Y + 2, rect.Width / 4 * 3, rect.Height / 3 * 2)
                 e.Graphics.DrawString(str, font, sb, rect, sf)
             Case "GB"
-                sb = New SolidBrush(Color.Gray)
+                sb.Dispose() : sb = New SolidBrush(Color.Gray)
                 e.Graphics.FillRectangle(sb, rect.X + 1, rect.Y + 1, rect.Width - 2, rect.Height - 2)
-                sb = New SolidBrush(Color.GreenYellow)
+                sb.Dispose() : sb = New SolidBrush(Color.GreenYellow)
                 e.Graphics.FillRectangle(sb, rect.X + 1, rect.Y + rect.Height \ 3, rect.Width \ 4 * 3, rect.Height \ 3 * 2)
                 e.Graphics.DrawRectangle(lineP, rect.X, rect.Y + rect.Height \ 3, rect.Width \ 4 * 3, rect.Height \ 3 * 2)
                 sf.Alignment = StringAlignment.Center
-                sb = New SolidBrush(Color.Red)
+                sb.Dispose() : sb = New SolidBrush(Color.Red)
                 str = "連" & vbCrLf & "動"
                 rect = New Rectangle(rect.X + 2, rect.Y + rect.Height / 3, rect.Width / 4 * 3, rect.Height / 3 * 2)
                 e.Graphics.DrawString(str, font, sb, rect, sf)
             Case "RB"
-                sb = New SolidBrush(Color.GreenYellow)
+                sb.Dispose() : sb = New SolidBrush(Color.GreenYellow)
                 e.Graphics.FillRectangle(sb, rect.X + 1, rect.Y + 1, rect.Width - 2, rect.Height - 2)
-                sb = New SolidBrush(Color.Gray)
+                sb.Dispose() : sb = New SolidBrush(Color.Gray)
                 e.Graphics.FillRectangle(sb, rect.X + 1, rect.Y + rect.Height \ 3, rect.Width \ 3 * 2, rect.Height \ 3)
                 e.Graphics.DrawRectangle(lineP, rect.X, rect.Y + rect.Height \ 3, rect.Width \ 3 * 2, rect.Height \ 3)
                 sf.Alignment = StringAlignment.Center
-                sb = New SolidBrush(Color.Red)
+                sb.Dispose() : sb = New SolidBrush(Color.Red)
                 str = "連"
                 rect = New Rectangle(rect.X + 2, rect.Y + 1, rect.Width - 4, rect.Height / 3)
                 e.Graphics.DrawString(str, font, sb, rect, sf)
@@ -72,6 +72,7 @@ Partial Public Class FormOptions
         End Select
 
         sb.Dispose()
+        lineP.Dispose()
 
         sf.Dispose()
 
@@ -312,6 +313,8 @@ Partial Public Class FormOptions
     End Sub
 
 
+    Private attachedThreadId As Integer = 0
+
     Private Sub attatchment()
         ' The return value is a thread id, not a process id; the process id out-argument is passed
         ' as 0.
@@ -327,7 +330,9 @@ Partial Public Class FormOptions
                     Dim targetThreadId As Integer = GetWindowThreadProcessId(targetWindowHandle, 0)
                     ' Joining input with the target's thread is done once per newly seen window;
                     ' it lets the later SetForegroundWindow calls take effect.
+                    If attachedThreadId <> 0 Then AttachThreadInput(myThreadProcessId, attachedThreadId, False)
                     AttachThreadInput(myThreadProcessId, targetThreadId, True)
+                    attachedThreadId = targetThreadId
                     OldWindowHandle = targetWindowHandle
                 End If
             End If
@@ -347,6 +352,9 @@ Partial Public Class FormOptions
                     Exit For
                 End If
             Next p
+            For Each q As Process In ps
+                If q IsNot p Then q.Dispose()
+            Next q
             p.Close()
             p.Dispose()
             If pf Then
@@ -363,6 +371,7 @@ Partial Public Class FormOptions
         Else
             TimerAttatch.Stop()
             SetForegroundWindow(myHandle)
+            If attachedThreadId <> 0 Then AttachThreadInput(myThreadProcessId, attachedThreadId, False) : attachedThreadId = 0 : OldWindowHandle = IntPtr.Zero
         End If
     End Sub
 
@@ -375,6 +384,7 @@ Partial Public Class FormOptions
         ' The timer is stopped first so no later tick fits again while the resize runs.
         TimerAttatch.Stop()
         SetForegroundWindow(myHandle)
+        If attachedThreadId <> 0 Then AttachThreadInput(myThreadProcessId, attachedThreadId, False) : attachedThreadId = 0 : OldWindowHandle = IntPtr.Zero
         Dim tgwnd As New WindowController.Window(targetProcessName)
         Dim rec As Rectangle = New Rectangle(Form1.Location, Form1.Size)
         If INNoutSIDE Then
@@ -514,11 +524,11 @@ Partial Public Class FormOptions
 
         Select Case fcolor
             Case 1
-                br = New SolidBrush(Color.Orange)
+                br.Dispose() : br = New SolidBrush(Color.Orange)
             Case 2
-                br = New SolidBrush(Color.Red)
+                br.Dispose() : br = New SolidBrush(Color.Red)
             Case 9
-                ff = New Font(cb.Font.Name, cb.Font.Size, FontStyle.Bold Or FontStyle.Underline)
+                ff.Dispose() : ff = New Font(cb.Font.Name, cb.Font.Size, FontStyle.Bold Or FontStyle.Underline)
         End Select
 
         ' Centres the text vertically within the item bounds.
