@@ -242,8 +242,9 @@ SkipReasonMessage:
         (System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & _
          "\" & Application.CompanyName & "\" & MyAppName)
 
-        ' GetFiles throws if the app data folder does not exist. Files are deleted first, then the
+        ' Nothing is deleted here if the app data folder does not exist. Files are deleted first, then the
         ' subfolders. The folder itself is kept.
+        If Directory.Exists(DirToDelete1) Then
         For Each FileToDelete As String In _
         My.Computer.FileSystem.GetFiles(DirToDelete1, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
 
@@ -262,6 +263,7 @@ SkipReasonMessage:
             Catch ex As Exception
             End Try
         Next
+        End If
 
         'Application Pathの取得
         Dim p As String = My.Application.Info.DirectoryPath
