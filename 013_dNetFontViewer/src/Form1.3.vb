@@ -54,6 +54,7 @@ Partial Public Class Form1
         If DataGridViewEx4.CurrentCell Is Nothing Then Exit Sub
         wc = New WebClient
         wc.Encoding = UTF8
+        Try
         For lstInx = 0 To DataGridViewEx4.Rows.Count - 1
             pth = DataGridViewEx4.Item("udhrTX", lstInx).Value
             ' Replace changes every ".txt" in the path, not just the extension.
@@ -89,7 +90,9 @@ Partial Public Class Form1
                 DataGridViewEx4.Item("L2R", lstInx).Value = ""
             End If
         Next lstInx
-        wc.Dispose()
+        Finally
+            wc.Dispose()
+        End Try
     End Sub
 #End Region
 
@@ -486,6 +489,7 @@ Partial Public Class Form1
 
         ' hScanListCollsにインストールされているフォントの配列を返します。
         Dim hScanList As FontFamily() = hScanListColls.Families
+        hScanListColls.Dispose()
 
         ' 英語圏のロケールをLCIDに変換する方法
         colr = CultureInfo.GetCultureInfo("en-US").LCID
