@@ -505,7 +505,7 @@ Partial Public Class Form1
             UDGV.Rows(R).DefaultCellStyle.ForeColor = Color.FromKnownColor(KnownColor.ControlText)
         Else
             ' Hex codes are compared as text, which is valid only when the lengths match.
-            If Uni_cdA <= UDGV(0, R).Value And UDGV(0, R).Value <= Uni_cdZ Then
+            If Uni_cdA <= UDGV(0, R).Value And UDGV(0, R).Value <= Uni_cdZ And UDGV(0, R).Value.Length = Uni_cdA.Length Then
                 UDGV.Rows(R).DefaultCellStyle.BackColor = Color.FromKnownColor(KnownColor.Window)
                 UDGV.Rows(R).DefaultCellStyle.ForeColor = Color.FromKnownColor(KnownColor.ControlText)
             Else
@@ -625,7 +625,7 @@ Partial Public Class Form1
         If L > DGV.Rows.Count Then L = DGV.Rows.Count
 
         ' Inside the current block nothing needs to change.
-        If Uni_cdA <= strV And strV <= Uni_cdZ Then
+        If Uni_cdA <= strV And strV <= Uni_cdZ And Uni_cdA.Length = strV.Length Then
 
         Else
             For i As Integer = 0 To DataGridViewEx5.Rows.Count - 1
