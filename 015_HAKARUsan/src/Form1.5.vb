@@ -34,6 +34,7 @@ Partial Public Class Form1
             ElseIf targetWindowHandle <> OldWindowHandle Then
                 'ターゲットスレッドのプロセスIDを取得する
                 Dim targetThreadProcessId As Integer = GetWindowThreadProcessId(targetWindowHandle, 0)
+                AttachThreadInput(myThreadProcessId, GetWindowThreadProcessId(OldWindowHandle, 0), False)
                 'フォアグラウンドスレッドにアタッチする
                 AttachThreadInput(myThreadProcessId, targetThreadProcessId, True)
                 ' Remembering the handle means AttachThreadInput runs only once per new target,
@@ -61,6 +62,9 @@ Partial Public Class Form1
                 End If
             Next
 
+            For Each q As Process In ps
+                If q IsNot p Then q.Dispose()
+            Next
             p.Close()
             p.Dispose()
 
