@@ -295,7 +295,9 @@ Partial Public Class Form1
         positions(cols.Length - 1) = 1.0F
 
         With PictureBox1
+            Dim oldImage As Image = .Image
             .Image = New Bitmap(.Width, .Height)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             g = Graphics.FromImage(.Image)
         End With
         g.Clear(Color.Transparent)
@@ -349,6 +351,8 @@ Partial Public Class Form1
                     g.DrawLine(upperPen, New PointF(x, upperRect.Top), New PointF(x, upperRect.Bottom))
                     g.DrawLine(lowerPen, New PointF(x, lowerRect.Top), New PointF(x, lowerRect.Bottom))
 
+                    upperPen.Dispose()
+                    lowerPen.Dispose()
                     upperBrush.Dispose()
                     lowerBrush.Dispose()
 
@@ -361,6 +365,7 @@ Partial Public Class Form1
 
                     g.DrawLine(grayPen, New Point(x, 0), New Point(x, grayRect.Height))
 
+                    grayPen.Dispose()
                     grayBrush.Dispose()
 
                 End If
@@ -376,6 +381,7 @@ Partial Public Class Form1
             End If
 
             lineBrush.Dispose()
+            bmpG.Dispose()
             bmp.Dispose()
 
         End If
