@@ -6,13 +6,15 @@ Partial Public Class Form1
     ''' Draws PCH as a path gradient on a new bitmap, then shows it in PictureBox1.
     ''' </summary>
     Private Sub DispPaletteRectangle()
-        With PictureBox1
+        With New Rectangle(0, 0, PictureBox1.Width, PictureBox1.Height)
             Dim gra As Graphics
             Dim bmp As New Bitmap(PictureBox1.Width, PictureBox1.Height)
             gra = Graphics.FromImage(bmp)
 
             'Set the path object.
             Dim path As New Drawing2D.GraphicsPath
+            Dim pgb As Drawing2D.PathGradientBrush = Nothing
+            Try
             ' Each case places exactly PCH.Length vertices, so every colour gets its own point.
             ' Example: 24 colours means 4 corners plus 5 evenly spaced points on each side, 4 +
             ' 5*4 = 24.
@@ -77,7 +79,7 @@ Partial Public Class Form1
             End Select
 
             '環状グラデーションブラシを作成する
-            Dim pgb As New Drawing2D.PathGradientBrush(path)
+            pgb = New Drawing2D.PathGradientBrush(path)
             Select Case CheckBoxWB.CheckState
                 Case CheckState.Checked
                     pgb.CenterColor = Color.Black
@@ -92,12 +94,19 @@ Partial Public Class Form1
             pgb.SurroundColors = PCH
             gra.FillRectangle(pgb, gra.VisibleClipBounds)
 
-
+            Catch
+                bmp.Dispose()
+                Throw
+            Finally
             'メモリを開放する
-            pgb.Dispose()
+            If pgb IsNot Nothing Then pgb.Dispose()
             gra.Dispose()
+            path.Dispose()
+            End Try
 
-            .Image = bmp
+            Dim oldImage As Image = PictureBox1.Image
+            PictureBox1.Image = bmp
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End With
     End Sub
 
