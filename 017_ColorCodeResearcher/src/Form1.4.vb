@@ -71,9 +71,11 @@ Partial Public Class Form1
 
         Dim i As Integer
         For i = 0 To PCH.Length - 1 '色間隔が等分でない場合
-            g.FillPie(New SolidBrush(PCH(i)), _
-                      New Rectangle(EdgX, EdgY, EdgO, EdgO), _
-                      (i * PCL_UNIT - PCL_UNIT / 2), PCL_UNIT)
+            Using pchBrush As New SolidBrush(PCH(i))
+                g.FillPie(pchBrush, _
+                          New Rectangle(EdgX, EdgY, EdgO, EdgO), _
+                          (i * PCL_UNIT - PCL_UNIT / 2), PCL_UNIT)
+            End Using
 
             If CheckBoxBL.Checked = True Then
                 g.DrawPie(gpen, _
@@ -112,6 +114,8 @@ Partial Public Class Form1
                 Continue For
             End If
             Dim rectX As New RectangleF(CSng(EdgX), CSng(EdgY), CSng(EdgO), CSng(EdgO))
+            PathGrBr.Dispose()
+            PathEx.Dispose()
             PathEx = New System.Drawing.Drawing2D.GraphicsPath
             PathEx.AddEllipse(rectX)
 
@@ -148,9 +152,11 @@ Partial Public Class Form1
                       (T * PAL_UNIT - 0.5F), PAL_UNIT)
 
             g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-            g.DrawArc(New Pen(PAL(T)), _
-                       New Rectangle(EdgX, EdgY, EdgO, EdgO), _
-                       (T * PAL_UNIT - 0.5F), PAL_UNIT)
+            Using palPen As New Pen(PAL(T))
+                g.DrawArc(palPen, _
+                           New Rectangle(EdgX, EdgY, EdgO, EdgO), _
+                           (T * PAL_UNIT - 0.5F), PAL_UNIT)
+            End Using
         Next T
 
         ' Mirroring happens before rotation, so the angle applies to the flipped image; flipY
@@ -166,7 +172,9 @@ Partial Public Class Form1
 
         ' TrackBarRotate.Value is used as degrees; a positive value turns the wheel clockwise on
         ' screen, as the y axis points down.
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = RotateBitmap(bmp, TrackBarRotate.Value, centerX, centerY)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         ' bmp can be disposed because RotateBitmap drew it into a new bitmap, which is the one
         ' PictureBox1 keeps.
@@ -232,6 +240,8 @@ Partial Public Class Form1
                 Continue For
             End If
             Dim rectX As New RectangleF(CSng(EdgX), CSng(EdgY), CSng(EdgO), CSng(EdgO))
+            PathGrBr.Dispose()
+            PathEx.Dispose()
             PathEx = New System.Drawing.Drawing2D.GraphicsPath
             PathEx.AddEllipse(rectX)
 
@@ -261,9 +271,11 @@ Partial Public Class Form1
                       (T * PAL_UNIT - 0.5F), PAL_UNIT)
 
             g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
-            g.DrawArc(New Pen(PAL(T)), _
-                       New Rectangle(EdgX, EdgY, EdgO, EdgO), _
-                       (T * PAL_UNIT - 0.5F), PAL_UNIT)
+            Using palPen As New Pen(PAL(T))
+                g.DrawArc(palPen, _
+                           New Rectangle(EdgX, EdgY, EdgO, EdgO), _
+                           (T * PAL_UNIT - 0.5F), PAL_UNIT)
+            End Using
         Next T
 
         If CheckBoxReverser.Checked = True Then '鏡像反転
@@ -275,7 +287,9 @@ Partial Public Class Form1
         Dim centerX As Single = rect.Width / 2
         Dim centerY As Single = rect.Height / 2
 
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = RotateBitmap(bmp, TrackBarRotate.Value, centerX, centerY)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         PathGrBr.Dispose()
         PathEx.Dispose()
@@ -337,9 +351,11 @@ Partial Public Class Form1
 
         Dim i As Integer
         For i = 0 To PCH.Length - 1 '色間隔が等分でない場合
-            g.FillPie(New SolidBrush(PCH(i)), _
-                      New Rectangle(EdgX, EdgY, EdgO, EdgO), _
-                      (i * PCL_UNIT - PCL_UNIT / 2), PCL_UNIT)
+            Using pchBrush As New SolidBrush(PCH(i))
+                g.FillPie(pchBrush, _
+                          New Rectangle(EdgX, EdgY, EdgO, EdgO), _
+                          (i * PCL_UNIT - PCL_UNIT / 2), PCL_UNIT)
+            End Using
 
             If CheckBoxBL.Checked = True Then '区画を分ける色
                 g.DrawPie(gpen, _
@@ -369,7 +385,9 @@ Partial Public Class Form1
         Dim centerX As Single = rect.Width / 2
         Dim centerY As Single = rect.Height / 2
 
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = RotateBitmap(bmp, TrackBarRotate.Value, centerX, centerY)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         PathEx.Dispose()
         gpen.Dispose()
