@@ -405,22 +405,28 @@ Partial Public Class Form1
 
         Select Case MyButton.Tag
             Case Nothing
+                sb.Dispose()
                 sb = New SolidBrush(Color.DarkGray)
                 e.Graphics.FillRectangle(sb, DrawRectangle.X + 1, DrawRectangle.Y + 1, DrawRectangle.Width - 2, DrawRectangle.Height - 2)
+                sb.Dispose()
                 sb = New SolidBrush(MyButton.ForeColor)
                 DrawText = "⏋" & vbCrLf & "連" & vbCrLf & "┤" & vbCrLf & "動" & vbCrLf & "⏌"
                 DrawRectangle = New Rectangle(DrawRectangle.X + 2, DrawRectangle.Y + 1, DrawRectangle.Width - 4, DrawRectangle.Height - 2)
                 e.Graphics.DrawString(DrawText, df, sb, DrawRectangle, sf)
             Case "RGB"
+                sb.Dispose()
                 sb = New SolidBrush(Color.GreenYellow)
                 e.Graphics.FillRectangle(sb, DrawRectangle.X + 1, DrawRectangle.Y + 1, DrawRectangle.Width - 2, DrawRectangle.Height - 2)
+                sb.Dispose()
                 sb = New SolidBrush(Color.Red)
                 DrawText = "⏋" & vbCrLf & "連" & vbCrLf & "┤" & vbCrLf & "動" & vbCrLf & "⏌"
                 DrawRectangle = New Rectangle(DrawRectangle.X + 2, DrawRectangle.Y + 1, DrawRectangle.Width - 4, DrawRectangle.Height - 2)
                 e.Graphics.DrawString(DrawText, df, sb, DrawRectangle, sf)
             Case "RG"
+                sb.Dispose()
                 sb = New SolidBrush(Color.Gray)
                 e.Graphics.FillRectangle(sb, DrawRectangle.X + 1, DrawRectangle.Y + 1, DrawRectangle.Width - 2, DrawRectangle.Height - 2)
+                sb.Dispose()
                 sb = New SolidBrush(Color.GreenYellow)
                 ' The band is three quarters of the width and two thirds of the height. A 40 by 30
                 ' client area gives 30 by 20.
@@ -428,26 +434,32 @@ Partial Public Class Form1
                 e.Graphics.DrawRectangle(dp, DrawRectangle.X, DrawRectangle.Y, CInt(DrawRectangle.Width / 4 * 3), CInt(DrawRectangle.Height / 3 * 2))
 
                 sf.Alignment = StringAlignment.Center
+                sb.Dispose()
                 sb = New SolidBrush(Color.Red)
                 DrawText = "連" & vbCrLf & "動"
                 DrawRectangle = New Rectangle(DrawRectangle.X + 2, DrawRectangle.Y + 2, CInt(DrawRectangle.Width / 4 * 3), CInt(DrawRectangle.Height / 3 * 2))
                 e.Graphics.DrawString(DrawText, df, sb, DrawRectangle, sf)
             Case "GB"
+                sb.Dispose()
                 sb = New SolidBrush(Color.Gray)
                 e.Graphics.FillRectangle(sb, DrawRectangle.X + 1, DrawRectangle.Y + 1, DrawRectangle.Width - 2, DrawRectangle.Height - 2)
+                sb.Dispose()
                 sb = New SolidBrush(Color.GreenYellow)
                 ' The band starts one third down, at y=10 for a height of 30.
                 e.Graphics.FillRectangle(sb, DrawRectangle.X + 1, DrawRectangle.Y + CInt(DrawRectangle.Height / 3), CInt(DrawRectangle.Width / 4 * 3), CInt(DrawRectangle.Height / 3 * 2))
                 e.Graphics.DrawRectangle(dp, DrawRectangle.X, DrawRectangle.Y + CInt(DrawRectangle.Height / 3), CInt(DrawRectangle.Width / 4 * 3), CInt(DrawRectangle.Height / 3 * 2))
 
                 sf.Alignment = StringAlignment.Center
+                sb.Dispose()
                 sb = New SolidBrush(Color.Red)
                 DrawText = "連" & vbCrLf & "動"
                 DrawRectangle = New Rectangle(DrawRectangle.X + 2, DrawRectangle.Y + CInt(DrawRectangle.Height / 3), CInt(DrawRectangle.Width / 4 * 3), CInt(DrawRectangle.Height / 3 * 2))
                 e.Graphics.DrawString(DrawText, df, sb, DrawRectangle, sf)
             Case "RB"
+                sb.Dispose()
                 sb = New SolidBrush(Color.GreenYellow)
                 e.Graphics.FillRectangle(sb, DrawRectangle.X + 1, DrawRectangle.Y + 1, DrawRectangle.Width - 2, DrawRectangle.Height - 2)
+                sb.Dispose()
                 sb = New SolidBrush(Color.Gray)
                 ' The gray middle band covers two thirds of the width and one third of the height,
                 ' starting one third down.
@@ -455,6 +467,7 @@ Partial Public Class Form1
                 e.Graphics.DrawRectangle(dp, DrawRectangle.X, DrawRectangle.Y + CInt(DrawRectangle.Height / 3), CInt(DrawRectangle.Width / 3 * 2), CInt(DrawRectangle.Height / 3))
 
                 sf.Alignment = StringAlignment.Center
+                sb.Dispose()
                 sb = New SolidBrush(Color.Red)
                 DrawText = "連"
                 DrawRectangle = New Rectangle(DrawRectangle.X + 2, DrawRectangle.Y + 1, DrawRectangle.Width - 4, CInt(DrawRectangle.Height / 3))
@@ -468,6 +481,7 @@ Partial Public Class Form1
                 e.Graphics.DrawString(DrawText, df, sb, DrawRectangle, sf)
         End Select
         sb.Dispose()
+        dp.Dispose()
         sf.Dispose()
     End Sub
 #End Region
