@@ -84,7 +84,7 @@ Partial Public Class Form1
                         bMax = 255 - wRB_Diff
                     Case wG < wB  'R>(wG<wB)
                         If wR > wB Then       'R>wB>wG
-                            rMin = 0 + wRB_Diff
+                            rMin = 0 + wRG_Diff
                             gMin = 0
                             bMin = 0 + wGB_Diff
 
@@ -221,7 +221,7 @@ Partial Public Class Form1
         If Not MyPicking Then Exit Sub
         If TimerSW Then Exit Sub
         Dim PvoxControl As PictureBox = CType(sender, PictureBox)
-        Dim PvoxBitMap As Bitmap = New Bitmap(PvoxControl.Width, PvoxControl.Height)
+        Dim PvoxBitMap As Bitmap
         PvoxBitMap = CType(PvoxControl.Image, Bitmap)
 
         Dim ptP As Point = New Point(Cursor.Position.X, Cursor.Position.Y)
@@ -244,7 +244,7 @@ Partial Public Class Form1
         If TimerSW Then Exit Sub
 
         Dim PvoxControl As PictureBox = CType(sender, PictureBox)
-        Dim PvoxBitMap As Bitmap = New Bitmap(PvoxControl.Width, PvoxControl.Height)
+        Dim PvoxBitMap As Bitmap
         PvoxBitMap = CType(PvoxControl.Image, Bitmap)
         Dim ptP As Point = New Point(Cursor.Position.X, Cursor.Position.Y)
         ptP = PvoxControl.PointToClient(ptP)
@@ -311,12 +311,15 @@ Partial Public Class Form1
         End If
 
         g.FillRectangle(lgb, rect)
+        lgb.Dispose()
+        gp.Dispose()
         Dim brs As SolidBrush = New SolidBrush(c)
 
         If CBool(settei(15).ToString) = True Then  '指針ポインタを描く
 
             Dim VX As Integer = CInt(PositionS)
             Dim SS As Color = ColorReverser(c)
+            brs.Dispose()
             brs = New SolidBrush(SS)
 
             Dim pts(2) As Point
@@ -334,7 +337,9 @@ Partial Public Class Form1
 
         g.Dispose()
         brs.Dispose()
+        Dim oldImage As Image = pvo.Image
         pvo.Image = CType(bmp, Image)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         pvo.Refresh()
     End Sub
     '■　階調マップ制御
@@ -368,7 +373,9 @@ Partial Public Class Form1
         g.Dispose()
 
         'PictureBox3に表示する
+        Dim oldImage As Image = pvo.Image
         pvo.Image = CType(bmp, Image)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         pvo.Refresh()
     End Sub
 
@@ -444,7 +451,9 @@ Partial Public Class Form1
         g.Dispose()
 
         'PictureBox4に表示する
+        Dim oldImage As Image = pvo.Image
         pvo.Image = CType(bmp, Image)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         pvo.Refresh()
     End Sub
     '■　汎用スポイトモード
@@ -549,6 +558,8 @@ Partial Public Class Form1
         ' its source point. The 1x1 bitmap takes just the pixel under the cursor.
         g.CopyFromScreen(New Point(Control.MousePosition.X, Control.MousePosition.Y), New Point(0, 0), bn.Size)
         tmpColor = bn.GetPixel(0, 0)
+        g.Dispose()
+        bn.Dispose()
 
         RGB_Control = True
         Button_ColorTrackSync.Tag = Nothing
