@@ -24,7 +24,7 @@ Partial Public Class Form1
 
         If CheckBoxGD.CheckState = CheckState.Checked Then
             CheckBoxCW.Enabled = True
-            CheckBoxBL.Enabled = True
+            CheckBoxBL.Enabled = (CheckBoxCW.CheckState <> CheckState.Indeterminate)
             CheckBoxReverser.Enabled = True
             NumericUpDownRotate.Enabled = True
             TrackBarRotate.Enabled = True
@@ -347,10 +347,11 @@ Partial Public Class Form1
         ' True means problems remain. The loop repeats only when the user answers Yes to edit
         ' again.
         Do
-            Dim start As Process = Process.Start(filename1full)
-            ' WaitForExit blocks this form until the opened program exits, so the check below
-            ' always reads the saved file and never a half-edited one.
-            start.WaitForExit()
+            Using start As Process = Process.Start(filename1full)
+                ' WaitForExit blocks this form until the opened program exits, so the check below
+                ' always reads the saved file and never a half-edited one.
+                start.WaitForExit()
+            End Using
 
             CheckBasicColors(filename1, jikkou)
 
@@ -498,8 +499,9 @@ Partial Public Class Form1
         ' Same edit loop as the basic colors. jikkou after the check chooses between accept,
         ' retry, backup and initial file.
         Do
-            Dim start As Process = Process.Start(filename1full)
-            start.WaitForExit()
+            Using start As Process = Process.Start(filename1full)
+                start.WaitForExit()
+            End Using
 
             CheckBasicColors(filename1, jikkou)
 
@@ -636,8 +638,9 @@ Partial Public Class Form1
         Dim jikkou As Boolean = False
 
         Do
-            Dim start As Process = Process.Start(filename1full)
-            start.WaitForExit()
+            Using start As Process = Process.Start(filename1full)
+                start.WaitForExit()
+            End Using
 
             CheckCollectedColors(True, "", jikkou)
 
