@@ -7,6 +7,8 @@ Partial Public Class Form1
         Dim csvName, csvFolder, csvFilePath As String
         If Not dtSetCL.Tables.Contains("色名") Then
             dtTblCN = dtSetCL.Tables.Add("色名")
+        Else
+            dtTblCN = dtSetCL.Tables("色名")
         End If
         ' Rows and columns are cleared and rebuilt, so the six-column layout below is the same on
         ' every call.
@@ -61,6 +63,7 @@ Partial Public Class Form1
         Dim Elm1_old, Elm3 As String
         Elm1_old = "" : Elm3 = ""
         Dim fs As New IO.StreamReader(csvFilePath, System.Text.Encoding.GetEncoding("UTF-16"))
+        Try
         Dim stBuffer As String = fs.ReadLine()
         ' LCN starts with one empty slot at index 0, so group names begin at index 1.
         ReDim LCN(0)
@@ -119,8 +122,10 @@ Partial Public Class Form1
             stBuffer = fs.ReadLine()
         Loop
 
+        Finally
         fs.Close()
         fs.Dispose()
+        End Try
     End Sub
     Private Sub CheckBasicColors(ByVal csvNameT As String, ByRef ERRsw As Boolean)
         Dim csvFolder, csvFilePath As String
@@ -296,13 +301,15 @@ Partial Public Class Form1
         maxcolm = 0
         fs = New System.IO.StreamReader(csvFilePath, System.Text.Encoding.GetEncoding("UTF-16"))
         stBuffer = fs.ReadLine()
-        ' The first line is read with no end-of-file check, so the file must hold at least one
-        ' line. Its field count sets the starting columns.
+        ' When the file holds at least one line, the first line's field count sets the starting
+        ' columns.
+        If Not IsNothing(stBuffer) Then
         sp = stBuffer.Split(vbTab)
         For spc = 0 To (sp.Length - 1)
             dtTblCC.Columns.Add(New DataColumn(spc.ToString, GetType(String)))
             maxcolm = spc
         Next
+        End If
 
         Do Until IsNothing(stBuffer)
             sp = stBuffer.Split(vbTab)
@@ -519,7 +526,9 @@ l1:
             Dim txtSub As String = ""
             ' System colours are marked with an asterisk next to the swatch.
             If sampleColor.IsSystemColor Then txtSub = "*"
-            e.Graphics.FillRectangle(New SolidBrush(sampleColor), rt)
+            Using swatchBrush As New SolidBrush(sampleColor)
+                e.Graphics.FillRectangle(swatchBrush, rt)
+            End Using
             e.Graphics.DrawRectangle(Pens.Black, rt)
             e.Graphics.DrawString(txtSub, e.Font, brush, rtsub)
             e.Graphics.DrawString(str, e.Font, brush, rtname)
@@ -528,6 +537,7 @@ l1:
         End If
 
         e.DrawFocusRectangle()
+        brush.Dispose()
     End Sub
 
     Private Sub ComboBox1_MeasureItem(ByVal sender As Object, ByVal e As System.Windows.Forms.MeasureItemEventArgs) Handles ComboBox1.MeasureItem
