@@ -384,7 +384,9 @@ Public Class Form3
 
             ' BMP becomes the PictureBox image, so it is not disposed with the other bitmaps
             ' below.
+            Dim oldImage As Image = .Image
             .Image = BMP
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             'DataGridViewSC と TableLayoutPanel を同期
             DataGridViewSC.AllowUserToAddRows = False
@@ -460,6 +462,7 @@ Public Class Form3
                 cbGamma.Colors = New Color() {col2TwoDim_D, col2TwoDim_L}
                 cbGamma.Positions = New Single() {0.0F, 1.0F}
 
+                gbGamma.Dispose()
                 gbGamma = New Drawing2D.LinearGradientBrush(rectGamma, col2TwoDim_D, col2TwoDim_L, Drawing2D.LinearGradientMode.Vertical)
 
                 gbGamma.InterpolationColors = cbGamma
@@ -679,7 +682,9 @@ Public Class Form3
             Dim cb3 As New Drawing2D.ColorBlend()
             Dim gb3 As New Drawing2D.LinearGradientBrush(rect1, Color.Black, Color.White, Drawing2D.LinearGradientMode.Vertical)
 
+            Dim oldImage As Image = .Image
             .Image = BMP
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             'DataGridViewSC と TableLayoutPanel を同期
             DataGridViewSC.AllowUserToAddRows = False
@@ -738,6 +743,7 @@ Public Class Form3
                 cb3.Colors = New Color() {c1, c2}
                 cb3.Positions = New Single() {0.0F, 1.0F}
 
+                gb3.Dispose()
                 gb3 = New Drawing2D.LinearGradientBrush(rect1, c1, c2, Drawing2D.LinearGradientMode.Vertical)
 
                 gb3.InterpolationColors = cb3
@@ -888,7 +894,9 @@ Public Class Form3
             g.FillRectangle(gb, rect0)
             g2.FillRectangle(gb2, rect1)
 
+            Dim oldImage As Image = .Image
             .Image = BMP
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             'DataGridViewSC と TableLayoutPanel を同期
             DataGridViewSC.AllowUserToAddRows = False
@@ -1516,8 +1524,8 @@ Public Class Form3
     Private Sub GetPointHorizontal(PBX As PictureBox)
 
         Dim cachaHv As Double
-        Dim BMP As New System.Drawing.Bitmap(PBX.Width, PBX.Height)
-        BMP = PBX.Image
+        Dim BMP As System.Drawing.Bitmap
+        BMP = CType(PBX.Image, System.Drawing.Bitmap)
 
         Dim pb As Point
         '①マウスカーソルの位置を取得する
@@ -1653,7 +1661,7 @@ Public Class Form3
         ContextMenuStrip1.Close()
     End Sub
     Private Sub ToolStripMenuItemCopy_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemCopy.Click
-        Clipboard.SetText(tooltiptext)
+        If tooltiptext <> "" Then Clipboard.SetText(tooltiptext)
         ContextMenuStrip1.Close()
     End Sub
     Private Sub ToolStripMenuItemCopyKnown_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemCopyKnown.Click
@@ -1687,6 +1695,7 @@ Public Class Form3
     End Sub
     Private Sub Hex_TextCopy(sw As Boolean)
         If Initialized = False Then Exit Sub
+        If tooltiptext = "" Then Exit Sub
 
         Dim tooltiptext_f As String() = tooltiptext.Split(vbCr)
 
@@ -1701,6 +1710,7 @@ Public Class Form3
     End Sub
     Private Sub Known_TextCopy()
         If Initialized = False Then Exit Sub
+        If tooltiptext = "" Then Exit Sub
 
         Dim tooltiptext_f As String() = tooltiptext.Split(vbCr)
 
@@ -1743,6 +1753,7 @@ Public Class Form3
     ''' </summary>
     Private Sub AddCollection()
         If Initialized = False Then Exit Sub
+        If tooltiptext = "" Then Exit Sub
         Dim tooltiptext_f As String() = tooltiptext.Split(vbCr)
 
         Dim bw As String = tooltiptext_f(2).Trim
@@ -1757,7 +1768,7 @@ Public Class Form3
     Private Sub ToolStripMenuItemCopy_R_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemCopy_R.Click
         Dim tooltiptext_f As String() = tooltiptext.Split(vbCr)
 
-        If tooltiptext_f(1) = "" Or IsDBNull(tooltiptext_f(1)) Or tooltiptext_f(1) Is Nothing Then
+        If tooltiptext_f.Length < 2 OrElse (tooltiptext_f(1) = "" Or IsDBNull(tooltiptext_f(1)) Or tooltiptext_f(1) Is Nothing) Then
         Else
             ' Splitting "R, G, B" on commas gives R, G and B at indexes 0, 1 and 2. Trim removes
             ' the leading vbLf and spaces.
@@ -1770,7 +1781,7 @@ Public Class Form3
     Private Sub ToolStripMenuItemCopy_G_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemCopy_G.Click
         Dim tooltiptext_f As String() = tooltiptext.Split(vbCr)
 
-        If tooltiptext_f(1) = "" Or IsDBNull(tooltiptext_f(1)) Or tooltiptext_f(1) Is Nothing Then
+        If tooltiptext_f.Length < 2 OrElse (tooltiptext_f(1) = "" Or IsDBNull(tooltiptext_f(1)) Or tooltiptext_f(1) Is Nothing) Then
         Else
             Dim rgb_f As String() = tooltiptext_f(1).Split(",")
             Dim bw As String = rgb_f(1).Trim
@@ -1781,7 +1792,7 @@ Public Class Form3
     Private Sub ToolStripMenuItemCopy_B_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemCopy_B.Click
         Dim tooltiptext_f As String() = tooltiptext.Split(vbCr)
 
-        If tooltiptext_f(1) = "" Or IsDBNull(tooltiptext_f(1)) Or tooltiptext_f(1) Is Nothing Then
+        If tooltiptext_f.Length < 2 OrElse (tooltiptext_f(1) = "" Or IsDBNull(tooltiptext_f(1)) Or tooltiptext_f(1) Is Nothing) Then
         Else
             Dim rgb_f As String() = tooltiptext_f(1).Split(",")
             Dim bw As String = rgb_f(2).Trim
