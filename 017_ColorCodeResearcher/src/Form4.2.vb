@@ -468,7 +468,7 @@ Partial Public Class Form4
     Private Sub ToolStripMenuItemCopyS_Click(sender As System.Object, e As System.EventArgs) Handles _
     ToolStripMenuItemCopy.Click '  "#112233 RGB{123, 45, 67} のコピー
         'Copy Operation - output = your copy mechanism
-        Clipboard.SetText(tooltiptext)
+        If Not String.IsNullOrEmpty(tooltiptext) Then Clipboard.SetText(tooltiptext)
         ContextMenuStrip1.Close()
         ContextMenuStrip2.Close()
     End Sub
@@ -507,6 +507,7 @@ Partial Public Class Form4
         Clipboard.SetImage(newBitmap)
         myBrush.Dispose()
         newGraphic.Dispose()
+        newBitmap.Dispose()
         ContextMenuStrip1.Close()
         ContextMenuStrip2.Close()
     End Sub
