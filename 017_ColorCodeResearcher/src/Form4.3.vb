@@ -642,7 +642,7 @@ Partial Public Class Form4
             Exit Sub
         End If
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-        If e.RowIndex < 0 Then
+        If e.RowIndex < 0 Or e.ColumnIndex < 0 Then
             Exit Sub
         End If
 
@@ -851,7 +851,7 @@ Partial Public Class Form4
             Exit Sub
         End If
 
-        If e.ColumnIndex < dgv.ColumnCount Then
+        If e.ColumnIndex < dgv.ColumnCount - 1 Then
             e.AdvancedBorderStyle.Right = DataGridViewAdvancedCellBorderStyle.None
         End If
 
