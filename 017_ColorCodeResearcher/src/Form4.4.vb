@@ -353,11 +353,11 @@ Partial Public Class Form4
                 e.Graphics.DrawLine(p, New Point(rect.Left, rect.Top), New Point(rect.Right, rect.Top))
                 e.Graphics.DrawLine(p, New Point(rect.Left, rect.Top), New Point(rect.Left, rect.Bottom))
 
-                If e.RowIndex = .Rows.Count Then
+                If e.RowIndex = .Rows.Count - 1 Then
                     e.Graphics.DrawLine(p, New Point(rect.Left, rect.Bottom), New Point(rect.Right, rect.Bottom))
                 End If
 
-                If e.ColumnIndex = .Columns.Count Then
+                If e.ColumnIndex = .Columns.Count - 1 Then
                     e.Graphics.DrawLine(p, New Point(rect.Right, rect.Top), New Point(rect.Right, rect.Bottom))
                 End If
 
@@ -374,6 +374,8 @@ Partial Public Class Form4
     Private Sub DataGridViewCC_PreviewKeyDown(sender As System.Object, e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles DataGridViewCC.PreviewKeyDown
 
         Dim dataGridView1 As DataGridView = DirectCast(sender, DataGridView)
+
+        If dataGridView1.CurrentCell Is Nothing Then Exit Sub
 
         If (e.Modifiers And Keys.Control) = Keys.Control Then
 
