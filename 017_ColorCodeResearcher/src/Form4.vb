@@ -238,6 +238,9 @@ Partial Public Class Form4
         Dim bb As Integer = 0
         Dim colCode As String = ""
         Dim gray As Integer = 0
+        Dim cr As Integer = 0
+        Dim cg As Integer = 0
+        Dim cb As Integer = 0
         ' The loops run to 256 so the top step is reached, and values of 256 are clamped to 255.
         ' For example, step 64 gives 0, 64, 128, 192, 255.
         For r = 0 To 256 Step n
@@ -246,13 +249,13 @@ Partial Public Class Form4
                 gg += 1
                 For b = 0 To 256 Step n
                     bb += 1
-                    If r >= 256 Then r = 255
-                    If g >= 256 Then g = 255
-                    If b >= 256 Then b = 255
-                    colCode = String.Format("#{0:X2}{1:X2}{2:X2}", r, g, b)
+                    cr = Math.Min(r, 255)
+                    cg = Math.Min(g, 255)
+                    cb = Math.Min(b, 255)
+                    colCode = String.Format("#{0:X2}{1:X2}{2:X2}", cr, cg, cb)
                     ' The channel sum is turned into a percentage of 768. For example, 255 on all
                     ' three channels gives 765 / 768 * 100, which is about 99.6 and rounds to 100.
-                    gray = CInt((r + g + b) / 768 * 100)
+                    gray = CInt((cr + cg + cb) / 768 * 100)
                 Next
             Next
         Next
