@@ -54,6 +54,7 @@ Public Class Form5
     ''' </summary>
     Private Sub PictureBoxGradiation()
         ReadMyColors()
+        If PCH Is Nothing Then Exit Sub
         PAL_Generator()
         DispPalette360()
     End Sub
@@ -111,6 +112,8 @@ Public Class Form5
                 Continue For
             End If
             Dim ee As RectangleF = New RectangleF(cx, cy, r, r)
+            pgb.Dispose()
+            path1.Dispose()
             path1 = New Drawing2D.GraphicsPath()
             path1.AddEllipse(ee)
             If CheckBoxWB.Checked = True Then
@@ -133,7 +136,9 @@ Public Class Form5
             g1.FillPie(pgb, New Rectangle(cx, cy, r, r), j * angle - 0.5F, angle)
             g1.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
             ' The anti-aliased arc smooths the rim that FillPie drew without smoothing.
-            g1.DrawArc(New Pen(PAL(j)), New Rectangle(cx, cy, r, r), j * angle - 0.5F, angle)
+            Using arcPen As New Pen(PAL(j))
+                g1.DrawArc(arcPen, New Rectangle(cx, cy, r, r), j * angle - 0.5F, angle)
+            End Using
         Next j
         cR = Waku.Width / 2
         cG = Waku.Height / 2
@@ -435,7 +440,7 @@ Public Class Form5
             Dim Code As String
             Dim Iro As Color
             Code = DGV(1, e.RowIndex).Value
-            If DGV(2, e.RowIndex).Value Is Nothing Then
+            If DGV.ColumnCount < 3 OrElse DGV(2, e.RowIndex).Value Is Nothing Then
             Else
                 Code = Code & "　" & DGV(2, e.RowIndex).Value
             End If
@@ -647,6 +652,9 @@ Public Class Form5
         If initialized = False Then
             Exit Sub
         End If
+        If tooltiptext = "" Then
+            Exit Sub
+        End If
         Dim TTEXT() As String = tooltiptext.Split(vbCrLf)
         Dim CpText As String = TTEXT(2).Trim()
         If CpText = "" Or IsDBNull(CpText) = True Or CpText Is Nothing Then Exit Sub
@@ -711,7 +719,7 @@ Public Class Form5
 
     Private Sub ToolStripMenuItemCopy_R_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemCopy_R.Click
         Dim TTEXT() As String = tooltiptext.Split(vbCrLf)
-        If TTEXT(1) = "" Or IsDBNull(TTEXT(1)) = True Or TTEXT(1) Is Nothing Then
+        If TTEXT.Length < 2 OrElse (TTEXT(1) = "" Or IsDBNull(TTEXT(1)) = True Or TTEXT(1) Is Nothing) Then
         Else
             Dim RGBtext() As String = TTEXT(1).Split(",")
             Dim cR = RGBtext(0).Trim()
@@ -722,7 +730,7 @@ Public Class Form5
 
     Private Sub ToolStripMenuItemCopy_G_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemCopy_G.Click
         Dim TTEXT() As String = tooltiptext.Split(vbCrLf)
-        If TTEXT(1) = "" Or IsDBNull(TTEXT(1)) = True Or TTEXT(1) Is Nothing Then
+        If TTEXT.Length < 2 OrElse (TTEXT(1) = "" Or IsDBNull(TTEXT(1)) = True Or TTEXT(1) Is Nothing) Then
         Else
             Dim RGBtext() As String = TTEXT(1).Split(",")
             Dim cG = RGBtext(1).Trim()
@@ -733,7 +741,7 @@ Public Class Form5
 
     Private Sub ToolStripMenuItemCopy_B_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemCopy_B.Click
         Dim TTEXT() As String = tooltiptext.Split(vbCrLf)
-        If TTEXT(1) = "" Or IsDBNull(TTEXT(1)) = True Or TTEXT(1) Is Nothing Then
+        If TTEXT.Length < 2 OrElse (TTEXT(1) = "" Or IsDBNull(TTEXT(1)) = True Or TTEXT(1) Is Nothing) Then
         Else
             Dim RGBtext() As String = TTEXT(1).Split(",")
             Dim cB = RGBtext(2).Trim()
