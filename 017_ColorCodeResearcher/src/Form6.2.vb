@@ -66,7 +66,7 @@ Partial Public Class Form6
 
         ' Stored slots 21 to 32 map onto sett 0 to 11. An empty string keeps the default, and c1
         ' records whether any slot was stored at all.
-        If Form1.settei.Length >= 32 Then
+        If Form1.settei.Length >= 33 Then
 
             For i As Integer = 0 To 11
                 If Form1.settei(i + 21) <> "" Then
@@ -213,7 +213,7 @@ Partial Public Class Form6
         sett(10) = Me.Location.Y.ToString()
 
         ' ReDim to upper bound 32 gives 33 elements, enough for indices 21 to 32.
-        If Form1.settei.Length < 32 Then ReDim Preserve Form1.settei(32)
+        If Form1.settei.Length < 33 Then ReDim Preserve Form1.settei(32)
 
         For i As Integer = 0 To 11
             Form1.settei(i + 21) = sett(i)
@@ -290,7 +290,7 @@ Partial Public Class Form6
             r3 = c2.R
             g3 = c2.G
             b3 = c2.B
-            Dim rect As Rectangle = pHSV1.DisplayRectangle
+            Dim rect As New Rectangle(0, 0, canvas.Width, canvas.Height)
             ' One pixel smaller, so the edge lines drawn at Width and Height still fall inside the
             ' bitmap.
             Dim rect2 As New Rectangle(rect.Left, rect.Top, CInt(rect.Width - 1), CInt(rect.Height - 1))
@@ -457,7 +457,9 @@ Partial Public Class Form6
         g5.Clear(Color.FromKnownColor(KnownColor.Control))
         g5.DrawImage(canvas, 0.0F, 0.0F, CSng(pHSV1.Width), CSng(pHSV1.Height))
         g5.Dispose()
+        Dim oldImage As Image = pHSV1.Image
         pHSV1.Image = c
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         canvas.Dispose()
 
