@@ -13,6 +13,7 @@ Partial Public Class Form6
         Dim strf As String
         Dim strCols() As String
 
+        If tooltiptext = "" Then Exit Sub
         strSf = tooltiptext.Split(vbCrLf)
 
         If strSf(1) = "" Or IsDBNull(strSf(1)) Or strSf(1) Is Nothing Then
@@ -34,6 +35,7 @@ Partial Public Class Form6
         Dim strf As String
         Dim strCols() As String
 
+        If tooltiptext = "" Then Exit Sub
         strSf = tooltiptext.Split(vbCrLf)
 
         If strSf(1) = "" Or IsDBNull(strSf(1)) Or strSf(1) Is Nothing Then
@@ -56,6 +58,7 @@ Partial Public Class Form6
         Dim strf As String
         Dim strCols() As String
 
+        If tooltiptext = "" Then Exit Sub
         strSf = tooltiptext.Split(vbCrLf)
 
         If strSf(1) = "" Or IsDBNull(strSf(1)) Or strSf(1) Is Nothing Then
@@ -277,7 +280,9 @@ Partial Public Class Form6
 
         ' 表示用のカラーグラデーション画像を作成する
         With PictureBoxH
+            Dim oldImage As Image = .Image
             .Image = New Bitmap(.Width, .Height)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             '描画先とするImageオブジェクトを作成する
             Dim canvas As Graphics = Graphics.FromImage(.Image)
             canvas.Clear(Color.Transparent)
@@ -552,9 +557,8 @@ Partial Public Class Form6
         Dim vs As Double = 0.0
         Dim vb As Double = 0.0
 
-        ' ReDim PCH(360) gives 361 entries; only 0 to 359 are filled here, so the last keeps the
-        ' default Color.
-        ReDim PCH(360)
+        ' ReDim PCH(359) gives 360 entries, one for each degree from 0 to 359.
+        ReDim PCH(359)
         For i As Integer = 0 To 359
             vh = CDbl(i)
             vs = CDbl(1.0)                    'Set in order to visually.
@@ -665,6 +669,10 @@ Partial Public Class Form6
 
 
     Private Sub NumericUpDownH_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDownH.MouseWheel
+        Me.BeginInvoke(New MethodInvoker(AddressOf NumericUpDownH_WheelApply))
+    End Sub
+
+    Private Sub NumericUpDownH_WheelApply()
         TrackBarH.Value = CInt(NumericUpDownH.Value)
         PictureBoxGradiation()
     End Sub
