@@ -19,8 +19,7 @@ Partial Public Class Form6
     End Sub
 
     Private Sub HorizontalHue(ByVal PBX As PictureBox)
-        Dim bmp1 As New Bitmap(PBX.Width, PBX.Height)
-        bmp1 = CType(PBX.Image, Bitmap)
+        Dim bmp1 As Bitmap = CType(PBX.Image, Bitmap)
         Dim fmousePoint As Point = Cursor.Position
         Dim mousePoint As New Point(fmousePoint.X, Cursor.Position.Y)
         'マウスの現在の座標を取得
