@@ -73,11 +73,14 @@ Public Class FormBwFw
         ' A system colour shows "*" in place of its name.
         If cl.IsSystemColor Then st2 = "*"
 
-        e.Graphics.FillRectangle(New SolidBrush(clL), FrameRect)
+        Using brushFill As New SolidBrush(clL)
+            e.Graphics.FillRectangle(brushFill, FrameRect)
+        End Using
         e.Graphics.DrawRectangle(Pens.Black, FrameRect)
 
         e.Graphics.DrawString(strTemp, e.Font, brushText, d5)
         e.Graphics.DrawString(st2, e.Font, brushText, d6)
+        brushText.Dispose()
 
         e.DrawFocusRectangle()
     End Sub
