@@ -284,23 +284,29 @@ Partial Public Class FormTOOL
 
 
     ''' <summary>
-    ''' Wheel scrolling sets no operation flag, so this handler syncs directly instead of relying on
-    ''' ValueChanged.
+    ''' Wheel scrolling sets no operation flag, so this handler syncs itself instead of relying on
+    ''' ValueChanged. The sync is posted so it runs after the field has applied the wheel step.
     ''' </summary>
     Private Sub NumericUpDownHSV_H_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDownHSV_H.MouseWheel
-        nv2tb_HSV_H()
-        HueVnv()
-        nv2HSV()
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                             nv2tb_HSV_H()
+                                             HueVnv()
+                                             nv2HSV()
+                                         End Sub))
     End Sub
 
     Private Sub NumericUpDownHSV_S_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDownHSV_S.MouseWheel
-        nv2tb_HSV_S()
-        nv2HSV()
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                             nv2tb_HSV_S()
+                                             nv2HSV()
+                                         End Sub))
     End Sub
 
     Private Sub NumericUpDownHSV_V_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDownHSV_V.MouseWheel
-        nv2tb_HSV_V()
-        nv2HSV()
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                             nv2tb_HSV_V()
+                                             nv2HSV()
+                                         End Sub))
     End Sub
 
     Private Sub NumericUpDownHSV_H_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles NumericUpDownHSV_H.KeyDown
@@ -388,6 +394,16 @@ Partial Public Class FormTOOL
         OperatingHSV_S = False
     End Sub
     Private Sub TrackBarHSV_V_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles TrackBarHSV_V.MouseUp
+        OperatingHSV_V = False
+    End Sub
+
+    Private Sub TrackBarHSV_H_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarHSV_H.KeyUp
+        OperatingHSV_H = False
+    End Sub
+    Private Sub TrackBarHSV_S_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarHSV_S.KeyUp
+        OperatingHSV_S = False
+    End Sub
+    Private Sub TrackBarHSV_V_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarHSV_V.KeyUp
         OperatingHSV_V = False
     End Sub
 
