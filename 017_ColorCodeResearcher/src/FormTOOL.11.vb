@@ -159,6 +159,9 @@ Partial Public Class FormTOOL
     Private Sub TrackBarHSL_L_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrackBarHSL_L.MouseUp
         OperatingHSL_L = False
     End Sub
+    Private Sub TrackBarHSL_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarHSL_H.KeyUp, TrackBarHSL_S.KeyUp, TrackBarHSL_L.KeyUp
+        OperatingHSL_H = False : OperatingHSL_S = False : OperatingHSL_L = False
+    End Sub
 
     ''' <summary>
     ''' Builds the preview color from the three HSI sliders. Each slider is scaled according to the
@@ -184,8 +187,8 @@ Partial Public Class FormTOOL
                 ' The slider value is multiplied by 3.6: 50 gives 180 and 100 gives 360.
                 H_I = (TrackBarHSI_H.Value * 3.6)
             Case rbHSI_H3.Checked, rbHSI_H4.Checked, rbHSI_H5.Checked
-                ' (value + 100) / 2 * 3.6: -100 gives 0, 0 gives 180 and 100 gives 360.
-                H_I = (((TrackBarHSI_H.Value + 100) / 2) * 3.6)
+                ' The slider keeps the same 0 to 100 position in every mode: 50 gives 180.
+                H_I = (TrackBarHSI_H.Value * 3.6)
         End Select
 
         'Saturation値変換
@@ -194,8 +197,8 @@ Partial Public Class FormTOOL
                 ' / is floating division in VB, so 37 gives 0.37 rather than 0.
                 S_I = (TrackBarHSI_S.Value / 100)
             Case rbHSI_S3.Checked
-                ' (value + 100) / 200: -100 gives 0, 0 gives 0.5 and 100 gives 1.
-                S_I = (((TrackBarHSI_S.Value) + 100) / 200)
+                ' The slider keeps the same 0 to 100 position in every mode: 25 gives 0.25.
+                S_I = (TrackBarHSI_S.Value / 100)
         End Select
 
         'Intensity値変換
@@ -203,7 +206,7 @@ Partial Public Class FormTOOL
             Case rbHSI_I1.Checked, rbHSI_I2.Checked
                 I_I = (TrackBarHSI_I.Value / 100)
             Case rbHSI_I3.Checked
-                I_I = (((TrackBarHSI_I.Value) + 100) / 200)
+                I_I = (TrackBarHSI_I.Value / 100)
         End Select
 
 
@@ -547,6 +550,9 @@ Partial Public Class FormTOOL
     Private Sub TrackBarHSI_I_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrackBarHSI_I.MouseUp
         OperatingHSI_I = False
     End Sub
+    Private Sub TrackBarHSI_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarHSI_H.KeyUp, TrackBarHSI_S.KeyUp, TrackBarHSI_I.KeyUp
+        OperatingHSI_H = False : OperatingHSI_S = False : OperatingHSI_I = False
+    End Sub
 
     ''' <summary>
     ''' Reads each slider as a percent and passes it as a fraction: 40 becomes 0.4. The alpha is
@@ -805,6 +811,9 @@ Partial Public Class FormTOOL
     End Sub
     Private Sub TrackBarCMYK_K_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrackBarCMYK_K.MouseUp
         OperatingCMYK_K = False
+    End Sub
+    Private Sub TrackBarCMYK_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarCMYK_C.KeyUp, TrackBarCMYK_M.KeyUp, TrackBarCMYK_Y.KeyUp, TrackBarCMYK_K.KeyUp
+        OperatingCMYK_C = False : OperatingCMYK_M = False : OperatingCMYK_Y = False : OperatingCMYK_K = False
     End Sub
 
     ''' <summary>
