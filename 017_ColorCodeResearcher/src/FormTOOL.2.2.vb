@@ -65,7 +65,7 @@ Partial Public Class FormTOOL
                 Case rbHSL_H1.Checked, rbHSL_H2.Checked, rbHSL_H9.Checked
                     H = TrackBarHSL_H.Value * 3.6
                 Case rbHSL_H3.Checked, rbHSL_H4.Checked, rbHSL_H5.Checked
-                    H = ((TrackBarHSL_H.Value + 100) / 2) * 3.6
+                    H = TrackBarHSL_H.Value * 3.6
             End Select
 
             ' In S1, S2 and S9 the position is a percent, so 40 gives 0.4.
@@ -73,7 +73,7 @@ Partial Public Class FormTOOL
                 Case rbHSL_S1.Checked, rbHSL_S2.Checked, rbHSL_S9.Checked
                     S = TrackBarHSL_S.Value / 100
                 Case rbHSL_S3.Checked
-                    S = (TrackBarHSL_S.Value + 100) / 200
+                    S = TrackBarHSL_S.Value / 100
             End Select
 
             ' Lightness follows the same percent rule as saturation.
@@ -81,7 +81,7 @@ Partial Public Class FormTOOL
                 Case rbHSL_L1.Checked, rbHSL_L2.Checked, rbHSL_L9.Checked
                     L = TrackBarHSL_L.Value / 100
                 Case rbHSL_L3.Checked
-                    L = (TrackBarHSL_L.Value + 100) / 200
+                    L = TrackBarHSL_L.Value / 100
             End Select
 
             HSLx = New HSLcnv.HSL(0, 0, 0)
@@ -280,7 +280,7 @@ Partial Public Class FormTOOL
                 MessageBox.Show("B *** " + H.ToString)
             End If
             color_RGB = HSLcnv.HSLtoRGB(HSLx._Hue, HSLx._Saturation, HSLx._Luminance)
-            color_unite = Color.FromArgb(color_RGB._Red, color_RGB._Green, color_RGB._Blue)
+            color_unite = Color.FromArgb(Alpha, color_RGB._Red, color_RGB._Green, color_RGB._Blue)
             Label1ColorChange(color_unite)
         End If
     End Sub
