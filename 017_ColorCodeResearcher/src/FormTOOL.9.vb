@@ -222,7 +222,7 @@ Partial Public Class FormTOOL
                 NumericUpDownXYZ_Y.DecimalPlaces = 4
                 NumericUpDownXYZ_Y.Increment = 0.0001
                 NumericUpDownXYZ_Y.Minimum = 0.0
-                NumericUpDownXYZ_Y.Maximum = 100
+                NumericUpDownXYZ_Y.Maximum = 1.0
                 NumericUpDownXYZ_Z.DecimalPlaces = 4
                 NumericUpDownXYZ_Z.Increment = 0.0001
                 NumericUpDownXYZ_Z.Minimum = 0.0
@@ -449,9 +449,9 @@ Partial Public Class FormTOOL
                 ' gives 180.
                 hue = TrackBarHSV_H.Value * 3.6
             Case rbHSV_H3.Checked, rbHSV_H4.Checked, rbHSV_H5.Checked
-                ' This shifts the position by 100, halves it, then scales it to degrees. Positions
-                ' -100, 0 and 100 give 0, 180 and 360.
-                hue = (TrackBarHSV_H.Value + 100) / 2 * 3.6
+                ' The slider also runs from 0 to 100 in these modes, so it scales to degrees the
+                ' same way. Positions 0, 50 and 100 give 0, 180 and 360.
+                hue = TrackBarHSV_H.Value * 3.6
         End Select
 
         Select Case True
@@ -460,8 +460,7 @@ Partial Public Class FormTOOL
                 ' 0.75.
                 sat = TrackBarHSV_S.Value / 100
             Case rbHSV_S3.Checked
-                ' Positions -100, 0 and 100 become 0, 0.5 and 1.
-                sat = (TrackBarHSV_S.Value + 100) / 200
+                sat = TrackBarHSV_S.Value / 100
         End Select
 
         Select Case True
@@ -470,8 +469,7 @@ Partial Public Class FormTOOL
                 ' 0.4.
                 bri = TrackBarHSV_V.Value / 100
             Case rbHSV_V3.Checked
-                ' Positions -100, 0 and 100 become 0, 0.5 and 1.
-                bri = (TrackBarHSV_V.Value + 100) / 200
+                bri = TrackBarHSV_V.Value / 100
         End Select
 
         Dim hsb As New HSBcnv.HSB(0, 0, 0)
