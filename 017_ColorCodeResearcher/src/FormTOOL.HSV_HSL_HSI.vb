@@ -100,19 +100,22 @@ Partial Public Class FormTOOL
     End Sub
 
     ''' <summary>
-    ''' Wheel changes do not go through the operation flag; the sync runs here directly.
+    ''' Wheel changes do not go through the operation flag; the sync is queued here to run after
+    ''' the box applies the wheel step.
     ''' </summary>
     Private Sub NumericUpDownYCbCr_Y_MouseWheel(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDownYCbCr_Y.MouseWheel
-        nv2tb_YCbCr()
-        nv2YCbCr()
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf SyncYCbCrFromNumeric))
     End Sub
 
     Private Sub NumericUpDownYCbCr_b_MouseWheel(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDownYCbCr_b.MouseWheel
-        nv2tb_YCbCr()
-        nv2YCbCr()
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf SyncYCbCrFromNumeric))
     End Sub
 
     Private Sub NumericUpDownYCbCr_r_MouseWheel(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles NumericUpDownYCbCr_r.MouseWheel
+        Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf SyncYCbCrFromNumeric))
+    End Sub
+
+    Private Sub SyncYCbCrFromNumeric()
         nv2tb_YCbCr()
         nv2YCbCr()
     End Sub
@@ -207,6 +210,9 @@ Partial Public Class FormTOOL
 
     Private Sub TrackBarYCbCr_r_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles TrackBarYCbCr_r.MouseUp
         OperatingYCbCr_r = False
+    End Sub
+    Private Sub TrackBarYCbCr_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarYCbCr_Y.KeyUp, TrackBarYCbCr_b.KeyUp, TrackBarYCbCr_r.KeyUp
+        OperatingYCbCr_Y = False : OperatingYCbCr_b = False : OperatingYCbCr_r = False
     End Sub
 
 #End Region
@@ -497,6 +503,9 @@ Partial Public Class FormTOOL
 
     Private Sub TrackBarYPbPr_r_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles TrackBarYPbPr_r.MouseUp
         OperatingYPbPr_r = False
+    End Sub
+    Private Sub TrackBarYPbPr_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarYPbPr_Y.KeyUp, TrackBarYPbPr_b.KeyUp, TrackBarYPbPr_r.KeyUp
+        OperatingYPbPr_Y = False : OperatingYPbPr_b = False : OperatingYPbPr_r = False
     End Sub
 
 #End Region
