@@ -87,12 +87,13 @@ Partial Public Class Settings
     Public Shared Sub LoadFromXmlFile(ByRef sts As Boolean)
         Dim path As String = GetSettingPath()
         Try
-            Dim fs As New FileStream(path, FileMode.Open, FileAccess.Read)
-            Dim obj As Object
-            Dim xs As New XmlSerializer(GetType(Settings))
-            obj = xs.Deserialize(fs)
-            fs.Close()
-            Settings.Instance = DirectCast(obj, Settings)
+            Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
+                Dim obj As Object
+                Dim xs As New XmlSerializer(GetType(Settings))
+                obj = xs.Deserialize(fs)
+                fs.Close()
+                Settings.Instance = DirectCast(obj, Settings)
+            End Using
             sts = True
         Catch ex As Exception
             sts = False
@@ -136,19 +137,23 @@ Partial Public Class Settings
     ''' </summary>
     Public Shared Sub LoadFromBinaryFile()
         Dim path As String = GetSettingPath()
-        Dim fs As New FileStream(path, _
+        Dim obj As Object
+        Using fs As New FileStream(path, _
         FileMode.Open, FileAccess.Read)
-        Dim f As New BinaryFormatter()
-        f.Binder = New SettingsBinder()
-        Dim obj As Object = _
-         f.Deserialize(fs)
-        fs.Close()
+            Dim f As New BinaryFormatter()
+            f.Binder = New SettingsBinder()
+            obj = _
+             f.Deserialize(fs)
+            fs.Close()
+        End Using
 
         Settings.Instance = DirectCast(obj, Settings)
     End Sub
 
     Public Shared Sub SaveToBinaryFile()
-        Dim path As String = GetSettingPath()
+        Dim path As String = GetSettingDir()
+        If Directory.Exists(path) = False Then Directory.CreateDirectory(path)
+        path = GetSettingPath()
         Dim fs As New FileStream(path, _
         FileMode.Create, FileAccess.Write)
         Dim f As New BinaryFormatter()
@@ -170,14 +175,17 @@ Partial Public Class Settings
 
         Dim regKey As Microsoft.Win32.RegistryKey = GetSettingRegistry()
 
-        ' When the value is absent, Instance is left unchanged.
-        If regKey.GetValue(valueName) IsNot Nothing Then
-            Dim bs As Byte() = DirectCast(regKey.GetValue(valueName), Byte())
-            Dim ms As New MemoryStream(bs, False)
-            Settings.Instance = DirectCast(bf.Deserialize(ms), Settings)
-            ms.Close()
-        End If
-        regKey.Close()
+        Try
+            ' When the value is absent, Instance is left unchanged.
+            If regKey.GetValue(valueName) IsNot Nothing Then
+                Dim bs As Byte() = DirectCast(regKey.GetValue(valueName), Byte())
+                Dim ms As New MemoryStream(bs, False)
+                Settings.Instance = DirectCast(bf.Deserialize(ms), Settings)
+                ms.Close()
+            End If
+        Finally
+            regKey.Close()
+        End Try
     End Sub
 
     Public Shared Sub LoadFromRegistrySTR(ByVal valueName As String, ByRef str As String)
