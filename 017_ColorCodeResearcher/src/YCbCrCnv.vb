@@ -20,9 +20,9 @@ Public Class YCbCrCnv
         temp._Y = rComponent * 0.299 + (gComponent * 0.587 + bComponent * 0.114)
         ' Cb weights sum to zero, so any grey gives Cb 0 and pure blue gives exactly 0.5. The Y
         ' weights sum to 1.0, so grey 128 gives Y ≈ 0.502.
-        temp._Cb = ((rComponent * 0.168736 - gComponent * 0.331264) * -1) + bComponent * 0.5
+        temp._Cb = ((rComponent * 0.168736 + gComponent * 0.331264) * -1) + bComponent * 0.5
         ' Cr weights also sum to zero; pure red gives exactly 0.5.
-        temp._Cr = (rComponent * 0.5) - (gComponent * 0.418688 - bComponent * 0.081312)
+        temp._Cr = (rComponent * 0.5) - (gComponent * 0.418688 + bComponent * 0.081312)
 
         Return temp
     End Function
@@ -32,7 +32,7 @@ Public Class YCbCrCnv
         ' Convert.ToInt32 rounds halves to even. Y 0.299 with Cr 0.5 gives (0.299 + 0.701) × 255 =
         ' 255.
         Dim red As Integer = Convert.ToInt32((y + 1.402 * cr) * 255)
-        Dim green As Integer = Convert.ToInt32(((y - (0.344136 * cb - 0.714136 * cr)) * 255))
+        Dim green As Integer = Convert.ToInt32(((y - (0.344136 * cb + 0.714136 * cr)) * 255))
         ' Y 0.114 with Cb 0.5 gives (0.114 + 0.886) × 255 = 255.
         Dim blue As Integer = Convert.ToInt32(((y + 1.772 * cb) * 255))
         Return New RGBcnv.RGB() With {._Red = red, ._Green = green, ._Blue = blue}
