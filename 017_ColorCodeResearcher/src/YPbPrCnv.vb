@@ -19,9 +19,9 @@ Public Class YPbPrCnv
         temp._Y = rComponent * 0.2126 + (gComponent * 0.7152 + bComponent * 0.0722)
         ' Pb weights sum to zero, so greys give Pb 0 and pure blue gives exactly 0.5. The Y
         ' weights sum to 1.0.
-        temp._Pb = ((rComponent * 0.114572 - gComponent * 0.385428) * -1) + bComponent * 0.5
+        temp._Pb = ((rComponent * 0.114572 + gComponent * 0.385428) * -1) + bComponent * 0.5
         ' Pr weights also sum to zero; pure red gives exactly 0.5.
-        temp._Pr = (rComponent * 0.5) - (gComponent * 0.454153 - bComponent * 0.045847)
+        temp._Pr = (rComponent * 0.5) - (gComponent * 0.454153 + bComponent * 0.045847)
 
         Return temp
     End Function
@@ -31,7 +31,7 @@ Public Class YPbPrCnv
         ' Convert.ToInt32 rounds halves to even. Y 0.2126 with Pr 0.5 gives (0.2126 + 0.7874) ×
         ' 255 = 255.
         Dim red As Integer = Convert.ToInt32((y + 1.5748 * pr) * 255)
-        Dim green As Integer = Convert.ToInt32((y - (0.187324 * pb - 0.468124 * pr)) * 255)
+        Dim green As Integer = Convert.ToInt32((y - (0.187324 * pb + 0.468124 * pr)) * 255)
         ' Y 0.0722 with Pb 0.5 gives (0.0722 + 0.9278) × 255 = 255.
         Dim blue As Integer = Convert.ToInt32((y + 1.8556 * pb) * 255)
 
