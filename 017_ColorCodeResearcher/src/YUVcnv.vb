@@ -19,9 +19,9 @@ Public Class YUVcnv
         temp._Y = rComponent * 0.299 + (gComponent * 0.587 + bComponent * 0.114)
         ' U weights add up to 0.00001, so white gives U of 0.00001 rather than 0; pure blue gives
         ' 0.436, the upper limit.
-        temp._U = ((rComponent * 0.14713 - gComponent * 0.28886) * -1) + bComponent * 0.436
+        temp._U = ((rComponent * 0.14713 + gComponent * 0.28886) * -1) + bComponent * 0.436
         ' V weights sum to exactly zero; pure red gives 0.615, the upper limit.
-        temp._V = (rComponent * 0.615) - (gComponent * 0.51499 - bComponent * 0.10001)
+        temp._V = (rComponent * 0.615) - (gComponent * 0.51499 + bComponent * 0.10001)
 
         Return temp
     End Function
@@ -30,7 +30,7 @@ Public Class YUVcnv
         ' Convert.ToInt32 rounds halves to even. Y 0.299 with V 0.615 gives about (0.299 + 0.701)
         ' × 255 = 255.
         Dim red As Integer = Convert.ToInt32((y + 1.1398373983739838 * v) * 255)
-        Dim green As Integer = Convert.ToInt32(((y - (0.39465170435897035 * u - 0.5805986066674976 * v)) * 255))
+        Dim green As Integer = Convert.ToInt32(((y - (0.39465170435897035 * u + 0.5805986066674976 * v)) * 255))
         ' Y 0.114 with U 0.436 gives about (0.114 + 0.886) × 255 = 255.
         Dim blue As Integer = Convert.ToInt32(((y + 2.032110091743119 * u) * 255))
         Return New RGBcnv.RGB() With {._Red = red, ._Green = green, ._Blue = blue}
