@@ -68,9 +68,12 @@ Public Class brabetroNet
         ' caught and reach the caller.
         Dim targetfile = "http://brabetro.jp/DataTexts/" & filename & ".txt"
         Dim wc As Net.WebClient = New Net.WebClient()
-        wc.Encoding = System.Text.Encoding.UTF8
-        nettext = wc.DownloadString(targetfile)
-        wc.Dispose()
+        Try
+            wc.Encoding = System.Text.Encoding.UTF8
+            nettext = wc.DownloadString(targetfile)
+        Finally
+            wc.Dispose()
+        End Try
 
     End Sub
 
@@ -124,10 +127,10 @@ Public Class brabetroNet
                         ' Only the first line whose name matches the assembly name is used,
                         ' because of Exit For.
                         If sp2(0) = an Then
-                            Select Case sp2(1)
-                                Case Is < mj.ToString
+                            Select Case Val(sp2(1))
+                                Case Is < mj
                                     '新しいバージョンではないので終了
-                                Case mj.ToString
+                                Case mj
                                     ' The minor number is padded to two digits to match the list,
                                     ' so minor 5 compares as "05".
                                     Select Case sp2(2)
@@ -139,7 +142,7 @@ Public Class brabetroNet
                                             bv = True
                                             '新しいバージョンあり！
                                     End Select
-                                Case Is > mj.ToString
+                                Case Is > mj
                                     bv = True
                                     '新しいバージョンあり！
                             End Select
