@@ -269,7 +269,9 @@ Partial Public Class Form6
         ' bmp1 can be released after this.
         g2.DrawImage(bmp1, 0, 0, PictureBox2.Width, PictureBox2.Height)
         g2.Dispose()
+        Dim oldImage As Image = PictureBox2.Image
         PictureBox2.Image = bmp2
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         bmp1.Dispose()
     End Sub
 
@@ -355,8 +357,8 @@ Partial Public Class Form6
             'refer  Form1.vb(Form1)
             '
             Dim strToolTip As String
-            strToolTip = dgv(1, e.RowIndex).Value
-            If dgv(2, e.RowIndex).Value Is Nothing Then
+            If dgv.ColumnCount > 1 Then strToolTip = dgv(1, e.RowIndex).Value
+            If dgv.ColumnCount < 3 OrElse dgv(2, e.RowIndex).Value Is Nothing Then
             Else
                 strToolTip = strToolTip & "　" & dgv(2, e.RowIndex).Value   ' 横に並べる
 
@@ -705,7 +707,7 @@ Partial Public Class Form6
     End Sub
     '
     Private Sub ToolStripMenuItemCopy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemCopy.Click
-        Clipboard.SetText(tooltiptext)
+        If Not String.IsNullOrEmpty(tooltiptext) Then Clipboard.SetText(tooltiptext)
         ContextMenuStrip1.Close()
     End Sub
     '
@@ -857,6 +859,7 @@ Partial Public Class Form6
         ' HEX部分をform1の色コレクションに追加する
         '
         If Not Initialized Then Exit Sub
+        If tooltiptext = "" Then Exit Sub
         '
         Dim str, value As String
         Dim arr() As String
