@@ -40,8 +40,13 @@ Public Class ClassPDF
                                  , MessageBoxDefaultButton.Button1)
                         Select Case result
                             Case DialogResult.Yes
-                                My.Computer.Network.DownloadFile(fullUrl, fileName, "", "", True, 60000, True,
-                                                                 Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                                Try
+                                    My.Computer.Network.DownloadFile(fullUrl, fileName, "", "", True, 60000, True,
+                                                                     Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                                Catch ex As Exception
+                                    MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+                                    Exit Sub
+                                End Try
                                 'ファイルの書き込みが完了するのを待つ
                                 Dim documentDownLoadStat As Boolean = False
                                 Do
@@ -124,8 +129,13 @@ Public Class ClassPDF
                                 Loop While CheckFileUsing(fileName) = True
                             End If
 
-                            My.Computer.Network.DownloadFile(fullUrl, fileName, "", "", True, 60000, True,
-                                                              Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                            Try
+                                My.Computer.Network.DownloadFile(fullUrl, fileName, "", "", True, 60000, True,
+                                                                  Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+                            Catch ex As Exception
+                                MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
+                                Exit Sub
+                            End Try
                             'ファイルの書き込みが完了するのを待つ
                             Dim documentDownLoadStat As Boolean = False
                             Do
@@ -178,6 +188,8 @@ Public Class ClassPDF
             If proc.Start() = False Then
                 MessageBox.Show("起動に失敗しました。", "エラー", MessageBoxButtons.OK)
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         Catch ex As InvalidOperationException
             MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK)
         End Try
@@ -213,6 +225,7 @@ Public Class ClassPDF
                 Dim errres As HttpWebResponse = CType(ex.Response, HttpWebResponse)
                 Console.WriteLine(errres.ResponseUri)
                 Console.WriteLine("{0}:{1}", errres.StatusCode, errres.StatusDescription)
+                errres.Close()
 
                 pdfStatus = "9"
             Else
