@@ -164,6 +164,7 @@ Partial Public Class Dialog2
         If Form1.ossw Then
             Dim brushDark As SolidBrush = New SolidBrush(ToolTipCLRBdarker)
             e.Graphics.FillRectangle(brushDark, e.Bounds)
+            brushDark.Dispose()
         Else
             e.Graphics.FillPath(txtBrushStyle, gfxBackgnd)
         End If
@@ -311,6 +312,7 @@ Partial Public Class Dialog2
             sizeC = e.Graphics.MeasureString(tTipText, fnt, e.Bounds.Width, fmt)
             rectC.X = CSng(e.Bounds.Width / 2 - sizeC.Width / 2)
             rectC.Y = CSng(e.Bounds.Height / 2 - sizeC.Height / 2)
+            txtBrush.Dispose()
             If CntgRodLine(3) = 1 Then
                 txtBrush = New SolidBrush(Color.Red)
             Else
@@ -626,7 +628,9 @@ Partial Public Class Dialog2
         If tWorDs(0) = "Cuneiform" Then
             ' Cuneiform always uses 42 points, whatever size was picked above. This font is the
             ' one disposed at the end.
-            fnt = New Font(fnt.Name, 42, fnt.Style)
+            Dim fnt42 As New Font(fnt.Name, 42, fnt.Style)
+            fnt.Dispose()
+            fnt = fnt42
             fmt.Alignment = StringAlignment.Center
             fmt.LineAlignment = StringAlignment.Center
             fmt.HotkeyPrefix = HotkeyPrefix.None
