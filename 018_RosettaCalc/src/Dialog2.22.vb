@@ -545,7 +545,7 @@ Partial Public Class Dialog2
         cmkt(0) = CInt(rtCmplTate) : cmkt(1) = CInt(rtCmplR17) : cmkt(2) = CInt(rtCmplR18)
         cmkt(3) = CInt(rtCmplR19)
 
-        TbkCmpl.Value = cmkt(i2) : LbkCmpl.Text = rtCmplTate
+        TbkCmpl.Value = cmkt(i2) : LbkCmpl.Text = cmkt(i2).ToString
 
         'radix
         strRT = rtWork10.Split(","c)
