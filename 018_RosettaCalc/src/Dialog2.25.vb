@@ -136,8 +136,8 @@ Partial Public Class Dialog2
                     Form1.MyOwnSW = False
                     ' The kanji preview uses an unsigned sample, unlike the negative one above.
                     Form1.KanjiBunkaKen(I, "123456789.012", LBF2(I).Text, False, iRBky, iRBkc, iRBkd, jCBkc, iRBkn)
-                    ToolTip1.SetToolTip(LBF1(I), LBF1(I).Text)
-                    ToolTip1.SetToolTip(CBF1(I), LBF1(I).Text)
+                    ToolTip1.SetToolTip(LBF2(I), LBF2(I).Text)
+                    ToolTip1.SetToolTip(CBF2(I), LBF2(I).Text)
                 Next
 
             Case 1 ' JISx
