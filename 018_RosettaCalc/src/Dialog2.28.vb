@@ -295,7 +295,7 @@ Partial Public Class Dialog2
         ToolTip1.SetToolTip(LBx(index), LBx(index).Text)
         tipSTR2 = "クリックで１～５の切替、右クリックでフォント変更" + vbCrLf + "現在の設定フォント：" + LBx(index).Font.Name
         ToolTip2.SetToolTip(LBx(index), tipSTR2)
-        DialogToolTipShow(ToolTip1.GetToolTip(sender), ToolTip2.GetToolTip(sender), sender.Tag)
+        DialogToolTipShow(ToolTip1.GetToolTip(sender), ToolTip2.GetToolTip(sender), RBx(index).Tag)
 
     End Sub
     Private Sub LBxs_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LBx1.MouseLeave, LBx2.MouseLeave, LBx4.MouseLeave, LBx3.MouseLeave, LBx5.MouseLeave
@@ -664,9 +664,9 @@ Partial Public Class Dialog2
     Private Sub DataGridView2_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView2.CurrentCellDirtyStateChanged
 
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
-        ' Only column 0 edits are committed here, yet the recalculation below runs on every dirty
-        ' change.
-        If dgv.CurrentCellAddress.X = 0 Then
+        ' Only column 0 and column 5 edits are committed here, yet the recalculation below runs on
+        ' every dirty change.
+        If dgv.CurrentCellAddress.X = 0 Or dgv.CurrentCellAddress.X = 5 Then
             If dgv.IsCurrentCellDirty = True Then
                 dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             End If
