@@ -138,6 +138,7 @@ Partial Public Class Dialog2
             ' with the same confirmations as a double click.
             Case Keys.Return
                 If iC >= 0 And iR >= 0 Then
+                    If dgv.Item(iC, iR).Value Is DBNull.Value OrElse dgv.Item(iC, iR).Value = "" Then Exit Select
                     If DataGridView2.CurrentCellAddress.X > 0 And DataGridView2.CurrentCellAddress.X < 5 And DataGridView2.CurrentCellAddress.Y >= 0 Then
                         If Not DataGridView2.CurrentCell.Displayed Then
                             DataGridView2.FirstDisplayedCell = DataGridView2.CurrentCell
