@@ -11,8 +11,8 @@ Partial Public Class Dialog2
         If TypeOf sender Is Label Then
             Dim PSR As Label = sender
             If PSR.Name <> LBgez.Name Then
-                FontChangerToolTipMessage("ゲエズ数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & LBgez.Font.Name)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("ゲエズ数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & LBgez.Font.Name)
             Else
                 Panel1.Focus()
             End If
@@ -32,8 +32,8 @@ Partial Public Class Dialog2
         If TypeOf sender Is Label Then
             Dim PSR As Label = sender
             If PSR.Name <> LBheb.Name Then
-                FontChangerToolTipMessage("ヘブライ数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & LBheb.Font.Name)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("ヘブライ数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & LBheb.Font.Name)
             Else
                 Panel1.Focus()
             End If
@@ -52,8 +52,8 @@ Partial Public Class Dialog2
         If TypeOf sender Is Label Then
             Dim PSR As Label = sender
             If PSR.Name <> LBabj.Name Then
-                FontChangerToolTipMessage("アブジャド数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & LBabj.Font.Name)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("アブジャド数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & LBabj.Font.Name)
             Else
                 Panel1.Focus()
             End If
@@ -96,8 +96,8 @@ Partial Public Class Dialog2
         If TypeOf sender Is Label Then
             Dim PSR As Label = sender
             If PSR.Name <> LBbri.Name Then
-                FontChangerToolTipMessage("点字数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & LBbri.Font.Name)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("点字数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & LBbri.Font.Name)
             Else
                 Panel1.Focus()
             End If
@@ -141,8 +141,8 @@ Partial Public Class Dialog2
                 End Select
                 ' The font check runs before FN is appended to the tooltip text.
                 FontCheckS(FN, F1)
-                FontChangerToolTipMessage("エジプト・ヒエログリフ数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & FN)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("エジプト・ヒエログリフ数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & FN)
             Else
                 Panel1.Focus()
             End If
@@ -171,8 +171,8 @@ Partial Public Class Dialog2
                 Else
                     FontCheckS(FN, F1)
                 End If
-                FontChangerToolTipMessage("エジプト系数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & FN)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("エジプト系数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & FN)
             Else
                 Panel1.Focus()
             End If
@@ -194,8 +194,8 @@ Partial Public Class Dialog2
         If TypeOf sender Is Label Then
             Dim PSR As Label = sender
             If PSR.Name <> LBcpE.Name Then
-                FontChangerToolTipMessage("コプト・エパクト数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & LBcpE.Font.Name)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("コプト・エパクト数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & LBcpE.Font.Name)
             Else
                 Panel1.Focus()
             End If
@@ -223,8 +223,8 @@ Partial Public Class Dialog2
                     Case RBrm01.Checked : FontCheckX(FN, "Rumi")
                     Case RBrm02.Checked : FontCheckG(FN)
                 End Select
-                FontChangerToolTipMessage("ルーミー数字記号のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & FN)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("ルーミー数字記号のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & FN)
             Else
                 Panel1.Focus()
             End If
@@ -245,8 +245,8 @@ Partial Public Class Dialog2
         If TypeOf sender Is Label Then
             Dim PSR As Label = sender
             If PSR.Name <> LBcun.Name Then
-                FontChangerToolTipMessage("楔形数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & FN)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("楔形数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & FN)
             Else
                 Panel1.Focus()
             End If
@@ -265,8 +265,8 @@ Partial Public Class Dialog2
         If TypeOf sender Is Label Then
             Dim PSR As Label = sender
             If PSR.Name <> LBopc.Name Then
-                FontChangerToolTipMessage("古代ペルシア数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & LBopc.Font.Name)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("古代ペルシア数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & LBopc.Font.Name)
             Else
                 Panel1.Focus()
             End If
@@ -299,8 +299,8 @@ Partial Public Class Dialog2
                     F1 = "Quivira"
                     FontCheckS(FN, F1)
                 End If
-                FontChangerToolTipMessage("古代アラビア系数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & FN)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("古代アラビア系数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & FN)
             Else
                 Panel1.Focus()
             End If
@@ -335,8 +335,8 @@ Partial Public Class Dialog2
                     End Select
                     FontCheckS(FN, F1)
                 End If
-                FontChangerToolTipMessage("レバント系数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & FN)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("レバント系数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & FN)
             Else
                 Panel1.Focus()
             End If
@@ -367,8 +367,8 @@ Partial Public Class Dialog2
                     End Select
                     FontCheckS(FN, F1)
                 End If
-                FontChangerToolTipMessage("ブラーフミー系数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & FN)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("ブラーフミー系数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & FN)
             Else
                 Panel1.Focus()
             End If
@@ -387,8 +387,8 @@ Partial Public Class Dialog2
         If TypeOf sender Is Label Then
             Dim PSR As Label = sender
             If PSR.Name <> LBary.Name Then
-                FontChangerToolTipMessage("アリヤバータ数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & LBary.Font.Name)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("アリヤバータ数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & LBary.Font.Name)
             Else
                 Panel1.Focus()
             End If
@@ -409,8 +409,8 @@ Partial Public Class Dialog2
             Dim PSR As Label = sender
             If PSR.Name <> LBkpd.Name Then
                 FontCheckS_Katapaya(FN)
-                FontChangerToolTipMessage("カタパヤーディ数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(PSR))
-                ToolTip2.SetToolTip(PSR, ToolTip2.GetToolTip(PSR) & vbCrLf & "現在の設定フォント：" & FN)
+                Dim T2 As String = ToolTip2.GetToolTip(PSR) : FontChangerToolTipMessage("カタパヤーディ数字のフォントは、ここを右クリックしても変更できます。", T2)
+                ToolTip2.SetToolTip(PSR, T2 & vbCrLf & "現在の設定フォント：" & FN)
                 ' Focus moves to OK_Button after the label's tooltip text is built.
                 OK_Button.Focus() : OK_Button.Select()
             Else
@@ -434,8 +434,8 @@ Partial Public Class Dialog2
         ToolTipCLRB = tl.BackColor : ToolTipCLRF = tl.ForeColor : ToolTipFont = LBkpd.Font
         Dim FN As String = ToolTipFont.Name
         FontCheckS_Katapaya(FN)
-        FontChangerToolTipMessage("カタパヤーディ数字のフォントは、ここを右クリックしても変更できます。", ToolTip2.GetToolTip(tl))
-        ToolTip2.SetToolTip(tl, ToolTip2.GetToolTip(tl) & vbCrLf & "現在の設定フォント：" & FN)
+        Dim T2 As String = ToolTip2.GetToolTip(tl) : FontChangerToolTipMessage("カタパヤーディ数字のフォントは、ここを右クリックしても変更できます。", T2)
+        ToolTip2.SetToolTip(tl, T2 & vbCrLf & "現在の設定フォント：" & FN)
         ' The primary tooltip text is reset to the label's own text on every entry.
         ToolTip1.SetToolTip(tl, tl.Text)
 
