@@ -567,7 +567,7 @@ Partial Public Class Dialog2
         ' The sample starts in the active font, so it keeps that face if no entry of L passes
         ' FontCheckAvailable.
         ToolTipFont = New Font(F1, 9, TFs)
-        ' The label comes from the active font name, not from the face picked from L below.
+        ' This label describes the active font; a face picked from L below gets its own label.
         Dim F2 As String = "推奨" : If F1.StartsWith("Unifont") Then F2 = "表示可能"
         Dim F As Integer = -1
         For i As Integer = 0 To L.Length - 1
@@ -582,7 +582,7 @@ Partial Public Class Dialog2
             Dim GF As Boolean = False
             For i As Integer = 0 To L.Length - 1
                 If FontCheckAvailable(L(i)) Then
-                    G &= vbCrLf & vbCrLf & "※選択により例示には" & F2 & "フォント[" & L(i) & "]を適用中"
+                    G &= vbCrLf & vbCrLf & "※選択により例示には" & If(L(i).StartsWith("Unifont"), "表示可能", "推奨") & "フォント[" & L(i) & "]を適用中"
                     G &= vbCrLf & "◆この例示のように表示するには設定フォントを変更します。◆"
                     ToolTipFont = New Font(L(i), 9, TFs) : GF = True : Exit For
                 End If
