@@ -194,7 +194,7 @@ Partial Public Class Dialog2
             ' "B" and LBhie set to "Aegyptus", the label check fails. If only "AegyptusSubset" is
             ' installed, the result is "AegyptusSubset". If neither candidate is installed, the
             ' result is "NewGardiner".
-            Dim ifc As New System.Drawing.Text.InstalledFontCollection
+            Using ifc As New System.Drawing.Text.InstalledFontCollection
             Dim fonts As System.Drawing.FontFamily() = ifc.Families
             Dim cfm As System.Drawing.FontFamily
             For DX = 0 To SrcFnms.Length - 1
@@ -210,6 +210,7 @@ Partial Public Class Dialog2
                     Exit For
                 End If
             Next
+            End Using
             ' The Font constructor substitutes a default family for a name that is not installed,
             ' so returning an absent name does not throw.
             If Fnm = "" Then
@@ -250,7 +251,7 @@ Partial Public Class Dialog2
             End If
         Next
         If Fnm = "" Then
-            Dim ifc As New System.Drawing.Text.InstalledFontCollection
+            Using ifc As New System.Drawing.Text.InstalledFontCollection
             Dim fonts As System.Drawing.FontFamily() = ifc.Families
             Dim cfm As System.Drawing.FontFamily
             For DX = 0 To MayaFnms.Length - 1
@@ -264,6 +265,7 @@ Partial Public Class Dialog2
                     Exit For
                 End If
             Next
+            End Using
             If Fnm = "" Then
                 Fnm = MayaFnms(0)
             End If
