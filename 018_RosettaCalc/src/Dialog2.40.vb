@@ -174,6 +174,7 @@ Partial Public Class Dialog2
             Next
         Next
 
+        IFC.Dispose()
         Return fnm
     End Function
     Private Sub CBcfS_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
