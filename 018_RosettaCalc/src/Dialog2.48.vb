@@ -324,7 +324,7 @@ Partial Public Class Dialog2
             Dim Cx As Integer = DG.CurrentCellAddress.X
             Dim Cy As Integer = DG.CurrentCellAddress.Y
             ' The row removed is the one holding the cursor, in whatever column the cursor is.
-            DG.Rows.RemoveAt(Cy)
+            If Cy >= 0 AndAlso Not DG.Rows(Cy).IsNewRow Then DG.Rows.RemoveAt(Cy)
             MessageBox.Show("指定の１行を削除しました。", "RosettaCalc 行削除", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             MessageBox.Show("行削除はキャンセルされました。", "RosettaCalc 行削除", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -346,6 +346,7 @@ Partial Public Class Dialog2
                 Me.ComboBoxSyoGengoFont.Items.Add(FFL.Name)
             End If
         Next
+        fonts.Dispose()
         ' With no saved font name, the default cell font of DataGridView1 is used as the one to
         ' select.
         If SGF = "" Then SGF = DataGridView1.DefaultCellStyle.Font.Name.ToString
