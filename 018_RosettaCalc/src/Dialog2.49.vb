@@ -491,6 +491,7 @@ Partial Public Class Dialog2
 
     Dim t As String = "" : Dim b1 As Boolean = False : Dim b2 As Boolean = False 'n = 0～4 radix1～5
     Call Rdix_TextAndHantei(t, b1, b2)
+    b1 = rdki(n) : b2 = rdkk(n)
     Call Simul_BOH_KetaEdit(t, b1, b2, rdkn(n), rdkt(n), n.ToString, t)
 
     Call Form1.BOH_DispEdit(rdrd(n).ToString, rdkd(n), t, t)
