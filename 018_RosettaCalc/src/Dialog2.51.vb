@@ -68,6 +68,7 @@ Partial Public Class Dialog2
                 p.X = l.Width / 2 - siz.Width / 2
             End If
             p.Y = l.Height / 2 - siz.Height / 2
+            bb.Dispose()
             bb = New SolidBrush(l.ForeColor)
             e.Graphics.DrawString(s, f, bb, p)
             f.Dispose()
@@ -94,6 +95,7 @@ Partial Public Class Dialog2
             ' is used.
             Dim siz As SizeF = e.Graphics.MeasureString(ss, f, l.Width + 500, sf)
             p.X = l.Padding.Left : p.Y = l.Height / 2 - siz.Height / 2
+            bb.Dispose()
             bb = New SolidBrush(l.ForeColor)
             e.Graphics.DrawString(ss, f, bb, p)
             f.Dispose()
