@@ -47,6 +47,7 @@ Partial Public Class Dialog2
 
                 'Col.:123456 ptR = カラム位置
                 Dim ptR As New PointF(x, ptL.Y)
+                brsF.Dispose()
                 brsF = New SolidBrush(.ForeColor)
 
                 Dim Flag_LBep As Boolean = False
@@ -84,13 +85,14 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
 
             '2桁の数値を180度回転した場合に、行の途中に文字を表示
             'Coptic英語では 12Ϣ = 6000 などのように表記することがある
-            If .Name = LBhie.Name Then
+            If .Name = LBhie.Name And .Text.Length > 0 Then
                 Dim rmj2 As New Font(.Font.Name, .Font.Size, .Font.Style)
                 Dim tgj2 As New Font(LabelTagFontName.Font.Name, .Font.Size, .Font.Style) 'フォント名
                 Dim sfh As New StringFormat
@@ -178,6 +180,7 @@ Partial Public Class Dialog2
                 Dim ptL As New PointF(.Padding.Left, .Height / 2 - szhL.Height / 2)
                 e.Graphics.DrawString(LBLt, tgj2, brsF, ptL)
                 Dim ptR As New PointF(x, .Height / 2 - szhR.Height / 2) 'カラム位置
+                brsF.Dispose()
                 brsF = New SolidBrush(.ForeColor)
                 e.Graphics.DrawString(LBRt, rmj2, brsF, ptR)
 
@@ -210,6 +213,7 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
@@ -237,6 +241,7 @@ Partial Public Class Dialog2
                 Dim ptR As New PointF(x, .Height / 2 - szhR.Height / 2) 'カラム位置
                 ' Only 1 gives red; any other positive value gives black. The numeral ignores
                 ' ForeColor, while the caption keeps it.
+                brsF.Dispose()
                 If CntgRodLine(3) = 1 Then
                     brsF = New SolidBrush(Color.Red)
                 Else
@@ -247,6 +252,7 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
@@ -271,6 +277,7 @@ Partial Public Class Dialog2
                 Dim ptL As New PointF(.Padding.Left, .Height / 2 - szhL.Height / 2)
                 e.Graphics.DrawString(LBLt, tgj2, brsF, ptL)
                 Dim ptR As New PointF(x, .Height / 2 - szhR.Height / 2) 'カラム位置
+                brsF.Dispose()
                 brsF = New SolidBrush(.ForeColor)
                 e.Graphics.DrawString(LBRt, rmj2, brsF, ptR)
 
@@ -295,6 +302,7 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
@@ -322,6 +330,7 @@ Partial Public Class Dialog2
                 Dim ptL As New PointF(.Padding.Left, .Height / 2 - szhL.Height / 2)
                 e.Graphics.DrawString(LBLt, tgj2, brsF, ptL)
                 Dim ptR As New PointF(x, .Height / 2 - szhR.Height / 2) 'カラム位置
+                brsF.Dispose()
                 brsF = New SolidBrush(.ForeColor)
                 e.Graphics.DrawString(LBRt, rmj2, brsF, ptR)
 
@@ -344,6 +353,7 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
@@ -372,6 +382,7 @@ Partial Public Class Dialog2
                 Dim ptL As New PointF(.Padding.Left, .Height / 2 - szhL.Height / 2)
                 e.Graphics.DrawString(LBLt, tgj2, brsF, ptL)
                 Dim ptR As New PointF(x, .Height / 2 - szhR.Height / 2) 'カラム位置
+                brsF.Dispose()
                 brsF = New SolidBrush(.ForeColor)
                 e.Graphics.DrawString(LBRt, rmj2, brsF, ptR)
 
@@ -424,6 +435,7 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
@@ -472,7 +484,9 @@ Partial Public Class Dialog2
                             OffsetY = Push1 * 3
                             ' rmj2 is reused after this Select, so the one-point-larger font also
                             ' sizes the mark and the numeral drawn at the end.
-                            rmj2 = New Font(rmj2.Name, rmj2.Size + 1, rmj2.Style)
+                            Dim rmjOld As Font = rmj2
+                            rmj2 = New Font(rmjOld.Name, rmjOld.Size + 1, rmjOld.Style)
+                            rmjOld.Dispose()
                     End Select
 
                     ' For a 30 px numeral, Push1 is 3, OffsetX is -4 and OffsetY is 3, so rectS is
@@ -508,7 +522,7 @@ Partial Public Class Dialog2
 
 
             'Rum 1/10px
-            If .Name = LBrum.Name Then
+            If .Name = LBrum.Name And .Text.Length > 0 Then
                 Dim rmj2 As New Font(.Font.Name, .Font.Size, .Font.Style)
                 Dim tgj2 As New Font(LabelTagFontName.Font.Name, .Font.Size, .Font.Style) '単位フォント
                 Dim sfh As New StringFormat
@@ -526,6 +540,7 @@ Partial Public Class Dialog2
                 Dim brsF As New SolidBrush(.ForeColor)
                 e.Graphics.DrawString(LBLt, tgj2, brsF, ptL)
                 Dim ptR As New PointF(x, .Height / 2 - szhR.Height / 2) 'カラム位置
+                brsF.Dispose()
                 brsF = New SolidBrush(.ForeColor)
                 e.Graphics.DrawString(LBRt, rmj2, brsF, ptR)
 
@@ -577,12 +592,13 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
 
             'Roman 1/10px
-            If .Name = LBrom.Name Then
+            If .Name = LBrom.Name And .Text.Length > 0 Then
                 Dim rmj2 As New Font(.Font.Name, .Font.Size, .Font.Style)
                 Dim tgj2 As New Font(LabelTagFontName.Font.Name, .Font.Size, .Font.Style)
                 Dim sfh As New StringFormat
@@ -605,6 +621,7 @@ Partial Public Class Dialog2
                 Dim ptL As New PointF(.Padding.Left, .Height / 2 - szhL.Height / 2)
                 e.Graphics.DrawString(LBLt, tgj2, brsF, ptL)
                 Dim ptR As New PointF(x, .Height / 2 - szhR.Height / 2) 'カラム位置
+                brsF.Dispose()
                 brsF = New SolidBrush(.ForeColor)
                 e.Graphics.DrawString(LBRt, rmj2, brsF, ptR)
 
@@ -652,6 +669,7 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
@@ -681,12 +699,13 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
             '古代南アラビア文字 SouthArabian 改行表記時の文字色が薄くなることの対策
             '.SizeToContent は行数の中央に表示されないため.Padding で対策
-            If .Name = LBoab.Name Then
+            If .Name = LBoab.Name And .Text.Length > 0 Then
                 Dim rmj2 As New Font(.Font.Name, .Font.Size, .Font.Style)
                 Dim tgj2 As New Font(LabelTagFontName.Font.Name, .Font.Size, .Font.Style)
                 Dim sfh As New StringFormat
@@ -708,7 +727,7 @@ Partial Public Class Dialog2
                 ' The bitmap is one pixel wider than the measurement. Far alignment puts the text
                 ' at its right edge, and after mirroring the spare column is on the left.
                 Dim rectR As New RectangleF(ptR.X, ptR.Y, CInt(szhR.Width) + 1, CInt(szhR.Height))
-                Dim rectT As New RectangleF(0, ptR.Y, CInt(szhR.Width) + 1, CInt(szhR.Height))
+                Dim rectT As New RectangleF(0, 0, CInt(szhR.Width) + 1, CInt(szhR.Height))
 
                 Dim bmp As New Bitmap(CInt(szhR.Width) + 1, CInt(szhR.Height))
                 Dim g As Graphics = Graphics.FromImage(bmp)
@@ -731,6 +750,7 @@ Partial Public Class Dialog2
                 rmj2.Dispose()
                 tgj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
@@ -753,6 +773,7 @@ Partial Public Class Dialog2
 
                 rmj2.Dispose()
                 sfh.Dispose()
+                brsB.Dispose()
                 brsF.Dispose()
             End If
 
