@@ -264,9 +264,11 @@ Partial Public Class Dialog2
 
         If (Control.MouseButtons And MouseButtons.Left) = MouseButtons.Left Then
         Else
-            ' A new empty menu is assigned on every right press, so the spin box shows no menu of
+            ' An empty menu is assigned on the first right press, so the spin box shows no menu of
             ' its own while the font picker opens.
-            numUD.ContextMenu = New ContextMenu
+            If numUD.ContextMenu Is Nothing Then
+                numUD.ContextMenu = New ContextMenu
+            End If
 
             'メニュー
             Dim topLeft As Point
