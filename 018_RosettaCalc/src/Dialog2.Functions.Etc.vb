@@ -560,6 +560,8 @@ Partial Public Class Dialog2
             ElseIf vCsw = "R1" Then
                 Rrbn1 = Rrbn1 & " " & vCSN & wMSN
             End If
+        Else
+            Rrbn1 = wMSN & Rrbn1
         End If
         ' Digit replacement runs last, on the complete string, in order 0 to 9. Any ASCII digit in
         ' the currency symbol, or in a replacement for a lower digit, is rewritten again by a
