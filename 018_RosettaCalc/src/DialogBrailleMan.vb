@@ -97,18 +97,14 @@ Public Class DialogBrailleMan
             ' Fields are stored by position, so file columns must follow the six-column order
             ' built above. A line with more than six fields makes dtRowBM(i) throw.
             For i = 0 To arrayT.Length - 1
-                ' Every double quote is removed from every field. A field made only of quotes
-                ' stays DBNull in the new row, and quotes inside other values do not survive a
-                ' save and reload.
-                If arrayT(i).Replace("""", "") = "" Then
-                Else
-                    dtRowBM(i) = arrayT(i).Replace("""", "")
+                ' A field that the save wrapped in quotes is unwrapped and its doubled quotes
+                ' undone. An empty field stays DBNull in the new row.
+                If arrayT(i).Length >= 2 AndAlso arrayT(i).StartsWith("""") AndAlso arrayT(i).EndsWith("""") Then
+                    arrayT(i) = arrayT(i).Substring(1, arrayT(i).Length - 2).Replace("""""", """")
                 End If
-                ' A lone double quote is saved as four quote characters: doubled to two, then
-                ' wrapped in quotes. Stripping quotes at 332 leaves that field empty, so this
-                ' check restores the single quote.
-                If arrayT(i) = """""""""" Then
-                    dtRowBM(i) = """"c
+                If arrayT(i) = "" Then
+                Else
+                    dtRowBM(i) = arrayT(i)
                 End If
             Next
             dtTblBM.Rows.Add(dtRowBM)
@@ -220,6 +216,7 @@ Public Class DialogBrailleMan
                 fileReaderZ.Close()
                 fileReaderZ.Dispose()
             Catch ex As Exception
+                If Not System.IO.File.Exists(PathName) Then Exit Sub
                 MessageBox.Show("単語帳'" & AlphabetBrail & "'が他で使用中です。先にそちらを閉じてください。", "ファイルエラー")
                 fileOK = True
             End Try
@@ -402,7 +399,7 @@ Public Class DialogBrailleMan
             dgv.CurrentCell = dgv.Item(selectedC, selectedR)
         End If
 
-        If Not TypeOf dgv.Columns.Item(e.ColumnIndex) Is DataGridViewTextBoxColumn Then Exit Sub
+        If e.ColumnIndex < 0 OrElse Not TypeOf dgv.Columns.Item(e.ColumnIndex) Is DataGridViewTextBoxColumn Then Exit Sub
 
         ' Passing True selects the whole text when editing starts.
         dgv.BeginEdit(True)
@@ -739,6 +736,8 @@ Public Class DialogBrailleMan
         S = S.Replace(vbLf, "")
         S = S.Replace(vbTab, "")
 
+        If S = "" And selectedR < 17 Then Exit Sub
+
         Select Case selectedC
             Case 0, 1
 
@@ -784,8 +783,8 @@ Public Class DialogBrailleMan
                 SystemInformation.DragSize.Height)
             If Not dragSize.Contains(e.X, e.Y) AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
                 'ドラッグ開始
-                DataGridViewBM.DoDragDrop(DataGridViewBM.CurrentCell.Value, DragDropEffects.All)
                 dragging = True
+                DataGridViewBM.DoDragDrop(DataGridViewBM.CurrentCell.Value, DragDropEffects.All)
             End If
             mouseDownPoint = Point.Empty
         End If
