@@ -42,7 +42,7 @@ Partial Class DialogFont
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 0.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.Button2, 0, 0)
-        Me.TableLayoutPanel1.Controls.Add(Me.ComboBox1, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.ComboBox1, 2, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Button1, 1, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.Label1, 2, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.ButtonGaiji, 1, 1)
