@@ -92,6 +92,7 @@ Public Class DialogFont
         Dim font As New Font(s, CType(sender, ComboBox).Font.Size, fs)
         ' The conversion rounds, so a measured height of 19.6 gives an item height of 20.
         e.ItemHeight = CType(e.Graphics.MeasureString(s, font).Height, Integer)
+        font.Dispose()
     End Sub
 
 
