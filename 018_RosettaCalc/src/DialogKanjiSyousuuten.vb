@@ -89,6 +89,7 @@ Public Class DialogKanjiSyousuuten
         'Rescaling the Tooltip Window
         e.ToolTipSize = TextRenderer.MeasureText(ToolTip1.GetToolTip(e.AssociatedControl), _
                                                  ToolTipFontX)
+        ToolTipFontX.Dispose()
     End Sub
 
     Private Sub ToolTip1_Draw(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawToolTipEventArgs)
@@ -109,6 +110,8 @@ Public Class DialogKanjiSyousuuten
         sf.HotkeyPrefix = Drawing.Text.HotkeyPrefix.None
         sf.FormatFlags = StringFormatFlags.NoWrap
         e.Graphics.DrawString(e.ToolTipText, ToolTipFontX, SystemBrushes.ActiveCaptionText, e.Bounds, sf)
+        sf.Dispose()
+        ToolTipFontX.Dispose()
 
 
     End Sub
@@ -302,9 +305,12 @@ Public Class DialogKanjiSyousuuten
         Do While Not IsNothing(Dataline)
             ' sItems holds 257 entries; further lines are read but dropped.
             If j < sItems.Length Then
-                ' Only the first tab-separated field is kept, with all double quotes removed.
+                ' Only the first tab-separated field is kept, with its CSV-style quoting undone.
                 array = Dataline.Split(vbTab)
-                sItems(j) = array(0).Replace("""", "")
+                sItems(j) = array(0)
+                If sItems(j).Length >= 2 AndAlso sItems(j).StartsWith("""") AndAlso sItems(j).EndsWith("""") Then
+                    sItems(j) = sItems(j).Substring(1, sItems(j).Length - 2).Replace("""""", """")
+                End If
                 ' Four double quotes, as SaveUserUnits writes a lone quote, read back as one
                 ' quote.
                 If array(0) = """""""""" Then sItems(j) = """"
