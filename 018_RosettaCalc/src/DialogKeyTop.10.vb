@@ -87,7 +87,7 @@ Partial Public Class DialogKeyTop
         LBxx540.MouseEnter, LBxx539.MouseEnter, LBxx538.MouseEnter, LBxx537.MouseEnter, LBxx536.MouseEnter, LBxx541.MouseEnter, _
         LBxx599.MouseEnter, LBxx598.MouseEnter, LBxx597.MouseEnter, LBxx596.MouseEnter, LBxx595.MouseEnter, LBxx594.MouseEnter, LBxx593.MouseEnter, LBxx592.MouseEnter, LBxx591.MouseEnter, LBxx590.MouseEnter, _
         LBxx589.MouseEnter, LBxx588.MouseEnter, LBxx587.MouseEnter, LBxx586.MouseEnter, LBxx585.MouseEnter, LBxx584.MouseEnter, LBxx583.MouseEnter, LBxx582.MouseEnter, LBxx581.MouseEnter
-        ' This group sets both tooltips but does not call DialogToolTipShow.
+        ' This group sets both tooltips and then calls DialogToolTipShow.
         Dim LBxx As Label
         LBxx = CType(sender, Label)
         ToolTipFont = LBxx.Font
@@ -103,6 +103,7 @@ Partial Public Class DialogKeyTop
         ToolTip2.SetToolTip(LBxx, tips)
 
         Panel2.Focus()      ' フォーカスをMainPanelに移す
+        Call DialogToolTipShow(ToolTip1.GetToolTip(CType(sender, Label)), ToolTip2.GetToolTip(CType(sender, Label)), sender.tag)
     End Sub
     Private Sub LBxx6_MouseEnter(sender As Object, e As System.EventArgs) Handles _
         LBxx620.MouseEnter, LBxx619.MouseEnter, LBxx618.MouseEnter, LBxx617.MouseEnter, LBxx616.MouseEnter, LBxx615.MouseEnter, LBxx614.MouseEnter, LBxx613.MouseEnter, LBxx612.MouseEnter, LBxx611.MouseEnter, _
@@ -598,6 +599,7 @@ Partial Public Class DialogKeyTop
         ' MeasureString returns a Single, and CInt rounds it to the nearest whole number with
         ' halves going to even, so 18.5 gives 18 and 19.5 gives 20.
         e.ItemHeight = CInt(e.Graphics.MeasureString(txt, lbFont).Height)
+        lbFont.Dispose()
     End Sub
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Call FontChange()
