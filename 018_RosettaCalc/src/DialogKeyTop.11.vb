@@ -105,8 +105,9 @@ Partial Public Class DialogKeyTop
             dtemp = Clipboard.GetText()
         Catch ex As Exception
             MessageBox.Show("貼り付けに失敗しました。", "RosettaCalc", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
-        ' If reading the clipboard failed, or it held no text, the cell is overwritten with an
+        ' If the clipboard held no text, the cell is overwritten with an
         ' empty string.
         dgv(colNo, rowNo).Value = dtemp
         For i As Integer = 0 To 9
