@@ -582,7 +582,7 @@ Partial Class DialogKeyTop
         Me.LBxx706.Name = "LBxx706"
         Me.LBxx706.Size = New System.Drawing.Size(22, 20)
         Me.LBxx706.TabIndex = 1520
-        Me.LBxx706.Text = ChrW(&H84) & ChrW(&HE085)
+        Me.LBxx706.Text = ChrW(&H85) & ChrW(&HE085)
         Me.LBxx706.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LBxx705
