@@ -489,6 +489,7 @@ Public Class DialogToolTip1
                 ' ascent lower. Its width is 0.17 x 45 = 7.65 at the default size.
                 e.Graphics.DrawLine(pen, rectf.Left + italicAdjust, rectf.Top, rectf.Right, rectf.Top + ascentPixel)
                 pen.Dispose()
+                regions(0).Dispose()
 
             End If
 
@@ -513,6 +514,7 @@ Public Class DialogToolTip1
 
             ' fBrush is replaced here and later draws in this call use the new colour: red when
             ' CntgRodLine(3) is 1, black otherwise.
+            fBrush.Dispose()
             If Dialog2.CntgRodLine(3) = 1 Then
                 fBrush = New SolidBrush(Color.Red)
             Else
@@ -564,6 +566,7 @@ Public Class DialogToolTip1
                 ' px, with an italic shift of 2.25 px.
                 e.Graphics.DrawLine(pen, rectf.Left + italicAdjust, rectf.Top + linewidth, rectf.Right + italicAdjust, rectf.Top + linewidth)
                 pen.Dispose()
+                regions(0).Dispose()
 
             End If
 
@@ -606,6 +609,7 @@ Public Class DialogToolTip1
                 End If
                 e.Graphics.DrawLine(pen, rectf.Left + italicAdjust, rectf.Top + linewidth, rectf.Right + italicAdjust, rectf.Top + linewidth)
                 pen.Dispose()
+                regions(0).Dispose()
 
             End If
 
@@ -656,6 +660,7 @@ Public Class DialogToolTip1
                 Dim pen As New Pen(fBrush, linewidth)
                 e.Graphics.DrawLine(pen, rectf.Left + italicAdjust, rectf.Top + linewidth * 3, rectf.Right + italicAdjust, rectf.Top + linewidth * 3)
                 pen.Dispose()
+                regions(0).Dispose()
 
             End If
             '＊2 2本線上
@@ -676,6 +681,7 @@ Public Class DialogToolTip1
                 Dim pen As New Pen(fBrush, linewidth)
                 e.Graphics.DrawLine(pen, rectf.Left + italicAdjust, rectf.Top + linewidth * 1, rectf.Right + italicAdjust, rectf.Top + linewidth * 1)
                 pen.Dispose()
+                regions(0).Dispose()
 
             End If
             '＊3 2本線下 
@@ -696,6 +702,7 @@ Public Class DialogToolTip1
                 Dim pen As New Pen(fBrush, linewidth)
                 e.Graphics.DrawLine(pen, rectf.Left + italicAdjust, rectf.Top - linewidth * 1, rectf.Right + italicAdjust, rectf.Top - linewidth * 1)
                 pen.Dispose()
+                regions(0).Dispose()
 
             End If
 
@@ -851,6 +858,7 @@ Public Class DialogToolTip1
                         ' one below it, 2.7 px each at 45 pt.
                         e.Graphics.DrawLine(pen, rectf.Left, rectf.Bottom - linewidth * 1, rectf.Right, rectf.Bottom - linewidth * 1)
                         pen.Dispose()
+                        regions(0).Dispose()
 
                     End If
                     '下線開始
@@ -877,6 +885,7 @@ Public Class DialogToolTip1
                         Dim pen As New Pen(fBrush, linewidth)
                         e.Graphics.DrawLine(pen, rectf.Left, rectf.Bottom + linewidth * 1, rectf.Right, rectf.Bottom + linewidth * 1)
                         pen.Dispose()
+                        regions(0).Dispose()
 
                     End If
                 End If
@@ -927,6 +936,7 @@ Public Class DialogToolTip1
                         Dim pen As New Pen(fBrush, linewidth)
                         e.Graphics.DrawLine(pen, rectf.Left, rectf.Bottom - linewidth * 1, rectf.Right, rectf.Bottom - linewidth * 1)
                         pen.Dispose()
+                        regions(0).Dispose()
 
                     End If
 
@@ -954,6 +964,7 @@ Public Class DialogToolTip1
                         Dim pen As New Pen(fBrush, linewidth)
                         e.Graphics.DrawLine(pen, rectf.Left, rectf.Bottom + linewidth * 1, rectf.Right, rectf.Bottom + linewidth * 1)
                         pen.Dispose()
+                        regions(0).Dispose()
 
                     End If
 
@@ -1026,6 +1037,7 @@ Public Class DialogToolTip1
                     End If
 
                     pen.Dispose()
+                    regions(0).Dispose()
 
                 End If
 
@@ -1039,7 +1051,9 @@ Public Class DialogToolTip1
 
             ' Cuneiform is redrawn at 42 pt in place of the size chosen above. Only this new font
             ' is disposed at the end.
-            fontL = New Font(fontL.Name, 42.0F, fontL.Style)
+            Dim baseFont As Font = fontL
+            fontL = New Font(baseFont.Name, 42.0F, baseFont.Style)
+            baseFont.Dispose()
 
             stringF.Alignment = StringAlignment.Center
             stringF.LineAlignment = StringAlignment.Center
@@ -1104,6 +1118,8 @@ Public Class DialogToolTip1
         ' Disposed last because every effect above reuses stringF and fontL.
         stringF.Dispose()
         fontL.Dispose()
+        fBrush.Dispose()
+        bgBrush.Dispose()
 
     End Sub
 
