@@ -246,6 +246,7 @@ Public Class DialogToolTip2
            System.Drawing.Drawing2D.SmoothingMode.AntiAlias
 
         e.Graphics.FillPath(grBrush, shape)
+        grBrush.Dispose()
 
         ' Clips the window to the balloon, so the area outside it is neither shown nor clicked.
         Me.Region = New Region(shape)
