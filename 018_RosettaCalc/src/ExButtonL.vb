@@ -1,6 +1,9 @@
 Public Class ExButtonL
     Inherits System.Windows.Forms.Button
 
+    ' Font created by this control, kept so it can be released when replaced.
+    Private mOwnFont As System.Drawing.Font
+
     Public Sub New()
         MyBase.New()
         ' Clicks must not take focus away from the input control.
@@ -22,6 +25,8 @@ Public Class ExButtonL
             Case Else
                 Me.Font = New System.Drawing.Font(Me.Font.Name, flSmaller * 0.4F, Me.Font.Style)
         End Select
+        If mOwnFont IsNot Nothing Then mOwnFont.Dispose()
+        mOwnFont = Me.Font
         MyBase.OnResize(e)
     End Sub
 
@@ -39,6 +44,8 @@ Public Class ExButtonL
             Case Else
                 Me.Font = New System.Drawing.Font(Me.Font.Name, flSmaller * 0.4F, Me.Font.Style)
         End Select
+        If mOwnFont IsNot Nothing Then mOwnFont.Dispose()
+        mOwnFont = Me.Font
         MyBase.OnTextChanged(e)
     End Sub
 
