@@ -1,6 +1,8 @@
 Public Class ExButtonS
     Inherits System.Windows.Forms.Button
 
+    Private m_Font As System.Drawing.Font
+
     Public Sub New()
         MyBase.New()
         ' Keeps clicks from taking focus off the input control.
@@ -13,7 +15,10 @@ Public Class ExButtonS
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
         Dim flSmaller As Single
         flSmaller = IIf((Me.Height < Me.Width), PixelsToPoints(Me.Height, True), PixelsToPoints(Me.Width, False))
-        Me.Font = New System.Drawing.Font(Me.Font.Name, flSmaller * 0.5F, Me.Font.Style)
+        Dim oldFont As System.Drawing.Font = m_Font
+        m_Font = New System.Drawing.Font(Me.Font.Name, flSmaller * 0.5F, Me.Font.Style)
+        Me.Font = m_Font
+        If oldFont IsNot Nothing Then oldFont.Dispose()
         MyBase.OnResize(e)
     End Sub
 
