@@ -1,6 +1,8 @@
 Public Class ExButtonSS
     Inherits System.Windows.Forms.Button
 
+    Private m_fntOwned As System.Drawing.Font
+
     Public Sub New()
         MyBase.New()
         Me.SetStyle(System.Windows.Forms.ControlStyles.Selectable, False)
@@ -10,7 +12,10 @@ Public Class ExButtonSS
         Dim flSmaller As Single
         flSmaller = IIf((Me.Height < Me.Width), PixelsToPoints(Me.Height, True), PixelsToPoints(Me.Width, False))
         ' A 38 percent scale: a 40 px side at 96 dpi gives 11.4 pt.
-        Me.Font = New System.Drawing.Font(Me.Font.Name, flSmaller * 0.38F, Me.Font.Style)
+        Dim fntOld As System.Drawing.Font = m_fntOwned
+        m_fntOwned = New System.Drawing.Font(Me.Font.Name, flSmaller * 0.38F, Me.Font.Style)
+        Me.Font = m_fntOwned
+        If fntOld IsNot Nothing Then fntOld.Dispose()
         MyBase.OnResize(e)
     End Sub
 
