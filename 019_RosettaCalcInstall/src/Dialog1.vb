@@ -29,6 +29,7 @@ Public Class Dialog1
             instFontNames(cnt) = i.Name
             cnt = cnt + 1
         Next
+        instFontCollection.Dispose()
         Array.Sort(instFontNames)
         ListBoxEudcFont.Items.Clear()
         For i = 0 To instFontNames.Length - 1
