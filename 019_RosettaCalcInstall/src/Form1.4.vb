@@ -26,7 +26,7 @@ Partial Public Class Form1
             Catch ex As Exception   '(1)
                 btn = True   '(1)
             End Try   '(1)
-        Loop While (btn = True)   '(1)
+        Loop While (btn = True) AndAlso File.Exists(csvPathW)   '(1)
 
         Dim enc As Encoding = Encoding.GetEncoding("UTF-16")
         Dim writer As New StreamWriter(csvPathW, False, enc)
@@ -121,7 +121,7 @@ Partial Public Class Form1
             Catch ex As Exception   '(1)
                 btn = True   '(1)
             End Try   '(1)
-        Loop While (btn = True)   '(1)
+        Loop While (btn = True) AndAlso File.Exists(Ftmp)   '(1)
 
         Dim enc As Encoding = Encoding.GetEncoding("UTF-16")
         Dim writer As New StreamWriter(Ftmp, False, enc)
@@ -153,6 +153,7 @@ Partial Public Class Form1
                 Exit For
             End If
         Next
+        fontList.Dispose()
         ' 英語版Windows環境であっても日本語でフォント名を取得できる為
         ' 取得した英語名がNullの場合は
         ' 日本語フォント名の英語名と見なし、処理を続行します
