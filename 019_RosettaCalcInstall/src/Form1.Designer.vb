@@ -335,7 +335,7 @@ Partial Class Form1
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 33.33333!))
-        Me.TableLayoutPanel5.Controls.Add(Me.ButtonBack1, 0, 0)
+        Me.TableLayoutPanel5.Controls.Add(Me.ButtonBack1, 1, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.ButtonCancel1, 2, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.ButtonOK1, 0, 0)
         Me.TableLayoutPanel5.Dock = System.Windows.Forms.DockStyle.Right
