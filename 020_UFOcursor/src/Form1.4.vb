@@ -612,8 +612,14 @@ Partial Public Class Form1
                     e.Graphics.DrawString(myText, myFont, myTextBrushs(clipIndex), labelRect, myStringFormat)
                 Next clipIndex
             End If
-            myStringFormat.Dispose()
         End If
+        myStringFormat.Dispose()
+        For Each br As Brush In myPaintBrushs
+            br.Dispose()
+        Next br
+        For Each br As Brush In myTextBrushs
+            br.Dispose()
+        Next br
     End Sub
 
     ''' <summary>
