@@ -33,7 +33,7 @@ Partial Public Class Form1
         If Not waveBuffer Is Nothing Then StopWaveSound()
 
         ' Reading Length needs a seekable stream.
-        ReDim waveBuffer(strm.Length)
+        ReDim waveBuffer(strm.Length - 1)
         strm.Read(waveBuffer, 0, waveBuffer.Length)
 
         ' Pinned because SND_ASYNC returns at once while winmm keeps reading this buffer; the
