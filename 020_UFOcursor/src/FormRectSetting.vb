@@ -263,6 +263,10 @@ Public Class FormRectSetting
     End Sub
 
     Private Sub FormRectSetting_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If bitmap IsNot Nothing Then
+            bitmap.Dispose()
+            bitmap = Nothing
+        End If
         If SecondClicked Then
             FormSettings.RectSetting_Done()
         End If
