@@ -274,7 +274,7 @@ Partial Public Class FormSettings
         e.Graphics.ResetTransform()
 
         '縁取りカーソルのＢＩＧ化率より大きい文字は描けない
-        If RadioButtonCursorCharNone.Checked = False Or label.Tag.ToString <> "" Then
+        If RadioButtonCursorCharNone.Checked = False Then
 
             '文字矢印
             Dim brush As SolidBrush = New SolidBrush(label.ForeColor)
