@@ -8,8 +8,9 @@ Partial Public Class FormSettings
         Dim lbl As Label = CType(sender, Label)
         Dim size As Integer = lbl.Width
 
-        ' One point type per vertex; the count must match the four points passed with it.
-        Dim gpBytes() As Byte = New Byte(3) {1, 1, 1, 1}
+        ' One point type per vertex; the count must match the four points passed with it. &H81 also
+        ' closes the outline, without which libgdiplus makes an empty region.
+        Dim gpBytes() As Byte = New Byte(3) {0, 1, 1, &H81}
 
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
         ' The region set below would clip a border away, so none is drawn.
