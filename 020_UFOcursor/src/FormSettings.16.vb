@@ -315,7 +315,7 @@ Partial Public Class FormSettings
             ' rows settei keeps its prior values.
             For Each row As DataRow In t0.Rows
                 For index As Integer = 0 To t0.Columns.Count - 1
-                    settei(index) = CStr(row(index))
+                    If Not row.IsNull(index) Then settei(index) = CStr(row(index))
                 Next
             Next
 
