@@ -299,7 +299,7 @@ Partial Public Class FormSettings
                         Continue For
                     ElseIf .Item(x, y).Value = True Then
 
-                        If y = 0 Then
+                        If tagSTR = "" Then
                             tagSTR = x.ToString
                         Else
                             tagSTR &= "," & x.ToString
