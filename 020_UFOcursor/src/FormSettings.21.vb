@@ -90,8 +90,8 @@ Partial Public Class FormSettings
         wmk = wb + wm
 
         '==== Ｘ軸、Ｙ軸の分割数算出
-        f3Xs = wmk / mx
-        f3Ys = hmk / mx
+        f3Xs = wmk \ mx
+        f3Ys = hmk \ mx
         If hmk Mod mx > 0 Then
             f3Ys += 1
         End If
@@ -908,6 +908,9 @@ Partial Public Class FormSettings
         Dim i As Integer
         col = e.ColumnIndex
         i = e.RowIndex
+        If i < 0 Then
+            Return
+        End If
 
         'ラジオボタンとチェックボックスだけの列を作ることはできないから、取り合えず、、選択している一つの列以外全てがチェックされないよう制御する
         Dim COLint As Integer
