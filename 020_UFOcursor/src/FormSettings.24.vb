@@ -83,6 +83,7 @@ Partial Public Class FormSettings
 
         'タブの背景を描く
         backBrush = New SolidBrush(tp.BackColor)
+        backBrush.Dispose()
 
         ' DrawItemState is a flag set, so Selected is tested with And alongside other states such
         ' as focus.
@@ -100,9 +101,13 @@ Partial Public Class FormSettings
         foreBrush = New SolidBrush(tp.ForeColor)
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
             '選択されているタブ
+            foreBrush.Dispose()
             foreBrush = Brushes.Red
         End If
         e.Graphics.DrawString(strTitle, tp.Font, foreBrush, e.Bounds, sf)
+        If (e.State And DrawItemState.Selected) <> DrawItemState.Selected Then
+            foreBrush.Dispose()
+        End If
 
         sf.Dispose() 'フォーマット解放
 
