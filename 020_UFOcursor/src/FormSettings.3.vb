@@ -1675,6 +1675,7 @@ Partial Public Class FormSettings
         ' The Region limits both drawing and mouse hits to the half-ellipse. The label's Paint
         ' handler was attached earlier.
         LabelMetronome.Region = New System.Drawing.Region(gp)
+        gp.Dispose()
 
         Initialized = True
         ' formSettingsAvail is set before the sounds are initialised and the stored tab is
