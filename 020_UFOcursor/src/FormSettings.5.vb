@@ -373,14 +373,15 @@ Partial Public Class FormSettings
             ' is off, the fill is transparent, the outline is dashed black, and both labels are
             ' hidden.
             If CarpetBlinkSW Then
+                p.Dispose()
                 p = New Pen(sb, 1)
 
                 If CheckBoxCarpetSpeedMeter.Checked Then
-                    LabelCarpetSpeedmeter.BackColor = Color.FromArgb(opacity3, CarpetColor.R, CarpetColor.G, CarpetColor.B)
+                    LabelCarpetSpeedmeter.BackColor = Color.FromArgb(opacity3 * 2.55, CarpetColor.R, CarpetColor.G, CarpetColor.B)
                     LabelCarpetSpeedmeter.Visible = True
                 End If
                 If CheckBoxCarpetMessageDisp.Checked Then
-                    LabelCarpetMessage.BackColor = Color.FromArgb(opacity3, CarpetColor.R, CarpetColor.G, CarpetColor.B)
+                    LabelCarpetMessage.BackColor = Color.FromArgb(opacity3 * 2.55, CarpetColor.R, CarpetColor.G, CarpetColor.B)
                     ' The message label is anchored to the bottom-right corner. A 200x100 panel
                     ' with a 60x20 label places it at (140, 80).
                     LabelCarpetMessage.Location = New Point(PanelCarpetBlinkSample.Width - LabelCarpetMessage.Width,
@@ -389,6 +390,7 @@ Partial Public Class FormSettings
                 End If
 
             Else
+                sb.Dispose()
                 sb = New SolidBrush(Color.Transparent)
                 p.DashStyle = Drawing2D.DashStyle.Dash
                 LabelCarpetSpeedmeter.BackColor = Color.Transparent
