@@ -87,9 +87,11 @@ Partial Public Class FormSettings
         If CheckBoxMacroWarpSW.Checked = True Then
             'マクロ変化枠を表示  
             If repeat < 5 Then
+                PN.Dispose()
                 PN = New Pen(BR1, 1)
                 LB.Text = "（記録中）　扱いたい位置と順番を記録"
             Else
+                BR1.Dispose()
                 BR1 = New SolidBrush(Color.Transparent) '黒い枠を表示に変更
                 PN.DashStyle = DashStyle.Dash
                 LB.Text = "【実行中】　別ソフトの操作・タイミング"
@@ -179,9 +181,11 @@ Partial Public Class FormSettings
         Else '非マクロ時
             'マクロ変化枠を表示  
             If repeat < 5 Then
+                PN.Dispose()
                 PN = New Pen(BR1, 1)
                 LB.Text = "（記録中）　扱いたい位置と順番を記録"
             Else
+                BR1.Dispose()
                 BR1 = New SolidBrush(Color.Transparent) '黒い枠を表示に変更
                 PN.DashStyle = DashStyle.Dash
                 LB.Text = "【実行中】　別ソフトの操作・タイミング"
@@ -283,6 +287,7 @@ Partial Public Class FormSettings
         BR3.Dispose()
         PN.Dispose()
         PN3.Dispose()
+        FN2.Dispose()
     End Sub
 
     Private Sub TrackBar_miliSec_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar_miliSec.Scroll
