@@ -83,14 +83,14 @@ Partial Public Class FormSettings
 				' Stroke is 8% of BTNsize, 7.5% inside the smaller diamond, so BTNsize 40 gives
 				' 3.2 px or 3.0 px.
 				Dim pen As New Pen(Brushh, BTNsize * 0.08!)
-				If UFOshape = "5" Then pen = New Pen(Brushh, BTNsize * 0.075!)
+				If UFOshape = "5" Then pen.Dispose() : pen = New Pen(Brushh, BTNsize * 0.075!)
 				' Inset keeps ring and square strokes inside their rectangles instead of spreading
 				' past them.
 				pen.Alignment = Drawing2D.PenAlignment.Inset
 				Dim speedBrush As New SolidBrush(UFOsSpeedmeterColor)
 				' Bars are 14% thick, 10% in the diamond, so BTNsize 40 gives 5.6 px or 4 px.
 				Dim Speedpen As New Pen(speedBrush, BTNsize * 0.14!)
-				If UFOshape = "5" Then Speedpen = New Pen(speedBrush, BTNsize * 0.1!)
+				If UFOshape = "5" Then Speedpen.Dispose() : Speedpen = New Pen(speedBrush, BTNsize * 0.1!)
 				Speedpen.Alignment = Drawing2D.PenAlignment.Inset
 
 				.ResetTransform()
@@ -228,6 +228,7 @@ Partial Public Class FormSettings
 
 				.ResetTransform()
 				pen.Dispose()
+				Speedpen.Dispose()
 				speedBrush.Dispose()
 			End If
 			Brushh.Dispose()
