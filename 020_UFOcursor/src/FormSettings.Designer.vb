@@ -929,8 +929,8 @@ Partial Class FormSettings
         Me.TableLayoutPanel1.SetColumnSpan(Me.TableLayoutPanel2, 4)
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 89.72081!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 10.27919!))
-        Me.TableLayoutPanel2.Controls.Add(Me.ButtonBrowser, 0, 1)
-        Me.TableLayoutPanel2.Controls.Add(Me.ButtonDescription, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.ButtonBrowser, 1, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.ButtonDescription, 1, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Label41, 0, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Label43, 0, 1)
         Me.TableLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Fill
