@@ -341,7 +341,7 @@ ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
             Not lbl.Tag.ToString = "" Then
                 Dim B As SolidBrush = New SolidBrush(lbl.ForeColor)
                 Dim pbrs As System.Drawing.Pen = New System.Drawing.Pen(CType(B, System.Drawing.Brush), gw * 0.08F)
-                If CursorShapeL = "5" Then pbrs = New System.Drawing.Pen(CType(B, System.Drawing.Brush), gw * 0.075F)
+                If CursorShapeL = "5" Then pbrs.Dispose() : pbrs = New System.Drawing.Pen(CType(B, System.Drawing.Brush), gw * 0.075F)
                 With pbrs
                     .Alignment = System.Drawing.Drawing2D.PenAlignment.Inset
                 End With
@@ -458,6 +458,7 @@ New Point(CInt(gw * 0.678F), CInt(gw * 0.742F))}
                         End If
                     Case Else
                         '"↖"      'ラベル設定の場合
+                        If Form1.LabelCursorChar.Text = "N" Then Exit Select
                         Dim sgwF As Single = lbl.Width / 100.0
                         Dim sgwb As Single = (lbl.Width / 100.0) * 0.9F
                         If Form1.LabelCursorCharBigger.Text Then
