@@ -380,10 +380,10 @@ Public Class FormUFOscanner
         YC = Hf + YaSS
         XC = Wf + YbS
 
-        ' Round the counts up. Example: XC = 203 with step 10 gives CInt(20.3) = 20, and the
+        ' Round the counts up. Example: XC = 203 with step 10 gives 203 \ 10 = 20, and the
         ' remainder 3 adds one, so there are 21 columns.
-        f3Xs = CInt(XC / f3StepInc)
-        f3Ys = CInt(YC / f3StepInc)
+        f3Xs = XC \ f3StepInc
+        f3Ys = YC \ f3StepInc
 
         If YC Mod f3StepInc > 0 Then
             f3Ys = f3Ys + 1
