@@ -97,7 +97,7 @@ Partial Public Class FormUFOshape
                 ' Stroke widths scale with the button: at BTNsize 100 the pen is 8 px, or 7.5 px
                 ' for the diamond, whose inner area is smaller.
                 Dim p As New Pen(B, BTNsize * 0.08F)
-                If UFOshape = "5" Then p = New Pen(B, BTNsize * 0.075F)
+                If UFOshape = "5" Then p.Dispose() : p = New Pen(B, BTNsize * 0.075F)
                 ' Inset keeps closed strokes inside their rectangle, so the symbol stays within
                 ' the box worked out below.
                 p.Alignment = Drawing2D.PenAlignment.Inset
@@ -106,7 +106,7 @@ Partial Public Class FormUFOshape
                 ' 15 px apart, leaving about 1 px between them. For the diamond, the 10% width
                 ' equals the 0.1 spacing, so the bars touch.
                 Dim pG As New Pen(S, BTNsize * 0.14F)
-                If UFOshape = "5" Then pG = New Pen(S, BTNsize * 0.1F)
+                If UFOshape = "5" Then pG.Dispose() : pG = New Pen(S, BTNsize * 0.1F)
                 pG.Alignment = Drawing2D.PenAlignment.Inset
                 ' Coordinates below are fractions of BTNsize in the button's own pixels, measured
                 ' from its top-left corner.
@@ -282,6 +282,8 @@ Partial Public Class FormUFOshape
                 ' identity.
                 e.Graphics.ResetTransform()
                 p.Dispose()
+                pG.Dispose()
+                S.Dispose()
             End If
             B.Dispose()
         End With
