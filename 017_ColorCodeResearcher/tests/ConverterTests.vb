@@ -27,6 +27,22 @@ Public Class ConverterTests
     End Sub
 
     <Fact>
+    Public Sub LumaAndColourDifferenceSpacesGoBackToTheSameColour()
+        ' Greys have no colour difference, and each space turns back into the colour it came from.
+        For Each code In {"#000000", "#FFFFFF", "#808080", "#FF0000", "#00FF00", "#0000FF", "#FF8000", "#123456", "#C0FFEE"}
+            Dim c As Color = ColorTranslator.FromHtml(code)
+            Dim expected As New RGBcnv.RGB(c.R, c.G, c.B)
+            Dim ycc = YCbCrCnv.RGB2YCbCr(c.R, c.G, c.B)
+            Assert.Equal(expected, YCbCrCnv.YCbCr2RGB(ycc._Y, ycc._Cb, ycc._Cr))
+            Dim ypp = YPbPrCnv.RGB2YPbPr(c.R, c.G, c.B)
+            Assert.Equal(expected, YPbPrCnv.YPbPr2RGB(ypp._Y, ypp._Pb, ypp._Pr))
+            Dim yuv = YUVcnv.RGBtoYUV(c.R, c.G, c.B)
+            Assert.Equal(expected, YUVcnv.YUVtoRGB(yuv._Y, yuv._U, yuv._V))
+            If c.R = c.G And c.G = c.B Then Assert.Equal({0.0, 0.0, 0.0, 0.0}, {ycc._Cb, ycc._Cr, ypp._Pb, ypp._Pr}.Select(Function(v) Math.Round(v, 4)))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub KnownValues()
         Dim orange = HSBcnv.RGBtoHSB(255, 128, 0)
         Assert.Equal(30.1, orange._Hue, 1)

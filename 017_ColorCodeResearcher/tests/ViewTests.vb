@@ -145,6 +145,21 @@ Public Class ViewTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheAdjustToolsSlidersGiveTheSameColourInTheCentredModes()
+        Using f = T.Started()
+            Dim tool = Opened(Of FormTOOL)(f.Button4)
+            ' Chartreuse (hue 90) taken to half saturation by the slider, in the mode that shows -100 to 100.
+            tool.rbHSV_S3.Checked = True
+            T.Raise(tool.TrackBarHSV_S, "OnScroll", EventArgs.Empty)
+            tool.TrackBarHSV_S.Value = 50
+            T.Raise(tool.TrackBarHSV_S, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            Assert.Equal(0D, tool.NumericUpDownHSV_S.Value)
+            Assert.InRange(CInt(tool.Label1.BackColor.B), 127, 128)
+            tool.Close()
+        End Using
+    End Sub
+
     ''' <summary>Ctrl+A (or End), then each key and Enter (or the given ending) as the keyboard's window messages reach the box's text box.</summary>
     Private Shared Function TypedIn(box As NumericUpDown, keys As String, Optional atEnd As Boolean = False, Optional ending As String = vbCr) As Decimal
         Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
