@@ -56,7 +56,9 @@ Partial Public Class Form6
                 DrawRotateLineHSL(g, rect.X, rect.Y, r, degrees(False))
             End If
             g.Dispose()
+            Dim oldImage As Image = .Image
             .Image = bmp
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End With
     End Sub
 
