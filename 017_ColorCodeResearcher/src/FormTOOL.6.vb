@@ -397,6 +397,9 @@ Partial Public Class FormTOOL
         OperatingB = False
         RGB_Control = False
     End Sub
+    Private Sub TrackBar_ColorS_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBar_ColorA.KeyUp, TrackBar_ColorR.KeyUp, TrackBar_ColorG.KeyUp, TrackBar_ColorB.KeyUp
+        OperatingA = False : OperatingR = False : OperatingG = False : OperatingB = False : RGB_Control = False
+    End Sub
 
     'Color Track Syncronize
     Private Sub TrackBar_Syncronize(ByVal MySpan As Integer)
