@@ -294,6 +294,9 @@ Partial Public Class FormTOOL
 
         OperatingXYZ_Z = False
     End Sub
+    Private Sub TrackBarXYZ_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarXYZ_X.KeyUp, TrackBarXYZ_Y.KeyUp, TrackBarXYZ_Z.KeyUp
+        OperatingXYZ_X = False : OperatingXYZ_Y = False : OperatingXYZ_Z = False
+    End Sub
 
 #End Region
 
@@ -641,6 +644,9 @@ Partial Public Class FormTOOL
     Private Sub TrackBarLab_b_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrackBarLab_b.MouseUp
         OperatingLab_b = False
     End Sub
+    Private Sub TrackBarLab_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarLab_L.KeyUp, TrackBarLab_a.KeyUp, TrackBarLab_b.KeyUp
+        OperatingLab_L = False : OperatingLab_a = False : OperatingLab_b = False
+    End Sub
 
 #End Region
 
@@ -951,6 +957,9 @@ Partial Public Class FormTOOL
     Private Sub TrackBarYUV_V_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrackBarYUV_V.MouseUp
 
         OperatingYUV_V = False
+    End Sub
+    Private Sub TrackBarYUV_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TrackBarYUV_Y.KeyUp, TrackBarYUV_U.KeyUp, TrackBarYUV_V.KeyUp
+        OperatingYUV_Y = False : OperatingYUV_U = False : OperatingYUV_V = False
     End Sub
 
 #End Region
