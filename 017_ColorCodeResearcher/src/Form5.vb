@@ -289,7 +289,7 @@ Public Class Form5
         Environment.SpecialFolder.ApplicationData),
         (Application.CompanyName & "\" & Application.ProductName & "\FILES"))
         TextBasicColors = MyFolderPath1 & "\" & ThisFile
-        Dim retryfgh As Boolean = False
+        Dim retry As Boolean = False
         If File.Exists(TextBasicColors) = False Then
             MessageBox.Show("'" & ThisFile & "'" & "が存在しません。今回は利用できません。", "ファイルエラー")
             Exit Sub
@@ -298,22 +298,22 @@ Public Class Form5
         ' while another program holds the file.
         Do
             Try
-                Dim EGH As StreamReader = New StreamReader(TextBasicColors, System.Text.Encoding.GetEncoding("UTF-16"))
-                retryfgh = False
-                EGH.Close()
-                EGH.Dispose()
+                Dim testReader As StreamReader = New StreamReader(TextBasicColors, System.Text.Encoding.GetEncoding("UTF-16"))
+                retry = False
+                testReader.Close()
+                testReader.Dispose()
             Catch ex As Exception
                 MessageBox.Show("'" & ThisFile & "'" & "が他で使用中です。先にそちらを閉じてください。", "ファイルエラー")
-                retryfgh = True
+                retry = True
             End Try
-        Loop While retryfgh = True
+        Loop While retry = True
         ' Resets PCH so colors from a previously selected group do not remain.
         ReDim PCH(0)
         Dim cnt2 As Integer = 0
         Dim DataArray() As String
         Dim textData As String
-        Dim HGX As StreamReader = New StreamReader(TextBasicColors, System.Text.Encoding.GetEncoding("UTF-16"))
-        textData = HGX.ReadLine
+        Dim reader As StreamReader = New StreamReader(TextBasicColors, System.Text.Encoding.GetEncoding("UTF-16"))
+        textData = reader.ReadLine
         Do Until IsNothing(textData)
             DataArray = textData.Split(vbTab)
             If DataArray(0) = ComboBox2.SelectedItem Then
@@ -329,10 +329,10 @@ Public Class Form5
                 ' line once more than one color has been found.
                 If cnt2 > 1 Then Exit Do
             End If
-            textData = HGX.ReadLine
+            textData = reader.ReadLine
         Loop
-        HGX.Close()
-        HGX.Dispose()
+        reader.Close()
+        reader.Dispose()
     End Sub
 #End Region
 
@@ -348,28 +348,28 @@ Public Class Form5
         Environment.SpecialFolder.ApplicationData),
         (Application.CompanyName & "\" & Application.ProductName & "\FILES"))
         TextBasicColors = MyFolderPath1 & "\" & ThisFile
-        Dim retrydfv As Boolean = False
+        Dim retry As Boolean = False
         If File.Exists(TextBasicColors) = False Then
             MessageBox.Show("'" & ThisFile & "'" & "が存在しません。今回は利用できません。", "ファイルエラー")
             Exit Sub
         End If
         Do
             Try
-                Dim EGD As StreamReader = New StreamReader(TextBasicColors, System.Text.Encoding.GetEncoding("UTF-16"))
-                retrydfv = False
-                EGD.Close()
-                EGD.Dispose()
+                Dim testReader As StreamReader = New StreamReader(TextBasicColors, System.Text.Encoding.GetEncoding("UTF-16"))
+                retry = False
+                testReader.Close()
+                testReader.Dispose()
             Catch ex As Exception
                 MessageBox.Show("'" & ThisFile & "'" & "が他で使用中です。先にそちらを閉じてください。", "ファイルエラー")
-                retrydfv = True
+                retry = True
             End Try
-        Loop While retrydfv = True
+        Loop While retry = True
         Dim anyWord As String = ""
         ComboBox2.Items.Clear()
         Dim DataArray() As String
         Dim textData As String
-        Dim DCF As StreamReader = New StreamReader(TextBasicColors, System.Text.Encoding.GetEncoding("UTF-16"))
-        textData = DCF.ReadLine
+        Dim reader As StreamReader = New StreamReader(TextBasicColors, System.Text.Encoding.GetEncoding("UTF-16"))
+        textData = reader.ReadLine
         Do Until IsNothing(textData)
             DataArray = textData.Split(vbTab)
             ' A name is added whenever it differs from the previous line's name, so a group split
@@ -378,10 +378,10 @@ Public Class Form5
                 anyWord = DataArray(0)
                 ComboBox2.Items.Add(anyWord)
             End If
-            textData = DCF.ReadLine
+            textData = reader.ReadLine
         Loop
-        DCF.Close()
-        DCF.Dispose()
+        reader.Close()
+        reader.Dispose()
     End Sub
 
     Private Sub CheckBoxWB_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxWB.CheckedChanged
