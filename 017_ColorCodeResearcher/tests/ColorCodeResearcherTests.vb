@@ -306,4 +306,18 @@ Public Class ColorCodeResearcherTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheColourNamesComeBackFromTheirBackUp()
+        Using f = Started()
+            Dim backUp = Path.Combine(DataDir, "FILES", "NamedColorsBackUp.txt")
+            File.WriteAllLines(backUp, File.ReadAllLines(backUp, System.Text.Encoding.Unicode).Take(3), System.Text.Encoding.Unicode)
+            ' Yes: reset; No: to the state last checked (the backup); then the notice.
+            Answer(DialogResult.Yes, DialogResult.No, DialogResult.OK)
+            Raise(f.LabelCollapser, "OnClick", EventArgs.Empty)
+            f.Button2.PerformClick()
+            Assert.Equal(3, f.dtSetCL.Tables("色名").Rows.Count)
+            Assert.Contains("元に戻しました", Shown.Last())
+        End Using
+    End Sub
+
 End Class
