@@ -111,6 +111,22 @@ Public Class KanjiOptionsTests
     End Sub
 
     <Fact>
+    Public Sub DigitSetWithoutACulturePatternKeepsTheMinusSign()
+        Dim d = SettingsDialogTests.Settings()
+        Dim restore = KanjiTab(d)
+        Try
+            d.TabControl1.SelectedIndex = 1
+            d.RBx1.Checked = True
+            d.RBxw0.Checked = True
+            ' The sample is -987654321.01234.
+            Assert.StartsWith("-987,654,321", d.LBx1.Text)
+        Finally
+            restore()
+        End Try
+        Assert.Empty(SettingsDialogTests.Errors)
+    End Sub
+
+    <Fact>
     Public Sub PresetSetsItsCharactersAndDecimalPoint()
         Dim d = SettingsDialogTests.Settings()
         Dim restore = KanjiTab(d)
