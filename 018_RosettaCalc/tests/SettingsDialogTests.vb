@@ -182,6 +182,22 @@ Public Class SettingsDialogTests
     End Sub
 
     <Fact>
+    Public Sub KanjiDecimalUnitWithAQuoteComesBackAsTyped()
+        Dim d = Settings()
+        Modal(Of DialogKanjiSyousuuten)(Sub() Press(d.RBkd9x),
+                                         Sub(k)
+                                             k.TextBox1.Text = "5"""
+                                             Press(k.RB99)
+                                             Raise(k.TableLayoutPanel1, "OnMouseLeave", EventArgs.Empty)
+                                         End Sub)
+        Modal(Of DialogKanjiSyousuuten)(Sub() Press(d.RBkd9x),
+                                         Sub(k)
+                                             Assert.Contains("5""", k.ComboBox1.Items.Cast(Of Object).Select(Function(o) o.ToString()))
+                                             Raise(k.TableLayoutPanel1, "OnMouseLeave", EventArgs.Empty)
+                                         End Sub)
+    End Sub
+
+    <Fact>
     Public Sub HelpKeyDownloadsTheManualFromTheWebAndOpensIt()
         Dim site = Path.Combine(Path.GetTempPath(), "rosetta-web")
         Directory.CreateDirectory(Path.Combine(site, "manuals.example", "Documents"))
