@@ -168,18 +168,15 @@ DoExit:     '（再チェック用ジャンプ先）
             pieces2 = strLine3.Split(charsT)
             dtRowBA = dtTblBA.NewRow()
             For strb = 0 To pieces2.Length - 1
-                ' Every double quote is removed before storing, and a field that ends up empty
-                ' leaves the cell DBNull. Missing trailing fields also stay DBNull. A line with
-                ' more than 19 fields makes the assignment throw, and so does non-numeric text in
-                ' the mark fields, which cannot convert to Integer.
-                If Not pieces2(strb).Replace("""", "") = "" Then
-                    dtRowBA(strb) = pieces2(strb).Replace("""", "")
+                ' A field that the save wrapped in quotes is unwrapped and its doubled quotes
+                ' undone, and an empty field leaves the cell DBNull. Missing trailing fields also
+                ' stay DBNull. A line with more than 19 fields makes the assignment throw, and so
+                ' does non-numeric text in the mark fields, which cannot convert to Integer.
+                If pieces2(strb).Length >= 2 AndAlso pieces2(strb).StartsWith("""") AndAlso pieces2(strb).EndsWith("""") Then
+                    pieces2(strb) = pieces2(strb).Substring(1, pieces2(strb).Length - 2).Replace("""""", """")
                 End If
-                ' A lone double quote is saved as four quotes (escaped to two, then enclosed: " →
-                ' "" → """"). The quote stripping above leaves nothing of it, so this puts the
-                ' single quote back.
-                If pieces2(strb) = """""""""" Then
-                    dtRowBA(strb) = """"c
+                If Not pieces2(strb) = "" Then
+                    dtRowBA(strb) = pieces2(strb)
                 End If
             Next
             dtTblBA.Rows.Add(dtRowBA)
@@ -382,6 +379,7 @@ DoExit:     '（再チェック用ジャンプ先）
             fs.Close()
             fs.Dispose()
         Catch ex As Exception
+            If Not File.Exists(pathT) Then Exit Sub
             MessageBox.Show("単語帳'" & listBrailleTxt & "'が他で使用中です。先にそちらを閉じてください。", "ファイルエラー")
             inError = True
         End Try
@@ -857,7 +855,7 @@ DoExit:     '（再チェック用ジャンプ先）
             nRow = c.CurrentCellAddress.Y
             ' The row is deleted through the bound view, and CurrentRows hides it. Nothing reaches
             ' the file until OK runs SaveUserBraille2.
-            c.Rows.RemoveAt(nRow)
+            If nRow >= 0 Then c.Rows.RemoveAt(nRow)
             MessageBox.Show( _
                 "指定の１行を削除しました。" & vbCrLf & vbCrLf & _
                 "最後に下で[OK]を押すと削除が確定します。", "RosettaCalc 行削除", _
