@@ -13,9 +13,9 @@ Partial Public Class FormSettings
         ' Any earlier sound is stopped and its pin released before the buffer is replaced.
         ' Otherwise the old handle would be overwritten while still allocated.
         If waveBuffer IsNot Nothing Then StopWaveSound()
-        ' ReDim takes an upper bound, so the buffer holds strm.Length + 1 bytes, and Read fills it
+        ' ReDim takes an upper bound, so the buffer holds strm.Length bytes, and Read fills it
         ' from the stream's current position.
-        ReDim waveBuffer(strm.Length)
+        ReDim waveBuffer(strm.Length - 1)
         strm.Read(waveBuffer, 0, waveBuffer.Length)
         ' The buffer is pinned because SND_ASYNC returns at once while playback keeps reading this
         ' memory. The handle stays allocated until StopWaveSound frees it, so the buffer lives in
