@@ -54,7 +54,7 @@ Partial Public Class Form1
             ' empty table leaves settei unchanged.
             For Each dr As DataRow In dt.Rows
                 For j As Integer = 0 To dt.Columns.Count - 1
-                    settei(j) = dr(j)
+                    If Not dr.IsNull(j) Then settei(j) = dr(j)
                 Next
             Next
             dt.Dispose()
