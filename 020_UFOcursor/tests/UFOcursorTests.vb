@@ -23,6 +23,7 @@ Public Class UFOcursorTests
         If Directory.Exists(DataDir) Then Directory.Delete(DataDir, True)
         Directory.CreateDirectory(Path.Combine(DataDir, "FILES"))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FILES", "settei_init.xml"), Path.Combine(DataDir, "FILES", "settei_init.xml"))
+        InitFileChange()
         If changes IsNot Nothing Then StoreSettings(changes)
         Dim installed As String = Directory.GetCreationTime(DataDir).ToString()
         Dim serial As String = "【 UFOcursor_" & installed & "-ABCDEFGH 】"
@@ -40,6 +41,10 @@ Public Class UFOcursorTests
             Settings.Instance = New Settings()
         End If
     End Sub
+
+    ''' <summary>A scenario's own change to the default settings file, made as it is installed.</summary>
+    Private Shared InitFileChange As Action = Sub()
+                                              End Sub
 
     ''' <summary>
     ''' Stores the settings as the program saves them when it closes: the defaults of settei_init.xml with the
@@ -688,6 +693,29 @@ Public Class UFOcursorTests
               Function() CInt(repeat.GetValue(Forms.FormSettings)) = 6)
     End Sub
 
+    ''' <summary>The カスタム pattern "3,12" with its first row unticked on the grid: OK keeps the second row alone.</summary>
+    Public Shared Sub CyclePatternScenario()
+        Dim F1 = Forms.Form1
+        Drive("70=Manual;84=3,12", AddressOf Started, Function() Key(F1.Button1, Keys.S), Function() Shows(Forms.FormSettings),
+              Function()
+                  Forms.FormSettings.TabControl1.SelectedIndex = 5
+                  Return True
+              End Function,
+              Function()
+                  Forms.FormSettings.DataGridViewCSP(3, 0).Value = False
+                  Forms.FormSettings.Button_OK.PerformClick()
+                  Return True
+              End Function,
+              Function() F1.Visible AndAlso Report(CStr(F1.LabelCyclePattern.Tag)))
+    End Sub
+
+    <Fact>
+    Public Sub TheCustomPatternSavesOnlyItsTickedRows()
+        Dim r = Run(NameOf(CyclePatternScenario))
+        Assert.Equal(0, r.Item1)
+        Assert.Equal("12", r.Item2)
+    End Sub
+
     <Fact>
     Public Sub TheMacroTabSampleRecordsAndReplaysItsPoints()
         Assert.Equal(0, Run(NameOf(MacroTabScenario)).Item1)
@@ -736,6 +764,24 @@ Public Class UFOcursorTests
     <Fact>
     Public Sub TheFirstStartOpensTheSettingsWithTheGuide()
         Dim r = Run(NameOf(FirstStartScenario))
+        Assert.Equal(0, r.Item1)
+        Assert.Equal("初回設定時の操作説明　(1/2)|初回設定時の操作説明　(2/2)", r.Item2)
+    End Sub
+
+    ''' <summary>The first start on a settings file that lacks one value (the message corner, 値98).</summary>
+    Public Shared Sub ShortDataFileScenario()
+        InitFileChange = Sub()
+                             Dim file = Path.Combine(DataDir, "FILES", "settei_init.xml")
+                             Dim doc = XDocument.Load(file)
+                             doc.Root.Element("settings").Element("値98").Remove()
+                             doc.Save(file)
+                         End Sub
+        FirstStartScenario()
+    End Sub
+
+    <Fact>
+    Public Sub TheFirstStartTakesASettingsFileThatLacksAValue()
+        Dim r = Run(NameOf(ShortDataFileScenario))
         Assert.Equal(0, r.Item1)
         Assert.Equal("初回設定時の操作説明　(1/2)|初回設定時の操作説明　(2/2)", r.Item2)
     End Sub
