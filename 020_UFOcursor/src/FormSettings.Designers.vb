@@ -482,7 +482,7 @@ Partial Public Class FormSettings
         Me.TableLayoutPanel21.ColumnCount = 2
         Me.TableLayoutPanel21.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 42.0!))
         Me.TableLayoutPanel21.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 42.0!))
-        Me.TableLayoutPanel21.Controls.Add(Me.Label251, 0, 0)
+        Me.TableLayoutPanel21.Controls.Add(Me.Label251, 1, 0)
         Me.TableLayoutPanel21.Controls.Add(Me.Label250, 0, 0)
         Me.TableLayoutPanel21.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TableLayoutPanel21.Location = New System.Drawing.Point(440, 18)
