@@ -340,8 +340,8 @@ ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
             If Not Form1.LabelCursorChar.Text = "N" Or _
             Not lbl.Tag.ToString = "" Then
                 Dim B As SolidBrush = New SolidBrush(lbl.ForeColor)
-                Dim pbrs As System.Drawing.Pen = New System.Drawing.Pen(CType(B, System.Drawing.Brush), gw * 0.08F)
-                If CursorShapeL = "5" Then pbrs.Dispose() : pbrs = New System.Drawing.Pen(CType(B, System.Drawing.Brush), gw * 0.075F)
+                Dim pbrs As System.Drawing.Pen = New System.Drawing.Pen(B, gw * 0.08F)
+                If CursorShapeL = "5" Then pbrs.Dispose() : pbrs = New System.Drawing.Pen(B, gw * 0.075F)
                 With pbrs
                     .Alignment = System.Drawing.Drawing2D.PenAlignment.Inset
                 End With
@@ -446,15 +446,15 @@ New Point(CInt(gw * 0.678F), CInt(gw * 0.742F))}
                         End If
                     Case "♯"
                         If CursorShapeL = "5" Then
-                            e.Graphics.DrawLine(pbrs, CSng(gw * 0.25F), CSng(gw * 0.4F), CSng(gw * 0.75F), CSng(gw * 0.4F))
-                            e.Graphics.DrawLine(pbrs, CSng(gw * 0.25F), CSng(gw * 0.6F), CSng(gw * 0.75F), CSng(gw * 0.6F))
-                            e.Graphics.DrawLine(pbrs, CSng(gw * 0.4F), CSng(gw * 0.25F), CSng(gw * 0.4F), CSng(gw * 0.75F))
-                            e.Graphics.DrawLine(pbrs, CSng(gw * 0.6F), CSng(gw * 0.25F), CSng(gw * 0.6F), CSng(gw * 0.75F))
+                            e.Graphics.DrawLine(pbrs, gw * 0.25F, gw * 0.4F, gw * 0.75F, gw * 0.4F)
+                            e.Graphics.DrawLine(pbrs, gw * 0.25F, gw * 0.6F, gw * 0.75F, gw * 0.6F)
+                            e.Graphics.DrawLine(pbrs, gw * 0.4F, gw * 0.25F, gw * 0.4F, gw * 0.75F)
+                            e.Graphics.DrawLine(pbrs, gw * 0.6F, gw * 0.25F, gw * 0.6F, gw * 0.75F)
                         Else
-                            e.Graphics.DrawLine(pbrs, CSng(gw * 0.2F), CSng(gw * 0.35F), CSng(gw * 0.8F), CSng(gw * 0.35F))
-                            e.Graphics.DrawLine(pbrs, CSng(gw * 0.2F), CSng(gw * 0.65F), CSng(gw * 0.8F), CSng(gw * 0.65F))
-                            e.Graphics.DrawLine(pbrs, CSng(gw * 0.35F), CSng(gw * 0.2F), CSng(gw * 0.35F), CSng(gw * 0.8F))
-                            e.Graphics.DrawLine(pbrs, CSng(gw * 0.65F), CSng(gw * 0.2F), CSng(gw * 0.65F), CSng(gw * 0.8F))
+                            e.Graphics.DrawLine(pbrs, gw * 0.2F, gw * 0.35F, gw * 0.8F, gw * 0.35F)
+                            e.Graphics.DrawLine(pbrs, gw * 0.2F, gw * 0.65F, gw * 0.8F, gw * 0.65F)
+                            e.Graphics.DrawLine(pbrs, gw * 0.35F, gw * 0.2F, gw * 0.35F, gw * 0.8F)
+                            e.Graphics.DrawLine(pbrs, gw * 0.65F, gw * 0.2F, gw * 0.65F, gw * 0.8F)
                         End If
                     Case Else
                         '"↖"      'ラベル設定の場合
