@@ -419,6 +419,22 @@ Public Class FrameCaptureTests
     End Sub
 
     <Fact>
+    Public Sub AFullPreviewTableDropsItsOldestShotForTheNextOne()
+        Using f = Started()
+            Dim shot As New Bitmap(8, 8), last As New Bitmap(9, 9)
+            For i = 0 To f.ITMAX
+                f.DuplexSimul_proc(f.ITL, shot, shot.Size)
+            Next
+            f.DuplexSimul_proc(f.ITL, last, last.Size)
+            f.DiagPicDisp()
+            Assert.Equal(f.ITMAX, f.ITL)
+            Assert.Same(last, f.ImageTbl(f.ITMAX))
+            Assert.Equal((f.ITMAX + 1) & " / " & (f.ITMAX + 1), Dialog().LabelITP.Text)
+            Dialog().Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DraggingTheTitleMovesTheFrame()
         Using f = Started()
             Dim loc = f.Location
