@@ -80,6 +80,22 @@ Public Class UninstallTests
     End Sub
 
     <Fact>
+    Public Sub WithoutTheDataFolderItStillUninstalls()
+        Dim log = NewStubLog()
+        File.WriteAllText(DeleteScript, "' delete script")
+        Try
+            Install()
+            Directory.Delete(DataDir, True)
+            Dim f = ShowForm(New Form1())
+            Assert.Equal("Uninstalled", Condition())
+            Assert.True(Logged(log, "xdg-open " & DeleteScript))
+            f.Dispose()
+        Finally
+            File.Delete(DeleteScript)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WithoutTheDeleteScriptTheUninstallEntryStays()
         File.Delete(DeleteScript)
         Dim f = ReadyToUninstall()
