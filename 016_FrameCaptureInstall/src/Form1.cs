@@ -678,42 +678,33 @@ namespace FrameCaptureInstall
 
             var UninstallerPath = Assembly.GetExecutingAssembly().Location;
             var DisplayName = MyAppName + "   (version " + _LatestVer + ")";
-            string g3 = "VersionMajor";
             int verPart = afv.ProductMajorPart;
-            Settings.SaveToRegistryUNinstallerDWORD(g3, ref verPart);
-            string g4 = "VersionMinor";
+            Settings.SaveToRegistryUNinstallerDWORD("VersionMajor", ref verPart);
             verPart = afv.ProductMinorPart;
-            Settings.SaveToRegistryUNinstallerDWORD(g4, ref verPart);
+            Settings.SaveToRegistryUNinstallerDWORD("VersionMinor", ref verPart);
             Settings.SaveToRegistryUNINSTALLER("InstallLocation", ref inst_path);
-            string g6 = "DisplayIcon";
             // ",0" selects the first icon resource in the executable.
             objPath = InstalledMainPath + ",0";
-            Settings.SaveToRegistryUNINSTALLER(g6, ref objPath);
-            string g8 = "Publisher";
+            Settings.SaveToRegistryUNINSTALLER("DisplayIcon", ref objPath);
             objPath = Application.CompanyName;
-            Settings.SaveToRegistryUNINSTALLER(g8, ref objPath);
+            Settings.SaveToRegistryUNINSTALLER("Publisher", ref objPath);
             Settings.SaveToRegistryUNINSTALLER("ModifyPath", ref objPath_TOOLs);
             Settings.SaveToRegistryUNINSTALLER("InstallSource", ref UninstallerPath);
             Settings.SaveToRegistryUNINSTALLER("Readme", ref ManualPath);
-            string g9 = "InstallDate";
             // The separators are dropped from the short date, so a yyyy/MM/dd culture gives the
             // yyyyMMdd form.
             objPath = dt7.ToShortDateString().Replace("/", "");
-            Settings.SaveToRegistryUNINSTALLER(g9, ref objPath);
+            Settings.SaveToRegistryUNINSTALLER("InstallDate", ref objPath);
             Settings.SaveToRegistryUNINSTALLER("DisplayName", ref DisplayName);
-            string g10 = "DisplayVersion";
             objPath = afv.ProductVersion.ToString();
-            Settings.SaveToRegistryUNINSTALLER(g10, ref objPath);
+            Settings.SaveToRegistryUNINSTALLER("DisplayVersion", ref objPath);
             Settings.SaveToRegistryUNINSTALLER("UninstallString", ref objPath_Uninstall);
-            string g14 = "URLUpdateInfo";
             objPath = "https://brabetro.example";
-            Settings.SaveToRegistryUNINSTALLER(g14, ref objPath);
-            string g15 = "URLInfoAbout";
+            Settings.SaveToRegistryUNINSTALLER("URLUpdateInfo", ref objPath);
             objPath = "https://brabetro.example/Overview/FrameCapture.html";
-            Settings.SaveToRegistryUNINSTALLER(g15, ref objPath);
-            string g1 = "HelpLink";
+            Settings.SaveToRegistryUNINSTALLER("URLInfoAbout", ref objPath);
             objPath = "https://brabetro.example/Overview/FrameCapture.html";
-            Settings.SaveToRegistryUNINSTALLER(g1, ref objPath);
+            Settings.SaveToRegistryUNINSTALLER("HelpLink", ref objPath);
 
 
 
