@@ -26,8 +26,8 @@ Public Class DialogCursors
         Timer1.Start()
     End Sub
     Private Sub RBs_Paint(sender As Object, e As PaintEventArgs)
-        Dim cares As Type = GetType(System.Windows.Forms.Cursors)
-        Dim props() As System.Reflection.PropertyInfo = cares.GetProperties(System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.Public)
+        Dim cursorsType As Type = GetType(System.Windows.Forms.Cursors)
+        Dim props() As System.Reflection.PropertyInfo = cursorsType.GetProperties(System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.Public)
         Dim rb As System.Windows.Forms.RadioButton = CType(sender, RadioButton)
         ' The Tag index picks the cursor by its position in the reflected list of public static
         ' Cursors properties, so button order and that list order must match; an index past the
@@ -36,18 +36,18 @@ Public Class DialogCursors
         rb.Text = props(_Index).Name
         Dim _BasePos As New Point(10, 5)
         Dim _BMP As New Bitmap(rb.Width, rb.Height)
-        Dim Kurs As Cursor = CType(props(_Index).GetValue(Nothing, Nothing), Cursor)
+        Dim cur As Cursor = CType(props(_Index).GetValue(Nothing, Nothing), Cursor)
         ' Centres the cursor image horizontally in the button: a width of 84 and a 32-pixel cursor
         ' give X = 42 - 16 = 26.
-        _BasePos.X = CInt((rb.Width / 2) - (Kurs.Size.Width / 2))
-        e.Graphics.DrawRectangle(Pens.LightGray, New Rectangle(_BasePos, Kurs.Size))
-        Kurs.Draw(e.Graphics, New Rectangle(_BasePos, Kurs.Size))
+        _BasePos.X = CInt((rb.Width / 2) - (cur.Size.Width / 2))
+        e.Graphics.DrawRectangle(Pens.LightGray, New Rectangle(_BasePos, cur.Size))
+        cur.Draw(e.Graphics, New Rectangle(_BasePos, cur.Size))
         If _BMP IsNot Nothing Then e.Graphics.DrawImage(_BMP, _BasePos)
         _BMP.Dispose()
         ' The cursor is reassigned on every paint, so the preview checkbox takes effect only after
         ' a repaint.
         If Me.CheckBox1.Checked Then
-            rb.Cursor = Kurs
+            rb.Cursor = cur
         Else
             rb.Cursor = Cursors.Default
         End If
