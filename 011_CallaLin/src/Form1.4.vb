@@ -360,7 +360,10 @@ Partial Public Class Form1
             End If
 
             gr.Dispose()
+            br.Dispose() : pn.Dispose() : fnt.Dispose()
+            Dim oldBmp As Image = PictureBox1.BackgroundImage
             PictureBox1.BackgroundImage = bmp
+            If oldBmp IsNot Nothing Then oldBmp.Dispose()
             PictureBox1.Refresh()
 
         ElseIf wdsw = True Then
