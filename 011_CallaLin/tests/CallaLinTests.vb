@@ -125,6 +125,9 @@ Public Class CallaLinTests
             f.ToolStripMenuItem_WRH.PerformClick()
             Assert.Contains(Shown, Function(s) s.Contains("窓枠・大きさの変更は失敗しました"))
             Assert.Equal(20, f.chou)
+            f.chou = 25
+            f.ToolStripMenuItem_WindowReduce10.PerformClick()
+            Assert.Equal(20, f.chou)
             f.ToolStripMenuItem_WMX.PerformClick()
             Assert.Equal(f.Width, f.chou)
             Dim y = f.Location.Y
