@@ -280,9 +280,9 @@ Partial Public Class Form2
     ToolStripMenuItem_WGL.Click, ToolStripMenuItem_WWH.Click
 
         Me.ContextMenuStrip1.Close()                       ' 2019/10/22
-        Dim Br5col_ As ToolStripMenuItem = DirectCast(sender, ToolStripMenuItem)
+        Dim tsitem As ToolStripMenuItem = DirectCast(sender, ToolStripMenuItem)
         ' Items are told apart by Name, so each colour item's Name must stay unique.
-        Select Case Br5col_.Name
+        Select Case tsitem.Name
             Case Me.ToolStripMenuItem_WBK.Name
                 Me.Label1.BackColor = Color.Black
             Case Me.ToolStripMenuItem_WRD.Name
