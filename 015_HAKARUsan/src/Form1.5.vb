@@ -150,11 +150,11 @@ Partial Public Class Form1
         ' The menu is closed first so it does not stay open over the form while the form moves.
         ContextMenuStrip1.Close()
 
-        Dim DocBx As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
+        Dim tsitem As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         Dim originPt As Point = New Point(0, 0)
         ' Items are told apart by Name, so every handled item needs a distinct, non-empty Name. If
         ' two Names are equal, both clicks take the first matching case.
-        Select Case DocBx.Name
+        Select Case tsitem.Name
             Case ToolStripMenuItem_LCU.Name
                 Location = New Point(Location.X, Location.Y - 10)
 
@@ -234,12 +234,12 @@ Partial Public Class Form1
 
         ContextMenuStrip1.Close()
 
-        Dim DocBx As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
+        Dim tsitem As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         ' The form is hidden while its size changes so that the resize and CenterPositioning
         ' appear as a single step.
         Visible = False
         Dim temp As Integer
-        Select Case DocBx.Name
+        Select Case tsitem.Name
             Case ToolStripMenuItem_MEV.Name
                 Height = Height + 50
             Case ToolStripMenuItem_MEH.Name
