@@ -154,6 +154,7 @@ Public Class JalraNixTests
         Assert.Equal(0, RunChild(Scenario(NameOf(NewerTableFromTheWeb)), NewHome()))
         Assert.Equal(0, RunChild(Scenario(NameOf(BrokenTableFromTheWeb)), NewHome()))
         Assert.Equal(0, RunChild(Scenario(NameOf(NoWebUsesBuiltIn)), NewHome()))
+        Assert.Equal(0, RunChild(Scenario(NameOf(SameTableWithCrLfFromTheWeb)), NewHome()))
     End Sub
 
     Public Shared Sub NewerTableFromTheWeb()
@@ -176,6 +177,13 @@ Public Class JalraNixTests
         Dim f = StartOffline()
         Assert.Contains(Shown, Function(s) s.StartsWith("インターネット接続をご確認ください"))
         Assert.Contains(Shown, Function(s) s.StartsWith("初期データが適用されました"))
+        Assert.Equal(4, f.DataGridViewEx1.Rows.Count)
+    End Sub
+
+    Public Shared Sub SameTableWithCrLfFromTheWeb()
+        Web(True, JalraNix.My.Resources.RecommendedFonts)
+        Dim f = Start(True)
+        Assert.Empty(Shown)
         Assert.Equal(4, f.DataGridViewEx1.Rows.Count)
     End Sub
 
