@@ -347,6 +347,7 @@ Public Class JalraNixTests
     <Fact>
     Public Sub FailedDownloadIsRetriedFromTheMirror()
         Assert.Equal(0, RunChild(Scenario(NameOf(MirrorRetry)), NewHome()))
+        Assert.Equal(0, RunChild(Scenario(NameOf(MirrorRetryOfRenamedFiles)), NewHome()))
     End Sub
 
     Public Shared Sub MirrorRetry()
@@ -361,6 +362,28 @@ Public Class JalraNixTests
         Dim log As String = File.ReadAllText(f.myLogFilePath)
         Assert.Contains("DemoSerif.zip ：ダウンロード成功", log)
         Assert.Contains("フォントのダウンロード：対象 [1] 件、失敗 [0] 件", log)
+    End Sub
+
+    Public Shared Sub MirrorRetryOfRenamedFiles()
+        ' The mirror keeps "SignWriting%202010.ttf" as SignWriting_2010.ttf, and so on.
+        Web(True, BuiltInTable().Replace("2020/04/01", "2099/01/01").
+            Replace("http://fonts.example/download/DemoSymbols.ttf", "http://fonts.example/download/SignWriting%202010.ttf").
+            Replace("http://fonts.example/docs/DemoSerif.pdf", "http://fonts.example/docs/Cretan%20Hieroglyphs.pdf"))
+        Dim mirror As String = Path.Combine(Home, "web", "font-mirror.example", "Downloads", "fonts")
+        Directory.CreateDirectory(mirror)
+        File.Copy("/usr/share/fonts/truetype/dejavu/DejaVuSerif-Bold.ttf", Path.Combine(mirror, "SignWriting_2010.ttf"))
+        File.WriteAllText(Path.Combine(mirror, "Cretan_Hieroglyphs.pdf"), "%PDF-1.4 manual")
+        Dim f = Start(True, DialogResult.Yes, DialogResult.OK)
+        Tick(f, "Demo Serif")
+        Tick(f, "Demo Symbols")
+        f.CheckBox1.Checked = True
+        f.CheckBoxPDF.Checked = True
+        f.CheckBoxOpenWkFolder.Checked = False
+        Answer(DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+        f.ButtonStartDownload.PerformClick()
+        Dim downloads As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), JalraNix.My.MyProject.Application.Info.AssemblyName, "_downloads")
+        Assert.True(File.Exists(Path.Combine(downloads, "SignWriting 2010.ttf")))
+        Assert.True(File.Exists(Path.Combine(downloads, "Cretan Hieroglyphs.pdf")))
     End Sub
 
     <Fact>
