@@ -43,6 +43,7 @@ Partial Public Class Form1
                         Next
                     End If
                 Next oFontFamily
+                oInstalledFontCollection.Dispose()
             Case "★"
                 ' Same font list as "☆". The branches differ only in the button caption and in
                 ' whether the button is enabled.
@@ -63,6 +64,7 @@ Partial Public Class Form1
                         Next
                     End If
                 Next oFontFamily
+                oInstalledFontCollection.Dispose()
             Case Else
                 Button2.Text = "変更/解除"
                 Button2.Enabled = True
