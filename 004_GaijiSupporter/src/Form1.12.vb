@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Structure SHFILEINFO
         Public hIcon As IntPtr ' : アイコンへのハンドル
-        Public iIcon As IntPtr ' : リスト内のインデックス
+        Public iIcon As Integer ' : リスト内のインデックス
         Public dwAttributes As Integer ' : SFGAO_フラグ
         <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=260)> _
         Public szDisplayName As String
