@@ -118,15 +118,18 @@ Partial Public Class Form1
         End If
 
         EUDC_Reset.Disabled()
-        File.Move(oldTTE, newTTE)
-        If File.Exists(oldEUF) Then File.Move(oldEUF, newEUF)
-        Dim keys() As String = {}
-        Dim files() As String = {}
-        LoadFromRegistryEUDC_ALL(keys, files)
-        For i As Integer = 0 To keys.Length - 1
-            If files(i) IsNot Nothing AndAlso files(i).ToLower = oldTTE.ToLower Then SaveToRegistryEUDC(keys(i), newTTE)
-        Next
-        EUDC_Reset.Enabled()
+        Try
+            File.Move(oldTTE, newTTE)
+            If File.Exists(oldEUF) Then File.Move(oldEUF, newEUF)
+            Dim keys() As String = {}
+            Dim files() As String = {}
+            LoadFromRegistryEUDC_ALL(keys, files)
+            For i As Integer = 0 To keys.Length - 1
+                If files(i) IsNot Nothing AndAlso files(i).ToLower = oldTTE.ToLower Then SaveToRegistryEUDC(keys(i), newTTE)
+            Next
+        Finally
+            EUDC_Reset.Enabled()
+        End Try
 
         GetEUDC_Linkage()
         Get_FontsTTE()
