@@ -126,6 +126,18 @@ Public Class GaijiSupporterTests
     End Sub
 
     <Fact>
+    Public Sub FileListKeepsAFileAlsoLinkedToAnUninstalledFont()
+        Setup()
+        Using key = Registry.CurrentUser.CreateSubKey(EudcKey)
+            key.SetValue("0 Not Installed", Path.Combine(EudcFolder, "A.TTE"))
+        End Using
+        Using f = Started()
+            f.TabControl1.SelectedIndex = 1
+            Assert.Contains(f.DataGridViewExEUDC.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(1).Value) = "A")
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LinksDumpGoesToTheClipboardAndNotepad()
         Dim fonts = Setup()
         Using f = Started()
