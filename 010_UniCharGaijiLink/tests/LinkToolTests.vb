@@ -91,6 +91,17 @@ Namespace Global
             f.Close()
         End Sub
 
+        ''' <summary>A.TTE is linked to an installed font and, sorting before it, to a font that is not installed.</summary>
+        Public Shared Sub FileListWithAnUninstalledFontsLink()
+            Setup()
+            Using key = Registry.CurrentUser.CreateSubKey(EudcKey)
+                key.SetValue("0 Not Installed", Path.Combine(Work, "A.TTE"))
+            End Using
+            Start()
+            Assert.Contains(C(Of DataGridView)("DataGridViewExEUDC").Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(1).Value) = "A")
+            f.Close()
+        End Sub
+
         Public Shared Sub AddReplaceRemove()
             Dim fonts = Setup()
             Start()
@@ -228,6 +239,11 @@ Public Class LinkToolTests
     <Fact>
     Public Sub LinksGridFromTheRegistry()
         Run(NameOf(Global.UniCharGaijiLink.LinksGrid))
+    End Sub
+
+    <Fact>
+    Public Sub FileListKeepsAFileAlsoLinkedToAnUninstalledFont()
+        Run(NameOf(Global.UniCharGaijiLink.FileListWithAnUninstalledFontsLink))
     End Sub
 
     <Fact>
