@@ -152,6 +152,17 @@ Public Class FontViewerTests
     End Sub
 
     <Fact>
+    Public Sub AFiveDigitRowSortingInsideAFourDigitBlockSelectsItsOwnBlock()
+        Dim f = OnTheUnicodeGrid()
+        f.DataGridViewEx5.CurrentCell = f.DataGridViewEx5("CODE", RowOf(f.DataGridViewEx5, "CODE", "U+1000"))
+        Pump(300)
+        ' Row "10000" (Linear B) lies between "1000" and "109F" (Myanmar) as text.
+        f.DataGridViewExUni.CurrentCell = f.DataGridViewExUni(1, &H1000)
+        Pump(100)
+        Assert.Equal("U+10000", f.DataGridViewEx5("CODE", f.DataGridViewEx5.CurrentCell.RowIndex).Value)
+    End Sub
+
+    <Fact>
     Public Sub SizeChoiceRepaintsTheUnicodeGridAtOnce()
         Dim f = OnTheUnicodeGrid()
         Dim before = Ink(f.DataGridViewExUni, 2, 5)
