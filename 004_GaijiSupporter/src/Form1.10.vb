@@ -70,14 +70,14 @@ Partial Public Class Form1
                 Button2.Enabled = True
 
                 Dim mayuzumi() As String = {}
-                For i As Integer = 0 To CInt(EUDC_Link.Length) - 1
+                For i As Integer = 0 To EUDC_Link.Length - 1
                     ' Keeps only EUDC_Link entries whose element 1 equals column 2 of the
                     ' current row and whose element 2 is the "●" link mark.
                     If EUDC_Link(i)(1) = dgv.Item(2, i_Current).Value Then
                         If EUDC_Link(i)(2) = "●" Then
                             ' Grows the array by one slot per match, starting from the empty
                             ' array above.
-                            ReDim Preserve mayuzumi(CInt(mayuzumi.Length))
+                            ReDim Preserve mayuzumi(mayuzumi.Length)
                             mayuzumi(mayuzumi.Length - 1) = EUDC_Link(i)(0)
                         End If
                     End If
@@ -85,7 +85,7 @@ Partial Public Class Form1
                 ' Linked fonts are listed alphabetically, unlike the installed-font order used
                 ' for "☆" and "★".
                 Array.Sort(mayuzumi)
-                For i As Integer = 0 To CInt(mayuzumi.Length) - 1
+                For i As Integer = 0 To mayuzumi.Length - 1
                     ComboBoxFonts.Items.Add(mayuzumi(i))
                 Next i
         End Select
@@ -873,9 +873,9 @@ Partial Public Class Form1
             Dim inputConvert = TextBox_DescSearch.Text
             ' Full-width and half-width spaces both separate keywords.
             inputConvert = inputConvert.Replace("　", " ")
-            searchWords = inputConvert.Split(New Char() {CType(" ", Char)})
+            searchWords = inputConvert.Split(New Char() {" "c})
             'キーワードが複数の場合
-            For i As Integer = 0 To CInt(searchWords.Length) - 1
+            For i As Integer = 0 To searchWords.Length - 1
 
                 If i > 0 Then
                     RowFilterB = RowFilterB & " AND "
