@@ -141,19 +141,19 @@ Partial Public Class Form1
             Case Is < 10
                 t = CType(i.ToString, Char)
             Case 10
-                t = CType("A", Char)
+                t = "A"c
             Case 11
-                t = CType("B", Char)
+                t = "B"c
             Case 12
-                t = CType("C", Char)
+                t = "C"c
             Case 13
-                t = CType("D", Char)
+                t = "D"c
             Case 14
-                t = CType("E", Char)
+                t = "E"c
             Case 15
-                t = CType("F", Char)
+                t = "F"c
             Case Else
-                t = CType("x", Char)
+                t = "x"c
         End Select
     End Sub
 
@@ -167,17 +167,17 @@ Partial Public Class Form1
             Case "0", "1", "2", "3", "4", "5", "6", "7", "8", "9"
                 i = CType(c, Integer)
             Case "A", "a"
-                i = CType("10", Integer)
+                i = 10
             Case "B", "b"
-                i = CType("11", Integer)
+                i = 11
             Case "C", "c"
-                i = CType("12", Integer)
+                i = 12
             Case "D", "d"
-                i = CType("13", Integer)
+                i = 13
             Case "E", "e"
-                i = CType("14", Integer)
+                i = 14
             Case "F", "f"
-                i = CType("15", Integer)
+                i = 15
             Case Else
                 i = -1
         End Select
