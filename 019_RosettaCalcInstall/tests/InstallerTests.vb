@@ -133,6 +133,17 @@ Public Class InstallerTests
         Assert.True(f.ButtonOK1.Enabled)
     End Sub
 
+    <Fact> Public Sub TheTermsPageShowsNextBackAndCancelInTheOrderOfTheOtherPages()
+        RunAsNewUser(GetType(InstallerTests), NameOf(TermsButtonsScenario))
+    End Sub
+    Public Shared Sub TermsButtonsScenario()
+        Dim f = Started()
+        f.ButtonOK0.PerformClick()
+        Pump(300)
+        Assert.True(f.ButtonOK1.Left < f.ButtonBack1.Left, "次へ, 戻る")
+        Assert.True(f.ButtonBack1.Left < f.ButtonCancel1.Left, "戻る, キャンセル")
+    End Sub
+
     <Fact> Public Sub TheViewerShowsReadMeAndTermsAndSizesItsText()
         RunAsNewUser(GetType(InstallerTests), NameOf(ViewerScenario))
     End Sub
