@@ -96,10 +96,10 @@ Partial Public Class Form1
 
         OS = Environment.OSVersion
 
-        ' Both parts must pass, so 6.2 and 6.3 match and 6.1 does not. On a match the Start menu
+        ' 6.2, 6.3 and 10.0 match and 6.1 does not. On a match the Start menu
         ' choice is fixed: the all-programs shortcut is on, the own-folder shortcut is off, and
         ' both boxes are locked.
-        If OS.Platform = PlatformID.Win32NT AndAlso OS.Version.Major >= 6 AndAlso OS.Version.Minor >= 2 Then
+        If OS.Platform = PlatformID.Win32NT AndAlso (OS.Version.Major > 6 OrElse (OS.Version.Major = 6 AndAlso OS.Version.Minor >= 2)) Then
 
             Win8L = True
 
