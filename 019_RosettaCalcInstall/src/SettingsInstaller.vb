@@ -15,6 +15,7 @@ Partial Public Class Settings
 
     Public Shared Sub LoadFromRegistryEUDC_ALL(ByRef key() As String, ByRef str() As String)
         Dim eudcRegkey As RegistryKey = Registry.CurrentUser.OpenSubKey("EUDC\" & DefaultCodePage(), False)
+        If eudcRegkey Is Nothing Then Exit Sub
         Dim i As Integer = 0
         For Each valueName As String In eudcRegkey.GetValueNames()
             ' Both arrays grow together; a value that is no string leaves str(i) Nothing.
