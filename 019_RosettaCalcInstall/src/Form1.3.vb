@@ -320,9 +320,10 @@ Partial Public Class Form1
                 LogIncrement(strEudcFolder)
             End If
 
-            ' Both font files are written between EUDC_Reset.Disabled and EUDC_Reset.Enabled. Keep
-            ' the two calls paired around the writes.
+            ' Both font files are written between EUDC_Reset.Disabled and EUDC_Reset.Enabled, which
+            ' runs even when a write fails.
             EUDC_Reset.Disabled()
+            Try
             Dim bufEuf As Byte() = My.Resources.RosettaCalcTokuteiGaiji
             Dim strEUFName As String = strEudcFolder & "\RosettaCalcTokuteiGaiji.EUF"
             IO.File.WriteAllBytes(strEUFName, bufEuf)
@@ -332,7 +333,9 @@ Partial Public Class Form1
             Dim strTTEName As String = strEudcFolder & "\RosettaCalcTokuteiGaiji.TTE"
             IO.File.WriteAllBytes(strTTEName, bufTte)
             LogIncrement(strTTEName)
-            EUDC_Reset.Enabled()
+            Finally
+                EUDC_Reset.Enabled()
+            End Try
 
             ' With no entries in EudcFonts, the font files are copied but no link is made. The
             ' closing message then tells the user to link them from the settings screen.
