@@ -1001,10 +1001,13 @@ Partial Public Class Form1
                                                     " - コピー (" & num.ToString & ")"
                             fullpathFileDestination_TTE = Path.Combine(parent_A_Directory, _
                                                                        fileName_A & FileExtension)
-                            ' Inside the loop a flag is only ever cleared, never set again. A file
-                            ' marked "-" never had its flag set, so it does not hold up the loop.
+                            ' Inside the loop a flag is set again whenever the name at this number
+                            ' is taken. A file marked "-" never had its flag set, so it does not hold
+                            ' up the loop.
                             If File.Exists(fullpathFileDestination_TTE) = False Then
                                 boolError_TTE = False
+                            Else
+                                boolError_TTE = True
                             End If
                         End If
 
@@ -1016,6 +1019,8 @@ Partial Public Class Form1
                                                                     fileName_B & fileOnlyName)
                             If File.Exists(fullpathFileDestination_EUF) = False Then
                                 boolError_EUF = False
+                            Else
+                                boolError_EUF = True
                             End If
                         End If
                     Loop While boolError_TTE = True Or boolError_EUF = True

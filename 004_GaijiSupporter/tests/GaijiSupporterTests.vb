@@ -228,6 +228,25 @@ Public Class GaijiSupporterTests
     End Sub
 
     <Fact>
+    Public Sub DuplicateInAandBSkipsANumberTakenByEitherFile()
+        Setup()
+        ' The .EUF copy names are taken up to (1) and the .TTE name at (2).
+        For Each taken In {Path.Combine(EudcFolder, "A - コピー.EUF"), Path.Combine(EudcFolder, "A - コピー (1).EUF")}
+            File.WriteAllBytes(taken, {0})
+        Next
+        File.WriteAllBytes(Path.Combine(EudcFolder, "A - コピー (2).TTE"), {7})
+        Using f = Started()
+            f.TabControl1.SelectedIndex = 2
+            f.RadioButton_CopyA.Checked = True
+            Pick(f.ListBox_A, "A.TTE")
+            f.ButtonAdvance.PerformClick()
+            Assert.Equal({CByte(7)}, File.ReadAllBytes(Path.Combine(EudcFolder, "A - コピー (2).TTE")))
+            Assert.True(File.Exists(Path.Combine(EudcFolder, "A - コピー (3).TTE")))
+            Assert.True(File.Exists(Path.Combine(EudcFolder, "A - コピー (3).EUF")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OneFolderForAandBTurnsOffTheOperationsBetweenThem()
         Setup()
         Using f = Started()
