@@ -1342,6 +1342,8 @@ Partial Public Class Form1
                                                             fileName_A & FileExtension)
                             If File.Exists(fullpathFileDestination_TTE) = False Then
                                 boolError_TTE = False
+                            Else
+                                boolError_TTE = True
                             End If
                         End If
                         If fileName_EUF <> "-" Then
@@ -1352,6 +1354,8 @@ Partial Public Class Form1
 
                             If File.Exists(fullpathFileDestination_EUF) = False Then
                                 boolError_EUF = False
+                            Else
+                                boolError_EUF = True
                             End If
                         End If
                     Loop While boolError_TTE = True Or boolError_EUF = True

@@ -230,19 +230,28 @@ Public Class GaijiSupporterTests
     <Fact>
     Public Sub DuplicateInAandBSkipsANumberTakenByEitherFile()
         Setup()
-        ' The .EUF copy names are taken up to (1) and the .TTE name at (2).
-        For Each taken In {Path.Combine(EudcFolder, "A - コピー.EUF"), Path.Combine(EudcFolder, "A - コピー (1).EUF")}
+        ' In A the .EUF copy names are taken up to (1) and the .TTE name at (2); in B the other way round.
+        For Each taken In {Path.Combine(EudcFolder, "A - コピー.EUF"), Path.Combine(EudcFolder, "A - コピー (1).EUF"),
+                           Path.Combine(Fonts, "EUDC - コピー.TTE"), Path.Combine(Fonts, "EUDC - コピー (1).TTE")}
             File.WriteAllBytes(taken, {0})
         Next
         File.WriteAllBytes(Path.Combine(EudcFolder, "A - コピー (2).TTE"), {7})
+        File.WriteAllBytes(Path.Combine(Fonts, "EUDC - コピー (2).EUF"), {7})
         Using f = Started()
             f.TabControl1.SelectedIndex = 2
+            f.Button_B_EUDC.PerformClick()
             f.RadioButton_CopyA.Checked = True
             Pick(f.ListBox_A, "A.TTE")
             f.ButtonAdvance.PerformClick()
             Assert.Equal({CByte(7)}, File.ReadAllBytes(Path.Combine(EudcFolder, "A - コピー (2).TTE")))
             Assert.True(File.Exists(Path.Combine(EudcFolder, "A - コピー (3).TTE")))
             Assert.True(File.Exists(Path.Combine(EudcFolder, "A - コピー (3).EUF")))
+            f.RadioButton_CopyB.Checked = True
+            Pick(f.ListBox_B, "EUDC.TTE")
+            f.ButtonAdvance.PerformClick()
+            Assert.Equal({CByte(7)}, File.ReadAllBytes(Path.Combine(Fonts, "EUDC - コピー (2).EUF")))
+            Assert.True(File.Exists(Path.Combine(Fonts, "EUDC - コピー (3).TTE")))
+            Assert.True(File.Exists(Path.Combine(Fonts, "EUDC - コピー (3).EUF")))
         End Using
     End Sub
 
