@@ -470,9 +470,9 @@ Partial Public Class Form1
                 If line.Substring(0, 1) = "#" Then
                 Else
                     ' A data line must be at least seven characters long: a six-character code, a
-                    ' semicolon at index 6, then the description. Lines starting with "#" and
-                    ' empty lines are skipped before this check.
-                    If line.Substring(6, 1) = ";" Then
+                    ' semicolon at index 6, then the description. Lines starting with "#", empty
+                    ' lines and shorter lines are skipped.
+                    If line.Length > 6 AndAlso line.Substring(6, 1) = ";" Then
                         CodeBUFF = line.Substring(0, 6)
                         TextDescBUFF = line.Substring(7, line.Length - 7)
                         OLDStr = ""
