@@ -494,7 +494,7 @@ Partial Public Class FormOptions
 
                     Case ObjColorVal_G < ObjColorVal_B
                         If ObjColorVal_R > ObjColorVal_B Then
-                            rMin = 0 + zDiff_RB
+                            rMin = 0 + zDiff_RG
                             gMin = 0
                             bMin = 0 + zDiff_GB
                             rMax = 255

@@ -419,6 +419,22 @@ Public Class FrameCaptureTests
     End Sub
 
     <Fact>
+    Public Sub LinkingAllThreeColoursLetsRedDownOnlyUntilTheLowestReachesZero()
+        Using f = Started()
+            ' R highest, B in the middle, G lowest: R may fall by 150 at most, to the R-G gap of 50.
+            f.SplitContainer_B.BackColor = Color.FromArgb(200, 150, 180)
+            Dim rMin As Decimal
+            WhenShown(Of FormOptions)(Sub(o)
+                                          ClickOn(o.Button_ColorTrackSync)
+                                          rMin = o.NumericUpDown_R.Minimum
+                                          o.ButtonCancel.PerformClick()
+                                      End Sub)
+            f.ButtonOption1.PerformClick()
+            Assert.Equal(50D, rMin)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AFullPreviewTableDropsItsOldestShotForTheNextOne()
         Using f = Started()
             Dim shot As New Bitmap(8, 8), last As New Bitmap(9, 9)
