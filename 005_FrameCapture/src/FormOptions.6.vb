@@ -225,11 +225,11 @@ Partial Public Class FormOptions
         rectAdjust = New Rectangle(0, 0, 1, 1)
 
         If INNoutSIDE Then
-            rectAdjust = tWdw.targetRectINN(Nothing)
+            rectAdjust = tWdw.targetRectINN(targetWindowHandle)
         ElseIf osVer() = "10" Then  ' GetWindowRectから
-            rectAdjust = WindowHelper.GetWindowRectangle(tWdw.targetHandle)
+            rectAdjust = WindowHelper.GetWindowRectangle(targetWindowHandle)
         Else
-            rectAdjust = tWdw.targetRectOUT(Nothing)  '外枠境界域
+            rectAdjust = tWdw.targetRectOUT(targetWindowHandle)  '外枠境界域
         End If
         Form1.optNUMszW = rectAdjust.Width
         Form1.optNUMszH = rectAdjust.Height
@@ -255,7 +255,7 @@ Partial Public Class FormOptions
             rezult = True
         End If
         ' Close does not end this method. The optional shadow pass below still runs and uses only
-        ' Form1, tWdw and locals.
+        ' Form1, targetWindowHandle and locals.
         Me.Close()
 
         ' The shadow enlargement is offered only for the outer-frame choice and only after the
@@ -315,7 +315,7 @@ Partial Public Class FormOptions
                 ' On these versions the first pass used targetRectOUT, so the window rectangle is
                 ' read again before 10 pixels are added per side. For example, 800×600 at
                 ' (100,100) becomes 820×620 at (90,90).
-                rectAdjust = WindowHelper.GetWindowRectangle(tWdw.targetHandle)
+                rectAdjust = WindowHelper.GetWindowRectangle(targetWindowHandle)
                 rectAdjust.Width += 20
                 rectAdjust.Height += 20
                 rectAdjust.X -= 10
