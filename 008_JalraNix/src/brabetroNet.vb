@@ -85,8 +85,11 @@ Public Class brabetroNet
         Dim uriStr = "http://brabetro.jp/DataTexts/" & filename & ".txt" '製作者サイトの呼び出し元
         Using wc As New System.Net.WebClient()
             wc.Encoding = System.Text.Encoding.UTF8 '★UTF-8で読みこむ時は、この1行が必要！
-            ' A download failure throws from here and is not caught in this method.
-            nettext = wc.DownloadString(uriStr)
+            ' A download failure (an error status or a timeout) leaves nettext "", as offline does.
+            Try
+                nettext = wc.DownloadString(uriStr)
+            Catch ex As System.Net.WebException
+            End Try
         End Using
     End Sub
 

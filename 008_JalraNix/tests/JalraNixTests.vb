@@ -155,6 +155,7 @@ Public Class JalraNixTests
         Assert.Equal(0, RunChild(Scenario(NameOf(BrokenTableFromTheWeb)), NewHome()))
         Assert.Equal(0, RunChild(Scenario(NameOf(NoWebUsesBuiltIn)), NewHome()))
         Assert.Equal(0, RunChild(Scenario(NameOf(SameTableWithCrLfFromTheWeb)), NewHome()))
+        Assert.Equal(0, RunChild(Scenario(NameOf(FailedTextDownloadsUseBuiltIn)), NewHome()))
     End Sub
 
     Public Shared Sub NewerTableFromTheWeb()
@@ -184,6 +185,15 @@ Public Class JalraNixTests
         Web(True, JalraNix.My.Resources.RecommendedFonts)
         Dim f = Start(True)
         Assert.Empty(Shown)
+        Assert.Equal(4, f.DataGridViewEx1.Rows.Count)
+    End Sub
+
+    Public Shared Sub FailedTextDownloadsUseBuiltIn()
+        ' The probe answers, but the version list and the font table are missing (404).
+        Web(True)
+        Directory.Delete(Path.Combine(Home, "web", "brabetro.jp"), True)
+        Dim f = Start(True, DialogResult.No, DialogResult.OK)
+        Assert.Contains(Shown, Function(s) s.StartsWith("インターネット接続をご確認ください"))
         Assert.Equal(4, f.DataGridViewEx1.Rows.Count)
     End Sub
 
