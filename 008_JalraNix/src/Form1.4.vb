@@ -202,7 +202,7 @@ Partial Public Class Form1
         szMsg = "" : msg2 = "" : msgtext1 = msgT2.Replace("する", "します。")       'ダイアログ用メッセージ
 
         ' 初期設定
-        Dim DlSz, SzT As Integer          ' ユニークリスト数、byteの合計
+        Dim DlSz As Integer, SzT As Long  ' ユニークリスト数、byteの合計
         Dim DlSz_1, DlSz_2, DlSz_3 As String    ' 表示用テキスト
         Dim dr As DriveInfo
         Dim SzFree, SzNd As Long                                ' フリー容量、作業容量
@@ -347,8 +347,6 @@ Partial Public Class Form1
                         If matchsw = False Then         ' 重複がないなら
                             ReDim Preserve DfU(DfU.Length)                  '    配列の再定義
                             DfU(DfU.Length - 1) = duptext
-                            ' DszT is an Integer. A running total above 2,147,483,647 bytes raises
-                            ' an OverflowException here.
                             DszT = DszT + CInt(FszT)
                         End If
                     End If

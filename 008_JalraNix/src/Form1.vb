@@ -71,8 +71,8 @@ Private Shared Function SendMessage(ByVal hWnd As HandleRef, ByVal Msg As UInteg
     Dim Icnt As Integer = 0
     Dim Dcnt As Integer = 0
     Dim Pcnt As Integer = 0
-    Dim DszT As Integer = 0
-    Dim PszT As Integer = 0
+    Dim DszT As Long = 0
+    Dim PszT As Long = 0
     Public exFLcnt As Integer = 0
     Public exFDcnt As Integer = 0
     Public myLogFilePath As String = ""

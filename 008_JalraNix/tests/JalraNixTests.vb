@@ -355,6 +355,25 @@ Public Class JalraNixTests
     End Sub
 
     <Fact>
+    Public Sub StartShowsADownloadTotalOverTwoGigabytes()
+        Assert.Equal(0, RunChild(Scenario(NameOf(LargeTotal)), NewHome()))
+    End Sub
+
+    Public Shared Sub LargeTotal()
+        ' Two archives of 1,100,000,000 bytes each.
+        Web(True, BuiltInTable().Replace("2020/04/01", "2099/01/01").Replace(vbTab & "1200" & vbTab, vbTab & "1100000000" & vbTab))
+        Dim f = Start(True, DialogResult.Yes, DialogResult.OK)
+        Tick(f, "DejaVu Sans")
+        Tick(f, "Demo Serif")
+        f.CheckBox1.Checked = True
+        Answer(DialogResult.No)
+        f.ButtonStartDownload.PerformClick()
+        ' With less than 5.5 GB free, the warning names the working space (2.5 times the total) instead.
+        Assert.Contains(Shown, Function(s) (s.StartsWith("処理の開始:") AndAlso s.Contains("2,200,000,000 bytes")) OrElse
+                                           (s.StartsWith("処理を開始できません。") AndAlso s.Contains("5,500,000,000 bytes")))
+    End Sub
+
+    <Fact>
     Public Sub FailedDownloadIsRetriedFromTheMirror()
         Assert.Equal(0, RunChild(Scenario(NameOf(MirrorRetry)), NewHome()))
         Assert.Equal(0, RunChild(Scenario(NameOf(MirrorRetryOfRenamedFiles)), NewHome()))
