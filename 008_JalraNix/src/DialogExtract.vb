@@ -210,7 +210,9 @@ Public Class DialogExtract
                 CompleteZLine(i)
                 MyNewLine(i + 1)
             Next
-            idz = iix
+            ' idz is the last row built. When MyNewLine could not build the next row (its entry had
+            ' not started), a later tick completes this row again and then builds that one.
+            idz = Label_Ls.Length - 1
         End If
         Label1.Text = Lb1
         If (idx = Efn.Length) And DOING Then

@@ -374,6 +374,33 @@ Public Class JalraNixTests
     End Sub
 
     <Fact>
+    Public Sub ExtractionBuildsTheRowOfAnEntryStartedAfterATick()
+        Dim dir As String = NewHome()
+        Dim zip As String = Path.Combine(dir, "abc.zip")
+        Using z As New Ionic.Zip.ZipFile()
+            For Each name In {"a.txt", "b.txt", "c.txt"}
+                z.AddEntry(name, name)
+            Next
+            z.Save(zip)
+        End Using
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
+        Using d As New DialogExtract()
+            GetType(DialogExtract).GetMethod("DialogExtract_Load", flags).Invoke(d, {d, EventArgs.Empty})
+            GetType(DialogExtract).GetField("exP", flags).SetValue(d, dir)
+            Dim tick As MethodInfo = GetType(DialogExtract).GetMethod("Timer1_Tick", flags)
+            Using z = Ionic.Zip.ZipFile.Read(zip)
+                AddHandler z.ExtractProgress, CType(GetType(DialogExtract).GetMethod("zip_ExtractProgress", flags).CreateDelegate(GetType(EventHandler(Of Ionic.Zip.ExtractProgressEventArgs)), d), EventHandler(Of Ionic.Zip.ExtractProgressEventArgs))
+                ' Timer1 ticks after each entry has finished, before the next one has started.
+                AddHandler z.ExtractProgress, Sub(s, e)
+                                                  If e.EventType = Ionic.Zip.ZipProgressEventType.Extracting_AfterExtractEntry Then tick.Invoke(d, {d, EventArgs.Empty})
+                                              End Sub
+                z.ExtractAll(dir)
+            End Using
+            Assert.Equal("# 3　c.txt", d.TableLayoutPanel1.GetControlFromPosition(0, 2).Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FailedDownloadIsRetriedFromTheMirror()
         Assert.Equal(0, RunChild(Scenario(NameOf(MirrorRetry)), NewHome()))
         Assert.Equal(0, RunChild(Scenario(NameOf(MirrorRetryOfRenamedFiles)), NewHome()))
