@@ -200,7 +200,7 @@ Partial Public Class FormTOOL
                     Case g1 < b1
 
                         If r1 > b1 Then
-                            rMin = 0 + ColorDiffAbs_RB
+                            rMin = 0 + ColorDiffAbs_RG
                             gMin = 0
                             bMin = 0 + ColorDiffAbs_GB
 

@@ -209,6 +209,18 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub TheAdjustToolsLinkedRedStopsWhereGreenReachesZero()
+        Using f = T.Started()
+            Dim tool = Opened(Of FormTOOL)(f.Button4)
+            ' Red largest, blue in the middle, green lowest: R-G is 50, R-B is 20.
+            TypedIn(tool.NumericUpDown_R, "200") : TypedIn(tool.NumericUpDown_G, "150") : TypedIn(tool.NumericUpDown_B, "180")
+            tool.Button_ColorTrackSync.PerformClick()
+            Assert.Equal(50D, TypedIn(tool.NumericUpDown_R, "0"))
+            tool.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheAdjustToolShowsTheColourInEverySpaceAndFormat()
         Using f = T.Started()
             ShowSecondPanel(f.Button4)
