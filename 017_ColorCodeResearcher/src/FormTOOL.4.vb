@@ -39,14 +39,19 @@ Partial Public Class FormTOOL
         ' reading of Value rewrites the text ("2" becomes "2.00") and Mono then leaves the caret at 0,
         ' so the caret is put back where the typing left it. Deleting is not handed on: that reading
         ' would put an emptied text's old value back, or "25.00" back for "25."; leaving the box hands
-        ' a KeyUp on instead, so that a delete's mark ends there too.
+        ' a KeyUp on instead, so that a delete's mark ends there too. Where that rewrite leaves the text
+        ' as it was ("6" stays "6"), Mono keeps its own changing-text mark and takes the next typed key
+        ' for its own change, so "64" stayed 6. .NET clears that mark after each rewrite; here each key
+        ' press clears it.
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
             Dim onKeyUp = GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim changingText = GetType(UpDownBase).GetProperty("ChangingText", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Dim boxes As New Stack(Of Control)(Controls.Cast(Of Control)())
             While boxes.Count > 0
                 Dim box As Control = boxes.Pop()
                 For Each child As Control In box.Controls : boxes.Push(child) : Next
                 If TypeOf box Is NumericUpDown Then
+                    AddHandler box.KeyDown, Sub() changingText.SetValue(box, False)
                     AddHandler box.Controls.OfType(Of TextBox)().First().KeyUp,
                         Sub(s, k)
                             If k.KeyCode = Keys.Back OrElse k.KeyCode = Keys.Delete OrElse s.Text = "" Then Exit Sub

@@ -209,6 +209,20 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub TwoDigitsTypedIntoTheAdjustToolsHexBoxesReachTheColour()
+        Using f = T.Started()
+            Dim tool = Opened(Of FormTOOL)(f.Button4)
+            tool.NumericUpDown_Gx.Select()
+            TypedIn(tool.NumericUpDown_Gx, "80", ending:="")
+            tool.NumericUpDown_Bx.Select()
+            TypedIn(tool.NumericUpDown_Bx, "7F", ending:="")
+            tool.NumericUpDown_R.Select()
+            Assert.Equal(Color.FromArgb(127, 128, 127), T.Rgb(tool.Label1.BackColor))
+            tool.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheAdjustToolsLinkedRedStopsWhereGreenReachesZero()
         Using f = T.Started()
             Dim tool = Opened(Of FormTOOL)(f.Button4)
