@@ -388,9 +388,9 @@ Partial Public Class FormOptions
         Dim tgwnd As New WindowController.Window(targetProcessName)
         Dim rec As Rectangle = New Rectangle(Form1.Location, Form1.Size)
         If INNoutSIDE Then
-            rec = tgwnd.targetRectINN(Nothing)
+            rec = tgwnd.targetRectINN(targetWindowHandle)
         ElseIf Form1.OSverSW = "10" And Form1.Win10sw Then
-            rec = WindowHelper.GetWindowRectangle(tgwnd.targetHandle)
+            rec = WindowHelper.GetWindowRectangle(targetWindowHandle)
             If Form1.FormSW Then
                 ' With ww = 8, a target of 800×600 at (100,50) becomes 816×608 at (92,50). Y is
                 ' unchanged, so the extra height is added at the bottom only.
@@ -399,7 +399,7 @@ Partial Public Class FormOptions
                 rec.X -= ww
             End If
         Else
-            rec = tgwnd.targetRectOUT(Nothing)
+            rec = tgwnd.targetRectOUT(targetWindowHandle)
         End If
         If Form1.FormSW = 0 Then
             Form1.optNUMszW = rec.Width

@@ -69,7 +69,7 @@ Partial Public Class Form1
             p.Dispose()
 
             ' A match in this program's own process is ignored. With no match, the form still
-            ' resizes using the last stored targetProcessName, and a beep signals the miss.
+            ' resizes to the foreground window, and a beep signals the miss.
             If Fd Then
                 If targetProcessID <> myProcessID Then form_ResizeMove()
             Else
@@ -105,11 +105,11 @@ Partial Public Class Form1
         ' INNoutSIDE takes precedence over the Windows 10 branch. OSverSW is compared as the
         ' string "10", not as a number.
         If INNoutSIDE Then
-            pwr = wc.targetRectINN(Nothing)
+            pwr = wc.targetRectINN(targetWindowHandle)
         ElseIf OSverSW = "10" Then
-            pwr = WindowHelper.GetWindowRectangle(wc.targetHandle())
+            pwr = WindowHelper.GetWindowRectangle(targetWindowHandle)
         Else
-            pwr = wc.targetRectOUT(Nothing)
+            pwr = wc.targetRectOUT(targetWindowHandle)
         End If
 
 #Region "TRY-out code"

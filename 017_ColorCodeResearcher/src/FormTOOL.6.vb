@@ -13,8 +13,7 @@ Partial Public Class FormTOOL
             nv2RGB()
         End If
 
-        ' Clearing here means a later Leave does not copy again. The next copy needs the box to be
-        ' entered again.
+        ' Clearing here means a later Leave does not copy again. The next key press arms it again.
         NumericGx_Operation = False
     End Sub
 
