@@ -155,7 +155,7 @@ Partial Public Class FormOptions
                         bMax = 255 - absRB
                     Case comG < comB 'g<b
                         If comR > comB Then  'r>b
-                            rMin = 0 + absRB
+                            rMin = 0 + absRG
                             gMin = 0
                             bMin = 0 + absGB
 

@@ -217,6 +217,20 @@ Public Class CallaLinTests
     End Sub
 
     <Fact>
+    Public Sub LinkingAllThreeColoursLetsRedDownOnlyUntilTheLowestReachesZero()
+        Dim f = Started()
+        Dim o = ShowForm(Forms.FormOptions)
+        ' R highest, B in the middle, G lowest: R may fall by 150 at most, to the R-G gap of 50.
+        o.NumericUpDown_R.Value = 200
+        o.NumericUpDown_G.Value = 150
+        o.NumericUpDown_B.Value = 180
+        o.Button_ColorTrackSync.PerformClick()
+        Assert.Equal(50D, o.NumericUpDown_R.Minimum)
+        o.ButtonCancel.PerformClick()
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub OptionsShowAndApplyHoleOrDrawnFrame()
         Dim f = Started()
         f.ToolStripMenuItem_OpCL.PerformClick()
