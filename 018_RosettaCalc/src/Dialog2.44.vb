@@ -157,7 +157,6 @@ Partial Public Class Dialog2
             LBcun.Font = CURfont 'OpTimeForm, 9, myFontStyleへ変更
             ToolTipFont = CURfont
             LBcun.Refresh()
-            CURfont.Dispose()
             If Initialized Then
                 MessageBox.Show("対応フォントが限定される類型選択の変更により" & vbCrLf &
                                 "楔形数字の設定フォントは推奨フォントへ自動的に変更されました。" & vbCrLf & vbCrLf &

@@ -203,6 +203,21 @@ Public Class NumeralOptionsTests
     End Sub
 
     <Fact>
+    Public Sub CuneiformTypeChangeLeavesThePreviewAFontToPaintWith()
+        Dim d = SettingsDialogTests.Settings()
+        Dim was = {d.RBcf10, d.RBcf11, d.RBcf12, d.RBcf13, d.RBcf14, d.RBcf15}.First(Function(r) r.Checked)
+        Try
+            ' No cuneiform font is installed here, so a type change always sets the recommended one.
+            If was Is d.RBcf12 Then d.RBcf10.Checked = True Else d.RBcf12.Checked = True
+            Using bmp As New Drawing.Bitmap(d.LBcun.Width, d.LBcun.Height)
+                d.LBcun.DrawToBitmap(bmp, d.LBcun.ClientRectangle)
+            End Using
+        Finally
+            was.Checked = True
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AryabhataWritesThirtySevenAndAHundredAsChosen()
         SettingsDialogTests.Settings()
         Dim e As String = ""
