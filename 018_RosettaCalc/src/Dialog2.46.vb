@@ -283,7 +283,6 @@ Partial Public Class Dialog2
             baseVariants(2) = "𒋗𒅆"
             greatSigns = {"𒄭", "", "", ""}
             closingSigns(0) = "𒇷𒅎"
-            ReDim Preserve closingSigns(0)
             ReDim Preserve openingSigns(1)
             openingSigns(1) = "𒃲"
         End If

@@ -218,6 +218,20 @@ Public Class NumeralOptionsTests
     End Sub
 
     <Fact>
+    Public Sub CuneiformTooltipsOfUllikummiAAndAssurbanipal()
+        Dim d = SettingsDialogTests.Settings()
+        ' As the dialog builds them for the preview's font (neither font is installed here).
+        Dim build = Sub(opt As Integer(), font As String)
+                        Dim rows(5)() As String
+                        For Each m In {"CuneiOnes_SetToolTips", "CuneiOPTn_SetToolTips"}
+                            d.GetType().GetMethod(m, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(d, {True, opt, rows, font})
+                        Next
+                    End Sub
+        build({0, 1, 0, 0, 0, 0, 0, 0, 1}, "UllikummiA")
+        Assert.EndsWith("    𒇷𒅎", d.ToolTip1.GetToolTip(d.RBcf23))
+    End Sub
+
+    <Fact>
     Public Sub AryabhataWritesThirtySevenAndAHundredAsChosen()
         SettingsDialogTests.Settings()
         Dim e As String = ""
