@@ -337,8 +337,8 @@ Partial Public Class Dialog2
         ReDim rightColumns(3)
         countSigns = {"", "", "", "", "", ""}
         leftColumns(0) = vCNA(wCUN(0))
-        leftColumns(1) = vCNA(wCUN(0))
-        leftColumns(2) = vCNA(wCUN(0))
+        leftColumns(1) = CType(vCNA(wCUN(0)).Clone(), String())
+        leftColumns(2) = CType(vCNA(wCUN(0)).Clone(), String())
         leftColumns(3) = vCNA(wCUN(0))
         rightColumns(0) = unitSigns
         rightColumns(1) = unitSigns

@@ -228,7 +228,12 @@ Public Class NumeralOptionsTests
                         Next
                     End Sub
         build({0, 1, 0, 0, 0, 0, 0, 0, 1}, "UllikummiA")
-        Assert.EndsWith("    𒇷𒅎", d.ToolTip1.GetToolTip(d.RBcf23))
+        Assert.EndsWith("    𒇷𒅎", d.ToolTip1.GetToolTip(d.RBcf23), StringComparison.Ordinal)
+        build({0, 0, 0, 0, 0, 0, 0, 0, 1}, "Assurbanipal")
+        ' The grid: the ones of the table, then the same with 𒄭 for the one.
+        Dim grid = d.ToolTip1.GetToolTip(d.RBcf21).Split({vbNewLine}, StringSplitOptions.None)
+        Assert.StartsWith("𒁹 𒈫 𒐈 𒍝", grid(1), StringComparison.Ordinal)
+        Assert.StartsWith("𒄭 𒈫 𒐈 𒍝", grid(2), StringComparison.Ordinal)
     End Sub
 
     <Fact>
