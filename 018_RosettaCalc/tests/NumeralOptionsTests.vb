@@ -237,6 +237,20 @@ Public Class NumeralOptionsTests
     End Sub
 
     <Fact>
+    Public Sub MarkStylesRunThroughTheirSigns()
+        Dim d = SettingsDialogTests.Settings()
+        For Each c In {d.CBXmk0, d.CBXmk1}
+            Dim styles = c.Items.Cast(Of String)()
+            Assert.Contains("⠚⠁⠃⠉⠙⠑⠋⠛⠓⠊", styles)
+            ' The weekdays in parentheses from 日 and from 月.
+            Assert.Equal(2, styles.Count(Function(s) s.Contains("㈫㈬㈭")))
+        Next
+        For Each run In {"ⓛⓜⓝ", "ΛΜΝ"}
+            Assert.Contains(d.CBXmk1.Items.Cast(Of String)(), Function(s) s.Contains(run))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub AryabhataWritesThirtySevenAndAHundredAsChosen()
         SettingsDialogTests.Settings()
         Dim e As String = ""
