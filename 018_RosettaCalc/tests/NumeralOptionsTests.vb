@@ -245,7 +245,7 @@ Public Class NumeralOptionsTests
             ' The weekdays in parentheses from 日 and from 月.
             Assert.Equal(2, styles.Count(Function(s) s.Contains("㈫㈬㈭")))
         Next
-        For Each run In {"ⓛⓜⓝ", "ΛΜΝ"}
+        For Each run In {"㊻㊼㊽", "ⓛⓜⓝ", "ΛΜΝ", "𝜕𝜖𝜗𝜘𝜙𝜚𝜛"}
             Assert.Contains(d.CBXmk1.Items.Cast(Of String)(), Function(s) s.Contains(run))
         Next
     End Sub
