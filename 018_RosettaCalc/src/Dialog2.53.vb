@@ -590,8 +590,8 @@ Partial Public Class Dialog2
                         DragDropEffects.All)
                     dragging = True
                 End If
+                mouseDownPoint = Point.Empty
             End If
-            mouseDownPoint = Point.Empty
         End If
 
     End Sub
@@ -617,8 +617,8 @@ Partial Public Class Dialog2
                         DragDropEffects.All)
                     dragging = True
                 End If
+                mouseDownPoint = Point.Empty
             End If
-            mouseDownPoint = Point.Empty
         End If
 
     End Sub

@@ -19,12 +19,14 @@ Public Class GridTests
 
     ''' <summary>
     ''' Presses the left key on a cell and moves onto another cell (of the same or the other grid),
-    ''' where the key is let go: the drag runs through the program's own DoDragDrop.
+    ''' where the key is let go: the drag runs through the program's own DoDragDrop. A slow hand first moves
+    ''' one pixel, within the drag box.
     ''' </summary>
-    Private Shared Sub Drag(g As DataGridView, c As Integer, r As Integer, target As DataGridView, tc As Integer, tr As Integer)
+    Private Shared Sub Drag(g As DataGridView, c As Integer, r As Integer, target As DataGridView, tc As Integer, tr As Integer, Optional slow As Boolean = False)
         Dim p = Cell(g, c, r)
         Cursor.Position = g.PointToScreen(p)
         SettingsDialogTests.Raise(g, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
+        If slow Then SettingsDialogTests.Raise(g, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, p.X + 1, p.Y, 0))
         Dim drop = target.PointToScreen(Cell(target, tc, tr))
         Cursor.Position = drop
         Dim released As Boolean = False
@@ -80,6 +82,24 @@ Public Class GridTests
         SettingsDialogTests.Press(d.OK_Button)
         d = SettingsDialogTests.Settings()
         d.TabControl1.SelectedIndex = tab
+    End Sub
+
+    <Fact>
+    Public Sub ADragStartsWhenTheFirstMoveStaysWithinTheDragBox()
+        Dim d = SettingsDialogTests.Settings()
+        Dim tab As Integer = GridTab(d)
+        Dim g3 = d.DataGridView3, g2 = d.DataGridView2
+        SettingsDialogTests.Type(g3, 0, 0, "丙")
+        SettingsDialogTests.Type(g3, 1, 0, "")
+        SettingsDialogTests.Type(g2, 4, 0, "丁")
+        Drag(g3, 0, 0, g3, 1, 0, True)
+        Assert.Equal("丙", Value(g3, 1, 0))
+        Drag(g2, 4, 0, g3, 0, 0, True)
+        Assert.Equal("丁", Value(g3, 0, 0))
+        Assert.Empty(SettingsDialogTests.Errors)
+        ' Hiding the dialog reads the user files back, so nothing typed here stays.
+        d.Hide()
+        SettingsDialogTests.Settings().TabControl1.SelectedIndex = tab
     End Sub
 
     <Fact>
