@@ -1085,8 +1085,8 @@ DoExit:     '（再チェック用ジャンプ先）
                     DataGridViewBA.DoDragDrop(DataGridViewBA.CurrentCell.Value, DragDropEffects.All)
                     dragging = True
                 End If
+                mouseDownPoint = Point.Empty
             End If
-            mouseDownPoint = Point.Empty
         End If
     End Sub
     Private Sub DataGridViewBA_DragEnter(sender As Object, e As DragEventArgs) Handles DataGridViewBA.DragEnter

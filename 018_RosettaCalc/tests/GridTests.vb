@@ -7,8 +7,9 @@ Imports Xunit
 
 ''' <summary>
 ''' The grids of the settings dialog's last tab, the user additions (DataGridView2, UserADD.txt) and
-''' the user dictionary (DataGridView3, UserDic.txt): drag, the clipboard menu and delete-all; and
-''' the complement options of the binary preview.
+''' the user dictionary (DataGridView3, UserDic.txt): drag, the clipboard menu and delete-all; the
+''' drag in the braille words dialog that its 日本語音節 key opens; and the complement options of the
+''' binary preview.
 ''' </summary>
 Public Class GridTests
 
@@ -100,6 +101,22 @@ Public Class GridTests
         ' Hiding the dialog reads the user files back, so nothing typed here stays.
         d.Hide()
         SettingsDialogTests.Settings().TabControl1.SelectedIndex = tab
+    End Sub
+
+    <Fact>
+    Public Sub BrailleWordsStartADragWhoseFirstMoveStaysWithinTheDragBox()
+        Dim d = SettingsDialogTests.Settings()
+        SettingsDialogTests.Modal(Of DialogBrailleAdd)(Sub() SettingsDialogTests.Press(d.ButtonBrailleAdd1),
+            Sub(b)
+                ' The dialog is wider than the test screen: its text columns are brought onto it.
+                b.Left = 0
+                Dim g = b.DataGridViewBA, started As Boolean = False
+                ' A drag that has started asks the grid whether to go on.
+                AddHandler g.QueryContinueDrag, Sub(o, e) started = True
+                Drag(g, 1, 0, g, 2, 0, True)
+                Assert.True(started)
+                SettingsDialogTests.Press(b.Cancel_Button)
+            End Sub)
     End Sub
 
     <Fact>
