@@ -748,12 +748,12 @@ Partial Public Class DialogKeyTop
             ' below.
             strfa = strArrayN(6)
             strna = strArrayN(7)
+        Else
+            DataGridViewSC.RowsDefaultCellStyle.BackColor = Me.LBxL(0).BackColor
+            DataGridViewSC.RowsDefaultCellStyle.ForeColor = Me.LBxL(0).ForeColor
+            DataGridViewSC.DefaultCellStyle.SelectionBackColor = Me.LBxL(0).BackColor
+            DataGridViewSC.DefaultCellStyle.SelectionForeColor = Me.LBxL(0).ForeColor
         End If
-
-        DataGridViewSC.RowsDefaultCellStyle.BackColor = Me.LBxL(0).BackColor
-        DataGridViewSC.RowsDefaultCellStyle.ForeColor = Me.LBxL(0).ForeColor
-        DataGridViewSC.DefaultCellStyle.SelectionBackColor = Me.LBxL(0).BackColor
-        DataGridViewSC.DefaultCellStyle.SelectionForeColor = Me.LBxL(0).ForeColor
 
         ' The table is rebuilt from nothing each time: grid columns first, then the data, the rows
         ' and the columns. It then gets ten string columns named "0" to "9", one for each

@@ -92,6 +92,37 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub TenKeyEditorReopensInTheColoursOfTheSavedScript()
+        Dim f = SettingsDialogTests.Started()
+        Dim d2 = SettingsDialogTests.Settings()
+        Dim was As String = d2.TenKeyTops
+        ' As above, the main form the closed editors leave is put back.
+        Dim mwf = GetType(Application).GetNestedType("MWFThread", BindingFlags.NonPublic)
+        Dim thread = mwf.GetProperty("Current", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim context = mwf.GetProperty("Context", BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Dim before = context.GetValue(thread)
+        Try
+            SettingsDialogTests.Modal(Of DialogKeyTop)(Sub() f.Button_KeyTop.PerformClick(),
+                Sub(k)
+                    SettingsDialogTests.Press(k.RBxL05)
+                    SettingsDialogTests.Press(k.OK_Button)
+                End Sub)
+            ' Reopened, the character grid selects its cells in the colour of the script chosen before.
+            Dim want, seen As Color
+            SettingsDialogTests.Modal(Of DialogKeyTop)(Sub() f.Button_KeyTop.PerformClick(),
+                Sub(k)
+                    want = k.LBxL050.BackColor
+                    seen = k.DataGridViewSC(0, 0).InheritedStyle.SelectionBackColor
+                    SettingsDialogTests.Press(k.OK_Button)
+                End Sub)
+            Assert.Equal(want, seen)
+        Finally
+            d2.TenKeyTops = was
+            context.SetValue(thread, before)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub StringEditorInsertsMarksAndControlsAtTheCaretOfBothBoxes()
         SettingsDialogTests.Started().Button_StringEditor.PerformClick()
         Dim ed = Global.RosettaCalc.My.MyProject.Forms.DialogStringEditor
