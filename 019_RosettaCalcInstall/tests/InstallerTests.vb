@@ -308,6 +308,9 @@ Public Class InstallerTests
         Assert.True(WaitFor(Function() f.IsDisposed))
         ' The installed copy, with nothing beside it but what the install laid out, shows its main window.
         Assert.True(WaitFor(Function() ShowsWindow("RosettaCalc"), 30000))
+        ' Mono writes the program's registry change of its first start 3 s later; ending the program
+        ' in the middle of that write would leave the key's file cut short.
+        Threading.Thread.Sleep(4000)
         AssertStartedAndEnd(launched)
         Assert.True(ShownText("試用期間は只今より【３０日間】です"))
         Assert.True(ShownText("リンクの設定も追加されました"))
