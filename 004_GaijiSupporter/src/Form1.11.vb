@@ -533,6 +533,9 @@ Partial Public Class Form1
         DialogWaiting.ProgressBar1.Minimum = 0
         DialogWaiting.ProgressBar1.Value = 0
 
+        ' The waiting dialog is modeless, so the form takes no input until the scan ends: a switch
+        ' now would reset the table and dictionary that the worker is still filling.
+        Me.Enabled = False
         '非同期時の進捗管理
         DialogWaiting.Show()
 
@@ -710,6 +713,7 @@ Partial Public Class Form1
         '非同期メソッド終了
 
         DialogWaiting.Close()
+        Me.Enabled = True
         ' Focus returns to this form after the dialog closes.
         Me.Activate()
     End Sub

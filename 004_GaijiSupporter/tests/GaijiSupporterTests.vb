@@ -342,6 +342,22 @@ Public Class GaijiSupporterTests
     End Sub
 
     <Fact>
+    Public Sub UndescribedScanTakesNoSwitchUntilItEnds()
+        Setup()
+        File.WriteAllText(Path.Combine(AppRoam, "UserDescriptionTexts", "A.txt"), "U+E001;やまかんむり" & vbCrLf)
+        Using f = Started()
+            f.TabControl1.SelectedIndex = 4
+            Pump(200)
+            f.DGVEx_EUDCfiles.CurrentCell = f.DGVEx_EUDCfiles.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "A").Cells(1)
+            f.RadioButton_UnDescriptions.Checked = True
+            Assert.True(f.BackgroundWorker1.IsBusy)
+            ' A click selects a radio button only when it can be selected.
+            Assert.False(f.RadioButton_Descriptions.CanSelect)
+            Assert.True(WaitFor(Function() f.DGVEx_Description.Columns.Count = 7 AndAlso f.RadioButton_Descriptions.CanSelect, 120000))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HintDialogShowsTheRulesAndASample()
         Setup()
         ' Dialog1 reads the grid of the default Form1, the one that the start makes.
